@@ -1,0 +1,57 @@
+Partial Class frmCompanyParameters
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SdNavigatorBar1 As SD.SDNavigatorBar
+    Friend WithEvents SdStatus1 As SD.SDStatus
+    Friend WithEvents SdValidator1 As SD.SDValidator
+    Friend WithEvents DxErrorProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents pnlHeader As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BLParamBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents DualList2 As MobileAdmin.DualList
+    Friend WithEvents DualList1 As MobileAdmin.DualList
+    Friend WithEvents CompanyTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlProducts As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Par_dfOnAccountMOPTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Par_dfCashMOPTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tbRecMop As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents BLRecMopGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BLRecMopBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BLRecMopGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colfk_Cmp_seq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmp_seq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmp_name As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfk_cura_seq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcura_code1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcura_name1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colcura_dec As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfk_ch_account_no As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colch_name As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfk_ch_account_auxb As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colauxb_name As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfk_mod_code As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colch_aux_type As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Par_InvRemarkMemoExEdit As DevExpress.XtraEditors.MemoExEdit
+    Friend WithEvents colmp_type As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEditType As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents Par_MaxLoggedInDevicesSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents RepositoryItemSpinEditRate As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents colmp_RateFL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmp_RateSL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Wa_name_consignmentTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Invt_nameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents wa_name_ReqtransferTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PhyC_reasonTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents tbParameters As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Par_EnableCounterInvCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Par_EnableCounterInvLabel As System.Windows.Forms.Label
+    Friend WithEvents Par_dfCashMOP2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents tbRetMop As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pnlRetMOP As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BLRetMopGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BLRetMopBindingSource As System.Windows.Forms.BindingSource
+End Class

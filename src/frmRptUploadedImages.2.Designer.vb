@@ -1,0 +1,64 @@
+Partial Class frmRptUploadedImages
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents barManager1 As DevExpress.XtraBars.BarManager
+    Private WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents splitContainer As System.Windows.Forms.SplitContainer
+    Private WithEvents layoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents btnSpecialHook As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents lblNbRows As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents bbiForeign As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiFirstLocal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiSecondLocal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ddbNew As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents pmGoto As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bbiSupplier As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ddbExport As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents pmExport As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bbrPdf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrHtml As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrMht As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrXls As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrXlsx As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrRtf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrText As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnNew As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdInquiry As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grvInquiry As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lciBtnAdd As DevExpress.XtraLayout.LayoutControlItem
+    Private WithEvents layoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lciExport As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciGrdInquiry As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lcibtnNew As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciNbRows As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciBtnSpecialHook As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents pnlPivotGrid As System.Windows.Forms.Panel
+    Private WithEvents splitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents pivotGridControl As DevExpress.XtraPivotGrid.PivotGridControl
+    Friend WithEvents ChartControl As DevExpress.XtraCharts.ChartControl
+    Private WithEvents panelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DropDownButton1 As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents btnGotoMonitoring As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents ceShowRowGrandTotals As DevExpress.XtraEditors.CheckEdit
+    Private WithEvents ceShowColumnGrandTotals As DevExpress.XtraEditors.CheckEdit
+    Private WithEvents ceSelectionOnly As DevExpress.XtraEditors.CheckEdit
+    Private WithEvents ceChartDataVertical As DevExpress.XtraEditors.CheckEdit
+    Private WithEvents checkShowPointLabels As DevExpress.XtraEditors.CheckEdit
+    Private WithEvents comboChartType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ImageCollection1 As DevExpress.Utils.ImageCollection
+    Private WithEvents barButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents barButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents barButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents barButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrDoc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrDocx As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrEpub As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbrXml As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbiPurchaseOrder As DevExpress.XtraBars.BarButtonItem
+
+End Class
