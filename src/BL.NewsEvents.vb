@@ -41,7 +41,7 @@ Public Class BLNewsEvents : Inherits DSInitialization.spwm_NewsEventsDataTable :
             pDataManip = value
         End Set
     End Property
-    Public Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
 
     End Sub

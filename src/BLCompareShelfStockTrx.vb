@@ -90,7 +90,7 @@ Public Class BLCompareShelfStockTrx
         Return Find(strSql, strDefaultQuery)
     End Function
 
-    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil)
+    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil) Implements IMyUtil.InitializeClass
 
     End Sub
 

@@ -86,7 +86,7 @@ Public Class BLGeneralParameters
     ''' <summary>
     ''' Maps the create and update audit roles to this table's gp_ column names for MyUtil.
     ''' </summary>
-    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil)
+    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil) Implements IMyUtil.InitializeClass
 
         Dim State As New SD.ClassManip.TableStatusFields()
         With State

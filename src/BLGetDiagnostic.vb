@@ -158,7 +158,7 @@ Public Class BLGetDiagnostic
         Return Find(strSql, strDefaultQuery)
     End Function
 
-    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil)
+    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil) Implements IMyUtil.InitializeClass
 
     End Sub
 

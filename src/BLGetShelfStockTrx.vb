@@ -103,7 +103,7 @@ Public Class BLGetShelfStockTrx
         Return Find(strSql, strDefaultQuery)
     End Function
 
-    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil)
+    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil) Implements IMyUtil.InitializeClass
 
     End Sub
 

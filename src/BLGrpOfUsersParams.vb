@@ -45,7 +45,7 @@ Public Class BLGrpOfUsersParams
 #End Region
 
 #Region " Class Core "
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
 
@@ -78,7 +78,7 @@ Public Class BLGrpOfUsersParams
         If Me.Rows.Count > 0 Then Return True Else Return False
     End Function
 
-    Public Function Find(ByVal strSql As String, ByVal strDefaultQuery As String) As DataTable
+    Public Function Find(ByVal strSql As String, ByVal strDefaultQuery As String) As DataTable Implements IMyUtil.Find
         Try
             Return DataManip.CreateDisconnectedDataTable("select uid, [User Name], [Is Sql Role]  From " & DataManip.OwnerSP & IIf(pUserTypeSec = UserType.SQL, "vwwm_findUserSecurity ", "vwwm_findProfileGroupUserSecurity ") & strSql & strDefaultQuery & " ORDER BY [Is Sql Role], [User Name] ", CommandType.Text)
         Catch ex As Exception
@@ -87,7 +87,7 @@ Public Class BLGrpOfUsersParams
         End Try
     End Function
 
-    Public Function FindResult(ByVal strSql As String, ByVal strDefaultQuery As String) As DataTable
+    Public Function FindResult(ByVal strSql As String, ByVal strDefaultQuery As String) As DataTable Implements IMyUtil.FindResult
         Return Find(strSql, strDefaultQuery)
     End Function
 

@@ -10,7 +10,7 @@ Public Class BLLoginHistory
     Private pMyUtil As New SD.ClassManip.MyUtil(Me)
     Private CurrentRow As DSInitialization.spwm_LoginHistoryRow
 
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
 

@@ -32,7 +32,7 @@ Public Class BLLoginNames
         pUserTypeSec = UserType
     End Sub
 
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
 

@@ -30,7 +30,7 @@ Public Class BLMenuShortcutsHeader
             pDataManip = Value
         End Set
     End Property
-    Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
     End Sub
 #Region "CRUD"

@@ -17,7 +17,7 @@ Public Class BLModules
     Private pMyUtil As New MyUtil(Me)
     Private CurrentRow As spwm_getModulesRow
 
-    Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
     End Sub
 

@@ -9,6 +9,9 @@ Public Class blMonitoringFilter
     Implements IMyUtil
     Private pMyUtil As New SD.ClassManip.MyUtil(Me)
     Private pDataManip As New DataManip(AppSettings.GetSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements IMyUtil.SetMainSetting
+        pDataManip = New SD.DataManip(SetSettings)
+    End Sub
     Public Property DataManip() As DataManip Implements IMyUtil.DataManip
         Get
             Return pDataManip

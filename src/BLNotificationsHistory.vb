@@ -13,7 +13,7 @@ Public Class BLNotificationsHistory
     Private pDataManip As New SD.DataManip(AppSettings.GetSettings)
 
 #Region "Property"
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
 

@@ -113,7 +113,7 @@ Public Class BLRecMop
     ''' This replaces the DataManip built from AppSettings in the constructor, so later fills and
     ''' saves use these settings.
     ''' </summary>
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
     Public Property DataManip() As SD.DataManip Implements SD.ClassManip.IMyUtil.DataManip

@@ -29,11 +29,11 @@ Public Class BLRegProfiles
         Me.pMyUtil = New SD.ClassManip.MyUtil(Me)
     End Sub
 
-    Public Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         Me.pDataManip = New DataManip(SetSettings)
     End Sub
 
-    Public Property DataManip() As DataManip
+    Public Property DataManip() As DataManip Implements SD.ClassManip.IMyUtil.DataManip
         Get
             Return Me.pDataManip
         End Get
@@ -42,7 +42,7 @@ Public Class BLRegProfiles
         End Set
     End Property
 
-    Public Function DeleteRow(ByVal dr As DataRow) As Boolean
+    Public Function DeleteRow(ByVal dr As DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
         Me.CurrentRow = dr
         Try
             Dim ParamManip As DataParam = Me.pDataManip.CreateParameterManip()

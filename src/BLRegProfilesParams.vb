@@ -62,6 +62,9 @@ Public Class BLRegProfilesParams
         End Set
     End Property
 
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
+        pDataManip = New SD.DataManip(SetSettings)
+    End Sub
     Public Property DataManip As SD.DataManip Implements SD.ClassManip.IMyUtil.DataManip
         Get
             Return pDataManip
@@ -71,7 +74,7 @@ Public Class BLRegProfilesParams
         End Set
     End Property
 
-    Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean
+    Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
         CurrentRow = dr
         Try
             Dim dpManip As SD.DataParam = pDataManip.CreateParameterManip
@@ -92,7 +95,7 @@ Public Class BLRegProfilesParams
     ''' <summary>
     ''' State is ignored. This overload only forwards the profile id.
     ''' </summary>
-    Public Function Fill(ByVal State As SD.MoveCursorStatus, ByVal TrxID As Double) As Boolean
+    Public Function Fill(ByVal State As SD.MoveCursorStatus, ByVal TrxID As Double) As Boolean Implements SD.ClassManip.IMyUtil.Fill
         Return Fill(TrxID)
     End Function
 
@@ -116,7 +119,7 @@ Public Class BLRegProfilesParams
         End Try
     End Function
 
-    Public Function Find(ByVal strSql As String, ByVal strDefaultQuery As String) As System.Data.DataTable
+    Public Function Find(ByVal strSql As String, ByVal strDefaultQuery As String) As System.Data.DataTable Implements SD.ClassManip.IMyUtil.Find
         Return Nothing
     End Function
 
@@ -124,10 +127,10 @@ Public Class BLRegProfilesParams
         Return Find(strSql, strDefaultQuery)
     End Function
 
-    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil)
+    Public Sub InitializeClass(ByVal _MyUtil As SD.ClassManip.MyUtil) Implements SD.ClassManip.IMyUtil.InitializeClass
     End Sub
 
-    Public Function InsertRow(ByVal dr As System.Data.DataRow) As Boolean
+    Public Function InsertRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.InsertRow
         CurrentRow = dr
         Dim dpManip As SD.DataParam = DataManip.CreateParameterManip
         Try
@@ -185,7 +188,7 @@ Public Class BLRegProfilesParams
         Return pMyUtil
     End Function
 
-    Public Function UpdateRow(ByVal dr As System.Data.DataRow) As Boolean
+    Public Function UpdateRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.UpdateRow
         CurrentRow = dr
         Dim dpManip As SD.DataParam = DataManip.CreateParameterManip
         Try

@@ -10,12 +10,15 @@ Inherits DSInitialization.spwm_GetRegProfilesTokensDataTable
 Implements IMyUtil
 #Region " Class Member Declarations "
 Private pDataManip As SD.DataManip
-Dim pMyUtil As MyUtil
+Dim pMyUtil As ClassManip.MyUtil
 Dim CurrentRow As mobileadmin.DSInitialization.spwm_GetRegProfilesTokensRow
 Public Sub New()
   MyBase.new()
   pDataManip = New SD.DataManip(AppSettings.GetSettings)
-  pMyUtil = New MyUtil(Me)
+  pMyUtil = New ClassManip.MyUtil(Me)
+End Sub
+Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements ClassManip.IMyUtil.SetMainSetting
+  pDataManip = New SD.DataManip(SetSettings)
 End Sub
 Public Property DataManip() As DataManip Implements ClassManip.IMyUtil.DataManip
   Get

@@ -17,7 +17,7 @@ Public Class BLRetMop
         pMyUtil = New SD.ClassManip.MyUtil(Me)
     End Sub
 
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
 
     End Sub

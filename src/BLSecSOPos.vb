@@ -19,6 +19,9 @@ Public Class BLSecSOPos
     End Sub
 
 
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
+        pDataManip = New SD.DataManip(SetSettings)
+    End Sub
     Public Property DataManip() As SD.DataManip Implements SD.ClassManip.IMyUtil.DataManip
         Get
             Return pDataManip

@@ -31,7 +31,7 @@ Public Class BLShelfStockTemplateDetail
     ''' Only the connection settings change here. The company sequence sent to the procedures
     ''' still comes from AppSettings.
     ''' </summary>
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
 
         pDataManip = New SD.DataManip(SetSettings)
 

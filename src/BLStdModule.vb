@@ -23,7 +23,7 @@ Public Class BLStdModule
 
     Private pMyUtil As New MyUtil(Me)
 
-    Public Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
     End Sub
 

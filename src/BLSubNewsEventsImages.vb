@@ -44,7 +44,7 @@ Public Class BLSubNewsEventsImages
         Me.pMyUtil = New ClassManip.MyUtil(Me)
         pNewsServices = ScreenType
     End Sub
-    Public Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements ClassManip.IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
     End Sub
 

@@ -31,7 +31,7 @@ Public Class BLCompanyParameters
     ''' Replaces the data access object used by Fill, InsertRow, UpdateRow and DeleteRow for all
     ''' later calls.
     ''' </summary>
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
 
@@ -288,7 +288,7 @@ Public Class BLCompanyParameters
 
     End Function
 
-    Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean
+    Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
         CurrentRow = dr
 
         Try
@@ -316,7 +316,7 @@ Public Class BLCompanyParameters
     ''' Returns the same MyUtil instance created in the constructor, so LastQueryRowCount and status
     ''' fields set through it persist between calls.
     ''' </summary>
-    Public Function MyUtil() As SD.ClassManip.MyUtil
+    Public Function MyUtil() As SD.ClassManip.MyUtil Implements SD.ClassManip.IMyUtil.MyUtil
         Return pMyUtil
     End Function
 

@@ -34,7 +34,7 @@ Public Class BlReportLayoutByMenu
   ''' <summary>
   ''' Each call replaces the current DataManip with a new one built from the given settings.
   ''' </summary>
-  Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+  Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
     Me.pDataManip = New SD.DataManip(SetSettings)
   End Sub
 

@@ -46,7 +46,7 @@ Public Class BlSubNewsEvents
     ''' <summary>
     ''' Only the connection settings are replaced. The screen type and pMyUtil are kept.
     ''' </summary>
-    Public Sub SetMainSetting(ByVal SetSettings As MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As MainSettings) Implements ClassManip.IMyUtil.SetMainSetting
         pDataManip = New DataManip(SetSettings)
     End Sub
 

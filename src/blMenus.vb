@@ -7,6 +7,9 @@ Imports SD.Util.MyUtil
 Public Class blMenus
     Implements SD.ClassManip.IMyUtil
     Private pDataManip As SD.DataManip
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
+        pDataManip = New SD.DataManip(SetSettings)
+    End Sub
     Public Property DataManip() As SD.DataManip Implements SD.ClassManip.IMyUtil.DataManip
         Get
             Return pDataManip

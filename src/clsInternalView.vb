@@ -32,7 +32,7 @@ Public Class BLMenuShortcutsDetail
     ''' Later calls use the new connection settings. Company sequence parameters still come from
     ''' AppSettings.GetSettings, not from SetSettings.
     ''' </summary>
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
     Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
@@ -214,7 +214,7 @@ Public Class BLMenuSecurity
         pMyUtil = New SD.ClassManip.MyUtil(Me)
 
     End Sub
-    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings)
+    Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
         pDataManip = New SD.DataManip(SetSettings)
     End Sub
     Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
