@@ -17,31 +17,36 @@ Namespace SD
         CommercialCode = 9
     End Enum
 
+    ''' <summary>
+    ''' The form's state, as FormManagement runs it: browsing (0, under the many names the forms
+    ''' test), editing the current record (1) and adding a new one (Insert, 2).
+    ''' </summary>
     Public Enum FormManagementStatus
         None = 0
-        Add
-        AddMode
-        BeforeEdit
-        Browse
-        BrowseMode
-        Consulting
-        DefaultMode
-        Edit
-        EditMode
-        EditOrDelete
-        FindStatus
-        Modify
-        Show
-        View
+        Browse = 0
+        BrowseMode = 0
+        View = 0
+        Consulting = 0
+        DefaultMode = 0
+        FindStatus = 0
+        Show = 0
+        Add = 0
+        AddMode = 0
+        Modify = 0
+        Edit = 1
+        EditMode = 1
+        EditOrDelete = 1
+        BeforeEdit = 1
+        Insert = 2
     End Enum
 
+    ''' <summary>What the form does with its record: not editing (0) or adding/editing (1).</summary>
     Public Enum FormActionStatus
-        None = 0
-        Browse
-        Delete
-        EditRecord
-        Update
-        View
+        Browse = 0
+        Delete = 0
+        View = 0
+        Update = 1
+        EditRecord = 1
     End Enum
 
     Public Enum ActionFromChild

@@ -283,12 +283,15 @@ Namespace SD
             End If
         End Sub
 
-        ''' <summary>Writes Server, Database and UserName back into the program's user settings and saves them.</summary>
-        Public Sub SaveSettings()
+        ''' <summary>
+        ''' Keeps Server, Database and UserName in the program's user settings (those LoadSettings
+        ''' was given) and saves them; the session's own values stay as they are.
+        ''' </summary>
+        Public Sub SaveConnectionSettings(ByVal Server As String, ByVal Database As String, ByVal UserName As String)
             If pStoredSettings Is Nothing Then Exit Sub
-            If pStoredSettings.Properties("Server") IsNot Nothing Then pStoredSettings("Server") = pServer
-            If pStoredSettings.Properties("Database") IsNot Nothing Then pStoredSettings("Database") = pDatabase
-            If pStoredSettings.Properties("UserName") IsNot Nothing Then pStoredSettings("UserName") = pUserName
+            If pStoredSettings.Properties("Server") IsNot Nothing Then pStoredSettings("Server") = Server
+            If pStoredSettings.Properties("Database") IsNot Nothing Then pStoredSettings("Database") = Database
+            If pStoredSettings.Properties("UserName") IsNot Nothing Then pStoredSettings("UserName") = UserName
             pStoredSettings.Save()
         End Sub
 

@@ -2,7 +2,8 @@
 -- Booleans are TINYINT(1) (they reach the program as Boolean). Keys the database makes are
 -- AUTO_INCREMENT; keys the program makes come from sd_Sequences (MyUtil.GetSequence).
 --
---   SD's own:            sd_Sequences, sd_Users (users and roles, the sysusers of SQL Server)
+--   SD's own:            sd_Sequences, sd_Users (users and roles, the sysusers of SQL Server),
+--                        sd_Favorites
 --   modules and menus:   sdn_Modules, sdn_SubModules, sdn_Menus, sdn_MenuSecurity,
 --                        sdn_StdReports, sdn_StdSubReports (the shipped report catalogue),
 --                        swm_ReportLayout, sdn_SubReportLayout (report layouts per company)
@@ -27,12 +28,25 @@ CREATE TABLE sd_Sequences (
     PRIMARY KEY (seq_table, seq_cmp_seq)
 );
 
--- Users and roles of the program (issqlrole 0 user, 1 role); a user's role is usr_role.
+-- Users and roles of the program (issqlrole 0 user, 1 role); a user's role is usr_role, an
+-- administrator (usr_IsAdmin) has every right on every menu.
 CREATE TABLE sd_Users (
-    uid       SMALLINT NOT NULL PRIMARY KEY,
-    usrname   VARCHAR(128) NOT NULL UNIQUE,
-    issqlrole INT NOT NULL DEFAULT 0,
-    usr_role  VARCHAR(128) NULL
+    uid         SMALLINT NOT NULL PRIMARY KEY,
+    usrname     VARCHAR(128) NOT NULL UNIQUE,
+    issqlrole   INT NOT NULL DEFAULT 0,
+    usr_role    VARCHAR(128) NULL,
+    usr_IsAdmin TINYINT(1) NOT NULL DEFAULT 0
+);
+
+-- The forms a user keeps among the favourites of a module.
+CREATE TABLE sd_Favorites (
+    fav_id       INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    fav_cmp_seq  INT NOT NULL,
+    fav_username VARCHAR(128) NOT NULL,
+    fav_module   VARCHAR(100) NOT NULL,
+    fav_form     VARCHAR(200) NOT NULL,
+    fav_title    VARCHAR(200) NULL,
+    UNIQUE KEY ux_sd_Favorites (fav_cmp_seq, fav_username, fav_module, fav_form)
 );
 
 -- ---------------------------------------------------------------------------------------------

@@ -13,21 +13,21 @@
 --   * Table-valued parameters arrive as JSON text (an array of row objects keyed by column name),
 --     read with JSON_TABLE. A caller's WHERE fragment (@strAnd) goes through sqlserver_fragment().
 --
--- For the start-up classes of SD (SDLogin, SDSelectCompany, SDCommon, Upgrade, SDMenuSecurity):
---   spsd_GetLoginNames()                      usrname: the users one may log in as
---   spsd_GetUser(strUserName)                 usrname, usr_role (MainSettings.Role)
---   spsd_GetCompanies(strUserName)            cmp_seq, cmp_code, cmp_name, cmp_address, cmp_tel,
---                                             cmp_vatregno, one row per company
---   spsd_GetCommonValues(intCmpSeq)           FirstLocal, FirstLocalDecimal, SecondLocal,
---                                             SecondLocalDecimal (MainSettings.Currency)
---   spsd_GetUpgradeRelease(strSubModuleName)  MaxVersion, MinVersion, RevVersion of the program's
---                                             database definitions (MainSettings.UpgradeRelease)
---   spsd_GetUserMenuSecurity(intCmpSeq, strUserName, strSubModuleName)
---                                             one row per menu of the program: mnu_id, fk_mnu_id,
---                                             mnu_name, mnu_title, mnu_controlname, sec_viewing,
---                                             sec_adding, sec_editing, sec_deleting, sec_printing
---                                             (the user's and the user's role's rights together;
---                                             0 where none), MainSettings.MenuSecurity
+-- For the start-up and report classes of SD (SDLogin, SDSelectCompany, SDCommon, Upgrade,
+-- SDMenuSecurity, SDFavorites, ReportManip):
+--   spsd_GetDBVersion(strModuleName)          MaxVersion, MinVersion, RevVersion: the version of the
+--                                             program's database definitions (MainSettings.UpgradeRelease)
+--   spsd_GetUserRole(strUserName)             Role ('' when none; MainSettings.Role)
+--   spsd_GetCompanies(strUserName)            CmpSeq, CmpCode, CmpName, CmpAddress, CmpTel, CmpVatRegNo,
+--                                             FirstLocal, FirstLocalDecimal, SecondLocal, SecondLocalDecimal
+--   spsd_GetUserMenuSecurity(intCmpSeq, strUserName, strRole, strSubModule)
+--                                             one row per menu of the sub-module: mnu_id, mnu_name,
+--                                             mnu_controlname, fk_mnu_id, sec_viewing, sec_adding,
+--                                             sec_editing, sec_deleting, sec_printing (MainSettings.MenuSecurity)
+--   spsd_GetReportLayoutByMenu(strMenuName, intCmpSeq)
+--                                             rptseq, rpttitle, rptpath, rptdatasrc, rptorder
+--   spsd_AddFavorite(intCmpSeq, strUserName, strModuleName, strFormName, strTitle)
+--                                             scalar 1 added, 0 already there
 -- and for SD itself: spsd_GetSequence(strTableName, intCmpSeq) (MyUtil.GetSequence),
 -- spsd_GetBeginFiscalYear(intCmpSeq, dteDate) (MainSettings.GetBeginFiscalYearByDate).
 --
@@ -62,60 +62,82 @@ BEGIN
 END
 //
 
-CREATE PROCEDURE spsd_GetLoginNames()
+CREATE PROCEDURE spsd_GetDBVersion(IN strModuleName VARCHAR(100))
 BEGIN
-    SELECT usrname FROM sd_Users WHERE issqlrole = 0 ORDER BY usrname;
+    SELECT smod_major AS MaxVersion, smod_minor AS MinVersion, smod_revision AS RevVersion
+      FROM sdn_SubModules WHERE smod_name = strModuleName;
 END
 //
 
-CREATE PROCEDURE spsd_GetUser(IN strUserName VARCHAR(128))
+CREATE PROCEDURE spsd_GetUserRole(IN strUserName VARCHAR(128))
 BEGIN
-    SELECT usrname, usr_role FROM sd_Users WHERE usrname = strUserName AND issqlrole = 0;
+    SELECT IFNULL((SELECT usr_role FROM sd_Users WHERE usrname = strUserName AND issqlrole = 0), '') AS Role;
 END
 //
 
 CREATE PROCEDURE spsd_GetCompanies(IN strUserName VARCHAR(128))
 BEGIN
-    SELECT cmp_seq, cmp_code1 AS cmp_code, cmp_name1 AS cmp_name, cmp_address, cmp_tel, cmp_vatregno
-      FROM erp_Company
-     ORDER BY cmp_seq;
-END
-//
-
-CREATE PROCEDURE spsd_GetCommonValues(IN intCmpSeq INT)
-BEGIN
-    SELECT fl.cura_code1 AS FirstLocal, fl.cura_dec AS FirstLocalDecimal,
+    SELECT c.cmp_seq AS CmpSeq, c.cmp_code1 AS CmpCode, c.cmp_name1 AS CmpName, c.cmp_address AS CmpAddress,
+           c.cmp_tel AS CmpTel, c.cmp_vatregno AS CmpVatRegNo,
+           fl.cura_code1 AS FirstLocal, fl.cura_dec AS FirstLocalDecimal,
            sl.cura_code1 AS SecondLocal, sl.cura_dec AS SecondLocalDecimal
       FROM erp_Company c
       LEFT JOIN erp_Currency fl ON fl.cura_seq = c.cmp_cura_seq_fl
       LEFT JOIN erp_Currency sl ON sl.cura_seq = c.cmp_cura_seq_sl
-     WHERE c.cmp_seq = intCmpSeq;
+     ORDER BY c.cmp_code1;
 END
 //
 
-CREATE PROCEDURE spsd_GetUpgradeRelease(IN strSubModuleName VARCHAR(100))
+-- Each right is the user's own row's, else the role's, else 0; an administrator has them all.
+CREATE PROCEDURE spsd_GetUserMenuSecurity(IN intCmpSeq INT, IN strUserName VARCHAR(128), IN strRole VARCHAR(128), IN strSubModule VARCHAR(100))
 BEGIN
-    SELECT smod_major AS MaxVersion, smod_minor AS MinVersion, smod_revision AS RevVersion
-      FROM sdn_SubModules WHERE smod_name = strSubModuleName;
-END
-//
-
-CREATE PROCEDURE spsd_GetUserMenuSecurity(IN intCmpSeq INT, IN strUserName VARCHAR(128), IN strSubModuleName VARCHAR(100))
-BEGIN
-    SELECT m.mnu_id, m.fk_mnu_id, m.mnu_name, m.mnu_title, m.mnu_controlname,
-           CAST(IFNULL(MAX(s.sec_viewing), 0) AS INT) AS sec_viewing,
-           CAST(IFNULL(MAX(s.sec_adding), 0) AS INT) AS sec_adding,
-           CAST(IFNULL(MAX(s.sec_editing), 0) AS INT) AS sec_editing,
-           CAST(IFNULL(MAX(s.sec_deleting), 0) AS INT) AS sec_deleting,
-           CAST(IFNULL(MAX(s.sec_printing), 0) AS INT) AS sec_printing
+    DECLARE v_admin INT DEFAULT 0;
+    SELECT IFNULL(MAX(usr_IsAdmin), 0) INTO v_admin FROM sd_Users WHERE usrname = strUserName AND issqlrole = 0;
+    SELECT m.mnu_id, m.mnu_name, m.mnu_controlname, m.fk_mnu_id,
+           CAST(CASE WHEN v_admin = 1 THEN 1 ELSE COALESCE(u.sec_viewing, r.sec_viewing, 0) END AS INT) AS sec_viewing,
+           CAST(CASE WHEN v_admin = 1 THEN 1 ELSE COALESCE(u.sec_adding, r.sec_adding, 0) END AS INT) AS sec_adding,
+           CAST(CASE WHEN v_admin = 1 THEN 1 ELSE COALESCE(u.sec_editing, r.sec_editing, 0) END AS INT) AS sec_editing,
+           CAST(CASE WHEN v_admin = 1 THEN 1 ELSE COALESCE(u.sec_deleting, r.sec_deleting, 0) END AS INT) AS sec_deleting,
+           CAST(CASE WHEN v_admin = 1 THEN 1 ELSE COALESCE(u.sec_printing, r.sec_printing, 0) END AS INT) AS sec_printing
       FROM sdn_Menus m
-      JOIN sdn_SubModules sm ON sm.smod_id = m.fk_smod_id AND sm.smod_name = strSubModuleName
-      LEFT JOIN sdn_MenuSecurity s ON s.fk_mnu_id = m.mnu_id AND s.sec_cmp_seq = intCmpSeq
-           AND ((s.sec_type = 0 AND s.sec_code = strUserName)
-             OR (s.sec_type = 1 AND s.sec_code = (SELECT u.usr_role FROM sd_Users u WHERE u.usrname = strUserName AND u.issqlrole = 0)))
+      JOIN sdn_SubModules sm ON sm.smod_id = m.fk_smod_id AND sm.smod_name = strSubModule
+      LEFT JOIN sdn_MenuSecurity u ON u.fk_mnu_id = m.mnu_id AND u.sec_cmp_seq = intCmpSeq
+           AND u.sec_type = 0 AND u.sec_code = strUserName
+      LEFT JOIN sdn_MenuSecurity r ON r.fk_mnu_id = m.mnu_id AND r.sec_cmp_seq = intCmpSeq
+           AND r.sec_type = 1 AND r.sec_code = IFNULL(strRole, '')
      WHERE m.mnu_isdeleted = 0
-     GROUP BY m.mnu_id, m.fk_mnu_id, m.mnu_name, m.mnu_title, m.mnu_controlname, m.mnu_order
      ORDER BY m.mnu_order, m.mnu_id;
+END
+//
+
+-- The active report layouts of a menu (its control name or the layout's menu name): the
+-- company's own, else the standard ones of the shipped catalogue.
+CREATE PROCEDURE spsd_GetReportLayoutByMenu(IN strMenuName VARCHAR(250), IN intCmpSeq INT)
+BEGIN
+    IF EXISTS (SELECT 1 FROM swm_ReportLayout r LEFT JOIN sdn_Menus m ON m.mnu_id = r.menuid
+                WHERE r.rptcmpseq = intCmpSeq AND r.rptActive = 1
+                  AND (r.rptmenuname = strMenuName OR m.mnu_controlname = strMenuName)) THEN
+        SELECT r.rptseq, r.rpttitle, r.rptpath, r.rptdatasrc, r.rptorder
+          FROM swm_ReportLayout r LEFT JOIN sdn_Menus m ON m.mnu_id = r.menuid
+         WHERE r.rptcmpseq = intCmpSeq AND r.rptActive = 1
+           AND (r.rptmenuname = strMenuName OR m.mnu_controlname = strMenuName)
+         ORDER BY r.rptorder, r.rptseq;
+    ELSE
+        SELECT CAST(s.std_rpt_id AS DECIMAL(18,0)) AS rptseq, s.RptTitle AS rpttitle, s.RptPath AS rptpath,
+               s.RptDatasource AS rptdatasrc, s.RptOrder AS rptorder
+          FROM sdn_StdReports s LEFT JOIN sdn_Menus m ON m.mnu_id = s.fk_mnu_id
+         WHERE s.IsDeleted = 0 AND (s.RptMenu = strMenuName OR m.mnu_controlname = strMenuName)
+         ORDER BY s.RptOrder, s.std_rpt_id;
+    END IF;
+END
+//
+
+CREATE PROCEDURE spsd_AddFavorite(IN intCmpSeq INT, IN strUserName VARCHAR(128), IN strModuleName VARCHAR(100),
+                                  IN strFormName VARCHAR(200), IN strTitle VARCHAR(200))
+BEGIN
+    INSERT IGNORE INTO sd_Favorites (fav_cmp_seq, fav_username, fav_module, fav_form, fav_title)
+    VALUES (intCmpSeq, strUserName, strModuleName, strFormName, strTitle);
+    SELECT ROW_COUNT() AS Added;
 END
 //
 

@@ -103,8 +103,8 @@ INSERT INTO erp_SalesActionType (sat_cmp_seq, sat_code, sat_name) VALUES
 -- ---------------------------------------------------------------------------------------------
 -- Users, modules, menus, menu security
 -- ---------------------------------------------------------------------------------------------
-INSERT INTO sd_Users (uid, usrname, issqlrole, usr_role) VALUES
-    (1, 'mobileadmin', 0, 'MobileAdmins'), (2, 'MobileAdmins', 1, NULL), (3, 'supervisor', 0, 'MobileAdmins');
+INSERT INTO sd_Users (uid, usrname, issqlrole, usr_role, usr_IsAdmin) VALUES
+    (1, 'mobileadmin', 0, 'MobileAdmins', 1), (2, 'MobileAdmins', 1, NULL, 0), (3, 'supervisor', 0, 'MobileAdmins', 0);
 
 INSERT INTO swm_ProfileGroups (grp_seq, grp_name) VALUES (1, 'Van Sellers'), (2, 'Pre-Sellers');
 
@@ -166,11 +166,33 @@ INSERT INTO sdn_Menus (mnu_id, fk_smod_id, fk_mnu_id, mnu_name, mnu_title, mnu_c
     (100601, 100, 100600, 'VdraByMonth', 'VDRA By Month', 'MnuVdraByMonth', 1, 2),
     (100602, 100, 100600, 'Diagnostic', 'Diagnostic', 'mnuDiagnostic', 2, 2);
 
--- Every right on the program's menus, in both companies, for the seed login.
+-- The seed login is an administrator (every right); its own rows here are the same, in both companies.
 INSERT INTO sdn_MenuSecurity (sec_cmp_seq, fk_mnu_id, sec_code, sec_type, sec_viewing, sec_adding, sec_editing, sec_deleting, sec_printing)
     SELECT c.cmp_seq, m.mnu_id, 'mobileadmin', 0, 1, 1, 1, 1, 1
       FROM sdn_Menus m CROSS JOIN erp_Company c
      WHERE m.fk_smod_id = 100;
+
+-- The rights of the role MobileAdmins in company 1: everything but deleting.
+INSERT INTO sdn_MenuSecurity (sec_cmp_seq, fk_mnu_id, sec_code, sec_type, sec_viewing, sec_adding, sec_editing, sec_deleting, sec_printing)
+    SELECT 1, m.mnu_id, 'MobileAdmins', 1, 1, 1, 1, 0, 1 FROM sdn_Menus m WHERE m.fk_smod_id = 100;
+
+-- Report layouts of the screens that print, in both companies (rptdatasrc: the procedure the
+-- report reads, called with the screen's parameters).
+INSERT INTO swm_ReportLayout (rptseq, rptcmpseq, menuid, rptmenuname, rpttitle, rptpath, rptdatasrc, rptorder, rptActive,
+                              rptl_addUser, rptl_addDate)
+    SELECT l.rptseq, c.cmp_seq, l.menuid, l.rptmenuname, l.rpttitle, l.rptpath, l.rptdatasrc, 1, 1, 'seed', NOW()
+      FROM erp_Company c CROSS JOIN (
+           SELECT 1 AS rptseq, 100404 AS menuid, 'MnuLoginHistory' AS rptmenuname, 'Login History' AS rpttitle,
+                  'rptLoginHistory.rpt' AS rptpath, 'spwm_LoginHistory' AS rptdatasrc
+           UNION ALL SELECT 2, 100403, 'MnuRptOfflineSyncHistory', 'Offline Sync History', 'rptOfflineSyncHistory.rpt', 'spwm_rptOfflineSyncHistory'
+           UNION ALL SELECT 3, 100301, 'MnuRegistrationsProfiles', 'Registrations Profiles', 'rptRegistrationsProfiles.rpt', 'spwm_GetRegistrationsProfiles'
+           UNION ALL SELECT 4, 100108, 'MnuMenuShortcutsTemplate', 'Menu Shortcuts Template', 'rptMenuShortcuts.rpt', 'spwm_FillMenuShortcutsDetail'
+           UNION ALL SELECT 5, 100501, 'MnuStockCountItemsTemplate', 'Stock Count Items Template', 'rptStockCountItemsTemplate.rpt', 'spwm_FillShelfStockTemplateDetail'
+           UNION ALL SELECT 6, 100502, 'MnuRptShelfCount', 'Shelf Count Comparison', 'rptCompareShelfStockTrx.rpt', 'spwm_CompareShelfStockTrx'
+           UNION ALL SELECT 7, 100401, 'frmrptSalesmanLocation', 'Salesman CheckIn', 'rptSalesmanLocation.rpt', 'spwm_rptSalesmanLocation') l;
+
+INSERT INTO sd_Sequences (seq_table, seq_cmp_seq, seq_value)
+    SELECT 'swm_ReportLayout', cmp_seq, 7 FROM erp_Company;
 
 -- ---------------------------------------------------------------------------------------------
 -- Parameters
