@@ -124,12 +124,11 @@ Namespace SD.ClassManip
         End Sub
 
         ''' <summary>
-        ''' The row's value of the column as it stands (Original for a deleted row), DBNull when the
-        ''' row has none, so that callers can call ToString on it.
+        ''' The row's value of the column as it stands (while the column is changing: the value before
+        ''' the change), the Original one for a deleted row.
         ''' </summary>
         Public Function GetColumnValue(ByVal Column As DataColumn, ByVal Row As DataRow) As Object
             If Row.RowState = DataRowState.Deleted Then Return Row(Column, DataRowVersion.Original)
-            If Not Row.HasVersion(DataRowVersion.Default) Then Return DBNull.Value
             Return Row(Column)
         End Function
 

@@ -34,7 +34,8 @@
 -- Here too: spwm_GeneralParameters, spwm_UpdateGeneralParameters, spwm_FillCompanyParameters,
 -- spwm_InsertCompanyParameters, spwm_UpdateCompanyParameters, spwm_DeleteCompanyParameters,
 -- spwm_FillRecMop, spwm_InsertRecMop, spwm_UpdateRecMop, spwm_DeleteRecMop, spwm_FillRetMop,
--- spwm_InsertRetMop, spwm_UpdateRetMop, spwm_DeleteRetMop, spwm_Getwservices, spwm_getModules.
+-- spwm_InsertRetMop, spwm_UpdateRetMop, spwm_DeleteRetMop, spwm_Getwservices, spwm_getModules,
+-- spwm_getSecPos, spwm_saveSecSOPos.
 
 DELIMITER //
 
@@ -556,6 +557,39 @@ BEGIN
       JOIN sdn_Modules m ON m.mod_id = s.fk_mod_id
      WHERE m.mod_iscustom = IFNULL(IsCustom, 0) AND s.smod_IsMobile = 1
      ORDER BY mod_order, mod_id, smod_order;
+END
+//
+
+-- ---------------------------------------------------------------------------------------------
+-- Sales-order security of the points of sale (here with SD's table-valued parameter test)
+-- ---------------------------------------------------------------------------------------------
+CREATE PROCEDURE spwm_getSecPos(IN intCmpSeq DECIMAL(18,0))
+BEGIN
+    SELECT ps.ps_cmp_seq AS fk_cmp_seq, ps.ps_code AS fk_ps_code, IFNULL(sp.sp_active, 0) AS sp_active
+      FROM erp_POS ps
+      LEFT JOIN swm_SecSOPos sp ON sp.fk_cmp_seq = ps.ps_cmp_seq AND sp.fk_ps_code = ps.ps_code
+     WHERE ps.ps_cmp_seq = intCmpSeq
+     ORDER BY ps.ps_code;
+END
+//
+
+-- dtSecPos: rows (fk_cmp_seq, fk_ps_code, sp_active) replacing those of their companies; returns 1.
+CREATE PROCEDURE spwm_saveSecSOPos(IN dtSecPos LONGTEXT)
+BEGIN
+    DECLARE EXIT HANDLER FOR SQLEXCEPTION
+    BEGIN
+        ROLLBACK;
+        SELECT 0 AS Saved;
+    END;
+    START TRANSACTION;
+    DELETE FROM swm_SecSOPos
+     WHERE fk_cmp_seq IN (SELECT j.fk_cmp_seq FROM JSON_TABLE(dtSecPos, '$[*]' COLUMNS (fk_cmp_seq INT PATH '$.fk_cmp_seq')) j);
+    INSERT INTO swm_SecSOPos (fk_cmp_seq, fk_ps_code, sp_active)
+    SELECT j.fk_cmp_seq, j.fk_ps_code, IFNULL(j.sp_active, 0) <> 0
+      FROM JSON_TABLE(dtSecPos, '$[*]' COLUMNS (fk_cmp_seq INT PATH '$.fk_cmp_seq', fk_ps_code VARCHAR(3) PATH '$.fk_ps_code',
+                                                 sp_active INT PATH '$.sp_active')) j;
+    COMMIT;
+    SELECT 1 AS Saved;
 END
 //
 

@@ -1,0 +1,33 @@
+''' <summary>
+''' Connects the program's session to the test database: the session the program makes at start-up
+''' (AppSettings.InitializeApplication, which also sets SD.MainSettings.MySettings), pointed at the
+''' database named by MOBILEADMIN_TEST_DB (default mobileadmin_test) on 127.0.0.1 as the seed login
+''' mobileadmin/mobileadmin, company 1.
+''' </summary>
+Friend Module TestDatabase
+
+    Public ReadOnly Property Name() As String
+        Get
+            Dim vName As String = Environment.GetEnvironmentVariable("MOBILEADMIN_TEST_DB")
+            If String.IsNullOrEmpty(vName) Then Return "mobileadmin_test"
+            Return vName
+        End Get
+    End Property
+
+    ''' <summary>The session, connected; made once and reused by every test.</summary>
+    Public Function Connect() As SD.MainSettings
+        If SD.MainSettings.MySettings Is Nothing Then
+            ' AppSettings comes into the program's build with the BL classes; it is reached by name
+            ' so that this file builds before them.
+            Type.GetType("MobileAdmin.AppSettings, MobileAdmin", True).GetMethod("InitializeApplication").Invoke(Nothing, Nothing)
+        End If
+        Dim vSettings As SD.MainSettings = SD.MainSettings.MySettings
+        vSettings.Server = "127.0.0.1"
+        vSettings.Database = Name
+        vSettings.UserName = "mobileadmin"
+        vSettings.UserPassword = "mobileadmin"
+        vSettings.CompanySeq = 1
+        Return vSettings
+    End Function
+
+End Module
