@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 ''' <summary>
 ''' Connects the program's session to the test database: the session the program makes at start-up
 ''' (AppSettings.InitializeApplication, which also sets SD.MainSettings.MySettings), pointed at the
@@ -14,8 +16,18 @@ Friend Module TestDatabase
         End Get
     End Property
 
+    ' Closes the message boxes the program shows on a failure (SD.Util.MyUtil), so that a failing
+    ' test ends with its asserts instead of waiting for a click. The timer ticks in the message
+    ' box's own loop, on the thread of the test that made it.
+    <ThreadStatic> Private pMessageCloser As Timer
+
     ''' <summary>The session, connected; made once and reused by every test.</summary>
     Public Function Connect() As SD.MainSettings
+        If pMessageCloser Is Nothing Then
+            pMessageCloser = New Timer With {.Interval = 200}
+            AddHandler pMessageCloser.Tick, Sub() CloseMessageBoxes()
+            pMessageCloser.Start()
+        End If
         If SD.MainSettings.MySettings Is Nothing Then
             ' AppSettings comes into the program's build with the BL classes; it is reached by name
             ' so that this file builds before them.
@@ -29,5 +41,11 @@ Friend Module TestDatabase
         vSettings.CompanySeq = 1
         Return vSettings
     End Function
+
+    Private Sub CloseMessageBoxes()
+        For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToArray
+            If vForm.Modal AndAlso vForm.GetType.Name.Contains("MessageBox") Then vForm.Close()
+        Next
+    End Sub
 
 End Module
