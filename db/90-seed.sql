@@ -226,6 +226,78 @@ INSERT INTO swm_RecMop (fk_Cmp_seq, mp_name, fk_cura_seq, fk_ch_account_no, fk_c
 INSERT INTO swm_RetMop (fk_Cmp_seq, fk_mod_code, fk_cura_seq) VALUES (1, 'CASH', 1);
 
 -- ---------------------------------------------------------------------------------------------
+-- What the mobiles have sent: two registrations, their logins and synchronisations, check-ins,
+-- sales notes, a request/return, a delivery order, the files uploaded with them, a shelf count
+-- and VDRA transactions
+-- ---------------------------------------------------------------------------------------------
+INSERT INTO swm_RegistrationsProfiles (rg_id, rg_firstname, rg_lastname, rg_username, rg_password, rg_WsName, rg_wsurl,
+                                       rg_email, rg_mobilenbr, rg_createddate, rg_active, rg_devicetoken, rg_devicetype,
+                                       fk_cmp_seq, fk_wa_code, rg_AuxType, fk_aux_id, rg_blocked, rg_SOUsername, fk_ps_code,
+                                       fk_bat_code, rg_NotificationSent, rg_app, pr_id, fk_grp_seq) VALUES
+    (1, 'Karim', 'Haddad', 'karim', 'k1234', 'SellDorWS', 'https://ws.cedar-trading.example/selldor', 'karim@cedar.example',
+     '+961 3 111111', '2024-01-15 09:00:00', 1, 'a1b2c3d4e5f6', 'Android 13', 1, 'W02', 0, 101, 0, 'karim', 'P01', 'SAL', 1,
+     'SellDor', NULL, 1),
+    (2, 'Walid', 'Market', 'market1', 'm1234', 'CaliaWS', 'https://ws.cedar-trading.example/calia', 'walid@market.example',
+     '+961 3 222222', '2024-02-01 10:30:00', 1, 'f6e5d4c3b2a1', 'iPhone 14', 1, 'W01', 2, 201, 0, NULL, 'P01', 'SAL', 0,
+     'Calia', NULL, NULL);
+
+INSERT INTO swm_RegProfilesParams (fk_rg_id, fk_cmp_seq, fk_wa_code, fk_ps_code, fk_bat_code, fk_aux_id, rgp_SOUsername,
+                                   rgp_ProfileDescription, AccCmpSeq, rgp_MachineID, rgp_ShiftNo, rgp_AccessInvoice, rgp_AccessReceipt,
+                                   rgp_AccessSalesOrder, rgp_AccessSalesNote, rgp_printerType, rgp_printerPaperWidth, rgp_defaultCmp,
+                                   rgp_showCust, fk_sal_wa_code) VALUES
+    (1, 1, 'W02', 'P01', 'SAL', 101, 'karim', 'Van seller Beirut', 1, 1, 1, 1, 1, 1, 1, 'Zebra', 80.00, 1, 1, 'W02'),
+    (2, 1, 'W01', 'P01', 'SAL', 201, NULL, 'Customer ordering', 1, NULL, NULL, 0, 0, 1, 0, NULL, NULL, 1, 0, NULL);
+
+INSERT INTO swm_RegProfilesTokens (fk_rg_id, rgt_devicetoken, rgt_devicetype, rgt_Blocked, rgt_date) VALUES
+    (1, 'a1b2c3d4e5f6', 'Android 13', 0, '2024-01-15 09:00:00'),
+    (1, '0ld70k3n', 'Android 11', 1, '2023-06-01 08:00:00'),
+    (2, 'f6e5d4c3b2a1', 'iPhone 14', 0, '2024-02-01 10:30:00');
+
+INSERT INTO swm_LoginHistory (lh_date, lh_username, fk_rg_id, fk_cmp_seq, lh_deviceToken, lh_deviceType, lh_deviceName,
+                              lh_deviceId, lh_app, lh_appVersion, lh_event) VALUES
+    ('2024-03-01 08:05:00', 'karim', 1, 1, 'a1b2c3d4e5f6', 'Android 13', 'Galaxy A54', 'dev-001', 'SellDor', '5.2.0', 'Login'),
+    ('2024-03-01 17:40:00', 'karim', 1, 1, 'a1b2c3d4e5f6', 'Android 13', 'Galaxy A54', 'dev-001', 'SellDor', '5.2.0', 'Logout'),
+    ('2024-03-02 09:15:00', 'market1', 2, 1, 'f6e5d4c3b2a1', 'iPhone 14', 'iPhone', 'dev-002', 'Calia', '2.1.0', 'Login');
+
+INSERT INTO swm_OfflineSyncHistory (fk_rg_id, fk_cmp_seq, fk_aux_id, sh_date, sh_send) VALUES
+    (1, 1, 101, '2024-03-01 08:10:00', 0), (1, 1, 101, '2024-03-01 17:30:00', 1);
+
+INSERT INTO erp_SalesmanCheckInOut (sio_cmp_seq, sio_user, sio_date, sio_type, sio_locationName, sio_longitude, sio_latitude,
+                                    fk_salauxid, fk_auxid) VALUES
+    (1, 'karim', '2024-03-01 09:00:00', 'CheckIn', 'Market One, Hamra', 35.48300000, 33.89600000, 101, 201),
+    (1, 'karim', '2024-03-01 09:40:00', 'CheckOut', 'Market One, Hamra', 35.48300000, 33.89600000, 101, 201),
+    (1, 'karim', '2024-03-01 10:15:00', 'CheckIn', 'City Pharmacy, Verdun', 35.48500000, 33.88100000, 101, 202),
+    (1, 'karim', '2024-03-01 10:50:00', 'CheckOut', 'City Pharmacy, Verdun', 35.48500000, 33.88100000, 101, 202);
+
+INSERT INTO erp_SalesNote (sn_id, sn_cmp_seq, sn_aux_id, sn_date, sn_action_date, sn_title, sn_sat_code, sn_time_spent, sn_note,
+                           sn_cct_serial, sn_adduser, sn_status) VALUES
+    (1, 1, 201, '2024-03-01 09:30:00', '2024-03-05 09:00:00', 'Shelf space', 'VIS', '00:30', 'Asked for a second shelf.', 1, 'karim', 0),
+    (2, 1, 202, '2024-03-01 10:45:00', '2024-03-08 10:00:00', 'New products', 'CAL', '00:15', 'Interested in snacks.', 2, 'karim', 1);
+
+INSERT INTO erp_RequestReturn (rr_id, rr_cmp_seq, rr_aux_id, rr_date, rr_cura_seq, rr_net, rr_netfl, rr_netsl, rr_disc, rr_vat,
+                               rr_remark, rr_adduser, rr_status) VALUES
+    (1, 1, 201, '2024-03-01 09:35:00', 1, 15.00, 15.00, 1342500, 0, 1.65, 'Damaged cans', 'karim', 0);
+
+INSERT INTO erp_DeliveryOrder (do_id, do_cmp_seq, do_aux_id, do_signature_file) VALUES (1, 1, 201, 'sig_do_1.png');
+
+INSERT INTO erp_Attachment (att_cust_note_id, att_cmp_seq, att_cust_aux_id, att_tra_ref_type, att_tra_ref_id, att_cpa_ref_id,
+                            att_type, att_url, att_order) VALUES
+    (1, 1, 201, 0, 0, 0, 'A', 'note_1_shelf.jpg', 1),
+    (1, 1, 201, 0, 0, 0, 'V', 'note_1_memo.wav', 1),
+    (0, 1, 201, 33, 1, 0, 'A', 'return_1_cans.jpg', 1),
+    (0, 1, 201, 0, 0, 1, 'S', 'sig_do_1.png', 1);
+
+INSERT INTO swm_ShelfStockHeader (fk_cmp_seq, ssh_seq, fk_rg_id, fk_cl_aux_id, fk_sal_aux_id, fk_cura_seq, ssh_date, ssh_desc) VALUES
+    (1, 1, 1, 201, 101, 1, '2024-03-01 09:20:00', 'March count'), (1, 2, 1, 201, 101, 1, '2024-03-15 09:20:00', 'Mid-March count');
+
+INSERT INTO swm_ShelfStockDetail (fk_cmp_seq, fk_ssh_seq, ssd_seq, fk_ia_item_id, fk_un_code, ssd_price, ssd_qty, ssd_remark, ssd_barcode) VALUES
+    (1, 1, 1, 1001, 'PCS', 0.75, 24, NULL, '5280000000011'), (1, 1, 2, 1003, 'PCS', 1.25, 10, 'Low', '5280000000035'),
+    (1, 2, 1, 1001, 'PCS', 0.75, 12, NULL, '5280000000011'), (1, 2, 2, 1003, 'PCS', 1.25, 18, NULL, '5280000000035');
+
+INSERT INTO swm_Vdra (vdra_year, vdra_month, vdra_date) VALUES
+    (2024, 1, '2024-01-10 10:00:00'), (2024, 1, '2024-01-20 11:00:00'), (2024, 2, '2024-02-05 09:00:00');
+
+-- ---------------------------------------------------------------------------------------------
 -- The program's login
 -- ---------------------------------------------------------------------------------------------
 CREATE USER IF NOT EXISTS 'mobileadmin'@'localhost' IDENTIFIED BY 'mobileadmin';
