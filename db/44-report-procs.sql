@@ -22,6 +22,8 @@
 -- spwm_GetSalesNotesRequestReturnInquiry / spwm_GetSignatures: the filter values arrive as
 -- quoted lists "'1','2'" (picked in a look-up) or, for customer, contact and action type when
 -- nothing was picked, as a typed name matched as contained text; dates as 'yyyy-MM-dd' ('' = open).
+-- (`Transaction #` is quoted with backticks: db/load.sh's mysql client would take the # inside
+-- brackets for the start of a comment.)
 -- Attachment = an uploaded file exists (erp_Attachment: note id for sales notes, ref type 33 and
 -- id for request/returns, cpa ref id and type S for signatures), as spwm_getUploadedImages reads them.
 --
@@ -124,7 +126,7 @@ BEGIN
 
     IF IFNULL(TrxType, 0) = 1 THEN
         SELECT 1 AS [Type], rr.rr_cmp_seq AS cmp_seq, c.cmp_name1 AS Company, c.cmp_code1 AS [Company Code],
-               rr.rr_id AS Id, rr.rr_id AS [Transaction #], rr.rr_adduser AS [User], cu.aux_name AS [Customer Name],
+               rr.rr_id AS Id, rr.rr_id AS `Transaction #`, rr.rr_adduser AS [User], cu.aux_name AS [Customer Name],
                rr.rr_aux_id AS [Aux Id], rr.rr_date AS [Date], cura.cura_code1 AS Currency,
                rr.rr_cura_seq AS [Currency Seq], cura.cura_dec AS [Currency Dec], rr.rr_net AS Net,
                rr.rr_netfl AS NetFl, rr.rr_netsl AS NetSl, rr.rr_disc AS Disc, rr.rr_vat AS Vat, rr.rr_remark AS Remark,
@@ -148,7 +150,7 @@ BEGIN
          ORDER BY rr.rr_date DESC, rr.rr_id DESC;
     ELSE
         SELECT 0 AS [Type], sn.sn_cmp_seq AS cmp_seq, c.cmp_name1 AS Company, c.cmp_code1 AS [Company Code],
-               sn.sn_id AS Id, sn.sn_id AS [Transaction #], sn.sn_adduser AS [User], cu.aux_name AS [Customer Name],
+               sn.sn_id AS Id, sn.sn_id AS `Transaction #`, sn.sn_adduser AS [User], cu.aux_name AS [Customer Name],
                sn.sn_aux_id AS [Aux Id], sn.sn_date AS [Date], sn.sn_action_date AS [Action Date], sn.sn_title AS Title,
                sat.sat_name AS [Action Type], sn.sn_time_spent AS [Time Spent], sn.sn_note AS Note,
                cct.cct_name AS [Contact Name], sn.sn_cct_serial AS [Contact Id],

@@ -1,34 +1,30 @@
--- Seed rows of the Transaction, Reports, ShelfDor and Tools screens (after 90-seed.sql): mobile
--- profiles with company lines, devices and notifications; login and offline-sync history;
--- uploaded sales notes, request/returns and signed delivery orders with their files; salesman
--- check-ins; item catalogues, stock-count templates and one customer's shelf counts on three
--- dates; VDRA rows over five months. Dates are relative to the day the database is loaded, so the
--- screens' default ranges (this month, this year) show them. No licence rows.
+-- Seed rows of the Transaction, Reports, ShelfDor and Tools screens, added to what 90-seed.sql
+-- already holds of the mobiles' data: more mobile profiles with company lines, devices and
+-- notifications; recent login and offline-sync history; this month's sales notes, request/returns
+-- and signed delivery orders with their files; salesman check-ins; item catalogues, stock-count
+-- templates and one customer's shelf counts on three more dates; VDRA rows over five months.
+-- Dates are relative to the day the database is loaded, so the screens' default ranges (this
+-- month, this year) show them. No licence rows.
 
 -- ---------------------------------------------------------------------------------------------
--- Registration profiles (1: the complete SellDor profile the diagnostic logs in with)
+-- More registration profiles (90-seed.sql has 1 Karim / SellDor and 2 Walid / Calia): a second
+-- SellDor salesman, a JobDor technician and an inactive SellDor profile of company 2
 -- ---------------------------------------------------------------------------------------------
 INSERT INTO swm_RegistrationsProfiles (rg_id, rg_firstname, rg_lastname, rg_username, rg_password, rg_WsName, rg_wsurl,
                                        rg_email, rg_mobilenbr, rg_createddate, rg_active, rg_devicetoken, rg_devicetype,
                                        fk_cmp_seq, fk_wa_code, rg_AuxType, fk_aux_id, rg_blocked, rg_SOUsername,
                                        fk_ps_code, fk_bat_code, rg_NotificationSent, rg_app, pr_id, fk_grp_seq, fk_us_code) VALUES
-    (1, 'Karim', 'Haddad', 'karim', 'k1234', 'SellDorWS', 'https://ws.cedar-trading.example/selldor',
-     'karim@cedar-trading.example', '+961 3 111111', CURDATE() - INTERVAL 60 DAY, 1, 'tok-karim-android-01', 'android 13',
-     1, 'W02', 0, 101, 0, 'karim', 'P01', 'SAL', 1, 'SellDor', NULL, 1, 'karim'),
-    (2, 'Rami', 'Khoury', 'rami', 'r1234', 'SellDorWS', 'https://ws.cedar-trading.example/selldor',
-     'rami@cedar-trading.example', '+961 3 222222', CURDATE() - INTERVAL 45 DAY, 1, 'tok-rami-iphone-01', 'iphone 14',
+    (3, 'Rami', 'Khoury', 'rami', 'r1234', 'SellDorWS', 'https://ws.cedar-trading.example/selldor',
+     'rami@cedar.example', '+961 3 333333', CURDATE() - INTERVAL 45 DAY, 1, 'c3d4e5f6a1b2', 'iPhone 14',
      1, 'W03', 0, 102, 0, 'rami', 'P02', 'SAL', 0, 'SellDor', NULL, 2, 'rami'),
-    (3, 'Walid', 'Market', 'market1', 'm1234', 'CaliaWS', 'https://ws.cedar-trading.example/calia',
-     'walid@market-one.example', '+961 3 333333', CURDATE() - INTERVAL 30 DAY, 1, 'tok-market1-android-01', 'android 12',
-     1, 'W01', 2, 201, 0, 'karim', 'P01', 'SAL', 1, 'Calia', NULL, NULL, NULL),
     (4, 'Nadia', 'Saad', 'nadia', 'n1234', 'JobDorWS', 'https://ws.cedar-trading.example/jobdor',
-     'nadia@cedar-trading.example', '+961 3 444444', CURDATE() - INTERVAL 20 DAY, 1, NULL, NULL,
+     'nadia@cedar.example', '+961 3 444444', CURDATE() - INTERVAL 20 DAY, 1, NULL, NULL,
      1, NULL, 3, 301, 0, NULL, NULL, NULL, 0, 'JobDor', NULL, NULL, NULL),
     (5, 'Omar', 'Fares', 'omar', 'o1234', 'SellDorWS', 'https://ws.cedar-distribution.example/selldor',
-     'omar@cedar-distribution.example', '+961 3 555555', CURDATE() - INTERVAL 10 DAY, 0, 'tok-omar-iphone-01', 'iphone 12',
+     'omar@cedar-distribution.example', '+961 3 555555', CURDATE() - INTERVAL 10 DAY, 0, 'e5f6a1b2c3d4', 'iPhone 12',
      2, 'W02', 0, 111, 0, 'omar', 'P01', 'SAL', 0, 'SellDor', NULL, 1, 'omar');
 
-INSERT INTO swm_RegProfilesParams (rgp_id, fk_rg_id, fk_cmp_seq, fk_wa_code, fk_ps_code, fk_bat_code, fk_aux_id,
+INSERT INTO swm_RegProfilesParams (fk_rg_id, fk_cmp_seq, fk_wa_code, fk_ps_code, fk_bat_code, fk_aux_id,
                                    rgp_SOUsername, rgp_ProfileDescription, AccCmpSeq, rgp_MachineID, rgp_ShiftNo,
                                    rgp_ShowItemAvailableQty, rgp_AccessInvoice, rgp_AccessReceipt, rgp_AccessSalesOrder,
                                    rgp_AccessSalesNote, rgp_AccessTimeSheet, rgp_AccessRequestReturn, rgp_SOPrintLayout,
@@ -36,79 +32,73 @@ INSERT INTO swm_RegProfilesParams (rgp_id, fk_rg_id, fk_cmp_seq, fk_wa_code, fk_
                                    rgp_InvItemsAvQty, JDBrCode, rgp_printerType, rgp_printerPaperWidth, rgp_HideQtyBtnPhyC,
                                    rgp_fdPcWhs, rgp_SDActivateOffline, rgp_OfflinePrintSpc, rgp_defaultCmp,
                                    rgp_MaxOffRecDate, rgp_MaxOffSendDate, rgp_showCust, fk_sal_wa_code) VALUES
-    (1, 1, 1, 'W02', 'P01', 'SAL', 101, 'karim', 'Van seller Beirut', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1, 1, 1, 1, 0,
-     NULL, 'Zebra', 3, 0, 0, 1, 0, 1, CURDATE() - INTERVAL 1 DAY, CURDATE() - INTERVAL 1 DAY, 0, 'W02'),
-    (2, 2, 1, 'W03', 'P02', 'SAL', 102, 'rami', 'Pre-seller Saida', 1, 2, 1, 0, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0, 0, 0,
-     NULL, 'Zebra', 4, 0, 0, 0, 0, 1, NULL, NULL, 0, 'W03'),
-    (3, 3, 1, 'W01', 'P01', 'SAL', 201, 'karim', 'Customer ordering', 1, NULL, NULL, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0, 0,
-     0, NULL, NULL, NULL, 0, 0, 0, 0, 1, NULL, NULL, 1, NULL),
-    (4, 4, 1, NULL, NULL, NULL, 301, NULL, 'Technician', 1, NULL, NULL, 0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0,
+    (3, 1, 'W03', 'P02', 'SAL', 102, 'rami', 'Pre-seller Saida', 1, 2, 1, 0, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0, 0, 0,
+     NULL, 'Zebra', 4, 0, 0, 1, 0, 1, CURDATE() - INTERVAL 1 DAY, CURDATE() - INTERVAL 1 DAY, 0, 'W03'),
+    (4, 1, NULL, NULL, NULL, 301, NULL, 'Technician', 1, NULL, NULL, 0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0,
      'BR1', NULL, NULL, 0, 0, 0, 0, 1, NULL, NULL, 0, NULL),
-    (5, 5, 2, 'W02', 'P01', 'SAL', 111, 'omar', 'Van seller North', 2, 1, 1, 1, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0, 0, 0,
+    (5, 2, 'W02', 'P01', 'SAL', 111, 'omar', 'Van seller North', 2, 1, 1, 1, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0, 0, 0,
      NULL, 'Zebra', 3, 0, 0, 1, 0, 1, NULL, NULL, 0, 'W02');
 
--- Device tokens; the shared tablet moved from Rami to Karim (spwm_BlockOldDeviceTokens blocks the older row).
-INSERT INTO swm_RegProfilesTokens (rgt_id, fk_rg_id, rgt_devicetoken, rgt_devicetype, rgt_Blocked, rgt_date) VALUES
-    (1, 1, 'tok-karim-android-01', 'android 13', 0, CURDATE() - INTERVAL 60 DAY),
-    (2, 2, 'tok-rami-iphone-01', 'iphone 14', 0, CURDATE() - INTERVAL 45 DAY),
-    (3, 2, 'tok-shared-tablet-01', 'android 11', 0, CURDATE() - INTERVAL 40 DAY),
-    (4, 1, 'tok-shared-tablet-01', 'android 11', 0, CURDATE() - INTERVAL 5 DAY),
-    (5, 3, 'tok-market1-android-01', 'android 12', 0, CURDATE() - INTERVAL 30 DAY),
-    (6, 5, 'tok-omar-iphone-01', 'iphone 12', 1, CURDATE() - INTERVAL 10 DAY);
+-- Device tokens; the shared tablet went from Rami to Karim (spwm_BlockOldDeviceTokens blocks Rami's row).
+INSERT INTO swm_RegProfilesTokens (fk_rg_id, rgt_devicetoken, rgt_devicetype, rgt_Blocked, rgt_date) VALUES
+    (3, 'c3d4e5f6a1b2', 'iPhone 14', 0, CURDATE() - INTERVAL 45 DAY),
+    (3, 'b7a8tab1et01', 'Android 11', 0, CURDATE() - INTERVAL 40 DAY),
+    (1, 'b7a8tab1et01', 'Android 11', 0, CURDATE() - INTERVAL 5 DAY),
+    (5, 'e5f6a1b2c3d4', 'iPhone 12', 1, CURDATE() - INTERVAL 10 DAY);
 
 INSERT INTO swm_NotificationsHistory (fk_rg_id, nh_devicetoken, nh_devicetype, nh_AuxType, nh_NotificationSent,
                                       nh_Notification, nh_NotificationSentDate, nh_NotificationSentUser,
                                       nh_NotificationProtocol, nh_NotificationInfo, nh_MobileApp) VALUES
-    (1, 'tok-karim-android-01', 'android 13', 0, 1, 'Your SellDor account is active.', CURDATE() - INTERVAL 59 DAY + INTERVAL 10 HOUR,
+    (1, 'a1b2c3d4e5f6', 'Android 13', 0, 1, 'Your SellDor account is active.', CURDATE() - INTERVAL 59 DAY + INTERVAL 10 HOUR,
      'mobileadmi', '1///karim///k1234///https://ws.cedar-trading.example/selldor///SellDorWS', 'Delivered', 'SellDor'),
-    (3, 'tok-market1-android-01', 'android 12', 2, 1, 'Your Calia account is active.', CURDATE() - INTERVAL 29 DAY + INTERVAL 11 HOUR,
+    (2, 'f6e5d4c3b2a1', 'iPhone 14', 2, 1, 'Your Calia account is active.', CURDATE() - INTERVAL 29 DAY + INTERVAL 11 HOUR,
      'mobileadmi', '1///market1///m1234///https://ws.cedar-trading.example/calia///CaliaWS', 'Delivered', 'Calia'),
-    (1, 'tok-karim-android-01', 'android 13', 0, 1, 'New price list from Monday.', CURDATE() - INTERVAL 3 DAY + INTERVAL 9 HOUR,
+    (1, 'a1b2c3d4e5f6', 'Android 13', 0, 1, 'New price list from Monday.', CURDATE() - INTERVAL 3 DAY + INTERVAL 9 HOUR,
      'mobileadmi', '0', 'Delivered', 'SellDor'),
-    (2, 'tok-rami-iphone-01', 'iphone 14', 0, 0, 'New price list from Monday.', CURDATE() - INTERVAL 3 DAY + INTERVAL 9 HOUR,
+    (3, 'c3d4e5f6a1b2', 'iPhone 14', 0, 0, 'New price list from Monday.', CURDATE() - INTERVAL 3 DAY + INTERVAL 9 HOUR,
      'mobileadmi', '0', 'Device token not registered', 'SellDor');
 
 -- ---------------------------------------------------------------------------------------------
--- Login and offline-sync history (written by the mobile web service)
+-- Recent logins and offline synchronisations (written by the mobile web service)
 -- ---------------------------------------------------------------------------------------------
 INSERT INTO swm_LoginHistory (lh_date, lh_username, fk_rg_id, fk_cmp_seq, lh_deviceToken, lh_deviceType, lh_deviceName,
                               lh_deviceId, lh_app, lh_appVersion, lh_event) VALUES
-    (CURDATE() - INTERVAL 12 DAY + INTERVAL 8 HOUR, 'karim', 1, 1, 'tok-karim-android-01', 'android 13', 'Galaxy A54', 'dev-0001', 'SellDor', '1.0.12', 'Login'),
-    (CURDATE() - INTERVAL 12 DAY + INTERVAL 17 HOUR, 'karim', 1, 1, 'tok-karim-android-01', 'android 13', 'Galaxy A54', 'dev-0001', 'SellDor', '1.0.12', 'Logout'),
-    (CURDATE() - INTERVAL 2 DAY + INTERVAL 8 HOUR, 'karim', 1, 1, 'tok-shared-tablet-01', 'android 11', 'Tab A8', 'dev-0003', 'SellDor', '1.0.12', 'Login'),
-    (CURDATE() - INTERVAL 2 DAY + INTERVAL 9 HOUR, 'rami', 2, 1, 'tok-rami-iphone-01', 'iphone 14', 'iPhone 14', 'dev-0002', 'SellDor', '1.0.12', 'Login'),
-    (CURDATE() - INTERVAL 1 DAY + INTERVAL 10 HOUR, 'market1', 3, 1, 'tok-market1-android-01', 'android 12', 'Redmi 12', 'dev-0004', 'Calia', '2.1.0', 'Login'),
-    (CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR, 'omar', 5, 2, 'tok-omar-iphone-01', 'iphone 12', 'iPhone 12', 'dev-0005', 'SellDor', '1.0.11', 'Login failed'),
-    (CURDATE() + INTERVAL 8 HOUR, 'karim', 1, 1, 'tok-karim-android-01', 'android 13', 'Galaxy A54', 'dev-0001', 'SellDor', '1.0.12', 'Login');
+    (CURDATE() - INTERVAL 12 DAY + INTERVAL 8 HOUR, 'karim', 1, 1, 'a1b2c3d4e5f6', 'Android 13', 'Galaxy A54', 'dev-001', 'SellDor', '5.2.1', 'Login'),
+    (CURDATE() - INTERVAL 12 DAY + INTERVAL 17 HOUR, 'karim', 1, 1, 'a1b2c3d4e5f6', 'Android 13', 'Galaxy A54', 'dev-001', 'SellDor', '5.2.1', 'Logout'),
+    (CURDATE() - INTERVAL 2 DAY + INTERVAL 8 HOUR, 'karim', 1, 1, 'b7a8tab1et01', 'Android 11', 'Tab A8', 'dev-003', 'SellDor', '5.2.1', 'Login'),
+    (CURDATE() - INTERVAL 2 DAY + INTERVAL 9 HOUR, 'rami', 3, 1, 'c3d4e5f6a1b2', 'iPhone 14', 'iPhone 14', 'dev-004', 'SellDor', '5.2.1', 'Login'),
+    (CURDATE() - INTERVAL 1 DAY + INTERVAL 10 HOUR, 'market1', 2, 1, 'f6e5d4c3b2a1', 'iPhone 14', 'iPhone', 'dev-002', 'Calia', '2.1.0', 'Login'),
+    (CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR, 'omar', 5, 2, 'e5f6a1b2c3d4', 'iPhone 12', 'iPhone 12', 'dev-005', 'SellDor', '5.1.9', 'Login failed'),
+    (CURDATE() + INTERVAL 8 HOUR, 'karim', 1, 1, 'a1b2c3d4e5f6', 'Android 13', 'Galaxy A54', 'dev-001', 'SellDor', '5.2.1', 'Login');
 
 INSERT INTO swm_OfflineSyncHistory (fk_rg_id, fk_cmp_seq, fk_aux_id, sh_date, sh_send) VALUES
     (1, 1, 101, CURDATE() - INTERVAL 12 DAY + INTERVAL 8 HOUR, 0),
     (1, 1, 101, CURDATE() - INTERVAL 12 DAY + INTERVAL 17 HOUR, 1),
-    (2, 1, 102, CURDATE() - INTERVAL 2 DAY + INTERVAL 9 HOUR, 0),
+    (3, 1, 102, CURDATE() - INTERVAL 2 DAY + INTERVAL 9 HOUR, 0),
     (1, 1, 101, CURDATE() - INTERVAL 1 DAY + INTERVAL 8 HOUR, 0),
     (1, 1, 101, CURDATE() - INTERVAL 1 DAY + INTERVAL 18 HOUR, 1),
     (5, 2, 111, CURDATE() - INTERVAL 1 DAY + INTERVAL 12 HOUR, 0);
 
 -- ---------------------------------------------------------------------------------------------
--- Uploaded transactions and their files (att_type A image, V voice memo, S signature; bare file
--- names under the general parameters' uploaded images / voice notes folders)
+-- Uploaded transactions of this month and their files (att_type A image, V voice memo, S
+-- signature; bare file names under the general parameters' uploaded images / voice folders)
 -- ---------------------------------------------------------------------------------------------
 INSERT INTO erp_SalesNote (sn_id, sn_cmp_seq, sn_aux_id, sn_date, sn_action_date, sn_title, sn_sat_code, sn_time_spent,
                            sn_note, sn_cct_serial, sn_adduser, sn_status) VALUES
-    (1, 1, 201, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 9 HOUR, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 10 HOUR,
+    (3, 1, 201, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 9 HOUR, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 10 HOUR,
      'Shelf space review', 'VIS', '00:45', 'Asked for a second cola facing near the cashier.', 1, 'karim', 1),
-    (2, 1, 202, CURDATE() + INTERVAL 11 HOUR, CURDATE() + INTERVAL 11 HOUR,
+    (4, 1, 202, CURDATE() + INTERVAL 11 HOUR, CURDATE() + INTERVAL 11 HOUR,
      'Order follow-up', 'CAL', '00:10', 'Pharmacy confirms the chips order for next week.', 2, 'karim', 0),
-    (3, 1, 201, CURDATE() + INTERVAL 15 HOUR, CURDATE() + INTERVAL 16 HOUR,
+    (5, 1, 201, CURDATE() + INTERVAL 15 HOUR, CURDATE() + INTERVAL 16 HOUR,
      'Promotion display', 'VIS', '00:30', 'Promotion stand installed.', 1, 'rami', 0),
-    (4, 2, 211, CURDATE() + INTERVAL 9 HOUR, CURDATE() + INTERVAL 9 HOUR,
+    (6, 2, 211, CURDATE() + INTERVAL 9 HOUR, CURDATE() + INTERVAL 9 HOUR,
      'First visit', 'VIS', '01:00', 'New customer in the north.', 3, 'omar', 0);
 
 INSERT INTO erp_RequestReturn (rr_id, rr_cmp_seq, rr_aux_id, rr_date, rr_cura_seq, rr_net, rr_netfl, rr_netsl, rr_disc,
                                rr_vat, rr_remark, rr_adduser, rr_status) VALUES
-    (1, 1, 201, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 12 HOUR, 1, 30.0000, 30.0000, 2685000.0000, 0, 3.3000,
+    (2, 1, 201, DATE_FORMAT(CURDATE(), '%Y-%m-01') + INTERVAL 12 HOUR, 1, 30.0000, 30.0000, 2685000.0000, 0, 3.3000,
      'Expired cola bottles', 'karim', 1),
-    (2, 1, 202, CURDATE() + INTERVAL 13 HOUR, 1, 14.0000, 14.0000, 1253000.0000, 1.0000, 1.5400,
+    (3, 1, 202, CURDATE() + INTERVAL 13 HOUR, 1, 14.0000, 14.0000, 1253000.0000, 1.0000, 1.5400,
      'Damaged chips box', 'karim', 0);
 
 INSERT INTO erp_DeliveryOrder (do_id, do_cmp_seq, do_aux_id, do_signature_file) VALUES
@@ -116,20 +106,20 @@ INSERT INTO erp_DeliveryOrder (do_id, do_cmp_seq, do_aux_id, do_signature_file) 
 
 INSERT INTO erp_Attachment (att_cust_note_id, att_cmp_seq, att_cust_aux_id, att_tra_ref_type, att_tra_ref_id, att_cpa_ref_id,
                             att_type, att_url, att_order) VALUES
-    (1, 1, 201, 0, 0, 0, 'A', 'sn_1_shelf_1.jpg', 1),
-    (1, 1, 201, 0, 0, 0, 'A', 'sn_1_shelf_2.jpg', 2),
-    (1, 1, 201, 0, 0, 0, 'V', 'sn_1_memo.mp3', 1),
-    (3, 1, 201, 0, 0, 0, 'A', 'sn_3_stand.jpg', 1),
-    (0, 1, 201, 33, 1, 0, 'A', 'rr_1_bottles.jpg', 1),
+    (3, 1, 201, 0, 0, 0, 'A', 'note_3_shelf_1.jpg', 1),
+    (3, 1, 201, 0, 0, 0, 'A', 'note_3_shelf_2.jpg', 2),
+    (3, 1, 201, 0, 0, 0, 'V', 'note_3_memo.wav', 1),
+    (5, 1, 201, 0, 0, 0, 'A', 'note_5_stand.jpg', 1),
+    (0, 1, 201, 33, 2, 0, 'A', 'return_2_bottles.jpg', 1),
     (0, 1, 201, 0, 0, 501, 'S', 'sig_do_501.png', 1);
 
--- Salesman check-ins and check-outs at customers (Salesman CheckIn report).
+-- Yesterday's and today's check-ins and check-outs (Salesman CheckIn report).
 INSERT INTO erp_SalesmanCheckInOut (sio_cmp_seq, sio_user, sio_date, sio_type, sio_locationName, sio_longitude,
                                     sio_latitude, fk_salauxid, fk_auxid) VALUES
-    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 9 HOUR, 'CheckIn', 'Market One, Hamra', 35.48290000, 33.89590000, 101, 201),
-    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 9 HOUR + INTERVAL 40 MINUTE, 'CheckOut', 'Market One, Hamra', 35.48290000, 33.89590000, 101, 201),
-    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR, 'CheckIn', 'City Pharmacy, Verdun', 35.48470000, 33.88510000, 101, 202),
-    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR + INTERVAL 25 MINUTE, 'CheckOut', 'City Pharmacy, Verdun', 35.48470000, 33.88510000, 101, 202),
+    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 9 HOUR, 'CheckIn', 'Market One, Hamra', 35.48300000, 33.89600000, 101, 201),
+    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 9 HOUR + INTERVAL 40 MINUTE, 'CheckOut', 'Market One, Hamra', 35.48300000, 33.89600000, 101, 201),
+    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR, 'CheckIn', 'City Pharmacy, Verdun', 35.48500000, 33.88100000, 101, 202),
+    (1, 'karim', CURDATE() - INTERVAL 1 DAY + INTERVAL 11 HOUR + INTERVAL 25 MINUTE, 'CheckOut', 'City Pharmacy, Verdun', 35.48500000, 33.88100000, 101, 202),
     (1, 'rami', CURDATE() + INTERVAL 10 HOUR, 'CheckIn', 'Corner Shop, Saida', 35.37060000, 33.56300000, 102, 203),
     (2, 'omar', CURDATE() + INTERVAL 9 HOUR, 'CheckIn', 'North Grocery, Tripoli', 35.84420000, 34.43670000, 111, 211);
 
@@ -152,21 +142,21 @@ INSERT INTO swm_ShelfStockTemplateDetail (fk_cmp_seq, fk_sth_seq, std_seq, fk_ia
 
 INSERT INTO sd_Sequences (seq_table, seq_cmp_seq, seq_value) VALUES ('swm_ShelfStockTemplateHeader', 1, 2);
 
--- Market One counted by Karim on three dates.
+-- Market One counted by Karim on three recent dates (90-seed.sql has two older counts, 1 and 2).
 INSERT INTO swm_ShelfStockHeader (fk_cmp_seq, ssh_seq, fk_rg_id, fk_cl_aux_id, fk_sal_aux_id, fk_cura_seq, ssh_date, ssh_desc) VALUES
-    (1, 1, 1, 201, 101, 1, CURDATE() - INTERVAL 20 DAY + INTERVAL 10 HOUR, 'Monthly count'),
-    (1, 2, 1, 201, 101, 1, CURDATE() - INTERVAL 10 DAY + INTERVAL 10 HOUR, 'Mid-month count'),
-    (1, 3, 1, 201, 101, 1, CURDATE() - INTERVAL 1 DAY + INTERVAL 10 HOUR, 'Count before promotion');
+    (1, 3, 1, 201, 101, 1, CURDATE() - INTERVAL 20 DAY + INTERVAL 10 HOUR, 'Monthly count'),
+    (1, 4, 1, 201, 101, 1, CURDATE() - INTERVAL 10 DAY + INTERVAL 10 HOUR, 'Mid-month count'),
+    (1, 5, 1, 201, 101, 1, CURDATE() - INTERVAL 1 DAY + INTERVAL 10 HOUR, 'Count before promotion');
 
 INSERT INTO swm_ShelfStockDetail (fk_cmp_seq, fk_ssh_seq, ssd_seq, fk_ia_item_id, fk_un_code, ssd_price, ssd_qty, ssd_remark, ssd_barcode) VALUES
-    (1, 1, 1, 1001, 'PCS', 0.7500, 18, NULL, '5290001000011'),
-    (1, 1, 2, 1002, 'PCS', 1.5000, 6, NULL, '5290001000028'),
-    (1, 1, 3, 1003, 'PCS', 1.2500, 10, NULL, '5290001000035'),
-    (1, 2, 1, 1001, 'PCS', 0.7500, 9, 'Low stock', '5290001000011'),
-    (1, 2, 2, 1003, 'PCS', 1.2500, 4, NULL, '5290001000035'),
-    (1, 3, 1, 1001, 'PCS', 0.7000, 30, 'Refilled', '5290001000011'),
-    (1, 3, 2, 1002, 'PCS', 1.5000, 12, NULL, '5290001000028'),
-    (1, 3, 3, 1003, 'PCS', 1.2000, 0, 'Out of stock', '5290001000035');
+    (1, 3, 1, 1001, 'PCS', 0.7500, 18, NULL, '5290001000011'),
+    (1, 3, 2, 1002, 'PCS', 1.5000, 6, NULL, '5290001000028'),
+    (1, 3, 3, 1003, 'PCS', 1.2500, 10, NULL, '5290001000035'),
+    (1, 4, 1, 1001, 'PCS', 0.7500, 9, 'Low stock', '5290001000011'),
+    (1, 4, 2, 1003, 'PCS', 1.2500, 4, NULL, '5290001000035'),
+    (1, 5, 1, 1001, 'PCS', 0.7000, 30, 'Refilled', '5290001000011'),
+    (1, 5, 2, 1002, 'PCS', 1.5000, 12, NULL, '5290001000028'),
+    (1, 5, 3, 1003, 'PCS', 1.2000, 0, 'Out of stock', '5290001000035');
 
 -- ---------------------------------------------------------------------------------------------
 -- VDRA rows over the last five months (15, 9, 12, 6 and 3 rows)
