@@ -2,7 +2,7 @@
 -- per-company parameters and device tokens (T1), the profiles to send a push notification to
 -- (T2) and the notifications history (T3). Conventions: the header of 30-core-procs.sql.
 --
--- First, three small functions that 44-report-procs.sql and 45-shelfdor-tools-procs.sql use too:
+-- First, four small functions that 44-report-procs.sql and 45-shelfdor-tools-procs.sql use too:
 --   wm_Bit(x)                 x <> 0 as TINYINT(1), so that a computed flag reaches the program as
 --                             Boolean (MySqlConnector reads TINYINT(1) as Boolean)
 --   wm_InList(value, list)    1 when value is an item of a value list as the screens send them:

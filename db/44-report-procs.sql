@@ -1,20 +1,19 @@
 -- Procedures of the Reports menu (notes/jobs.md §8): the uploaded images / monitoring screen
 -- (R2: sales notes, request/returns and delivery-order signatures, its filter look-ups, saved
--- grid layouts and filter sets, the sub-module executables), the salesman check-in report and its
--- filter look-ups (R1), the offline sync history (R3) and the login history (R4).
+-- grid layouts and filter sets, the sub-module executables), the data of the salesman check-in
+-- report (R1), the offline sync history (R3) and the login history (R4).
 -- Conventions: the header of 30-core-procs.sql; wm_Bit, wm_InList, wm_Contains and wm_InDays
 -- come from 43-transaction-procs.sql.
 --
--- Look-ups of the search/report filter controls (result columns as the screens bind them):
+-- Look-ups of the monitoring screen's search filter (result columns as the screen binds them):
 --   spwm_GetHelpCompany(strCodes, strUserName, strAnd, intMultiSelect)   Code, Name, Seq
 --   spwm_GetHelpCustomer(strCodes, strAnd, intMultiSelect)               Name, ID, [Company Seq]
 --   spwm_GetHelpContacts(strCodes, strAnd, intMultiSelect)               Name, Serial, CustomerID, Customer
 --   spwm_GetHelpActionTypes(strCodes, strAnd, intMultiSelect)            Name, Code, [Company Seq]
 --   spwm_getHelpUser(strCodes, strAnd, intMultiSelect)                   UserName, [User]
---   spwm_GetCompanyMultiSelectHelp(strCodes, strAnd, intMultiSelect)     Seq, Code, Name
---   spwm_GetSIOTypeMultiSelectHelp(strCodes, strAnd, intMultiSelect)     Type, sio_type
---   spwm_GetSalesmanLocationHelp(strSalAuxName)                          ID, Name
---   spwm_GetCustomerLocationHelp(intSalAuxId, strCustAuxName)            ID, Name (the salesman's customers)
+-- (The salesman check-in report's filter look-ups, spwm_GetCompanyMultiSelectHelp,
+-- spwm_GetSIOTypeMultiSelectHelp, spwm_GetSalesmanLocationHelp and spwm_GetCustomerLocationHelp,
+-- are BLHelp's and live with the other look-ups in 40-lookup-procs.sql.)
 -- A multi-select look-up (intMultiSelect 1) lists every row (the help screen filters and ticks
 -- itself); a single one lists the rows whose code or name contains strCodes. strAnd is the
 -- caller's WHERE fragment (aliases rpaux: the customer's third party, cust: the customer).
@@ -355,7 +354,7 @@ END
 //
 
 -- ---------------------------------------------------------------------------------------------
--- Salesman check-in report (R1): data source (report layout rptdatasrc) and filter look-ups
+-- Salesman check-in report (R1): the data source (report layout rptdatasrc)
 -- ---------------------------------------------------------------------------------------------
 -- strCompanySeq, strTrxType: comma lists ('' / NULL = all types); intSalAuxId, intAuxId: NULL or
 -- 0 = all; dtFrom .. dtTill: days. Duration: minutes since the salesman's check-in at the same
@@ -378,52 +377,6 @@ BEGIN
                AND wm_InDays(x.sio_date, dtFrom, dtTill)) s
      WHERE IFNULL(strTrxType, '') = '' OR wm_InList(s.sio_type, strTrxType)
      ORDER BY s.sio_date, s.sio_seq;
-END
-//
-
-CREATE PROCEDURE spwm_GetCompanyMultiSelectHelp(IN strCodes VARCHAR(8000), IN strAnd VARCHAR(8000), IN intMultiSelect INT)
-BEGIN
-    DECLARE v_text VARCHAR(8000) DEFAULT IF(IFNULL(intMultiSelect, 0) = 1, '', IFNULL(strCodes, ''));
-    SET @wm_sql = CONCAT('SELECT c.cmp_seq AS Seq, c.cmp_code1 AS Code, c.cmp_name1 AS Name FROM erp_Company c ',
-                         'WHERE wm_Contains(CONCAT(c.cmp_code1, '' '', c.cmp_name1), ?)', wm_AndFragment(strAnd),
-                         ' ORDER BY c.cmp_code1');
-    PREPARE wm_stmt FROM @wm_sql;
-    EXECUTE wm_stmt USING v_text;
-    DEALLOCATE PREPARE wm_stmt;
-END
-//
-
--- The check-in/out types (the two the mobile writes, and any other found).
-CREATE PROCEDURE spwm_GetSIOTypeMultiSelectHelp(IN strCodes VARCHAR(8000), IN strAnd VARCHAR(8000), IN intMultiSelect INT)
-BEGIN
-    DECLARE v_text VARCHAR(8000) DEFAULT IF(IFNULL(intMultiSelect, 0) = 1, '', IFNULL(strCodes, ''));
-    SET @wm_sql = CONCAT('SELECT t.sio_type AS [Type], t.sio_type FROM (',
-                         'SELECT ''CheckIn'' AS sio_type UNION SELECT ''CheckOut'' ',
-                         'UNION SELECT DISTINCT x.sio_type FROM erp_SalesmanCheckInOut x WHERE IFNULL(x.sio_type, '''') <> '''') t ',
-                         'WHERE wm_Contains(t.sio_type, ?)', wm_AndFragment(strAnd), ' ORDER BY t.sio_type');
-    PREPARE wm_stmt FROM @wm_sql;
-    EXECUTE wm_stmt USING v_text;
-    DEALLOCATE PREPARE wm_stmt;
-END
-//
-
-CREATE PROCEDURE spwm_GetSalesmanLocationHelp(IN strSalAuxName VARCHAR(100))
-BEGIN
-    SELECT a.aux_id AS ID, a.aux_name AS Name
-      FROM erp_Aux a
-     WHERE a.aux_type = 'S' AND wm_Contains(CONCAT(a.aux_id, ' ', a.aux_name), strSalAuxName)
-     ORDER BY a.aux_name, a.aux_id;
-END
-//
-
-CREATE PROCEDURE spwm_GetCustomerLocationHelp(IN intSalAuxId INT, IN strCustAuxName VARCHAR(100))
-BEGIN
-    SELECT a.aux_id AS ID, a.aux_name AS Name
-      FROM erp_Customer cu
-      JOIN erp_Aux a ON a.aux_id = cu.cust_aux_id
-     WHERE (IFNULL(intSalAuxId, 0) = 0 OR cu.cust_sal_aux_id = intSalAuxId)
-       AND wm_Contains(CONCAT(a.aux_id, ' ', a.aux_name), strCustAuxName)
-     ORDER BY a.aux_name, a.aux_id;
 END
 //
 
