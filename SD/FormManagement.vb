@@ -339,8 +339,13 @@ Namespace SD
             pForm.FillBlankInForm()
             pForm.SetupFormLink()
             If pBindingSource IsNot Nothing AndAlso pBindingSource.DataSource IsNot Nothing Then
-                pBindingSource.AddNew()
-                pBindingSource.EndEdit()
+                Dim NewView As DataRowView = TryCast(pBindingSource.AddNew(), DataRowView)
+                If NewView IsNot Nothing Then
+                    NewView.EndEdit()
+                    ShowRow(NewView.Row)
+                Else
+                    pBindingSource.EndEdit()
+                End If
             End If
             SetFormStatus(FormManagementStatus.Insert)
             UpdateStatusInfo()
@@ -370,8 +375,7 @@ Namespace SD
         ''' goes back to browsing and reloads the saved record.
         ''' </summary>
         Private Sub SaveRecord()
-            pOwner.Validate()
-            If pBindingSource IsNot Nothing Then pBindingSource.EndEdit()
+            PushEditorValues()
             If Not pForm.ValidateForm() Then
                 ExpandErrorList()
                 Exit Sub
@@ -572,6 +576,34 @@ Namespace SD
             End If
             Return pLastPKValue
         End Function
+
+        ''' <summary>
+        ''' Moves the binding source onto the row.
+        ''' </summary>
+        Private Sub ShowRow(ByVal Row As DataRow)
+            For i As Integer = 0 To pBindingSource.Count - 1
+                Dim View As DataRowView = TryCast(pBindingSource(i), DataRowView)
+                If View IsNot Nothing AndAlso View.Row Is Row Then
+                    pBindingSource.Position = i
+                    Exit Sub
+                End If
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Validates the focused editor and writes what the bound editors show into the row.
+        ''' </summary>
+        Private Sub PushEditorValues()
+            If pOwner IsNot Nothing Then
+                pOwner.Validate()
+                For Each Ctrl As Control In BoundControls(pOwner)
+                    For Each Item As Binding In Ctrl.DataBindings
+                        If Item.DataSource Is pBindingSource AndAlso Item.IsBinding Then Item.WriteValue()
+                    Next
+                Next
+            End If
+            If pBindingSource IsNot Nothing Then pBindingSource.EndEdit()
+        End Sub
 
         Private Sub RememberPK()
             If pPKColumn Is Nothing Then Exit Sub
