@@ -619,7 +619,7 @@ Namespace SD
 #Region " Locking "
         ''' <summary>
         ''' Makes the editors in the container read-only (Lock True) or editable again; nested
-        ''' panels are followed, grids and user controls are left to the form.
+        ''' panels are followed, grids, trees and user controls are left to the form.
         ''' </summary>
         Public Sub LockUnlockControls(ByVal Container As Control, ByVal Lock As Boolean)
             If Container Is Nothing Then Exit Sub
@@ -628,7 +628,7 @@ Namespace SD
                     CType(Ctrl, BaseEdit).Properties.ReadOnly = Lock
                 ElseIf TypeOf Ctrl Is TextBoxBase Then
                     CType(Ctrl, TextBoxBase).ReadOnly = Lock
-                ElseIf TypeOf Ctrl Is GridControl OrElse TypeOf Ctrl Is UserControl Then
+                ElseIf TypeOf Ctrl Is GridControl OrElse TypeOf Ctrl Is DevExpress.XtraTreeList.TreeList OrElse TypeOf Ctrl Is UserControl Then
                     Continue For
                 ElseIf Ctrl.HasChildren Then
                     LockUnlockControls(Ctrl, Lock)
@@ -872,7 +872,7 @@ Namespace SD
                 Fields = Nothing
             End Try
             Dim Row As DataRow = GetCurrentRow()
-            If Fields Is Nothing OrElse Row Is Nothing OrElse Row.RowState = DataRowState.Deleted OrElse Row.RowState = DataRowState.Detached Then
+            If Row Is Nothing OrElse Row.RowState = DataRowState.Deleted OrElse Row.RowState = DataRowState.Detached Then
                 pStatus.CreatedBy = ""
                 pStatus.CreatedDate = Date.MinValue
                 pStatus.ModifiedBy = ""

@@ -152,6 +152,15 @@ Namespace SD
             End Get
         End Property
 
+        ''' <summary>
+        ''' True once Initialize has given the rows.
+        ''' </summary>
+        Public ReadOnly Property IsInitialized() As Boolean
+            Get
+                Return pTable IsNot Nothing
+            End Get
+        End Property
+
         Friend ReadOnly Property Header() As String
             Get
                 Return pHeader
@@ -433,7 +442,9 @@ Namespace SD
     Friend Class SDHelpList
         Inherits Form
 
+        Private Const TickColumn As String = "Select"
         Private pHelp As SDHelpScreen
+        Private pTable As DataTable
         Private pView As DataView
         Private pSearch As TextBox
         Private pGrid As DataGridView
@@ -472,7 +483,7 @@ Namespace SD
             pGrid.AllowUserToDeleteRows = False
             pGrid.RowHeadersVisible = False
             pGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            pGrid.MultiSelect = Help.MultiSelect
+            pGrid.MultiSelect = False
             If Help.TouchScreen Then pGrid.RowTemplate.Height = 36
             If Help.AutoFitColumn Then pGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
@@ -495,7 +506,19 @@ Namespace SD
             Me.Controls.Add(Top)
             Me.Controls.Add(Bottom)
 
-            pView = New DataView(Help.Table)
+            ' A multi-select list works on a copy with a tick column; row i of the copy is row i
+            ' of the look-up's table.
+            pTable = Help.Table
+            If Help.MultiSelect Then
+                pTable = Help.Table.Copy()
+                pTable.Columns.Add(TickColumn, GetType(Boolean)).DefaultValue = False
+                pTable.Columns(TickColumn).SetOrdinal(0)
+                For Each Row As DataRow In pTable.Rows
+                    Row(TickColumn) = False
+                Next
+                pGrid.ReadOnly = False
+            End If
+            pView = New DataView(pTable)
             pView.RowFilter = SDHelpScreen.ContainsFilter(Help.Table, Filter)
             pGrid.DataSource = pView
             AddHandler pGrid.DataBindingComplete, AddressOf Grid_DataBindingComplete
@@ -524,6 +547,8 @@ Namespace SD
 
         Private Sub Grid_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs)
             For Each Col As DataGridViewColumn In pGrid.Columns
+                Col.ReadOnly = Not (pHelp.MultiSelect AndAlso Col.DataPropertyName = TickColumn)
+                If Col.DataPropertyName = TickColumn Then Continue For
                 Col.Visible = pHelp.IsColumnVisible(Col.DataPropertyName)
                 Dim Width As Integer = pHelp.ColumnWidth(Col.DataPropertyName)
                 If Width > 0 Then
@@ -538,16 +563,28 @@ Namespace SD
             For i As Integer = 0 To pView.Count - 1
                 If String.Equals(pView(i)(pStart.Key).ToString, pStart.Value.ToString, StringComparison.OrdinalIgnoreCase) Then
                     pGrid.ClearSelection()
-                    Dim FirstVisible As DataGridViewColumn = pGrid.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-                    If FirstVisible IsNot Nothing Then pGrid.CurrentCell = pGrid.Rows(i).Cells(FirstVisible.Index)
+                    For Each Col As DataGridViewColumn In pGrid.Columns
+                        If Col.Visible Then
+                            pGrid.CurrentCell = pGrid.Rows(i).Cells(Col.Index)
+                            Exit For
+                        End If
+                    Next
                     pGrid.Rows(i).Selected = True
                     Exit For
                 End If
             Next
         End Sub
 
+        ''' <summary>
+        ''' The look-up table's row for a row of the list (the same row unless multi-select).
+        ''' </summary>
+        Private Function OriginalRow(ByVal Row As DataRow) As DataRow
+            If pTable Is pHelp.Table Then Return Row
+            Return pHelp.Table.Rows(pTable.Rows.IndexOf(Row))
+        End Function
+
         Private Sub Search_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
-            pView.RowFilter = SDHelpScreen.ContainsFilter(pView.Table, pSearch.Text)
+            pView.RowFilter = SDHelpScreen.ContainsFilter(pHelp.Table, pSearch.Text)
         End Sub
 
         Private Sub Search_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
@@ -582,14 +619,19 @@ Namespace SD
         ''' </summary>
         Private Sub Accept()
             If pHelp.OnlyForDisplay Then Exit Sub
+            pGrid.EndEdit()
             pPickedRows.Clear()
-            For Each GridRow As DataGridViewRow In pGrid.SelectedRows
-                pPickedRows.Insert(0, CType(GridRow.DataBoundItem, DataRowView).Row)
-            Next
-            If pPickedRows.Count = 0 AndAlso pGrid.CurrentRow IsNot Nothing Then
-                pPickedRows.Add(CType(pGrid.CurrentRow.DataBoundItem, DataRowView).Row)
+            If pHelp.MultiSelect Then
+                For i As Integer = 0 To pTable.Rows.Count - 1
+                    If CBool(pTable.Rows(i)(TickColumn)) Then pPickedRows.Add(pHelp.Table.Rows(i))
+                Next
             End If
-            If pPickedRows.Count = 0 AndAlso pView.Count = 1 Then pPickedRows.Add(pView(0).Row)
+            If pPickedRows.Count = 0 AndAlso pGrid.SelectedRows.Count > 0 Then
+                pPickedRows.Add(OriginalRow(CType(pGrid.SelectedRows(0).DataBoundItem, DataRowView).Row))
+            ElseIf pPickedRows.Count = 0 AndAlso pGrid.CurrentRow IsNot Nothing Then
+                pPickedRows.Add(OriginalRow(CType(pGrid.CurrentRow.DataBoundItem, DataRowView).Row))
+            End If
+            If pPickedRows.Count = 0 AndAlso pView.Count = 1 Then pPickedRows.Add(OriginalRow(pView(0).Row))
             If pPickedRows.Count = 0 Then Exit Sub
             Me.DialogResult = DialogResult.OK
             Me.Close()

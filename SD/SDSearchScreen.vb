@@ -195,6 +195,8 @@ Namespace SD
             For i As Integer = 0 To pView.Count - 1
                 If String.Equals(pView(i)(pStart.Key).ToString, pStart.Value.ToString, StringComparison.OrdinalIgnoreCase) Then
                     pRecords.CurrentCell = pRecords.Rows(i).Cells(0)
+                    pRecords.ClearSelection()
+                    pRecords.Rows(i).Selected = True
                     Exit For
                 End If
             Next
@@ -306,8 +308,10 @@ Namespace SD
         End Sub
 
         Private Sub Accept()
-            If pRecords.CurrentRow Is Nothing Then Exit Sub
-            pPickedRow = CType(pRecords.CurrentRow.DataBoundItem, DataRowView).Row
+            Dim Picked As DataGridViewRow = pRecords.CurrentRow
+            If pRecords.SelectedRows.Count > 0 Then Picked = pRecords.SelectedRows(0)
+            If Picked Is Nothing Then Exit Sub
+            pPickedRow = CType(Picked.DataBoundItem, DataRowView).Row
             Me.DialogResult = DialogResult.OK
             Me.Close()
         End Sub
