@@ -145,12 +145,19 @@ Namespace SD
             If pErrors.Count = 0 OrElse pErrorBox.Visible Then Exit Sub
             pCollapsedHeight = Me.Height
             pErrorBox.Visible = True
-            Me.Height = pCollapsedHeight + Math.Min(6, pErrors.Count) * pErrorBox.ItemHeight + 8
+            Dim Grow As Integer = Math.Min(6, pErrors.Count) * pErrorBox.ItemHeight + 8
+            ' Not docked, the strip grows upwards so the list stays inside the form.
+            If Me.Dock = DockStyle.None Then
+                Me.Top -= Grow
+                Me.BringToFront()
+            End If
+            Me.Height = pCollapsedHeight + Grow
         End Sub
 
         Friend Sub HideErrorList()
             If Not pErrorBox.Visible Then Exit Sub
             pErrorBox.Visible = False
+            If Me.Dock = DockStyle.None Then Me.Top += Me.Height - pCollapsedHeight
             Me.Height = pCollapsedHeight
         End Sub
 
