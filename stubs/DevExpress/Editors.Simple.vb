@@ -1,0 +1,639 @@
+' Stand-in for the DevExpress WinForms forms, labels, buttons, panels and lists
+' (DevExpress.XtraEditors.XtraForm, XtraUserControl, LabelControl, SimpleButton, CheckButton,
+' DropDownButton, PanelControl, GroupControl, SplitContainerControl, ListBoxControl), built on the
+' matching WinForms controls.
+
+Imports System.ComponentModel
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+
+Namespace Global.DevExpress.XtraEditors
+
+    Public Enum LabelAutoSizeMode
+        [Default]
+        None
+        Horizontal
+        Vertical
+    End Enum
+
+    Public Enum SplitFixedPanel
+        None
+        Panel1
+        Panel2
+    End Enum
+
+    ''' <summary>A form (skins are not drawn; the form looks as WinForms draws it).</summary>
+    Public Class XtraForm
+        Inherits Form
+    End Class
+
+    Public Class XtraUserControl
+        Inherits UserControl
+    End Class
+
+    ''' <summary>A label whose colours and font come from Appearance.</summary>
+    Public Class LabelControl
+        Inherits Label
+        Private WithEvents pAppearance As New AppearanceObject
+        Private pAutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return pAppearance
+            End Get
+        End Property
+
+        Public Shadows Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return pAutoSizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                pAutoSizeMode = value
+                AutoSize = value <> LabelAutoSizeMode.None AndAlso value <> LabelAutoSizeMode.Vertical
+            End Set
+        End Property
+
+        Public Property StyleController As Object
+
+        Private Sub pAppearance_Changed(sender As Object, e As EventArgs) Handles pAppearance.Changed
+            pAppearance.ApplyTo(Me)
+            TextAlign = pAppearance.ContentAlignment(TextAlign)
+        End Sub
+    End Class
+
+    ''' <summary>A push button with an image placed by ImageLocation and colours from Appearance.</summary>
+    Public Class SimpleButton
+        Inherits Button
+        Private WithEvents pAppearance As New AppearanceObject
+        Private pImageLocation As ImageLocation = ImageLocation.Default
+        Private pToolTip As New ToolTip
+        Private pToolTipText As String = ""
+        Private pSuperTip As SuperToolTip
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return pAppearance
+            End Get
+        End Property
+
+        Public Property ImageLocation As ImageLocation
+            Get
+                Return pImageLocation
+            End Get
+            Set(value As ImageLocation)
+                pImageLocation = value
+                Select Case value
+                    Case ImageLocation.MiddleLeft
+                        ImageAlign = ContentAlignment.MiddleLeft
+                        TextImageRelation = TextImageRelation.ImageBeforeText
+                    Case ImageLocation.MiddleRight
+                        ImageAlign = ContentAlignment.MiddleRight
+                        TextImageRelation = TextImageRelation.TextBeforeImage
+                    Case ImageLocation.TopCenter
+                        ImageAlign = ContentAlignment.TopCenter
+                        TextImageRelation = TextImageRelation.ImageAboveText
+                    Case ImageLocation.BottomCenter
+                        ImageAlign = ContentAlignment.BottomCenter
+                        TextImageRelation = TextImageRelation.TextAboveImage
+                    Case Else
+                        ImageAlign = ContentAlignment.MiddleCenter
+                        TextImageRelation = TextImageRelation.Overlay
+                End Select
+            End Set
+        End Property
+
+        Public Property ToolTip As String
+            Get
+                Return pToolTipText
+            End Get
+            Set(value As String)
+                pToolTipText = If(value, "")
+                pToolTip.SetToolTip(Me, pToolTipText)
+            End Set
+        End Property
+
+        Public Property SuperTip As SuperToolTip
+            Get
+                Return pSuperTip
+            End Get
+            Set(value As SuperToolTip)
+                pSuperTip = value
+                If value IsNot Nothing AndAlso pToolTipText = "" Then pToolTip.SetToolTip(Me, value.GetText())
+            End Set
+        End Property
+
+        Public Property StyleController As Object
+        Public Property MenuManager As Object
+
+        Private Sub pAppearance_Changed(sender As Object, e As EventArgs) Handles pAppearance.Changed
+            pAppearance.ApplyTo(Me)
+            If Not pAppearance.BackColor.IsEmpty Then UseVisualStyleBackColor = False
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then pToolTip.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ''' <summary>A button that stays down while Checked; buttons of one GroupIndex exclude each other.</summary>
+    Public Class CheckButton
+        Inherits SimpleButton
+        Private pChecked As Boolean
+
+        Public Event CheckedChanged As EventHandler
+
+        Public Property GroupIndex As Integer = -1
+
+        Public Property Checked As Boolean
+            Get
+                Return pChecked
+            End Get
+            Set(value As Boolean)
+                If pChecked = value Then Return
+                pChecked = value
+                FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
+                If value Then
+                    FlatAppearance.BorderSize = 2
+                    If GroupIndex >= 0 AndAlso Parent IsNot Nothing Then
+                        For Each c In Parent.Controls.OfType(Of CheckButton)()
+                            If c IsNot Me AndAlso c.GroupIndex = GroupIndex Then c.Checked = False
+                        Next
+                    End If
+                End If
+                Invalidate()
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If GroupIndex < 0 OrElse Not pChecked Then Checked = Not pChecked
+            MyBase.OnClick(e)
+        End Sub
+    End Class
+
+    ''' <summary>A button whose arrow part opens its DropDownControl (a PopupMenu).</summary>
+    Public Class DropDownButton
+        Inherits SimpleButton
+        Private pDropDownControl As Object
+
+        Public Property DropDownControl As Object
+            Get
+                Return pDropDownControl
+            End Get
+            Set(value As Object)
+                pDropDownControl = value
+                Invalidate()
+            End Set
+        End Property
+
+        Public Property ActAsDropDown As Boolean
+
+        Private ReadOnly Property ArrowRectangle As Rectangle
+            Get
+                Return New Rectangle(Width - 16, 0, 16, Height)
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            MyBase.OnPaint(pevent)
+            If pDropDownControl Is Nothing Then Return
+            Dim r = ArrowRectangle
+            pevent.Graphics.DrawLine(SystemPens.ControlDark, r.Left, 4, r.Left, Height - 4)
+            TextRenderer.DrawText(pevent.Graphics, "▼", New Font(Font.FontFamily, 6), r, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(mevent As MouseEventArgs)
+            If pDropDownControl IsNot Nothing AndAlso (ActAsDropDown OrElse ArrowRectangle.Contains(mevent.Location)) AndAlso mevent.Button = MouseButtons.Left Then
+                ShowDropDown()
+                Return
+            End If
+            MyBase.OnMouseUp(mevent)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If pDropDownControl IsNot Nothing AndAlso (ActAsDropDown OrElse ArrowRectangle.Contains(PointToClient(Control.MousePosition))) Then Return
+            MyBase.OnClick(e)
+        End Sub
+
+        Public Sub ShowDropDown()
+            Dim pm = TryCast(pDropDownControl, XtraBars.PopupMenu)
+            If pm IsNot Nothing Then
+                pm.ShowPopup(PointToScreen(New Point(0, Height)))
+                Return
+            End If
+            Dim cms = TryCast(pDropDownControl, ContextMenuStrip)
+            If cms IsNot Nothing Then cms.Show(Me, New Point(0, Height))
+        End Sub
+    End Class
+
+    ''' <summary>A panel with a DevExpress-style border.</summary>
+    Public Class PanelControl
+        Inherits Panel
+        Implements ISupportInitialize
+        Private pBorderStyle As BorderStyles = BorderStyles.Default
+        Private WithEvents pAppearance As New AppearanceObject
+
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw, True)
+        End Sub
+
+        Public Shadows Property BorderStyle As BorderStyles
+            Get
+                Return pBorderStyle
+            End Get
+            Set(value As BorderStyles)
+                pBorderStyle = value
+                Invalidate()
+            End Set
+        End Property
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return pAppearance
+            End Get
+        End Property
+
+        Public Property LookAndFeel As Object
+
+        Private Sub pAppearance_Changed(sender As Object, e As EventArgs) Handles pAppearance.Changed
+            pAppearance.ApplyTo(Me)
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If pBorderStyle <> BorderStyles.NoBorder Then ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>A panel with a caption bar showing Text.</summary>
+    Public Class GroupControl
+        Inherits PanelControl
+        Private WithEvents pAppearanceCaption As New AppearanceObject
+
+        Public Sub New()
+            Padding = New Padding(2, 22, 2, 2)
+        End Sub
+
+        Public ReadOnly Property AppearanceCaption As AppearanceObject
+            Get
+                Return pAppearanceCaption
+            End Get
+        End Property
+
+        Public Property ShowCaption As Boolean = True
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
+        End Sub
+
+        Private Sub pAppearanceCaption_Changed(sender As Object, e As EventArgs) Handles pAppearanceCaption.Changed
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Not ShowCaption Then Return
+            Dim r As New Rectangle(1, 1, Width - 2, 19)
+            Using b As New SolidBrush(If(pAppearanceCaption.BackColor.IsEmpty, SystemColors.ControlLight, pAppearanceCaption.BackColor))
+                e.Graphics.FillRectangle(b, r)
+            End Using
+            Using f As New Font(If(pAppearanceCaption.Font, Font), FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, Text, f, New Rectangle(6, 1, Width - 10, 19), If(pAppearanceCaption.ForeColor.IsEmpty, ForeColor, pAppearanceCaption.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            End Using
+        End Sub
+    End Class
+
+    ''' <summary>One side of a SplitContainerControl.</summary>
+    Public Class SplitGroupPanel
+        Inherits PanelControl
+
+        Public Sub New()
+            BorderStyle = BorderStyles.NoBorder
+        End Sub
+    End Class
+
+    ''' <summary>Two panels with a movable splitter between them; Horizontal puts them side by side.</summary>
+    Public Class SplitContainerControl
+        Inherits Control
+        Implements ISupportInitialize
+        Private pPanel1 As New SplitGroupPanel With {.Name = "Panel1"}
+        Private pPanel2 As New SplitGroupPanel With {.Name = "Panel2"}
+        Private pHorizontal As Boolean = True
+        Private pSplitterPosition As Integer = 100
+        Private pFixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
+        Private pCollapsed As SplitFixedPanel = SplitFixedPanel.None
+        Private pDragging As Boolean
+        Private Const SplitterWidth As Integer = 5
+
+        Public Sub New()
+            Controls.Add(pPanel1)
+            Controls.Add(pPanel2)
+            Size = New Size(200, 100)
+        End Sub
+
+        Public ReadOnly Property Panel1 As SplitGroupPanel
+            Get
+                Return pPanel1
+            End Get
+        End Property
+
+        Public ReadOnly Property Panel2 As SplitGroupPanel
+            Get
+                Return pPanel2
+            End Get
+        End Property
+
+        Public Property Horizontal As Boolean
+            Get
+                Return pHorizontal
+            End Get
+            Set(value As Boolean)
+                pHorizontal = value
+                PerformLayout()
+            End Set
+        End Property
+
+        ''' <summary>Size of the fixed panel.</summary>
+        Public Property SplitterPosition As Integer
+            Get
+                Return pSplitterPosition
+            End Get
+            Set(value As Integer)
+                pSplitterPosition = Math.Max(0, value)
+                PerformLayout()
+            End Set
+        End Property
+
+        Public Property FixedPanel As SplitFixedPanel
+            Get
+                Return pFixedPanel
+            End Get
+            Set(value As SplitFixedPanel)
+                pFixedPanel = value
+                PerformLayout()
+            End Set
+        End Property
+
+        ''' <summary>The panel hidden so that the other fills the control (None: both shown).</summary>
+        Public Property PanelVisibility As SplitFixedPanel
+            Get
+                Return pCollapsed
+            End Get
+            Set(value As SplitFixedPanel)
+                pCollapsed = value
+                PerformLayout()
+            End Set
+        End Property
+
+        Public Property Collapsed As Boolean
+            Get
+                Return pCollapsed <> SplitFixedPanel.None
+            End Get
+            Set(value As Boolean)
+                pCollapsed = If(value, If(pFixedPanel = SplitFixedPanel.None, SplitFixedPanel.Panel1, pFixedPanel), SplitFixedPanel.None)
+                PerformLayout()
+            End Set
+        End Property
+
+        Private ReadOnly Property Extent As Integer
+            Get
+                Return If(pHorizontal, ClientSize.Width, ClientSize.Height)
+            End Get
+        End Property
+
+        ''' <summary>Offset of the splitter from the top/left edge.</summary>
+        Private ReadOnly Property SplitterOffset As Integer
+            Get
+                If pFixedPanel = SplitFixedPanel.Panel2 Then Return Math.Max(0, Extent - pSplitterPosition - SplitterWidth)
+                Return Math.Min(pSplitterPosition, Math.Max(0, Extent - SplitterWidth))
+            End Get
+        End Property
+
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            MyBase.OnLayout(levent)
+            Dim r = ClientRectangle
+            pPanel1.Visible = pCollapsed <> SplitFixedPanel.Panel1
+            pPanel2.Visible = pCollapsed <> SplitFixedPanel.Panel2
+            If pCollapsed = SplitFixedPanel.Panel1 Then
+                pPanel2.Bounds = r
+                Return
+            ElseIf pCollapsed = SplitFixedPanel.Panel2 Then
+                pPanel1.Bounds = r
+                Return
+            End If
+            Dim s = SplitterOffset
+            If pHorizontal Then
+                pPanel1.Bounds = New Rectangle(0, 0, s, r.Height)
+                pPanel2.Bounds = New Rectangle(s + SplitterWidth, 0, Math.Max(0, r.Width - s - SplitterWidth), r.Height)
+            Else
+                pPanel1.Bounds = New Rectangle(0, 0, r.Width, s)
+                pPanel2.Bounds = New Rectangle(0, s + SplitterWidth, r.Width, Math.Max(0, r.Height - s - SplitterWidth))
+            End If
+        End Sub
+
+        Private Function OnSplitter(p As Point) As Boolean
+            If pCollapsed <> SplitFixedPanel.None Then Return False
+            Dim s = SplitterOffset
+            Dim v = If(pHorizontal, p.X, p.Y)
+            Return v >= s AndAlso v < s + SplitterWidth
+        End Function
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            pDragging = e.Button = MouseButtons.Left AndAlso OnSplitter(e.Location)
+        End Sub
+
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            If pDragging Then
+                Dim v = Math.Max(0, Math.Min(Extent - SplitterWidth, If(pHorizontal, e.X, e.Y)))
+                SplitterPosition = If(pFixedPanel = SplitFixedPanel.Panel2, Extent - v - SplitterWidth, v)
+            Else
+                Cursor = If(OnSplitter(e.Location), If(pHorizontal, Cursors.VSplit, Cursors.HSplit), Cursors.Default)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            pDragging = False
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>A list of items over a WinForms ListBox; its mouse and drag events are the control's.</summary>
+    Public Class ListBoxControl
+        Inherits Control
+        Implements ISupportInitialize
+        Protected WithEvents pList As ListBox
+        Private pItems As ListBoxItemCollection
+
+        Public Event SelectedIndexChanged As EventHandler
+        Public Event SelectedValueChanged As EventHandler
+
+        Public Sub New()
+            pList = CreateList()
+            pList.Dock = DockStyle.Fill
+            pList.IntegralHeight = False
+            pItems = New ListBoxItemCollection(pList)
+            Controls.Add(pList)
+            AddHandler pList.MouseDown, Sub(s, e) OnMouseDown(e)
+            AddHandler pList.MouseUp, Sub(s, e) OnMouseUp(e)
+            AddHandler pList.MouseMove, Sub(s, e) OnMouseMove(e)
+            AddHandler pList.MouseDoubleClick, Sub(s, e) OnMouseDoubleClick(e)
+            AddHandler pList.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler pList.Click, Sub(s, e) OnClick(e)
+            AddHandler pList.KeyDown, Sub(s, e) OnKeyDown(e)
+            AddHandler pList.DragOver, Sub(s, e) OnDragOver(e)
+            AddHandler pList.DragDrop, Sub(s, e) OnDragDrop(e)
+            AddHandler pList.DragEnter, Sub(s, e) OnDragEnter(e)
+            AddHandler pList.GotFocus, Sub(s, e) OnGotFocus(e)
+            Size = New Size(120, 95)
+        End Sub
+
+        Protected Overridable Function CreateList() As ListBox
+            Return New ListBox
+        End Function
+
+        Public ReadOnly Property Items As ListBoxItemCollection
+            Get
+                Return pItems
+            End Get
+        End Property
+
+        Public ReadOnly Property ItemCount As Integer
+            Get
+                Return pList.Items.Count
+            End Get
+        End Property
+
+        Public Property SelectedIndex As Integer
+            Get
+                Return pList.SelectedIndex
+            End Get
+            Set(value As Integer)
+                pList.SelectedIndex = value
+            End Set
+        End Property
+
+        Public Property SelectedItem As Object
+            Get
+                Return pList.SelectedItem
+            End Get
+            Set(value As Object)
+                pList.SelectedItem = value
+            End Set
+        End Property
+
+        Public ReadOnly Property SelectedItems As ListBox.SelectedObjectCollection
+            Get
+                Return pList.SelectedItems
+            End Get
+        End Property
+
+        Public Property SelectionMode As SelectionMode
+            Get
+                Return pList.SelectionMode
+            End Get
+            Set(value As SelectionMode)
+                pList.SelectionMode = value
+            End Set
+        End Property
+
+        Public Property DataSource As Object
+            Get
+                Return pList.DataSource
+            End Get
+            Set(value As Object)
+                pList.DataSource = value
+            End Set
+        End Property
+
+        Public Property DisplayMember As String
+            Get
+                Return pList.DisplayMember
+            End Get
+            Set(value As String)
+                pList.DisplayMember = value
+            End Set
+        End Property
+
+        Public Property ValueMember As String
+            Get
+                Return pList.ValueMember
+            End Get
+            Set(value As String)
+                pList.ValueMember = value
+            End Set
+        End Property
+
+        Public Property SelectedValue As Object
+            Get
+                Return pList.SelectedValue
+            End Get
+            Set(value As Object)
+                pList.SelectedValue = value
+            End Set
+        End Property
+
+        Public Property IncrementalSearch As Boolean
+        Public Property HotTrackItems As Boolean
+
+        Public Overrides Property AllowDrop As Boolean
+            Get
+                Return pList.AllowDrop
+            End Get
+            Set(value As Boolean)
+                pList.AllowDrop = value
+                MyBase.AllowDrop = value
+            End Set
+        End Property
+
+        ''' <summary>Index of the item at a point of this control, or -1.</summary>
+        Public Function IndexFromPoint(p As Point) As Integer
+            Dim i = pList.IndexFromPoint(p)
+            If i = ListBox.NoMatches Then Return -1
+            Return i
+        End Function
+
+        Public Function GetItemText(index As Integer) As String
+            Return pList.GetItemText(pList.Items(index))
+        End Function
+
+        Private Sub pList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles pList.SelectedIndexChanged
+            RaiseEvent SelectedIndexChanged(Me, e)
+        End Sub
+
+        Private Sub pList_SelectedValueChanged(sender As Object, e As EventArgs) Handles pList.SelectedValueChanged
+            RaiseEvent SelectedValueChanged(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            If Not pList.Focused Then pList.Focus()
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
