@@ -45,7 +45,7 @@ Namespace Global.DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             pProperties = item
             pInGrid = inGrid
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
             BackColor = SystemColors.Window
             Size = New Size(100, 20)
         End Sub
@@ -508,6 +508,14 @@ Namespace Global.DevExpress.XtraEditors
                 pText.SelectedText = value
             End Set
         End Property
+
+        ''' <summary>Starts typing with a character (a grid opening the editor on a key press).</summary>
+        Friend Sub StartTyping(ch As Char)
+            If Not TextEditable OrElse Not pText.Visible Then Return
+            pText.Focus()
+            pText.Text = ch
+            pText.SelectionStart = pText.TextLength
+        End Sub
 
         ''' <summary>Whether the user may type in the text box.</summary>
         Protected Overridable ReadOnly Property TextEditable As Boolean

@@ -360,7 +360,6 @@ Namespace Global.DevExpress.Utils
         Inherits System.ComponentModel.Component
         Private pTip As New ToolTip
         Private pShownObject As Object
-        Private pControls As New List(Of Control)
 
         Public Event GetActiveObjectInfo As ToolTipControllerGetActiveObjectInfoEventHandler
 
@@ -371,35 +370,46 @@ Namespace Global.DevExpress.Utils
             container.Add(Me)
         End Sub
 
+        Private pSources As New Dictionary(Of Control, Control)
+
         ''' <summary>Called by controls whose ToolTipController is set to this one.</summary>
         Friend Sub Attach(ctl As Control)
-            If pControls.Contains(ctl) Then Return
-            pControls.Add(ctl)
-            AddHandler ctl.MouseMove, AddressOf OnMouseMove
-            AddHandler ctl.MouseLeave, AddressOf OnMouseLeave
+            Attach(ctl, ctl)
         End Sub
 
-        Friend Sub Detach(ctl As Control)
-            If Not pControls.Remove(ctl) Then Return
-            RemoveHandler ctl.MouseMove, AddressOf OnMouseMove
-            RemoveHandler ctl.MouseLeave, AddressOf OnMouseLeave
+        ''' <summary>Shows tips for a control whose mouse moves are seen on one of its parts.</summary>
+        Friend Sub Attach(reported As Control, source As Control)
+            If pSources.ContainsKey(source) Then Return
+            pSources(source) = reported
+            AddHandler source.MouseMove, AddressOf OnMouseMove
+            AddHandler source.MouseLeave, AddressOf OnMouseLeave
+        End Sub
+
+        Friend Sub Detach(source As Control)
+            If Not pSources.Remove(source) Then Return
+            RemoveHandler source.MouseMove, AddressOf OnMouseMove
+            RemoveHandler source.MouseLeave, AddressOf OnMouseLeave
         End Sub
 
         Private Sub OnMouseMove(sender As Object, e As MouseEventArgs)
-            Dim ctl = DirectCast(sender, Control)
-            Dim args As New ToolTipControllerGetActiveObjectInfoEventArgs(ctl, e.Location)
+            Dim src = DirectCast(sender, Control)
+            Dim ctl As Control = Nothing
+            If Not pSources.TryGetValue(src, ctl) Then Return
+            Dim p = If(ctl Is src, e.Location, ctl.PointToClient(src.PointToScreen(e.Location)))
+            Dim args As New ToolTipControllerGetActiveObjectInfoEventArgs(ctl, p)
             RaiseEvent GetActiveObjectInfo(Me, args)
             If args.Info Is Nothing OrElse String.IsNullOrEmpty(args.Info.Text) Then
                 If pShownObject IsNot Nothing Then pTip.Hide(ctl)
                 pShownObject = Nothing
             ElseIf Not Object.Equals(args.Info.Object, pShownObject) Then
                 pShownObject = args.Info.Object
-                pTip.Show(args.Info.Text, ctl, e.X + 12, e.Y + 18)
+                pTip.Show(args.Info.Text, ctl, p.X + 12, p.Y + 18)
             End If
         End Sub
 
         Private Sub OnMouseLeave(sender As Object, e As EventArgs)
-            pTip.Hide(DirectCast(sender, Control))
+            Dim ctl As Control = Nothing
+            If pSources.TryGetValue(DirectCast(sender, Control), ctl) Then pTip.Hide(ctl)
             pShownObject = Nothing
         End Sub
 

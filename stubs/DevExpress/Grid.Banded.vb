@@ -1,0 +1,263 @@
+' Stand-in for the DevExpress WinForms banded grid views (DevExpress.XtraGrid.Views.BandedGrid:
+' BandedGridView, AdvBandedGridView, GridBand, BandedGridColumn) and the card view
+' (DevExpress.XtraGrid.Views.Card.CardView). Bands group columns under a caption drawn above their
+' headers; a hidden band hides its columns. The card view keeps its columns and data like any
+' column view (the grid shows its main view only).
+
+Imports System.ComponentModel
+Imports DevExpress.Utils
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+
+Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
+
+    Public Class BandedGridColumn
+        Inherits GridColumn
+        Private pOwnerBand As GridBand
+
+        Public Property OwnerBand As GridBand
+            Get
+                Return pOwnerBand
+            End Get
+            Set(value As GridBand)
+                If pOwnerBand Is value Then Return
+                If pOwnerBand IsNot Nothing Then pOwnerBand.Columns.Remove(Me)
+                pOwnerBand = value
+                If value IsNot Nothing AndAlso Not value.Columns.Contains(Me) Then value.Columns.Add(Me)
+                Changed()
+            End Set
+        End Property
+
+        Friend Sub SetOwnerBand(band As GridBand)
+            pOwnerBand = band
+        End Sub
+
+        Public Property ColVIndex As Integer
+        Public Property RowIndex As Integer
+        Public Property RowCount As Integer = 1
+        Public Property AutoFillDown As Boolean
+    End Class
+
+    Public Class GridBandColumnCollection
+        Inherits System.Collections.ObjectModel.Collection(Of BandedGridColumn)
+        Private pBand As GridBand
+
+        Friend Sub New(band As GridBand)
+            pBand = band
+        End Sub
+
+        Public Sub AddRange(columns As BandedGridColumn())
+            For Each c In columns
+                Add(c)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As BandedGridColumn)
+            MyBase.InsertItem(index, item)
+            item.SetOwnerBand(pBand)
+            pBand.Changed()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            Me(index).SetOwnerBand(Nothing)
+            MyBase.RemoveItem(index)
+            pBand.Changed()
+        End Sub
+    End Class
+
+    Public Class OptionsBand
+        Public Property AllowMove As Boolean = True
+        Public Property AllowSize As Boolean = True
+        Public Property AllowHotTrack As Boolean = True
+        Public Property AllowPress As Boolean = True
+        Public Property ShowInCustomizationForm As Boolean = True
+        Public Property FixedWidth As Boolean
+    End Class
+
+    ''' <summary>A caption over a set of columns.</summary>
+    <ToolboxItem(False)>
+    Public Class GridBand
+        Inherits Component
+        Private pColumns As GridBandColumnCollection
+        Private pVisible As Boolean = True
+        Private pCaption As String = ""
+        Private WithEvents pAppearanceHeader As New AppearanceObject
+        Private pOptions As New OptionsBand
+        Private pChildren As GridBandCollection
+        Friend View As BandedGridView
+
+        Public Sub New()
+            pColumns = New GridBandColumnCollection(Me)
+        End Sub
+
+        Friend Sub Changed()
+            If View IsNot Nothing Then View.OnColumnsChanged()
+        End Sub
+
+        Public Property Name As String = ""
+        Public Property Tag As Object
+        Public Property Width As Integer = 75
+        Public Property MinWidth As Integer = 10
+        Public Property RowCount As Integer = 1
+        Public Property ImageIndex As Integer = -1
+        Public Property ImageAlignment As StringAlignment = StringAlignment.Near
+        Public Property ToolTip As String = ""
+        Public Property Fixed As Integer
+
+        Public Property Caption As String
+            Get
+                Return pCaption
+            End Get
+            Set(value As String)
+                pCaption = If(value, "")
+                If View IsNot Nothing Then View.Inner.Invalidate()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return pVisible
+            End Get
+            Set(value As Boolean)
+                If pVisible = value Then Return
+                pVisible = value
+                Changed()
+            End Set
+        End Property
+
+        Public ReadOnly Property Columns As GridBandColumnCollection
+            Get
+                Return pColumns
+            End Get
+        End Property
+
+        Public ReadOnly Property AppearanceHeader As AppearanceObject
+            Get
+                Return pAppearanceHeader
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsBand As OptionsBand
+            Get
+                Return pOptions
+            End Get
+        End Property
+
+        Public ReadOnly Property Children As GridBandCollection
+            Get
+                If pChildren Is Nothing Then pChildren = New GridBandCollection(View)
+                Return pChildren
+            End Get
+        End Property
+
+        ''' <summary>Position among the bands (-1: hidden).</summary>
+        Public ReadOnly Property VisibleIndex As Integer
+            Get
+                If View Is Nothing OrElse Not pVisible Then Return -1
+                Return View.Bands.Where(Function(b) b.Visible).ToList().IndexOf(Me)
+            End Get
+        End Property
+
+        Private Sub pAppearanceHeader_Changed(sender As Object, e As EventArgs) Handles pAppearanceHeader.Changed
+            If View IsNot Nothing Then View.Inner.Invalidate()
+        End Sub
+    End Class
+
+    Public Class GridBandCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridBand)
+        Private pView As BandedGridView
+
+        Friend Sub New(view As BandedGridView)
+            pView = view
+        End Sub
+
+        Public Sub AddRange(bands As GridBand())
+            For Each b In bands
+                Add(b)
+            Next
+        End Sub
+
+        Public Overloads Function AddBand(caption As String) As GridBand
+            Dim b As New GridBand With {.Caption = caption}
+            Add(b)
+            Return b
+        End Function
+
+        Protected Overrides Sub InsertItem(index As Integer, item As GridBand)
+            item.View = pView
+            MyBase.InsertItem(index, item)
+            If pView IsNot Nothing Then pView.OnColumnsChanged()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            If pView IsNot Nothing Then pView.OnColumnsChanged()
+        End Sub
+    End Class
+
+    ''' <summary>A grid view whose columns are grouped into bands.</summary>
+    Public Class BandedGridView
+        Inherits GridView
+        Private pBands As GridBandCollection
+
+        Public Sub New()
+            MyBase.New()
+            pBands = New GridBandCollection(Me)
+        End Sub
+
+        Public Sub New(grid As GridControl)
+            Me.New()
+            GridControl = grid
+        End Sub
+
+        Public ReadOnly Property Bands As GridBandCollection
+            Get
+                Return pBands
+            End Get
+        End Property
+
+        ''' <summary>Visible columns of visible bands, band by band (then columns not in a band).</summary>
+        Public Overrides ReadOnly Property VisibleColumns As List(Of GridColumn)
+            Get
+                Dim res As New List(Of GridColumn)
+                If pBands Is Nothing Then Return MyBase.VisibleColumns
+                For Each b In pBands
+                    If Not b.Visible Then Continue For
+                    res.AddRange(b.Columns.Where(Function(c) c.Visible AndAlso Columns.Contains(c)).OrderBy(Function(c) c.VisibleIndex).ThenBy(Function(c) b.Columns.IndexOf(c)))
+                Next
+                For Each c In MyBase.VisibleColumns
+                    Dim bc = TryCast(c, BandedGridColumn)
+                    If bc Is Nothing OrElse bc.OwnerBand Is Nothing Then res.Add(c)
+                Next
+                Return res
+            End Get
+        End Property
+    End Class
+
+    Public Class AdvBandedGridView
+        Inherits BandedGridView
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        Public Sub New(grid As GridControl)
+            MyBase.New(grid)
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace Global.DevExpress.XtraGrid.Views.Card
+    ''' <summary>A view showing each row as a card of fields (kept as a column view; not drawn).</summary>
+    Public Class CardView
+        Inherits ColumnView
+
+        Public Property FocusedCardTopFieldIndex As Integer
+        Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
+        Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
+        Public Property CardCaptionFormat As String = ""
+        Public Property CardWidth As Integer = 200
+    End Class
+End Namespace

@@ -1,0 +1,1139 @@
+' Stand-in for the DevExpress WinForms grid view (DevExpress.XtraGrid.Views.Grid: GridView, its
+' options, event arguments and hit info). The view shows its rows in a DataGridView (virtual mode:
+' cells are read from the view) inside the grid control; a cell is edited by an in-place editor made
+' from the column's repository item and placed over the cell, as the vendor's grid does; the editor's
+' value is validated (ValidatingEditor) and posted to the row, and a changed row is validated
+' (ValidateRow, InvalidRowException) before the focus leaves it.
+
+Imports System.ComponentModel
+Imports System.Xml.Linq
+Imports DevExpress.Data
+Imports DevExpress.Utils
+Imports DevExpress.Utils.Menu
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+Namespace Global.DevExpress.XtraGrid.Views.Grid
+
+#Region "Enums, options"
+    Public Enum GridMenuType
+        User
+        Summary
+        Column
+        Group
+        Row
+    End Enum
+
+    Public Enum GroupFooterShowMode
+        Hidden
+        VisibleIfExpanded
+        VisibleAlways
+    End Enum
+
+    Public Enum NewItemRowPosition
+        None
+        Top
+        Bottom
+    End Enum
+
+    Public Class GridOptionsView
+        Private pView As GridView
+        Private pColumnAutoWidth As Boolean = True
+        Private pShowAutoFilterRow As Boolean
+        Private pShowIndicator As Boolean = True
+        Private pShowColumnHeaders As Boolean = True
+
+        Friend Sub New(view As GridView)
+            pView = view
+        End Sub
+
+        Public Property ColumnAutoWidth As Boolean
+            Get
+                Return pColumnAutoWidth
+            End Get
+            Set(value As Boolean)
+                pColumnAutoWidth = value
+                pView.OnColumnsChanged()
+            End Set
+        End Property
+
+        Public Property ShowAutoFilterRow As Boolean
+            Get
+                Return pShowAutoFilterRow
+            End Get
+            Set(value As Boolean)
+                pShowAutoFilterRow = value
+                pView.OnColumnsChanged()
+            End Set
+        End Property
+
+        Public Property ShowIndicator As Boolean
+            Get
+                Return pShowIndicator
+            End Get
+            Set(value As Boolean)
+                pShowIndicator = value
+                pView.OnColumnsChanged()
+            End Set
+        End Property
+
+        Public Property ShowColumnHeaders As Boolean
+            Get
+                Return pShowColumnHeaders
+            End Get
+            Set(value As Boolean)
+                pShowColumnHeaders = value
+                pView.OnColumnsChanged()
+            End Set
+        End Property
+
+        Public Property ShowGroupPanel As Boolean = True
+        Public Property ShowFooter As Boolean
+        Public Property ShowGroupedColumns As Boolean
+        Public Property RowAutoHeight As Boolean
+        Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
+        Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
+        Public Property EnableAppearanceEvenRow As Boolean
+        Public Property EnableAppearanceOddRow As Boolean
+        Public Property NewItemRowPosition As NewItemRowPosition = NewItemRowPosition.None
+        Public Property UseDefaultDragAndDropRendering As Boolean = True
+        Public Property ShowDetailButtons As Boolean = True
+        Public Property ShowViewCaption As Boolean
+        Public Property AllowCellMerge As Boolean
+        Public Property ShowBands As Boolean = True
+        Public Property ShowFilterPanelMode As Integer
+    End Class
+
+    Public Class GridOptionsCustomization
+        Public Property AllowSort As Boolean = True
+        Public Property AllowGroup As Boolean = True
+        Public Property AllowFilter As Boolean = True
+        Public Property AllowColumnMoving As Boolean = True
+        Public Property AllowColumnResizing As Boolean = True
+        Public Property AllowQuickHideColumns As Boolean = True
+        Public Property AllowBandMoving As Boolean = True
+        Public Property AllowBandResizing As Boolean = True
+        Public Property AllowChangeColumnParent As Boolean
+        Public Property CustomizationFormStyle As Integer
+        Public Property ShowBandsInCustomizationForm As Boolean = True
+    End Class
+
+    Public Class GridOptionsSelection
+        Public Property MultiSelect As Boolean
+        Public Property EnableAppearanceFocusedCell As Boolean = True
+        Public Property EnableAppearanceFocusedRow As Boolean = True
+        Public Property EnableAppearanceHideSelection As Boolean = True
+        Public Property InvertSelection As Boolean
+        Public Property MultiSelectMode As Integer
+    End Class
+
+    Public Class GridOptionsNavigation
+        Public Property EnterMoveNextColumn As Boolean
+        Public Property AutoMoveRowFocus As Boolean = True
+        Public Property AutoFocusNewRow As Boolean
+        Public Property UseTabKey As Boolean = True
+    End Class
+
+    Public Class GridOptionsMenu
+        Public Property EnableColumnMenu As Boolean = True
+        Public Property EnableGroupPanelMenu As Boolean = True
+        Public Property EnableFooterMenu As Boolean = True
+        Public Property ShowGroupSummaryEditorItem As Boolean
+        Public Property ShowAutoFilterRowItem As Boolean = True
+    End Class
+
+    Public Class GridOptionsPrint
+        Public Property AutoWidth As Boolean = True
+        Public Property PrintHeader As Boolean = True
+        Public Property PrintFooter As Boolean = True
+        Public Property PrintGroupFooter As Boolean = True
+        Public Property ExpandAllDetails As Boolean
+        Public Property PrintDetails As Boolean
+    End Class
+
+    Public Class GridOptionsDetail
+        Public Property EnableMasterViewMode As Boolean = True
+        Public Property ShowDetailTabs As Boolean = True
+        Public Property AllowZoomDetail As Boolean = True
+        Public Property SmartDetailExpand As Boolean = True
+    End Class
+
+    Public Class GridOptionsHint
+        Public Property ShowColumnHeaderHints As Boolean = True
+        Public Property ShowCellHints As Boolean = True
+        Public Property ShowFooterHints As Boolean = True
+    End Class
+
+    Public Class GridOptionsFilter
+        Public Property AllowFilterEditor As Boolean = True
+        Public Property AllowColumnMRUFilterList As Boolean = True
+        Public Property AllowMRUFilterList As Boolean = True
+    End Class
+
+    ''' <summary>Appearances of the parts of a grid view.</summary>
+    Public Class GridViewAppearances
+        Private pView As GridView
+        Private pItems As New Dictionary(Of String, AppearanceObject)
+
+        Friend Sub New(view As GridView)
+            pView = view
+        End Sub
+
+        Private Function Get_(name As String) As AppearanceObject
+            Dim a As AppearanceObject = Nothing
+            If Not pItems.TryGetValue(name, a) Then
+                a = New AppearanceObject
+                AddHandler a.Changed, Sub() pView.OnAppearanceChanged()
+                pItems(name) = a
+            End If
+            Return a
+        End Function
+
+        Public ReadOnly Property Row As AppearanceObject
+            Get
+                Return Get_("Row")
+            End Get
+        End Property
+
+        Public ReadOnly Property EvenRow As AppearanceObject
+            Get
+                Return Get_("EvenRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property OddRow As AppearanceObject
+            Get
+                Return Get_("OddRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property FocusedRow As AppearanceObject
+            Get
+                Return Get_("FocusedRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property FocusedCell As AppearanceObject
+            Get
+                Return Get_("FocusedCell")
+            End Get
+        End Property
+
+        Public ReadOnly Property SelectedRow As AppearanceObject
+            Get
+                Return Get_("SelectedRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property HideSelectionRow As AppearanceObject
+            Get
+                Return Get_("HideSelectionRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property HeaderPanel As AppearanceObject
+            Get
+                Return Get_("HeaderPanel")
+            End Get
+        End Property
+
+        Public ReadOnly Property BandPanel As AppearanceObject
+            Get
+                Return Get_("BandPanel")
+            End Get
+        End Property
+
+        Public ReadOnly Property GroupRow As AppearanceObject
+            Get
+                Return Get_("GroupRow")
+            End Get
+        End Property
+
+        Public ReadOnly Property GroupPanel As AppearanceObject
+            Get
+                Return Get_("GroupPanel")
+            End Get
+        End Property
+
+        Public ReadOnly Property FooterPanel As AppearanceObject
+            Get
+                Return Get_("FooterPanel")
+            End Get
+        End Property
+
+        Public ReadOnly Property Empty As AppearanceObject
+            Get
+                Return Get_("Empty")
+            End Get
+        End Property
+
+        Public ReadOnly Property ViewCaption As AppearanceObject
+            Get
+                Return Get_("ViewCaption")
+            End Get
+        End Property
+
+        Friend Function Has(name As String) As AppearanceObject
+            Dim a As AppearanceObject = Nothing
+            pItems.TryGetValue(name, a)
+            Return a
+        End Function
+    End Class
+#End Region
+
+#Region "Event arguments"
+    Public Class RowCellClickEventArgs
+        Inherits MouseEventArgs
+        Private pRowHandle As Integer
+        Private pColumn As GridColumn
+        Private pValue As Object
+
+        Public Sub New(e As MouseEventArgs, rowHandle As Integer, column As GridColumn, cellValue As Object)
+            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            pRowHandle = rowHandle
+            pColumn = column
+            pValue = cellValue
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+            Get
+                Return pRowHandle
+            End Get
+        End Property
+
+        Public ReadOnly Property Column As GridColumn
+            Get
+                Return pColumn
+            End Get
+        End Property
+
+        Public ReadOnly Property CellValue As Object
+            Get
+                Return pValue
+            End Get
+        End Property
+
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub RowCellClickEventHandler(sender As Object, e As RowCellClickEventArgs)
+
+    Public Class RowCellStyleEventArgs
+        Inherits EventArgs
+        Private pRowHandle As Integer
+        Private pColumn As GridColumn
+        Private pAppearance As AppearanceObject
+
+        Public Sub New(rowHandle As Integer, column As GridColumn, appearance As AppearanceObject)
+            pRowHandle = rowHandle
+            pColumn = column
+            pAppearance = appearance
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+            Get
+                Return pRowHandle
+            End Get
+        End Property
+
+        Public ReadOnly Property Column As GridColumn
+            Get
+                Return pColumn
+            End Get
+        End Property
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return pAppearance
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub RowCellStyleEventHandler(sender As Object, e As RowCellStyleEventArgs)
+
+    ''' <summary>Arguments of CustomRowCellEdit: the handler may pick another editor for a cell.</summary>
+    Public Class CustomRowCellEditEventArgs
+        Inherits EventArgs
+        Private pRowHandle As Integer
+        Private pColumn As GridColumn
+
+        Public Sub New(rowHandle As Integer, column As GridColumn, item As RepositoryItem)
+            pRowHandle = rowHandle
+            pColumn = column
+            RepositoryItem = item
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+            Get
+                Return pRowHandle
+            End Get
+        End Property
+
+        Public ReadOnly Property Column As GridColumn
+            Get
+                Return pColumn
+            End Get
+        End Property
+
+        Public Property RepositoryItem As RepositoryItem
+    End Class
+
+    Public Delegate Sub CustomRowCellEditEventHandler(sender As Object, e As CustomRowCellEditEventArgs)
+
+    ''' <summary>The context menu a grid view is about to show.</summary>
+    Public Class GridViewMenu
+        Inherits DXPopupMenu
+        Private pView As GridView
+
+        Public Sub New(view As GridView)
+            pView = view
+        End Sub
+
+        Public ReadOnly Property View As GridView
+            Get
+                Return pView
+            End Get
+        End Property
+    End Class
+
+    Public Class PopupMenuShowingEventArgs
+        Inherits EventArgs
+        Private pMenu As GridViewMenu
+        Private pMenuType As GridMenuType
+        Private pHitInfo As GridHitInfo
+        Private pPoint As Point
+
+        Public Sub New(menu As GridViewMenu, menuType As GridMenuType, hitInfo As GridHitInfo, point As Point)
+            pMenu = menu
+            pMenuType = menuType
+            pHitInfo = hitInfo
+            pPoint = point
+        End Sub
+
+        Public Property Menu As GridViewMenu
+            Get
+                Return pMenu
+            End Get
+            Set(value As GridViewMenu)
+                pMenu = value
+            End Set
+        End Property
+
+        Public ReadOnly Property MenuType As GridMenuType
+            Get
+                Return pMenuType
+            End Get
+        End Property
+
+        Public ReadOnly Property HitInfo As GridHitInfo
+            Get
+                Return pHitInfo
+            End Get
+        End Property
+
+        Public ReadOnly Property Point As Point
+            Get
+                Return pPoint
+            End Get
+        End Property
+
+        Public Property Allow As Boolean = True
+    End Class
+
+    Public Delegate Sub PopupMenuShowingEventHandler(sender As Object, e As PopupMenuShowingEventArgs)
+#End Region
+
+    ''' <summary>A table of rows and columns shown in a DataGridView inside the grid control.</summary>
+    Public Class GridView
+        Inherits ColumnView
+        Friend Inner As GridInner
+        Private pOptionsView As GridOptionsView
+        Private pCustomization As New GridOptionsCustomization
+        Private pSelection As New GridOptionsSelection
+        Private pNavigation As New GridOptionsNavigation
+        Private pMenu As New GridOptionsMenu
+        Private pPrint As New GridOptionsPrint
+        Private pDetail As New GridOptionsDetail
+        Private pHint As New GridOptionsHint
+        Private pFilter As New GridOptionsFilter
+        Private pAppearance As GridViewAppearances
+        Private pGroupSummary As New GridGroupSummaryItemCollection
+        Private pGroupFormat As String = "{0}: [#image]{1} {2}"
+        Private pEditor As BaseEdit
+        Private pEditorRow As Integer
+        Private pEditorColumn As GridColumn
+        Private pClosing As Boolean
+        Private pShownColumns As New List(Of GridColumn)
+        Private pLastGroupColumns As String = ""
+
+        Public Event RowCellClick As RowCellClickEventHandler
+        Public Event RowClick As RowClickEventHandler
+        Public Event RowCellStyle As RowCellStyleEventHandler
+        Public Event CustomDrawCell As RowCellCustomDrawEventHandler
+        Public Event CustomRowCellEdit As CustomRowCellEditEventHandler
+        Public Event CustomRowCellEditForEditing As CustomRowCellEditEventHandler
+        Public Event PopupMenuShowing As PopupMenuShowingEventHandler
+        Public Event StartGrouping As EventHandler
+        Public Event EndGrouping As EventHandler
+
+        Public Sub New()
+            pOptionsView = New GridOptionsView(Me)
+            pAppearance = New GridViewAppearances(Me)
+            Inner = New GridInner(Me)
+        End Sub
+
+        Public Sub New(grid As GridControl)
+            Me.New()
+            GridControl = grid
+        End Sub
+
+#Region "Options and appearance"
+        Public ReadOnly Property OptionsView As GridOptionsView
+            Get
+                Return pOptionsView
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsCustomization As GridOptionsCustomization
+            Get
+                Return pCustomization
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsSelection As GridOptionsSelection
+            Get
+                Return pSelection
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsNavigation As GridOptionsNavigation
+            Get
+                Return pNavigation
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsMenu As GridOptionsMenu
+            Get
+                Return pMenu
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsPrint As GridOptionsPrint
+            Get
+                Return pPrint
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsDetail As GridOptionsDetail
+            Get
+                Return pDetail
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsHint As GridOptionsHint
+            Get
+                Return pHint
+            End Get
+        End Property
+
+        Public ReadOnly Property OptionsFilter As GridOptionsFilter
+            Get
+                Return pFilter
+            End Get
+        End Property
+
+        Public ReadOnly Property Appearance As GridViewAppearances
+            Get
+                Return pAppearance
+            End Get
+        End Property
+
+        Public ReadOnly Property GroupSummary As GridGroupSummaryItemCollection
+            Get
+                Return pGroupSummary
+            End Get
+        End Property
+
+        Public Property GroupFormat As String
+            Get
+                Return pGroupFormat
+            End Get
+            Set(value As String)
+                pGroupFormat = value
+            End Set
+        End Property
+
+        Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
+        Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
+        Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
+        Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
+        Public Property BestFitMaxRowCount As Integer = -1
+        Public Property FocusRectStyle As Integer
+        Public Property RowHeight As Integer = -1
+        Public Property IndicatorWidth As Integer = -1
+        Public Property LevelIndent As Integer = -1
+        Public Property PreviewFieldName As String = ""
+        Public Property ScrollStyle As Integer
+
+        Friend Overrides Sub OnAppearanceChanged()
+            Inner.ApplyAppearance()
+        End Sub
+#End Region
+
+#Region "Display"
+        Friend Overrides Sub Attach(host As GridControl)
+            host.HostInner(Inner)
+            OnColumnsChanged()
+        End Sub
+
+        Friend Overrides Sub Detach()
+            HideEditor()
+            If Inner.Parent IsNot Nothing Then Inner.Parent.Controls.Remove(Inner)
+        End Sub
+
+        ''' <summary>The columns the DataGridView shows, in order.</summary>
+        Friend ReadOnly Property ShownColumns As List(Of GridColumn)
+            Get
+                Return pShownColumns
+            End Get
+        End Property
+
+        Friend Overrides Sub OnColumnsChanged()
+            If Inner Is Nothing Then Return
+            HideEditor()
+            pShownColumns = VisibleColumns
+            Inner.BuildColumns(pShownColumns)
+            Dim g = String.Join(",", Columns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).Select(Function(c) c.Name))
+            If g <> pLastGroupColumns Then
+                pLastGroupColumns = g
+                RaiseEvent EndGrouping(Me, EventArgs.Empty)
+            End If
+        End Sub
+
+        Friend Overrides Sub OnRowsChanged(reorder As Boolean)
+            If Inner Is Nothing Then Return
+            If reorder Then Inner.SetRowCount(RowCount)
+            Inner.Invalidate()
+        End Sub
+
+        Friend Overrides Sub OnFocusedRowMoved()
+            If Inner IsNot Nothing Then Inner.ShowFocus(FocusedRowHandle, FocusedColumn)
+        End Sub
+
+        Friend Overrides Sub OnFocusedColumnMoved()
+            If Inner IsNot Nothing Then Inner.ShowFocus(FocusedRowHandle, FocusedColumn)
+        End Sub
+
+        Public Overrides Sub LayoutChanged()
+            OnColumnsChanged()
+            Inner.Invalidate()
+        End Sub
+
+        Public Overrides Sub RefreshRow(rowHandle As Integer)
+            If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.InvalidateRow(rowHandle) Else Inner.Invalidate()
+        End Sub
+
+        Friend Overrides Sub OnFiltersCleared()
+            If GridControl IsNot Nothing Then GridControl.ClearFilterTexts()
+        End Sub
+
+        ''' <summary>Sizes the visible columns to their widest text.</summary>
+        Public Sub BestFitColumns()
+            For Each c In pShownColumns
+                BestFitColumn(c)
+            Next
+        End Sub
+
+        Friend Overrides Sub BestFitColumn(col As GridColumn)
+            Dim f = Inner.Font
+            Dim w = TextRenderer.MeasureText(col.GetCaption(), f).Width + 24
+            Dim n = If(BestFitMaxRowCount > 0, Math.Min(BestFitMaxRowCount, RowCount), RowCount)
+            For h = 0 To n - 1
+                w = Math.Max(w, TextRenderer.MeasureText(GetRowCellDisplayText(h, col), f).Width + 12)
+            Next
+            col.Width = Math.Min(w, 600)
+        End Sub
+
+        Public Sub ExpandAllGroups()
+        End Sub
+
+        Public Sub CollapseAllGroups()
+        End Sub
+
+        Public Sub ExpandGroupRow(rowHandle As Integer)
+        End Sub
+
+        Public Sub CollapseGroupRow(rowHandle As Integer)
+        End Sub
+
+        ''' <summary>What lies at a point of the grid control.</summary>
+        Public Function CalcHitInfo(pt As Point) As GridHitInfo
+            Return Inner.CalcHitInfo(pt)
+        End Function
+
+        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
+            Return CalcHitInfo(New Point(x, y))
+        End Function
+
+        Public Overrides Sub Focus()
+            If Inner.CanFocus Then Inner.Focus()
+        End Sub
+
+        Public Sub MakeRowVisible(rowHandle As Integer)
+            Inner.ShowFocus(rowHandle, FocusedColumn)
+        End Sub
+
+        Public Property TopRowIndex As Integer
+            Get
+                Return Math.Max(0, Inner.FirstDisplayedScrollingRowIndex)
+            End Get
+            Set(value As Integer)
+                If value >= 0 AndAlso value < Inner.RowCount Then Inner.FirstDisplayedScrollingRowIndex = value
+            End Set
+        End Property
+#End Region
+
+#Region "Selection"
+        Public Overrides Function GetSelectedRows() As Integer()
+            If pSelection.MultiSelect Then
+                Dim rows = Inner.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).OrderBy(Function(i) i).ToArray()
+                If rows.Length > 0 Then Return rows
+            End If
+            Return MyBase.GetSelectedRows()
+        End Function
+
+        Public Overrides Sub SelectRow(rowHandle As Integer)
+            If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.Rows(rowHandle).Selected = True
+        End Sub
+
+        Public Overrides Sub UnselectRow(rowHandle As Integer)
+            If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.Rows(rowHandle).Selected = False
+        End Sub
+
+        Public Overrides Sub ClearSelection()
+            Inner.ClearSelection()
+        End Sub
+
+        Public Overrides Sub SelectAll()
+            If pSelection.MultiSelect Then Inner.SelectAll()
+        End Sub
+#End Region
+
+#Region "Cells"
+        ''' <summary>The cell's editor: the column's, unless CustomRowCellEdit picks another.</summary>
+        Friend Overrides Function GetRowCellRepositoryItem(rowHandle As Integer, column As GridColumn) As RepositoryItem
+            Dim item = column.RealColumnEdit
+            Dim e As New CustomRowCellEditEventArgs(rowHandle, column, item)
+            RaiseEvent CustomRowCellEdit(Me, e)
+            Return If(e.RepositoryItem, item)
+        End Function
+
+        Friend Function GetEditingRepositoryItem(rowHandle As Integer, column As GridColumn) As RepositoryItem
+            Dim item = GetRowCellRepositoryItem(rowHandle, column)
+            Dim e As New CustomRowCellEditEventArgs(rowHandle, column, item)
+            RaiseEvent CustomRowCellEditForEditing(Me, e)
+            Return If(e.RepositoryItem, item)
+        End Function
+
+        ''' <summary>The appearance a cell is drawn with (column's, then RowCellStyle's changes).</summary>
+        Friend Function GetCellAppearance(rowHandle As Integer, column As GridColumn) As AppearanceObject
+            Dim a As New AppearanceObject
+            Dim src = column.AppearanceCell
+            a.BackColor = src.BackColor
+            a.ForeColor = src.ForeColor
+            a.Font = src.Font
+            a.TextOptions.HAlignment = src.TextOptions.HAlignment
+            RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(rowHandle, column, a))
+            Return a
+        End Function
+
+        Friend Function HasCustomDrawCell() As Boolean
+            Return CustomDrawCellEvent IsNot Nothing
+        End Function
+
+        Friend Function RaiseCustomDrawCell(e As RowCellCustomDrawEventArgs) As Boolean
+            RaiseEvent CustomDrawCell(Me, e)
+            Return e.Handled
+        End Function
+
+        Friend Sub RaiseRowCellClick(e As RowCellClickEventArgs)
+            RaiseEvent RowCellClick(Me, e)
+            RaiseEvent RowClick(Me, New RowClickEventArgs(e, e.RowHandle))
+        End Sub
+
+        Friend Sub RaisePopupMenuShowing(e As PopupMenuShowingEventArgs)
+            RaiseEvent PopupMenuShowing(Me, e)
+        End Sub
+
+        ''' <summary>Whether a cell's editor buttons are drawn (ShowButtonMode of column and view).</summary>
+        Friend Function ShowsButtons(rowHandle As Integer, column As GridColumn) As Boolean
+            Dim mode = If(column.ShowButtonMode <> ShowButtonModeEnum.Default, column.ShowButtonMode, ShowButtonMode)
+            Select Case mode
+                Case ShowButtonModeEnum.ShowAlways : Return True
+                Case ShowButtonModeEnum.ShowForFocusedRow : Return rowHandle = FocusedRowHandle
+                Case ShowButtonModeEnum.ShowOnlyInEditor : Return False
+                Case Else : Return rowHandle = FocusedRowHandle AndAlso column Is FocusedColumn
+            End Select
+        End Function
+#End Region
+
+#Region "Editor"
+        Public Overrides ReadOnly Property ActiveEditor As BaseEdit
+            Get
+                Return pEditor
+            End Get
+        End Property
+
+        ''' <summary>Opens the focused cell's editor over the cell.</summary>
+        Public Overrides Sub ShowEditor()
+            ShowEditorCore()
+        End Sub
+
+        Friend Function ShowEditorCore() As BaseEdit
+            If pEditor IsNot Nothing Then Return pEditor
+            Dim h = FocusedRowHandle, col = FocusedColumn
+            If Not CanEditCell(h, col) Then Return Nothing
+            Dim ci = pShownColumns.IndexOf(col)
+            If ci < 0 OrElse h >= Inner.RowCount Then Return Nothing
+            Inner.ShowFocus(h, col)
+            Dim item = GetEditingRepositoryItem(h, col)
+            If item Is Nothing Then Return Nothing
+            Dim ed = item.CreateEditor()
+            ed.EditValue = GetRowCellValue(h, col)
+            ed.IsModified = False
+            Dim r = Inner.GetCellDisplayRectangle(ci, h, False)
+            If r.Width <= 0 OrElse r.Height <= 0 Then
+                ed.Dispose()
+                Return Nothing
+            End If
+            ed.Bounds = r
+            ed.Font = Inner.Font
+            pEditor = ed
+            pEditorRow = h
+            pEditorColumn = col
+            AddHandler ed.KeyDown, AddressOf Editor_KeyDown
+            AddHandler ed.LostFocus, AddressOf Editor_LostFocus
+            AddHandler ed.EditValueChanged, AddressOf Editor_EditValueChanged
+            Inner.Controls.Add(ed)
+            ed.BringToFront()
+            ed.Focus()
+            RaiseShownEditor()
+            Return ed
+        End Function
+
+        Private Sub RemoveEditor()
+            Dim ed = pEditor
+            If ed Is Nothing Then Return
+            pEditor = Nothing
+            RemoveHandler ed.KeyDown, AddressOf Editor_KeyDown
+            RemoveHandler ed.LostFocus, AddressOf Editor_LostFocus
+            RemoveHandler ed.EditValueChanged, AddressOf Editor_EditValueChanged
+            Dim hadFocus = ed.ContainsFocus
+            Inner.Controls.Remove(ed)
+            ed.Dispose()
+            If hadFocus AndAlso Inner.CanFocus Then Inner.Focus()
+            Inner.Invalidate()
+            RaiseHiddenEditor()
+        End Sub
+
+        Public Overrides Sub HideEditor()
+            RemoveEditor()
+        End Sub
+
+        ''' <summary>Validates the editor's value (ValidatingEditor) and writes it to the cell.</summary>
+        Public Overrides Function PostEditor() As Boolean
+            Dim ed = pEditor
+            If ed Is Nothing Then Return True
+            If Not ed.DoValidate() Then Return False
+            Dim v = ed.EditValue
+            If Not ed.IsModified Then Return True
+            If Not ValidateEditorValue(v) Then Return False
+            Try
+                SetRowCellValue(pEditorRow, pEditorColumn, v)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End Try
+            If pEditor Is ed Then ed.IsModified = False
+            Return True
+        End Function
+
+        Friend Overrides Function CloseEditorCore() As Boolean
+            If pEditor Is Nothing OrElse pClosing Then Return True
+            pClosing = True
+            Try
+                If Not PostEditor() Then Return False
+                RemoveEditor()
+                Return True
+            Finally
+                pClosing = False
+            End Try
+        End Function
+
+        Private Sub Editor_EditValueChanged(sender As Object, e As EventArgs)
+            Dim ed = DirectCast(sender, BaseEdit)
+            If ed.IsModified Then RaiseCellValueChanging(pEditorRow, pEditorColumn, ed.EditValue)
+        End Sub
+
+        Private Sub Editor_LostFocus(sender As Object, e As EventArgs)
+            Dim ed = TryCast(sender, BaseEdit)
+            If ed Is Nothing OrElse Not Inner.IsHandleCreated Then Return
+            Inner.BeginInvoke(New MethodInvoker(Sub()
+                                                    If pEditor IsNot ed OrElse ed.ContainsFocus Then Return
+                                                    Dim pe = TryCast(ed, PopupBaseEdit)
+                                                    If pe IsNot Nothing AndAlso pe.IsPopupOpen Then Return
+                                                    If Form.ActiveForm IsNot Nothing AndAlso Form.ActiveForm IsNot Inner.FindForm() Then Return
+                                                    If Not CloseEditorCore() AndAlso pEditor Is ed Then ed.Focus()
+                                                End Sub))
+        End Sub
+
+        ''' <summary>Keys in the editor: the grid's EditorKeyDown and the view's KeyDown come first;
+        ''' then Enter posts, Esc cancels, Tab and Up/Down post and move.</summary>
+        Private Sub Editor_KeyDown(sender As Object, e As KeyEventArgs)
+            If GridControl IsNot Nothing Then GridControl.RaiseEditorKeyDown(e)
+            If e.Handled Then Return
+            RaiseKeyDown(e)
+            If e.Handled OrElse pEditor Is Nothing Then Return
+            Dim pe = TryCast(pEditor, PopupBaseEdit)
+            Select Case e.KeyCode
+                Case Keys.Escape
+                    HideEditor()
+                    e.Handled = True
+                Case Keys.Enter
+                    If CloseEditorCore() AndAlso pNavigation.EnterMoveNextColumn Then Inner.MoveColumn(1)
+                    e.Handled = True
+                Case Keys.Tab
+                    If CloseEditorCore() Then Inner.MoveColumn(If(e.Shift, -1, 1))
+                    e.Handled = True
+                Case Keys.Up, Keys.Down
+                    If TypeOf pEditor Is MemoEdit OrElse (pe IsNot Nothing AndAlso (e.Alt OrElse pe.IsPopupOpen)) Then Return
+                    If CloseEditorCore() Then MoveBy(If(e.KeyCode = Keys.Up, -1, 1))
+                    e.Handled = True
+            End Select
+        End Sub
+#End Region
+
+#Region "Layout"
+        ''' <summary>Writes the columns' order, width, visibility, sort and grouping as XML.</summary>
+        Public Sub SaveLayoutToStream(stream As IO.Stream)
+            SaveLayoutToStream(stream, OptionsLayoutBase.FullLayout)
+        End Sub
+
+        Public Sub SaveLayoutToStream(stream As IO.Stream, options As OptionsLayoutBase)
+            Dim root As New XElement("GridLayout")
+            For Each c In Columns
+                root.Add(New XElement("Column", New XAttribute("Name", c.Name), New XAttribute("FieldName", c.FieldName),
+                    New XAttribute("VisibleIndex", c.VisibleIndex), New XAttribute("Width", c.Width), New XAttribute("SortOrder", c.SortOrder.ToString()),
+                    New XAttribute("SortIndex", c.SortIndex), New XAttribute("GroupIndex", c.GroupIndex), New XAttribute("Caption", c.Caption)))
+            Next
+            root.Save(stream)
+            stream.Flush()
+        End Sub
+
+        Public Sub RestoreLayoutFromStream(stream As IO.Stream)
+            RestoreLayoutFromStream(stream, OptionsLayoutBase.FullLayout)
+        End Sub
+
+        Public Sub RestoreLayoutFromStream(stream As IO.Stream, options As OptionsLayoutBase)
+            Dim doc As XElement
+            Try
+                doc = XElement.Load(stream)
+            Catch ex As Xml.XmlException
+                Return
+            End Try
+            BeginUpdate()
+            Try
+                ClearSorting()
+                Dim sorts As New List(Of KeyValuePair(Of Integer, KeyValuePair(Of GridColumn, ColumnSortOrder)))
+                For Each x In doc.Elements("Column")
+                    Dim c = Columns.ColumnByName(CStr(x.Attribute("Name")))
+                    If c Is Nothing Then c = Columns.ColumnByFieldName(CStr(x.Attribute("FieldName")))
+                    If c Is Nothing Then Continue For
+                    c.VisibleIndex = CInt(x.Attribute("VisibleIndex"))
+                    c.Width = CInt(x.Attribute("Width"))
+                    c.GroupIndex = CInt(x.Attribute("GroupIndex"))
+                    Dim so As ColumnSortOrder
+                    If [Enum].TryParse(CStr(x.Attribute("SortOrder")), so) AndAlso so <> ColumnSortOrder.None Then
+                        sorts.Add(New KeyValuePair(Of Integer, KeyValuePair(Of GridColumn, ColumnSortOrder))(CInt(x.Attribute("SortIndex")), New KeyValuePair(Of GridColumn, ColumnSortOrder)(c, so)))
+                    End If
+                Next
+                For Each s In sorts.OrderBy(Function(k) k.Key)
+                    s.Value.Key.SortOrder = s.Value.Value
+                Next
+            Finally
+                EndUpdate()
+            End Try
+        End Sub
+#End Region
+
+#Region "Export"
+        ''' <summary>The shown columns' captions and the rows' display texts.</summary>
+        Friend Function GetExportTable() As ExportTable
+            Dim t As New ExportTable
+            For Each c In pShownColumns
+                t.Headers.Add(c.GetCaption())
+            Next
+            For h = 0 To RowCount - 1
+                Dim cells As New List(Of String)
+                For Each c In pShownColumns
+                    Dim item = GetRowCellRepositoryItem(h, c)
+                    If TypeOf item Is RepositoryItemCheckEdit AndAlso c.DisplayFormat.FormatType = FormatType.None Then
+                        cells.Add(If(DirectCast(item, RepositoryItemCheckEdit).GetCheckState(GetRowCellValue(h, c)) = CheckState.Checked, "Yes", "No"))
+                    Else
+                        cells.Add(GetRowCellDisplayText(h, c))
+                    End If
+                Next
+                t.Rows.Add(cells.ToArray())
+            Next
+            Return t
+        End Function
+
+        Public Sub ExportToXls(filePath As String)
+            GetExportTable().WriteXls(filePath)
+        End Sub
+
+        Public Sub ExportToXlsx(filePath As String)
+            GetExportTable().WriteXlsx(filePath)
+        End Sub
+
+        Public Sub ExportToPdf(filePath As String)
+            GetExportTable().WritePdf(filePath, ViewCaption)
+        End Sub
+
+        Public Sub ExportToHtml(filePath As String)
+            GetExportTable().WriteHtml(filePath, ViewCaption)
+        End Sub
+
+        Public Sub ExportToMht(filePath As String)
+            GetExportTable().WriteMht(filePath, ViewCaption)
+        End Sub
+
+        Public Sub ExportToRtf(filePath As String)
+            GetExportTable().WriteRtf(filePath)
+        End Sub
+
+        Public Sub ExportToText(filePath As String)
+            GetExportTable().WriteText(filePath)
+        End Sub
+
+        Public Sub ExportToCsv(filePath As String)
+            GetExportTable().WriteCsv(filePath)
+        End Sub
+#End Region
+    End Class
+
+    Public Class RowClickEventArgs
+        Inherits MouseEventArgs
+        Private pRowHandle As Integer
+
+        Public Sub New(e As MouseEventArgs, rowHandle As Integer)
+            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            pRowHandle = rowHandle
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+            Get
+                Return pRowHandle
+            End Get
+        End Property
+
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub RowClickEventHandler(sender As Object, e As RowClickEventArgs)
+
+End Namespace
+
+Namespace Global.DevExpress.XtraGrid.Views.Grid.ViewInfo
+    Public Enum GridHitTest
+        None
+        Row
+        RowCell
+        RowIndicator
+        Column
+        ColumnPanel
+        Band
+        BandPanel
+        EmptyRow
+    End Enum
+
+    ''' <summary>What lies at a point of a grid: a cell (row and column), a column header, a band.</summary>
+    <Serializable>
+    Public Class GridHitInfo
+        Public Property HitPoint As Point
+        Public Property HitTest As GridHitTest = GridHitTest.None
+        Public Property RowHandle As Integer = Integer.MinValue
+        <NonSerialized> Private pColumn As XtraGrid.Columns.GridColumn
+        <NonSerialized> Private pBand As XtraGrid.Views.BandedGrid.GridBand
+
+        Public Property Column As XtraGrid.Columns.GridColumn
+            Get
+                Return pColumn
+            End Get
+            Set(value As XtraGrid.Columns.GridColumn)
+                pColumn = value
+            End Set
+        End Property
+
+        Public Property Band As XtraGrid.Views.BandedGrid.GridBand
+            Get
+                Return pBand
+            End Get
+            Set(value As XtraGrid.Views.BandedGrid.GridBand)
+                pBand = value
+            End Set
+        End Property
+
+        Public ReadOnly Property InRow As Boolean
+            Get
+                Return HitTest = GridHitTest.Row OrElse HitTest = GridHitTest.RowCell OrElse HitTest = GridHitTest.RowIndicator
+            End Get
+        End Property
+
+        Public ReadOnly Property InRowCell As Boolean
+            Get
+                Return HitTest = GridHitTest.RowCell
+            End Get
+        End Property
+
+        Public ReadOnly Property InColumn As Boolean
+            Get
+                Return HitTest = GridHitTest.Column
+            End Get
+        End Property
+
+        Public ReadOnly Property InColumnPanel As Boolean
+            Get
+                Return HitTest = GridHitTest.Column OrElse HitTest = GridHitTest.ColumnPanel
+            End Get
+        End Property
+
+        Public ReadOnly Property InBandPanel As Boolean
+            Get
+                Return HitTest = GridHitTest.Band OrElse HitTest = GridHitTest.BandPanel
+            End Get
+        End Property
+
+        Public ReadOnly Property InGroupPanel As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public ReadOnly Property InGroupRow As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public ReadOnly Property IsValid As Boolean
+            Get
+                Return HitTest <> GridHitTest.None
+            End Get
+        End Property
+    End Class
+End Namespace
