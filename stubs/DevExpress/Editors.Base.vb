@@ -104,6 +104,11 @@ Namespace Global.DevExpress.XtraEditors
             End Get
             Set(value As String)
                 pErrorText = If(value, "")
+                ApplyToolTip(Me)
+                For Each c As Control In Controls
+                    ApplyToolTip(c)
+                Next
+                PerformLayout()
                 Invalidate()
             End Set
         End Property
@@ -276,9 +281,10 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Private Sub ApplyToolTip(ctl As Control)
-            pToolTip.SetToolTip(ctl, pToolTipText)
+            Dim text = If(pErrorText <> "", pErrorText, pToolTipText)
+            pToolTip.SetToolTip(ctl, text)
             For Each c As Control In ctl.Controls
-                pToolTip.SetToolTip(c, pToolTipText)
+                pToolTip.SetToolTip(c, text)
             Next
         End Sub
 
