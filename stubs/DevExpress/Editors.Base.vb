@@ -45,7 +45,7 @@ Namespace Global.DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             pProperties = item
             pInGrid = inGrid
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
             BackColor = SystemColors.Window
             Size = New Size(100, 20)
         End Sub
@@ -104,6 +104,11 @@ Namespace Global.DevExpress.XtraEditors
             End Get
             Set(value As String)
                 pErrorText = If(value, "")
+                ApplyToolTip(Me)
+                For Each c As Control In Controls
+                    ApplyToolTip(c)
+                Next
+                PerformLayout()
                 Invalidate()
             End Set
         End Property
@@ -276,9 +281,10 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Private Sub ApplyToolTip(ctl As Control)
-            pToolTip.SetToolTip(ctl, pToolTipText)
+            Dim text = If(pErrorText <> "", pErrorText, pToolTipText)
+            pToolTip.SetToolTip(ctl, text)
             For Each c As Control In ctl.Controls
-                pToolTip.SetToolTip(c, pToolTipText)
+                pToolTip.SetToolTip(c, text)
             Next
         End Sub
 
@@ -508,6 +514,14 @@ Namespace Global.DevExpress.XtraEditors
                 pText.SelectedText = value
             End Set
         End Property
+
+        ''' <summary>Starts typing with a character (a grid opening the editor on a key press).</summary>
+        Friend Sub StartTyping(ch As Char)
+            If Not TextEditable OrElse Not pText.Visible Then Return
+            pText.Focus()
+            pText.Text = ch
+            pText.SelectionStart = pText.TextLength
+        End Sub
 
         ''' <summary>Whether the user may type in the text box.</summary>
         Protected Overridable ReadOnly Property TextEditable As Boolean
