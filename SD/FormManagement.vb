@@ -794,12 +794,11 @@ Namespace SD
 
 #Region " Helpers "
         Public Function IsF2KeyDown(ByVal e As KeyEventArgs) As Boolean
-            Return e IsNot Nothing AndAlso e.KeyCode = Keys.F2 AndAlso Not e.Control AndAlso Not e.Alt
+            Return Util.MyUtil.IsF2KeyDown(e)
         End Function
 
         Public Function EmptyIfNull(ByVal Value As Object) As Object
-            If Value Is Nothing OrElse IsDBNull(Value) Then Return ""
-            Return Value
+            Return Util.MyUtil.EmptyIfNull(Value)
         End Function
 
         Public Sub CatchException(ByVal ex As Exception)
