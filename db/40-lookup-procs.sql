@@ -1,6 +1,7 @@
 -- Pick-list look-ups (BLHelp): one procedure per look-up, each returning the columns its help
 -- screens bind (AddValueBinding source columns, SetColumnProperty names, ReturnResultCode/Column).
--- Conventions as in 30-core-procs.sql. The typed text (strCode, strName, ...) matches when it is
+-- Conventions as in 30-core-procs.sql. A company seq of 0 (no company chosen in a filter) lists
+-- every company's rows. The typed text (strCode, strName, ...) matches when it is
 -- empty or contained in the code or the name. A caller's WHERE fragment (strAnd) is written
 -- against the procedure's own tables and aliases, so those keep the names the fragments use
 -- (cmp_seq, swm_c_param, mod_*, ch_*, auxb_*, re_type, br_/fa_/ty_/cc_/ia_/pc_ columns,
@@ -95,7 +96,7 @@ BEGIN
            wa.wa_name AS Warehouse, a.aux_wa_code AS WarehouseCode
       FROM erp_Aux a
       LEFT JOIN erp_Warehouse wa ON wa.wa_cmp_seq = a.aux_cmp_seq AND wa.wa_code = a.aux_wa_code
-     WHERE a.aux_type = 'S' AND a.aux_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT)
+     WHERE a.aux_type = 'S' AND (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR a.aux_cmp_seq = CAST(intCmpSeq AS INT))
        AND wm_matches(strName, a.aux_username, a.aux_name) = 1
      ORDER BY a.aux_name;
 END
@@ -105,7 +106,7 @@ CREATE PROCEDURE spwm_GetClientHelp(IN strName VARCHAR(100), IN intCmpSeq VARCHA
 BEGIN
     SELECT a.aux_name AS Name, a.aux_id AS Seq, a.aux_username AS Username, a.aux_password AS Password
       FROM erp_Aux a
-     WHERE a.aux_type = 'C' AND a.aux_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT)
+     WHERE a.aux_type = 'C' AND (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR a.aux_cmp_seq = CAST(intCmpSeq AS INT))
        AND wm_matches(strName, a.aux_username, a.aux_name) = 1
      ORDER BY a.aux_name;
 END
@@ -115,7 +116,7 @@ CREATE PROCEDURE spwm_GetEmployeeHelp(IN strName VARCHAR(100), IN intCmpSeq VARC
 BEGIN
     SELECT a.aux_name AS Name, a.aux_id AS Seq, a.aux_username AS Username, a.aux_password AS Password
       FROM erp_Aux a
-     WHERE a.aux_type = 'E' AND a.aux_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT)
+     WHERE a.aux_type = 'E' AND (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR a.aux_cmp_seq = CAST(intCmpSeq AS INT))
        AND wm_matches(strName, a.aux_username, a.aux_name) = 1
      ORDER BY a.aux_name;
 END
@@ -126,7 +127,7 @@ CREATE PROCEDURE spwm_GetThirdPartyHelp(IN strName VARCHAR(100), IN intCmpSeq VA
 BEGIN
     SELECT a.aux_name AS Name, a.aux_id AS Seq, CASE a.aux_type WHEN 'S' THEN 'Salesman' ELSE 'Customer' END AS Type
       FROM erp_Aux a
-     WHERE a.aux_type IN ('S', 'C') AND a.aux_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT)
+     WHERE a.aux_type IN ('S', 'C') AND (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR a.aux_cmp_seq = CAST(intCmpSeq AS INT))
        AND wm_matches(strName, a.aux_username, a.aux_name) = 1
      ORDER BY a.aux_name;
 END
@@ -208,7 +209,7 @@ CREATE PROCEDURE spwm_GetWarehouseHelp(IN strName VARCHAR(100), IN intCmpSeq VAR
 BEGIN
     SELECT wa_name AS Name, wa_code AS Code
       FROM erp_Warehouse
-     WHERE wa_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) AND wm_matches(strName, wa_code, wa_name) = 1
+     WHERE (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR wa_cmp_seq = CAST(intCmpSeq AS INT)) AND wm_matches(strName, wa_code, wa_name) = 1
      ORDER BY wa_code;
 END
 //
@@ -217,7 +218,7 @@ CREATE PROCEDURE spwm_GetPOSHelp(IN strName VARCHAR(100), IN intCmpSeq VARCHAR(2
 BEGIN
     SELECT ps_name AS Name, ps_code AS Code
       FROM erp_POS
-     WHERE ps_cmp_seq = CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) AND wm_matches(strName, ps_code, ps_name) = 1
+     WHERE (CAST(IFNULL(NULLIF(intCmpSeq, ''), '0') AS INT) = 0 OR ps_cmp_seq = CAST(intCmpSeq AS INT)) AND wm_matches(strName, ps_code, ps_name) = 1
      ORDER BY ps_code;
 END
 //
@@ -227,7 +228,7 @@ CREATE PROCEDURE spwm_GetBatchHelp(IN strName VARCHAR(100), IN intAccCmpSeq VARC
 BEGIN
     SELECT bat_name AS Name, bat_code AS Code
       FROM erp_Batch
-     WHERE bat_cmp_seq = CAST(IFNULL(NULLIF(intAccCmpSeq, ''), '0') AS INT) AND wm_matches(strName, bat_code, bat_name) = 1
+     WHERE (CAST(IFNULL(NULLIF(intAccCmpSeq, ''), '0') AS INT) = 0 OR bat_cmp_seq = CAST(intAccCmpSeq AS INT)) AND wm_matches(strName, bat_code, bat_name) = 1
      ORDER BY bat_code;
 END
 //
