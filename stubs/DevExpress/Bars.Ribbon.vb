@@ -540,6 +540,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
             BackColor = SystemColors.Window
         End Sub
 
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property Gallery As GalleryControlGallery
             Get
                 Return pGallery

@@ -578,73 +578,56 @@ Namespace Global.DevExpress.XtraEditors.Controls
         End Function
     End Class
 
-    ''' <summary>The items of a list box control, kept in its inner WinForms ListBox.</summary>
+    ''' <summary>The items of a list box control (its WinForms ListBox shows them).</summary>
     Public Class ListBoxItemCollection
-        Implements IEnumerable
-        Private pList As ListBox
+        Inherits System.Collections.ObjectModel.Collection(Of Object)
+        Private pUpdate As Integer
 
-        Friend Sub New(list As ListBox)
-            pList = list
+        Public Event CollectionChanged As EventHandler
+
+        Public Sub New()
         End Sub
 
-        Public Function Add(item As Object) As Integer
-            Return pList.Items.Add(item)
-        End Function
+        Private Sub Changed()
+            If pUpdate = 0 Then RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
 
         Public Sub AddRange(items As Object())
-            pList.Items.AddRange(items)
+            BeginUpdate()
+            For Each i In items
+                Add(i)
+            Next
+            EndUpdate()
         End Sub
-
-        Public Sub Insert(index As Integer, item As Object)
-            pList.Items.Insert(index, item)
-        End Sub
-
-        Public Sub Remove(item As Object)
-            pList.Items.Remove(item)
-        End Sub
-
-        Public Sub RemoveAt(index As Integer)
-            pList.Items.RemoveAt(index)
-        End Sub
-
-        Public Sub Clear()
-            pList.Items.Clear()
-        End Sub
-
-        Public Function Contains(item As Object) As Boolean
-            Return pList.Items.Contains(item)
-        End Function
-
-        Public Function IndexOf(item As Object) As Integer
-            Return pList.Items.IndexOf(item)
-        End Function
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return pList.Items.Count
-            End Get
-        End Property
-
-        Default Public Property Item(index As Integer) As Object
-            Get
-                Return pList.Items(index)
-            End Get
-            Set(value As Object)
-                pList.Items(index) = value
-            End Set
-        End Property
 
         Public Sub BeginUpdate()
-            pList.BeginUpdate()
+            pUpdate += 1
         End Sub
 
         Public Sub EndUpdate()
-            pList.EndUpdate()
+            pUpdate = Math.Max(0, pUpdate - 1)
+            Changed()
         End Sub
 
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return pList.Items.GetEnumerator()
-        End Function
+        Protected Overrides Sub InsertItem(index As Integer, item As Object)
+            MyBase.InsertItem(index, item)
+            Changed()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            Changed()
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As Object)
+            MyBase.SetItem(index, item)
+            Changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Changed()
+        End Sub
     End Class
 #End Region
 

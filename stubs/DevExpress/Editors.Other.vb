@@ -365,13 +365,13 @@ Namespace Global.DevExpress.XtraEditors
     End Class
 
     ''' <summary>A track bar; Value is an Integer between Properties.Minimum and Maximum.</summary>
-    Public Class ZoomTrackBarControl
+    Public Class TrackBarControl
         Inherits BaseEdit
         Private WithEvents pTrack As TrackBar
         Private pUpdating As Boolean
 
         Public Sub New()
-            Me.New(New RepositoryItemZoomTrackBar, False)
+            Me.New(New RepositoryItemTrackBar, False)
         End Sub
 
         Friend Sub New(item As RepositoryItem)
@@ -453,6 +453,29 @@ Namespace Global.DevExpress.XtraEditors
             MyBase.OnEditValueChanged(e)
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
+    End Class
+
+    ''' <summary>A track bar for zoom values.</summary>
+    Public Class ZoomTrackBarControl
+        Inherits TrackBarControl
+
+        Public Sub New()
+            Me.New(New RepositoryItemZoomTrackBar, False)
+        End Sub
+
+        Friend Sub New(item As RepositoryItem)
+            Me.New(item, True)
+        End Sub
+
+        Friend Sub New(item As RepositoryItem, inGrid As Boolean)
+            MyBase.New(item, inGrid)
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemZoomTrackBar
+            Get
+                Return DirectCast(MyBase.Properties, RepositoryItemZoomTrackBar)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A progress bar whose marquee runs until Properties.Stopped.</summary>

@@ -181,6 +181,10 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
 
+        Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
+        Public Property AllowDropDownWhenReadOnly As DefaultBoolean = DefaultBoolean.Default
+        Public Property PopupFormMinSize As Size
+
         Public ReadOnly Property Buttons As EditorButtonCollection
             Get
                 Return pButtons
@@ -354,9 +358,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Property ShowFooter As Boolean = True
         Public Property DropDownRows As Integer = 7
         Public Property PopupWidth As Integer
-        Public Property PopupFormMinSize As Size
-        Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowDropDownWhenReadOnly As DefaultBoolean = DefaultBoolean.Default
 
         ''' <summary>Fills Columns with one column per field of the data source.</summary>
         Public Sub PopulateColumns()
@@ -462,7 +463,14 @@ Namespace Global.DevExpress.XtraEditors.Repository
 #Region "Date, number and check editors"
     ''' <summary>Settings of the time part of a date editor's drop-down.</summary>
     Public Class VistaTimeProperties
+        Implements ISupportInitialize
         Private pButtons As New EditorButtonCollection
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public ReadOnly Property Buttons As EditorButtonCollection
             Get
@@ -670,16 +678,20 @@ Namespace Global.DevExpress.XtraEditors.Repository
             RaiseEvent ValueChanged(sender, e)
         End Sub
 
+        Public Property Middle As Integer
+        Public Property ScrollThumbStyle As ScrollThumbStyle = ScrollThumbStyle.Rectangle
+
         Friend Overrides Function CreateEditor() As BaseEdit
-            Return New ZoomTrackBarControl(Me)
+            Return New TrackBarControl(Me)
         End Function
     End Class
 
     Public Class RepositoryItemZoomTrackBar
         Inherits RepositoryItemTrackBar
 
-        Public Property Middle As Integer
-        Public Property ScrollThumbStyle As ScrollThumbStyle = ScrollThumbStyle.Rectangle
+        Friend Overrides Function CreateEditor() As BaseEdit
+            Return New ZoomTrackBarControl(Me)
+        End Function
     End Class
 
     Public Class RepositoryItemMarqueeProgressBar
@@ -697,7 +709,7 @@ Namespace Global.DevExpress.XtraEditors.Repository
         End Property
 
         Public Property ProgressViewStyle As ProgressViewStyle = ProgressViewStyle.Broken
-        Public Property ProgressAnimationMode As Integer
+        Public Property ProgressAnimationMode As Utils.Drawing.ProgressAnimationMode = Utils.Drawing.ProgressAnimationMode.Default
         Public Property ShowTitle As Boolean
 
         Friend Overrides Function CreateEditor() As BaseEdit

@@ -482,7 +482,7 @@ Namespace Global.DevExpress.XtraEditors
         Inherits Control
         Implements ISupportInitialize
         Protected WithEvents pList As ListBox
-        Private pItems As ListBoxItemCollection
+        Private WithEvents pItems As New ListBoxItemCollection
 
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
@@ -491,7 +491,6 @@ Namespace Global.DevExpress.XtraEditors
             pList = CreateList()
             pList.Dock = DockStyle.Fill
             pList.IntegralHeight = False
-            pItems = New ListBoxItemCollection(pList)
             Controls.Add(pList)
             AddHandler pList.MouseDown, Sub(s, e) OnMouseDown(e)
             AddHandler pList.MouseUp, Sub(s, e) OnMouseUp(e)
@@ -516,6 +515,16 @@ Namespace Global.DevExpress.XtraEditors
                 Return pItems
             End Get
         End Property
+
+        ''' <summary>Shows the items again, keeping the selected item when it is still there.</summary>
+        Private Sub pItems_CollectionChanged(sender As Object, e As EventArgs) Handles pItems.CollectionChanged
+            Dim sel = pList.SelectedItem
+            pList.BeginUpdate()
+            pList.Items.Clear()
+            pList.Items.AddRange(pItems.ToArray())
+            pList.EndUpdate()
+            If sel IsNot Nothing AndAlso pItems.Contains(sel) Then pList.SelectedItem = sel
+        End Sub
 
         Public ReadOnly Property ItemCount As Integer
             Get

@@ -151,13 +151,24 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
             End Get
         End Property
 
-        ''' <summary>Position among the bands (-1: hidden).</summary>
-        Public ReadOnly Property VisibleIndex As Integer
+        ''' <summary>Position among the visible bands (-1: hidden); setting it moves the band there.</summary>
+        Public Property VisibleIndex As Integer
             Get
-                If View Is Nothing OrElse Not pVisible Then Return -1
+                If View Is Nothing Then Return If(pVisible, pSetIndex, -1)
+                If Not pVisible Then Return -1
                 Return View.Bands.Where(Function(b) b.Visible).ToList().IndexOf(Me)
             End Get
+            Set(value As Integer)
+                pSetIndex = value
+                If value < 0 Then
+                    Visible = False
+                    Return
+                End If
+                pVisible = True
+                If View IsNot Nothing Then View.MoveBand(Me, value)
+            End Set
         End Property
+        Private pSetIndex As Integer
 
         Private Sub pAppearanceHeader_Changed(sender As Object, e As EventArgs) Handles pAppearanceHeader.Changed
             If View IsNot Nothing Then View.Inner.Invalidate()
@@ -216,6 +227,15 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
                 Return pBands
             End Get
         End Property
+
+        ''' <summary>Moves a band to a position among the visible bands.</summary>
+        Friend Sub MoveBand(band As GridBand, visibleIndex As Integer)
+            If Not pBands.Contains(band) Then Return
+            Dim visible = pBands.Where(Function(b) b.Visible AndAlso b IsNot band).ToList()
+            pBands.Remove(band)
+            Dim at = If(visibleIndex >= visible.Count, pBands.Count, pBands.IndexOf(visible(Math.Max(0, visibleIndex))))
+            pBands.Insert(at, band)
+        End Sub
 
         ''' <summary>Visible columns of visible bands, band by band (then columns not in a band).</summary>
         Public Overrides ReadOnly Property VisibleColumns As List(Of GridColumn)

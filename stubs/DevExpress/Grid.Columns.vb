@@ -48,6 +48,80 @@ Namespace Global.DevExpress.XtraGrid.Columns
         Public Property TabStop As Boolean = True
     End Class
 
+    ''' <summary>A summary of a column's values over the view's rows (shown in the footer).</summary>
+    Public Class GridColumnSummaryItem
+        Friend Column As GridColumn
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, displayFormat As String)
+            Me.SummaryType = summaryType
+            Me.FieldName = fieldName
+            Me.DisplayFormat = displayFormat
+        End Sub
+
+        Public Property SummaryType As SummaryItemType = SummaryItemType.None
+        Public Property FieldName As String = ""
+        Public Property DisplayFormat As String = ""
+        Public Property Tag As Object
+
+        ''' <summary>The summary of the field over the view's rows (Nothing when there is none).</summary>
+        Public ReadOnly Property SummaryValue As Object
+            Get
+                If Column Is Nothing OrElse Column.View Is Nothing OrElse SummaryType = SummaryItemType.None OrElse SummaryType = SummaryItemType.Custom Then Return Nothing
+                Dim v = Column.View
+                Dim field = If(FieldName <> "", FieldName, Column.FieldName)
+                If SummaryType = SummaryItemType.Count Then Return v.RowCount
+                Dim nums As New List(Of Decimal)
+                For h = 0 To v.RowCount - 1
+                    Dim x = v.GetRowCellValue(h, field)
+                    Dim d As Decimal
+                    If x IsNot Nothing AndAlso Not IsDBNull(x) AndAlso Decimal.TryParse(Convert.ToString(x), d) Then nums.Add(d)
+                Next
+                Select Case SummaryType
+                    Case SummaryItemType.Sum : Return nums.Sum()
+                    Case SummaryItemType.Min : Return If(nums.Count = 0, Nothing, CObj(nums.Min()))
+                    Case SummaryItemType.Max : Return If(nums.Count = 0, Nothing, CObj(nums.Max()))
+                    Case SummaryItemType.Average : Return If(nums.Count = 0, Nothing, CObj(nums.Average()))
+                End Select
+                Return Nothing
+            End Get
+        End Property
+
+        Public Function GetDisplayText(value As Object, isFooter As Boolean) As String
+            If DisplayFormat <> "" Then Return FormatInfo.FormatValue(value, DisplayFormat)
+            Return If(value Is Nothing, "", Convert.ToString(value))
+        End Function
+    End Class
+
+    Public Class GridColumnSummaryItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridColumnSummaryItem)
+        Private pColumn As GridColumn
+
+        Friend Sub New(column As GridColumn)
+            pColumn = column
+        End Sub
+
+        ''' <summary>Adds a summary like the column's SummaryItem.</summary>
+        Public Overloads Function Add() As GridColumnSummaryItem
+            Dim it As New GridColumnSummaryItem(pColumn.SummaryItem.SummaryType, pColumn.SummaryItem.FieldName, pColumn.SummaryItem.DisplayFormat)
+            Add(it)
+            Return it
+        End Function
+
+        Public Overloads Function Add(summaryType As SummaryItemType, fieldName As String, displayFormat As String) As GridColumnSummaryItem
+            Dim it As New GridColumnSummaryItem(summaryType, fieldName, displayFormat)
+            Add(it)
+            Return it
+        End Function
+
+        Protected Overrides Sub InsertItem(index As Integer, item As GridColumnSummaryItem)
+            item.Column = pColumn
+            MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
     ''' <summary>A column of a grid view: shows the FieldName field of each row.</summary>
     <ToolboxItem(False)>
     Public Class GridColumn
@@ -67,9 +141,26 @@ Namespace Global.DevExpress.XtraGrid.Columns
         Private pGroupFormat As New FormatInfo
         Private pView As ColumnView
 
+        Private pSummaryItem As GridColumnSummaryItem
+        Private pSummary As GridColumnSummaryItemCollection
+
         Public Sub New()
             pOptions = New OptionsColumn(Me)
+            pSummaryItem = New GridColumnSummaryItem With {.Column = Me}
+            pSummary = New GridColumnSummaryItemCollection(Me)
         End Sub
+
+        Public ReadOnly Property SummaryItem As GridColumnSummaryItem
+            Get
+                Return pSummaryItem
+            End Get
+        End Property
+
+        Public ReadOnly Property Summary As GridColumnSummaryItemCollection
+            Get
+                Return pSummary
+            End Get
+        End Property
 
         ''' <summary>The view the column belongs to.</summary>
         Public Property View As ColumnView

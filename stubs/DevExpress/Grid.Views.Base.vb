@@ -390,6 +390,12 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Public Overridable Sub RefreshData()
         End Sub
 
+        Public Overridable ReadOnly Property DataRowCount As Integer
+            Get
+                Return 0
+            End Get
+        End Property
+
         Public Overridable Sub LayoutChanged()
         End Sub
 
@@ -874,7 +880,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public ReadOnly Property DataRowCount As Integer
+        Public Overrides ReadOnly Property DataRowCount As Integer
             Get
                 Return pRows.Count
             End Get

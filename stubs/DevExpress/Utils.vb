@@ -460,11 +460,22 @@ Namespace Global.DevExpress.Utils
         Inherits System.Collections.ObjectModel.Collection(Of Image)
         Private pKeys As New Dictionary(Of Integer, String)
 
+        ''' <summary>The image at a position (Nothing past the end).</summary>
+        Default Public Overloads Property Item(index As Integer) As Image
+            Get
+                If index < 0 OrElse index >= Count Then Return Nothing
+                Return MyBase.Item(index)
+            End Get
+            Set(value As Image)
+                MyBase.Item(index) = value
+            End Set
+        End Property
+
         Public Sub SetKeyName(index As Integer, name As String)
             pKeys(index) = name
         End Sub
 
-        Public Overloads ReadOnly Property Item(name As String) As Image
+        Default Public Overloads ReadOnly Property Item(name As String) As Image
             Get
                 For Each kv In pKeys
                     If String.Equals(kv.Value, name, StringComparison.OrdinalIgnoreCase) AndAlso kv.Key < Count Then Return Me(kv.Key)
@@ -626,6 +637,12 @@ Namespace Global.DevExpress.Utils.Menu
 End Namespace
 
 Namespace Global.DevExpress.Utils.Drawing
+    Public Enum ProgressAnimationMode
+        [Default]
+        Cycle
+        PingPong
+    End Enum
+
     ''' <summary>The graphics an owner-draw handler paints with.</summary>
     Public Class GraphicsCache
         Private pGraphics As Graphics
