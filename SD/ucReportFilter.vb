@@ -377,7 +377,10 @@ Namespace SD
             btnPreview.Text = "Preview"
             btnPrint.Name = "btnPrint"
             btnPrint.Text = "Print"
-            pnlButtons.Controls.AddRange(New Control() {btnBrowse, btnPreview, btnPrint})
+            For Each btn As Button In New Button() {btnBrowse, btnPreview, btnPrint}
+                btn.AutoSize = True
+                pnlButtons.Controls.Add(btn)
+            Next
 
             pGrid.Name = "grdReport"
             pGrid.Dock = DockStyle.Fill
@@ -613,7 +616,7 @@ Namespace SD
                 Dim vGroupName As String = If(vDef.Group, "")
                 If Not vGroups.ContainsKey(vGroupName) Then
                     Dim grp As New GroupBox With {.Text = vGroupName, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-                    Dim tbl As New TableLayoutPanel With {.ColumnCount = 4, .AutoSize = True, .Dock = DockStyle.Fill}
+                    Dim tbl As New TableLayoutPanel With {.ColumnCount = 4, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Location = New Point(6, 18)}
                     grp.Controls.Add(tbl)
                     pnlFilters.Controls.Add(grp)
                     vGroups.Add(vGroupName, tbl)

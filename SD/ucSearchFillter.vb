@@ -204,7 +204,10 @@ Namespace SD
             btnUpdate.Text = "Update Filters"
             btnLoad.Name = "btnLoad"
             btnLoad.Text = "Load Filters"
-            pnlButtons.Controls.AddRange(New Control() {btnApply, btnClear, btnSave, btnUpdate, btnLoad})
+            For Each btn As Button In New Button() {btnApply, btnClear, btnSave, btnUpdate, btnLoad}
+                btn.AutoSize = True
+                pnlButtons.Controls.Add(btn)
+            Next
 
             Me.Controls.Add(pnlFields)
             Me.Controls.Add(pnlButtons)
@@ -316,7 +319,7 @@ Namespace SD
         Private Sub BuildEditor(ByVal f As FilterField, ByVal MaxLength As Integer, ByVal IsReadOnly As Boolean, ByVal DateFormat As String)
             If Not pGroups.ContainsKey(f.Group) Then
                 Dim grp As New GroupBox With {.Text = f.Group, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-                Dim tbl As New TableLayoutPanel With {.ColumnCount = 3, .AutoSize = True, .Dock = DockStyle.Fill}
+                Dim tbl As New TableLayoutPanel With {.ColumnCount = 3, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Location = New Point(6, 18)}
                 grp.Controls.Add(tbl)
                 pnlFields.Controls.Add(grp)
                 pGroups.Add(f.Group, tbl)
@@ -337,9 +340,12 @@ Namespace SD
                         End If
                         AddHandler dtp.ValueChanged, Sub() f.chkDate.Checked = True
                     Next
+                    Dim pnlDates As New FlowLayoutPanel With {.AutoSize = True, .Margin = New Padding(0)}
+                    pnlDates.Controls.Add(f.dtFrom)
+                    pnlDates.Controls.Add(f.dtTill)
                     vTable.Controls.Add(f.chkDate)
-                    vTable.Controls.Add(f.dtFrom)
-                    vTable.Controls.Add(f.dtTill)
+                    vTable.Controls.Add(pnlDates)
+                    vTable.SetColumnSpan(pnlDates, 2)
                 Case DataType.ListOfValues
                     f.cboList = New ComboBox With {.Name = "cbo" & f.Key, .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 200, .Enabled = Not IsReadOnly}
                     If Not f.Mandatory Then f.cboList.Items.Add(New ListItem("", ""))
