@@ -167,7 +167,7 @@ Namespace SD
         Private pMyAppSettings As MainSettings
         Private pInitialized As Boolean
         Private pFields As New List(Of FilterField)
-        Private pGroups As New Dictionary(Of String, TableLayoutPanel)
+        Private pGroups As New List(Of String)
 
         Private pnlFields As New FlowLayoutPanel
         Private pnlButtons As New FlowLayoutPanel
@@ -188,8 +188,8 @@ Namespace SD
         Public Sub New()
             pnlFields.Name = "pnlFields"
             pnlFields.Dock = DockStyle.Fill
-            pnlFields.FlowDirection = FlowDirection.TopDown
-            pnlFields.WrapContents = False
+            pnlFields.FlowDirection = FlowDirection.LeftToRight
+            pnlFields.WrapContents = True
             pnlFields.AutoScroll = True
 
             pnlButtons.Dock = DockStyle.Bottom
@@ -316,19 +316,17 @@ Namespace SD
             f.HelpFields = If(HelpValueProperties.DataField, New List(Of SearchFilterHelpField))
         End Sub
 
+        ''' <summary>
+        ''' Each field is a cell (caption, editor, button); the cells wrap across the panel's width and
+        ''' each group starts on a new line.
+        ''' </summary>
         Private Sub BuildEditor(ByVal f As FilterField, ByVal MaxLength As Integer, ByVal IsReadOnly As Boolean, ByVal DateFormat As String)
-            If Not pGroups.ContainsKey(f.Group) Then
-                Dim grp As New GroupBox With {.Text = f.Group, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
-                Dim tbl As New TableLayoutPanel With {.ColumnCount = 3, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Location = New Point(6, 18)}
-                grp.Controls.Add(tbl)
-                pnlFields.Controls.Add(grp)
-                pGroups.Add(f.Group, tbl)
-            End If
-            Dim vTable As TableLayoutPanel = pGroups(f.Group)
+            Dim pnlCell As New FlowLayoutPanel With {.Name = "pnl" & f.Key, .AutoSize = True, .WrapContents = False, .Margin = New Padding(0, 0, 12, 0)}
+            Dim lblCaption As New Label With {.Text = f.Caption, .AutoSize = False, .Width = 100, .Height = 21, .TextAlign = ContentAlignment.MiddleLeft}
 
             Select Case f.Type
                 Case DataType.DateField
-                    f.chkDate = New CheckBox With {.Name = "chk" & f.Key, .Text = f.Caption, .AutoSize = True, .Enabled = Not IsReadOnly}
+                    f.chkDate = New CheckBox With {.Name = "chk" & f.Key, .Text = f.Caption, .AutoSize = False, .Width = 100, .Enabled = Not IsReadOnly}
                     f.dtFrom = New DateTimePicker With {.Name = "dtFrom" & f.Key, .Width = 110, .Enabled = Not IsReadOnly}
                     f.dtTill = New DateTimePicker With {.Name = "dtTill" & f.Key, .Width = 110, .Enabled = Not IsReadOnly}
                     For Each dtp As DateTimePicker In New DateTimePicker() {f.dtFrom, f.dtTill}
@@ -340,21 +338,14 @@ Namespace SD
                         End If
                         AddHandler dtp.ValueChanged, Sub() f.chkDate.Checked = True
                     Next
-                    Dim pnlDates As New FlowLayoutPanel With {.AutoSize = True, .Margin = New Padding(0)}
-                    pnlDates.Controls.Add(f.dtFrom)
-                    pnlDates.Controls.Add(f.dtTill)
-                    vTable.Controls.Add(f.chkDate)
-                    vTable.Controls.Add(pnlDates)
-                    vTable.SetColumnSpan(pnlDates, 2)
+                    pnlCell.Controls.AddRange(New Control() {f.chkDate, f.dtFrom, f.dtTill})
                 Case DataType.ListOfValues
                     f.cboList = New ComboBox With {.Name = "cbo" & f.Key, .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 200, .Enabled = Not IsReadOnly}
                     If Not f.Mandatory Then f.cboList.Items.Add(New ListItem("", ""))
                     For Each vItem As ListItem In f.Items
                         f.cboList.Items.Add(vItem)
                     Next
-                    vTable.Controls.Add(New Label With {.Text = f.Caption, .AutoSize = True, .Anchor = AnchorStyles.Left})
-                    vTable.Controls.Add(f.cboList)
-                    vTable.SetColumnSpan(f.cboList, 2)
+                    pnlCell.Controls.AddRange(New Control() {lblCaption, f.cboList})
                 Case Else
                     f.txtHelp = New TextBox With {.Name = "txt" & f.Key, .Width = 200, .ReadOnly = IsReadOnly}
                     If MaxLength > 0 Then f.txtHelp.MaxLength = MaxLength
@@ -373,10 +364,14 @@ Namespace SD
                     AddHandler f.txtHelp.TextChanged, Sub()
                                                           If Not f.SettingText Then f.Picked = Nothing
                                                       End Sub
-                    vTable.Controls.Add(New Label With {.Text = f.Caption, .AutoSize = True, .Anchor = AnchorStyles.Left})
-                    vTable.Controls.Add(f.txtHelp)
-                    vTable.Controls.Add(f.btnHelp)
+                    pnlCell.Controls.AddRange(New Control() {lblCaption, f.txtHelp, f.btnHelp})
             End Select
+
+            If pnlFields.Controls.Count > 0 AndAlso Not pGroups.Contains(f.Group) Then
+                pnlFields.SetFlowBreak(pnlFields.Controls(pnlFields.Controls.Count - 1), True)
+            End If
+            If Not pGroups.Contains(f.Group) Then pGroups.Add(f.Group)
+            pnlFields.Controls.Add(pnlCell)
         End Sub
 
         ''' <summary>
