@@ -865,29 +865,26 @@ Namespace SD
             End Sub
 
             Public Sub AddTo(ByVal Table As TableLayoutPanel)
+                Dim vRow As Integer = Table.RowCount
+                Table.RowCount = vRow + 1
                 Dim lbl As New Label With {.AutoSize = True, .Anchor = AnchorStyles.Left, .Text = pDef.Item & If(pDef.Mandatory, " *", "")}
+                Table.Controls.Add(lbl, 0, vRow)
                 Select Case pDef.TypeControl
                     Case SDReportFilterType.CustomControl
                         lbl.Font = New Font(lbl.Font, FontStyle.Bold)
-                        Table.Controls.Add(lbl)
                         Table.SetColumnSpan(lbl, 4)
                     Case SDReportFilterType.DateFromTill
                         dtFrom = NewDatePicker("dtFrom" & pKey)
                         dtTill = NewDatePicker("dtTill" & pKey)
-                        Dim pnl As New FlowLayoutPanel With {.AutoSize = True, .Margin = New Padding(0)}
-                        pnl.Controls.Add(dtFrom)
-                        pnl.Controls.Add(dtTill)
-                        Table.Controls.Add(lbl)
-                        Table.Controls.Add(pnl)
-                        Table.SetColumnSpan(pnl, 3)
+                        Table.Controls.Add(dtFrom, 1, vRow)
+                        Table.Controls.Add(dtTill, 2, vRow)
                     Case Else
                         txtValue = New TextBox With {.Name = "txt" & pKey, .Width = If(pDef.Width = SDReportFilterWidth.custom, 320, 200), .Enabled = Not pDef.IsDisabled}
                         btnPick = New Button With {.Name = "btnPick" & pKey, .Text = "...", .Width = 28, .Enabled = Not pDef.IsDisabled}
                         btnClear = New Button With {.Name = "btnClear" & pKey, .Text = "x", .Width = 28, .Enabled = Not pDef.IsDisabled}
-                        Table.Controls.Add(lbl)
-                        Table.Controls.Add(txtValue)
-                        Table.Controls.Add(btnPick)
-                        Table.Controls.Add(btnClear)
+                        Table.Controls.Add(txtValue, 1, vRow)
+                        Table.Controls.Add(btnPick, 2, vRow)
+                        Table.Controls.Add(btnClear, 3, vRow)
                 End Select
             End Sub
 
