@@ -426,6 +426,7 @@ Namespace SD
                 If Not e.Help.IsInitialized Then e.Help.Initialize(e.DataSource, vMultiple)
                 e.Help.SetHeaderValue(f.HelpTitle)
                 e.Help.BlnFromF2 = True
+                e.Help.CallerControl = Me
                 If Not e.Help.Show() Then Return
                 Dim vRows As List(Of DataRow) = e.Help.SelectedRows
                 If vRows Is Nothing OrElse vRows.Count = 0 Then Return
