@@ -3,7 +3,6 @@
 Imports SD.LanguageHelper.en
 Imports SD.Util
 Imports SD.SDHelpScreen
-Imports SD.IFormManagement
 Imports SD.ControlArrays
 Imports WirelessAdministrator.BLL
 

@@ -38,7 +38,7 @@ Public Class frmCompareShelfStockTrx
     End Property
 
     Private pFrmStatus As FormManagementStatus
-    Property FrmStatus() As FormManagementStatus Implements IFormManagement.FormStatus
+    Property FrmStatus() As FormManagementStatus
         Get
             Return pFrmStatus
         End Get

@@ -68,7 +68,7 @@ Public Class frmGrpOfUsersParams : Implements SD.IFormManagement
         Return True
 
     End Function
-    Public Function FillBlankInForm() As Boolean
+    Public Function FillBlankInForm() As Boolean Implements SD.IFormManagement.FillBlankInForm
 
         Return True
     End Function

@@ -159,7 +159,7 @@ Public Class frmLoginHistory
         dtFromDate.Focus()
     End Sub
 
-    Public Function ActionSent(ByVal frm As SD.IFrmMain, ByVal e As SD.SDEventArgs) As Boolean
+    Public Function ActionSent(ByVal frm As SD.IFrmMain, ByVal e As SD.SDEventArgs) As Boolean Implements SD.IFormManagement.ActionSent
 
         Return True
     End Function

@@ -324,7 +324,7 @@ Public Class frmMenuShortcuts
         Return blnFormStatus
     End Function
 
-    Public Function ValidateHeader() As Boolean Implements SD.IForm.ValidateHeader
+    Public Function ValidateHeader() As Boolean
         MyUtil.ClearStatusError()
         Dim ValStatus As Boolean = True
 

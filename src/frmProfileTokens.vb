@@ -131,7 +131,7 @@ Public Class frmProfileTokens
     Public Function RefreshForm(ByVal FromAction As SD.FormManagementStatus) As Boolean Implements SD.IFormManagement.RefreshForm
     End Function
 
-    Public Function Save() As Boolean
+    Public Function Save() As Boolean Implements SD.IFormManagement.Save
         Return True
     End Function
 

@@ -3,7 +3,7 @@ Partial Public Class frmRegProfilesParams
     Inherits DevExpress.XtraEditors.XtraForm
     Implements SD.IFormManagement
 
-    Public Function ValidateForm() As Boolean
+    Public Function ValidateForm() As Boolean Implements SD.IFormManagement.ValidateForm
         MyUtil.ClearStatusError()
         Dim valid As Boolean = True
 

@@ -101,10 +101,10 @@ Public Class frmRptShelfStockTrx
         Return True
     End Function
 
-    Public Sub EditedForm(ByVal IsAdd As Boolean) Implements SD.IFormManagement.FormChanging
+    Public Sub EditedForm(ByVal IsAdd As Boolean) Implements SD.IFormManagement.EditedForm
 
     End Sub
-    Public Function EditForm(ByVal IsAdd As Boolean) As Boolean Implements SD.IFormManagement.FormEditing
+    Public Function EditForm(ByVal IsAdd As Boolean) As Boolean Implements SD.IFormManagement.EditForm
         Return True
     End Function
 
@@ -197,7 +197,7 @@ Public Class frmRptShelfStockTrx
         End Try
     End Function
 
-    Public Function RefreshForm(ByVal FromAction As SD.FormManagementStatus) As Boolean Implements SD.IFormManagement.FormRefresh
+    Public Function RefreshForm(ByVal FromAction As SD.FormManagementStatus) As Boolean Implements SD.IFormManagement.RefreshForm
         Return True
     End Function
 
@@ -219,7 +219,7 @@ Public Class frmRptShelfStockTrx
         BLGetShelfStockTrxGridControl.DataSource = pBlGetShelfStockTrx
     End Sub
 
-    Public Function ValidateForm() As Boolean Implements SD.IFormManagement.FormValidation
+    Public Function ValidateForm() As Boolean Implements SD.IFormManagement.ValidateForm
         Try
             MyUtil.ClearStatusError()
             Dim blnValid As Boolean = True

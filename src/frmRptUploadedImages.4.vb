@@ -2,7 +2,6 @@ Partial Public Class frmRptUploadedImages
     Inherits System.Windows.Forms.Form
     Implements SD.IFormManagement
 
-    Public Property TrxType As Integer
 
 #Region "DETAILS"
 
@@ -77,7 +76,7 @@ Partial Public Class frmRptUploadedImages
                                ByVal servername As String, _
                                ByVal databasename As String, _
                                ByVal dsn As String, _
-                               Optional ByVal isDotNet As Boolean = False) Implements SD.IFormManagement.LoadForm
+                               Optional ByVal isDotNet As Boolean = False)
         ' Forwards to frmMain with the same isDotNet flag. Any exception ends here with only a
         ' generic message, and its detail is discarded.
         Try
@@ -98,7 +97,7 @@ Partial Public Class frmRptUploadedImages
                                ByVal defaultValue1 As String, _
                                ByVal DatabaseName As String, _
                                ByVal defaultValue2 As String, _
-                               Optional ByVal isDotNet As Boolean = False) Implements SD.IFormManagement.LoadFormAddMode
+                               Optional ByVal isDotNet As Boolean = False)
         ' Same forwarding and error handling as LoadForm.
         Try
             If isDotNet = True Then
@@ -114,7 +113,7 @@ Partial Public Class frmRptUploadedImages
     ''' <summary>
     ''' Maps TrxType to a screen id. Any TrxType not listed returns 0.
     ''' </summary>
-    Public Function getScreenId() As Integer Implements SD.IFormManagement.getScreenId
+    Public Function getScreenId() As Integer
         Select Case TrxType
             Case 16
                 Return 2
@@ -347,7 +346,7 @@ Partial Public Class frmRptUploadedImages
         grvinquiryClick(sender, e)
     End Sub
 
-    Public Sub grvinquiryClick(sender As Object, e As EventArgs) Implements SD.IFormManagement.grvinquiryClick
+    Public Sub grvinquiryClick(sender As Object, e As EventArgs)
         If grvInquiry.GetFocusedDataRow Is Nothing Then
             Return
         End If
@@ -361,7 +360,7 @@ Partial Public Class frmRptUploadedImages
         grvInquiryDoubleClick(sender, e)
     End Sub
 
-    Public Sub grvInquiryDoubleClick(sender As Object, e As EventArgs) Implements SD.IFormManagement.grvInquiryDoubleClick
+    Public Sub grvInquiryDoubleClick(sender As Object, e As EventArgs)
         OpenDetails()
     End Sub
 
