@@ -13,7 +13,7 @@ Partial Public Class frmRegistrationsProfiles
 
 #Region "IFormManagement"
 
-    Public Function PrintReport(ByVal PreviewReport As Boolean Implements SD.IFormManagement.PrintReport) As Boolean
+    Public Function PrintReport(ByVal PreviewReport As Boolean) As Boolean Implements SD.IFormManagement.PrintReport
         Try
             Dim myReportManip As New SD.ReportManip(MainSettings.MySettings)
             Dim myParam As New SDPrintReportParam
