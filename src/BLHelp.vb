@@ -211,7 +211,7 @@ Public Class BLHelp
         End Try
     End Function
 
-    Public Function GetCurHelp(ByVal strCode As String, ByVal strAnd As String) As DataTable
+    Public Function GetCurHelp(ByVal strCode As String, Optional ByVal strAnd As String = "") As DataTable
 
         Try
             Dim oDataParam As DataParam = pDataManip.CreateParameterManip
@@ -612,7 +612,7 @@ Public Class BLHelp
     ''' <summary>
     ''' intIncludeCompany is sent as Int as given. Its value is not checked here.
     ''' </summary>
-    Public Function GetProfilesByCompHelp(ByVal strCode As String, ByVal strAnd As String, ByVal intIncludeCompany As Integer) As DataTable
+    Public Function GetProfilesByCompHelp(ByVal strCode As String, ByVal strAnd As String, Optional ByVal intIncludeCompany As Integer = 1) As DataTable
 
         Try
 

@@ -22,6 +22,8 @@ Public Class BLSubNewsEventsImages
         Main
         SalesNotes
         RequestReturn
+        SubServices = Services
+        Banner = Main
     End Enum
     Public Property NewsServices() As BLSubNewsEventsImages.ScreenType
         Get

@@ -37,7 +37,7 @@ Partial Public Class frmCompanyParameters
     ''' May return Nothing when there is no current row, so callers check for Nothing before reading
     ''' columns.
     ''' </summary>
-    Private Function GetHeaderRow(ByVal WithEndEdit As Boolean) As DSInitialization.spwm_FillCompanyParametersRow
+    Private Function GetHeaderRow(Optional ByVal WithEndEdit As Boolean = False) As DSInitialization.spwm_FillCompanyParametersRow
         Return MyUtil.GetCurrentRow(WithEndEdit)
     End Function
 
@@ -45,7 +45,7 @@ Partial Public Class frmCompanyParameters
     ''' DirectCast throws if the focused row is not a spwm_FillRecMopRow; no focused row gives
     ''' Nothing.
     ''' </summary>
-    Private Function GetGridRow(ByVal WithEndEdit As Boolean) As DSInitialization.spwm_FillRecMopRow
+    Private Function GetGridRow(Optional ByVal WithEndEdit As Boolean = False) As DSInitialization.spwm_FillRecMopRow
 
         Return DirectCast(BLRecMopGridView.GetFocusedDataRow, DSInitialization.spwm_FillRecMopRow)
 

@@ -24,7 +24,7 @@ Partial Public Class frmRegistrationsProfiles
     ''' <summary>
     ''' Returns the focused grid row cast to the typed registrations-profiles row.
     ''' </summary>
-    Private Function GetGridRow(ByVal WithEndEdit As Boolean) As MobileAdmin.DSInitialization.spwm_GetRegistrationsProfilesRow
+    Private Function GetGridRow(Optional ByVal WithEndEdit As Boolean = False) As MobileAdmin.DSInitialization.spwm_GetRegistrationsProfilesRow
         Return CType(BLRegProfilesGridView.GetFocusedDataRow, MobileAdmin.DSInitialization.spwm_GetRegistrationsProfilesRow)
     End Function
 

@@ -281,7 +281,7 @@ Partial Class frmReportLayoutView
         '
         'BLSubReportLayoutByMenuBindingSource
         '
-        Me.BLSubReportLayoutByMenuBindingSource.DataSource = GetType(SD.BLSubReportLayoutByMenu)
+        Me.BLSubReportLayoutByMenuBindingSource.DataSource = GetType(BLSubReportLayoutByMenu)
         '
         'BLSubReportLayoutByMenuGridControl
         '

@@ -223,7 +223,7 @@ Public Class frmRequestReturnDetails
             .SubNewsEventsID = -1
             .ImagePath = AppSettings.GetSettings.GeneralParams.gp_UploadedImagesLocalPath
             .FormStatus = FormActionStatus.EditRecord
-            .NewsServices = SD.BLSubNewsEventsImages.ScreenType.RequestReturn
+            .NewsServices = BLSubNewsEventsImages.ScreenType.RequestReturn
             .ShowDialog(Me)
 
             objSubNewsEventsImages = .SubNewsEventsImages

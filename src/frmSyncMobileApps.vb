@@ -29,6 +29,8 @@ Public Class frmSyncMobileApps
         None
         menu
         Report
+        Tabs = menu
+        Reports = Report
     End Enum
 
     Private MyUtil As New SD.FormManagement(Me)
