@@ -134,6 +134,14 @@ Partial Public Class DualList
     End Sub
 
 
+    Private Sub ListBoxControl_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press point and its list box start a drag; MouseMove begins it once the mouse has moved far enough.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Me.pListBox = TryCast(sender, ListBoxControl)
+            Me.pPointer = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub ListBoxControl_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstDefault.MouseMove, lstSelected.MouseMove
         Try
             'Make sure the left button is pressed

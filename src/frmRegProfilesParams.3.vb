@@ -107,8 +107,8 @@ Partial Public Class frmRegProfilesParams
             ' block saving.
             If Not countPrinterTypePaper > 0 Then
                 invalidPrinterTypePaperGroup = ""
-                Array.ForEach((From aux In pBLProfilesParams Select aux Where getInvalidPaperWidth(aux.printerType, aux.paperWidth)).ToArray(), Sub(aux)
-                                                                                                                                                 invalidPrinterTypePaperGroup += aux.rgp_rg_cmp_code.ToString()
+                Array.ForEach((From aux In pBLProfilesParams Select aux Where getInvalidPaperWidth(aux.rgp_printerType, aux.rgp_printerPaperWidth)).ToArray(), Sub(aux)
+                                                                                                                                                 invalidPrinterTypePaperGroup += aux.CmpCode.ToString()
                                                                                                                                              End Sub)
 
                 If invalidPrinterTypePaperGroup <> String.Empty Then

@@ -206,14 +206,13 @@ Partial Public Class frmRegistrationsProfiles
                 If p > 0 Then dtp = pBLRegProfilesParams.Select("rgp_id <> 0").CopyToDataTable()
 
                 Dim fddList As String = ""
-                ' Each modified profile gives one "fk_documenttype_id^lbObj^Objdatafield" entry,
-                ' and the entries are joined by commas.
-                Array.ForEach((From dr In pBLRegProfiles Where dr.RowState = DataRowState.Modified).ToArray(), Sub(dr) fddList = fddList & IIf(fddList <> "", "," & dr.fk_documenttype_id.ToString + "^" + dr.lbObj.ToString + "^" + dr.Objdatafield, dr.fk_documenttype_id.ToString + "^" + dr.lbObj.ToString + "^" + dr.Objdatafield))
+                ' Each deleted profile gives its rg_id (strDelRgIds of ValidateRegProfiles), and the
+                ' ids are joined by commas.
+                Array.ForEach((From dr In pBLRegProfiles Where dr.RowState = DataRowState.Deleted).ToArray(), Sub(dr) fddList = fddList & IIf(fddList <> "", "," & dr(pBLRegProfiles.rg_idColumn, DataRowVersion.Original).ToString, dr(pBLRegProfiles.rg_idColumn, DataRowVersion.Original).ToString))
 
                 Dim fdlist As String = ""
-                ' Every parameter row that is not deleted gives one
-                ' "fk_rg_id^objfield^fk_dfx_ObjField" entry, joined by commas.
-                Array.ForEach((From drp In pBLRegProfilesParams Where drp.RowState <> DataRowState.Deleted).ToArray(), Sub(drp) fdlist = fdlist & IIf(fdlist <> "", "," & drp.fk_rg_id.ToString + "^" + drp.objfield + "^" + drp.fk_dfx_ObjField, drp.fk_rg_id.ToString + "^" + drp.objfield + "^" + drp.fk_dfx_ObjField))
+                ' Every deleted parameter row gives its rgp_id (strDelRgParamIds), joined by commas.
+                Array.ForEach((From drp In pBLRegProfilesParams Where drp.RowState = DataRowState.Deleted).ToArray(), Sub(drp) fdlist = fdlist & IIf(fdlist <> "", "," & drp(pBLRegProfilesParams.rgp_idColumn, DataRowVersion.Original).ToString, drp(pBLRegProfilesParams.rgp_idColumn, DataRowVersion.Original).ToString))
 
                 ' Each returned row carries one message in CheckError, and each message fails the
                 ' validation.

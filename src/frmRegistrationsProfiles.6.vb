@@ -234,9 +234,9 @@ Partial Public Class frmRegistrationsProfiles
         FillRegProfileParams(GetGridRow(False))
 
         If ClearThirdParty = True Then
-            ' Clears third-party fields on every parameter whose aux type differs from the
-            ' profile's.
-            Array.ForEach(Of DataRow)(pBLRegProfilesParams.AsEnumerable.Where(Function(dr) (dr.fk_aux_typeRow.aux_id <> AuxType)).ToArray(), AddressOf ClearParamsThirdPartyInfo)
+            ' Clears third-party fields on every parameter that has one: the parameters' third
+            ' parties were picked among the profile's previous type, which now differs.
+            Array.ForEach(Of DataRow)(pBLRegProfilesParams.AsEnumerable.Where(Function(dr) (Not dr.Isfk_aux_idNull)).ToArray(), AddressOf ClearParamsThirdPartyInfo)
         End If
 
         Dim frm As New frmRegProfilesParams
