@@ -29,9 +29,7 @@ Friend Module TestDatabase
             pMessageCloser.Start()
         End If
         If SD.MainSettings.MySettings Is Nothing Then
-            ' AppSettings comes into the program's build with the BL classes; it is reached by name
-            ' so that this file builds before them.
-            Type.GetType("MobileAdmin.AppSettings, MobileAdmin", True).GetMethod("InitializeApplication").Invoke(Nothing, Nothing)
+            AppSettings.InitializeApplication()
         End If
         Dim vSettings As SD.MainSettings = SD.MainSettings.MySettings
         vSettings.Server = "127.0.0.1"
