@@ -483,7 +483,7 @@ Namespace Global.DevExpress.XtraBars
                 If Object.Equals(pEditValue, value) Then Return
                 pEditValue = value
                 For Each ed In pEditors
-                    ed.EditValue = value
+                    ed.SetEditValueSilently(value)
                 Next
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
@@ -492,7 +492,7 @@ Namespace Global.DevExpress.XtraBars
         Friend Overrides Function CreateToolStripItem(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             If pEdit Is Nothing Then Return MyBase.CreateToolStripItem(link, inMenu)
             Dim ed = pEdit.CreateEditor()
-            ed.EditValue = pEditValue
+            ed.SetEditValueSilently(pEditValue)
             ed.Width = If(Width > 0, Width, EditWidth)
             pEditors.Add(ed)
             AddHandler ed.EditValueChanged, Sub(s, e)
@@ -964,7 +964,7 @@ Namespace Global.DevExpress.XtraBars
             pStrip.Text = BarName
             If pAppearance.Normal.Font IsNot Nothing Then pStrip.Font = pAppearance.Normal.Font
             For Each l In pLinks
-                l.AttachTo(pStrip.Items, False)
+                l.AttachTo(pStrip.Items, TypeOf pStrip Is MenuStrip)
             Next
             pStrip.Visible = pVisible
             Return pStrip
@@ -973,7 +973,7 @@ Namespace Global.DevExpress.XtraBars
         Private Sub LinksChanged(link As BarItemLink, added As Boolean) Implements ILinksOwner.LinksChanged
             If pStrip Is Nothing Then Return
             If added Then
-                link.AttachTo(pStrip.Items, False)
+                link.AttachTo(pStrip.Items, TypeOf pStrip Is MenuStrip)
             Else
                 link.Detach()
             End If

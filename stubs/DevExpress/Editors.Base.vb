@@ -180,6 +180,12 @@ Namespace Global.DevExpress.XtraEditors
             OnEditValueChanged(EventArgs.Empty)
         End Sub
 
+        ''' <summary>Shows a value without raising the change events (a bar's edit item showing its value).</summary>
+        Friend Sub SetEditValueSilently(value As Object)
+            pEditValue = value
+            UpdateDisplay()
+        End Sub
+
         Protected Overridable Sub OnEditValueChanging(e As ChangingEventArgs)
             RaiseEvent EditValueChanging(Me, e)
         End Sub
@@ -901,7 +907,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
-            MyBase.EditValue = 0D
+            SetEditValueSilently(0D)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit

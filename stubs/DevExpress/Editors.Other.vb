@@ -28,7 +28,7 @@ Namespace Global.DevExpress.XtraEditors
             BackColor = Color.Transparent
             pCheck = New CheckBox With {.Dock = DockStyle.Fill, .BackColor = Color.Transparent, .AutoCheck = False}
             HostInner(pCheck)
-            MyBase.EditValue = Properties.ValueUnchecked
+            SetEditValueSilently(Properties.ValueUnchecked)
             ApplySettings()
         End Sub
 
@@ -385,7 +385,7 @@ Namespace Global.DevExpress.XtraEditors
             pTrack = New TrackBar With {.Dock = DockStyle.Fill, .TickStyle = TickStyle.None, .AutoSize = False}
             HostInner(pTrack)
             ApplyRange()
-            MyBase.EditValue = pTrack.Value
+            SetEditValueSilently(pTrack.Value)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemTrackBar

@@ -340,8 +340,8 @@ Namespace Global.DevExpress.XtraTabbedMdi
             AddHandler pParent.MdiChildActivate, AddressOf Parent_MdiChildActivate
             For Each c In pParent.MdiChildren
                 Track(c)
-                c.WindowState = FormWindowState.Maximized
             Next
+            If pParent.ActiveMdiChild IsNot Nothing Then pParent.ActiveMdiChild.WindowState = FormWindowState.Maximized
             RebuildTabs()
         End Sub
 
