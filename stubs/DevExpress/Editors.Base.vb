@@ -173,8 +173,8 @@ Namespace Global.DevExpress.XtraEditors
                     Return
                 End If
                 value = ce.NewValue
-                IsModified = True
             End If
+            IsModified = True
             pEditValue = value
             UpdateDisplay()
             OnEditValueChanged(EventArgs.Empty)

@@ -48,7 +48,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dock = DockStyle.Fill
             ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
             RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
-            DoubleBuffered = True
+            DoubleBuffered = False
         End Sub
 
         Private ReadOnly Property Banded As BandedGridView
@@ -209,7 +209,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If col Is Nothing OrElse e.RowIndex < 0 Then Return
             Dim a = pView.GetCellAppearance(e.RowIndex, col)
             a.ApplyTo(e.CellStyle)
-            If a.TextOptions.HAlignment = HorzAlignment.Default Then
+            Dim item = pView.GetRowCellRepositoryItem(e.RowIndex, col)
+            If a.TextOptions.HAlignment = HorzAlignment.Default AndAlso Not TypeOf item Is RepositoryItemLookUpEdit AndAlso Not TypeOf item Is RepositoryItemComboBox Then
                 Dim t = If(Nullable.GetUnderlyingType(col.ColumnType), col.ColumnType)
                 If t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Integer) OrElse t Is GetType(Long) OrElse t Is GetType(Single) OrElse t Is GetType(Short) Then
                     e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -284,16 +285,24 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                     Return
                 End If
             End If
-            Dim be = TryCast(item, RepositoryItemButtonEdit)
-            If be IsNot Nothing AndAlso be.Buttons.Count > 0 AndAlso pView.ShowsButtons(h, col) Then
-                e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
-                Dim area = e.CellBounds
+        End Sub
+
+        ''' <summary>Draws the editor buttons of a row's button cells.</summary>
+        Private Sub DrawRowButtons(g As Graphics, h As Integer)
+            If Not pView.IsValidRowHandle(h) Then Return
+            For ci = 0 To ColumnCount - 1
+                Dim col = ShownColumn(ci)
+                If col Is Nothing Then Continue For
+                Dim be = TryCast(pView.GetRowCellRepositoryItem(h, col), RepositoryItemButtonEdit)
+                If be Is Nothing OrElse be.Buttons.Count = 0 OrElse TypeOf be Is RepositoryItemSpinEdit OrElse Not pView.ShowsButtons(h, col) Then Continue For
+                If pView.ActiveEditor IsNot Nothing AndAlso h = pView.FocusedRowHandle AndAlso col Is pView.FocusedColumn Then Continue For
+                Dim area = GetCellDisplayRectangle(ci, h, True)
+                If area.Width <= 2 OrElse area.Height <= 2 Then Continue For
                 area.Inflate(-1, -1)
                 For Each kv In be.Buttons.Layout(area)
-                    kv.Key.Paint(e.Graphics, kv.Value, False, e.CellStyle.Font)
+                    If kv.Value.Left >= area.Left Then kv.Key.Paint(g, kv.Value, False, Font)
                 Next
-                e.Handled = True
-            End If
+            Next
         End Sub
 
         Private Shared Function PictureOf(value As Object) As Image
@@ -328,9 +337,16 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             e.Handled = True
         End Sub
 
-        ''' <summary>Draws each band's caption across its columns' headers.</summary>
+        ''' <summary>Draws the editor buttons of button cells and each band's caption across its
+        ''' columns' headers over the painted rows.</summary>
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
+            If RowCount > 0 AndAlso ColumnCount > 0 Then
+                Dim first = Math.Max(0, FirstDisplayedScrollingRowIndex)
+                For h = first To Math.Min(RowCount - 1, first + DisplayedRowCount(True))
+                    DrawRowButtons(e.Graphics, h)
+                Next
+            End If
             Dim bv = Banded
             If bv Is Nothing OrElse Not ColumnHeadersVisible Then Return
             Dim top = HeaderRowHeight

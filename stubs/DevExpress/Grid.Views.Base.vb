@@ -1330,7 +1330,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Friend Function CanEditCell(rowHandle As Integer, column As GridColumn) As Boolean
             If column Is Nothing OrElse Not IsValidRowHandle(rowHandle) Then Return False
             If Not pBehavior.Editable OrElse pBehavior.ReadOnly Then Return False
-            If Not column.OptionsColumn.AllowEdit Then Return False
+            If Not column.OptionsColumn.AllowEdit OrElse column.OptionsColumn.ReadOnly Then Return False
             Dim ce As New CancelEventArgs
             RaiseEvent ShowingEditor(Me, ce)
             Return Not ce.Cancel
