@@ -147,6 +147,7 @@ Namespace SD
                 pBindingSource = BindingSource
                 pPKColumn = PKColumn
                 pStatus = Status
+                If pOwner IsNot Nothing Then FormatCheckStates()
                 If pBindingSource IsNot Nothing AndAlso TypeOf BL Is DataTable Then
                     pBindingSource.DataSource = BL
                 End If
@@ -979,6 +980,34 @@ Namespace SD
             Next
             Return Found
         End Function
+
+        ''' <summary>
+        ''' Check boxes bound by CheckState to a Boolean column: Mono's Binding can't convert
+        ''' between the two as .NET's binding formatter does, so the bindings convert here.
+        ''' </summary>
+        Private Sub FormatCheckStates()
+            For Each Ctrl As Control In BoundControls(pOwner)
+                For Each B As Binding In Ctrl.DataBindings
+                    If B.PropertyName <> "CheckState" Then Continue For
+                    AddHandler B.Format, AddressOf CheckState_Format
+                    AddHandler B.Parse, AddressOf CheckState_Parse
+                Next
+            Next
+        End Sub
+
+        Private Shared Sub CheckState_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is Boolean Then
+                e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+            ElseIf e.Value Is Nothing OrElse IsDBNull(e.Value) Then
+                e.Value = CheckState.Indeterminate
+            End If
+        End Sub
+
+        Private Shared Sub CheckState_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is CheckState Then
+                e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
+            End If
+        End Sub
 
         Private Sub ApplyMaxLength()
             Dim Table As DataTable = TryCast(pMyUtil, DataTable)
