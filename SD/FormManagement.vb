@@ -136,9 +136,9 @@ Namespace SD
         End Sub
 
         ''' <summary>
-        ''' Binds the BL table to the binding source, wires the navigator, links the form's tables
-        ''' (SetupFormLink), loads the first record and puts the form in browse status. Any of the
-        ''' arguments may be Nothing.
+        ''' Binds the BL table to the binding source, wires the navigator, makes the form's child
+        ''' tables and links them (FillBlankInForm, SetupFormLink, as an Add does), loads the first
+        ''' record and puts the form in browse status. Any of the arguments may be Nothing.
         ''' </summary>
         Public Sub InitializeForm(ByVal BL As ClassManip.IMyUtil, ByVal BindingSource As BindingSource, ByVal PKColumn As DataColumn, _
                                   ByVal Navigator As SDNavigatorBar, ByVal Status As SDStatus)
@@ -157,7 +157,10 @@ Namespace SD
                     AddHandler pNavigator.NavigatorAction, AddressOf Navigator_NavigatorAction
                     pNavigator.MenuSecurity = pFormSecurity
                 End If
-                If pForm IsNot Nothing Then pForm.SetupFormLink()
+                If pForm IsNot Nothing Then
+                    pForm.FillBlankInForm()
+                    pForm.SetupFormLink()
+                End If
                 If pSetMaxLength Then ApplyMaxLength()
 
                 If pForm IsNot Nothing AndAlso pMyUtil IsNot Nothing Then
