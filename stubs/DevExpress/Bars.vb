@@ -672,7 +672,7 @@ Namespace Global.DevExpress.XtraBars
             End Get
             Set(value As Boolean)
                 pBeginGroup = value
-                If pSeparator IsNot Nothing Then pSeparator.Available = value
+                If pItems IsNot Nothing Then UpdateSeparators(pItems)
             End Set
         End Property
 
@@ -703,7 +703,7 @@ Namespace Global.DevExpress.XtraBars
             pTsi.Tag = Me
             AddHandler pTsi.Click, AddressOf Tsi_Click
             pItem.UpdateToolStripItem(pTsi)
-            pSeparator = New ToolStripSeparator With {.Available = pBeginGroup}
+            pSeparator = New ToolStripSeparator With {.Available = False, .Tag = Me}
             Dim at = items.Count
             If Owner IsNot Nothing Then
                 Dim idx = Owner.IndexOf(Me)
@@ -718,12 +718,28 @@ Namespace Global.DevExpress.XtraBars
             If at < 0 Then at = items.Count
             items.Insert(at, pSeparator)
             items.Insert(at + 1, pTsi)
+            UpdateSeparators(items)
+        End Sub
+
+        ''' <summary>A group's separator shows only between shown entries (none first in the list, none for a hidden item).</summary>
+        Friend Shared Sub UpdateSeparators(items As ToolStripItemCollection)
+            Dim seen = False
+            For Each tsi As ToolStripItem In items
+                Dim link = TryCast(tsi.Tag, BarItemLink)
+                If TypeOf tsi Is ToolStripSeparator AndAlso link IsNot Nothing Then
+                    Dim show = seen AndAlso link.pBeginGroup AndAlso link.pTsi IsNot Nothing AndAlso link.pTsi.Available
+                    If tsi.Available <> show Then tsi.Available = show
+                ElseIf tsi.Available Then
+                    seen = True
+                End If
+            Next
         End Sub
 
         Friend Sub Detach()
             If pItems IsNot Nothing Then
                 If pTsi IsNot Nothing Then pItems.Remove(pTsi)
                 If pSeparator IsNot Nothing Then pItems.Remove(pSeparator)
+                UpdateSeparators(pItems)
             End If
             If pTsi IsNot Nothing Then
                 RemoveHandler pTsi.Click, AddressOf Tsi_Click
@@ -741,7 +757,10 @@ Namespace Global.DevExpress.XtraBars
         End Sub
 
         Private Sub Item_Changed(sender As Object, e As EventArgs)
-            If pTsi IsNot Nothing Then pItem.UpdateToolStripItem(pTsi)
+            If pTsi IsNot Nothing Then
+                pItem.UpdateToolStripItem(pTsi)
+                If pItems IsNot Nothing Then UpdateSeparators(pItems)
+            End If
         End Sub
 
         Private Sub Tsi_Click(sender As Object, e As EventArgs)

@@ -447,6 +447,70 @@ Namespace Global.DevExpress.XtraEditors
 #End Region
     End Class
 
+    ''' <summary>The text box inside a text editor. A one-line editor's box is a multi-line box kept to
+    ''' one line (no Enter, line breaks become spaces): Mono's one-line box without a border is as
+    ''' high as its font and cuts the letters' lower parts. Password boxes stay one-line boxes.</summary>
+    Friend Class InnerTextBox
+        Inherits TextBox
+        Private pOneLine As Boolean = True
+        ''' <summary>Set while the editor shows its value (its line breaks are kept then; typed or pasted ones become spaces).</summary>
+        Friend ShowingValue As Boolean
+
+        Public Sub New()
+            UpdateMode()
+        End Sub
+
+        Friend Property OneLine As Boolean
+            Get
+                Return pOneLine
+            End Get
+            Set(value As Boolean)
+                pOneLine = value
+                UpdateMode()
+            End Set
+        End Property
+
+        ''' <summary>Whether this is a one-line box shown as a multi-line one.</summary>
+        Private ReadOnly Property KeptToOneLine As Boolean
+            Get
+                Return pOneLine AndAlso Multiline
+            End Get
+        End Property
+
+        Friend Sub UpdateMode()
+            If Not pOneLine Then Return
+            Dim ml = PasswordChar = ControlChars.NullChar AndAlso Not UseSystemPasswordChar
+            If Multiline <> ml Then Multiline = ml
+            If ml Then
+                WordWrap = False
+                AcceptsReturn = False
+                ScrollBars = ScrollBars.None
+            End If
+        End Sub
+
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            If KeptToOneLine AndAlso (keyData And Keys.KeyCode) = Keys.Enter Then Return False
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If KeptToOneLine AndAlso (e.KeyChar = ControlChars.Cr OrElse e.KeyChar = ControlChars.Lf) Then e.Handled = True
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If KeptToOneLine AndAlso Not ShowingValue Then
+                Dim t = MyBase.Text
+                If t.IndexOf(ControlChars.Cr) >= 0 OrElse t.IndexOf(ControlChars.Lf) >= 0 Then
+                    MyBase.Text = t.Replace(ControlChars.CrLf, " ").Replace(ControlChars.Cr, " ").Replace(ControlChars.Lf, " ")
+                    SelectionStart = TextLength
+                    Return
+                End If
+            End If
+            MyBase.OnTextChanged(e)
+        End Sub
+    End Class
+
     ''' <summary>A one-line text editor over a WinForms TextBox. EditValue follows the text as it
     ''' is typed; the unfocused editor shows the value by DisplayFormat.</summary>
     Public Class TextEdit
@@ -466,7 +530,7 @@ Namespace Global.DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
             SetStyle(ControlStyles.Selectable, False)
-            pText = New TextBox With {.BorderStyle = BorderStyle.None, .BackColor = BackColor}
+            pText = New InnerTextBox With {.BorderStyle = BorderStyle.None, .BackColor = BackColor}
             HostInner(pText)
             ApplySettings()
         End Sub
@@ -540,6 +604,7 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overridable Sub ApplySettings()
             pText.ReadOnly = Not TextEditable
             If Properties.PasswordChar <> ControlChars.NullChar Then pText.PasswordChar = Properties.PasswordChar
+            DirectCast(pText, InnerTextBox).UpdateMode()
             If Properties.MaxLength > 0 Then pText.MaxLength = Properties.MaxLength
             Dim ap = Properties.Appearance
             If Not ap.ForeColor.IsEmpty Then pText.ForeColor = ap.ForeColor
@@ -584,10 +649,13 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub UpdateDisplay()
             If pTyping Then Return
             pUpdating = True
+            Dim box = DirectCast(pText, InnerTextBox)
+            box.ShowingValue = True
             Try
                 pText.Text = If(pText.Focused, GetEditText(EditValue), GetDisplayText(EditValue))
             Finally
                 pUpdating = False
+                box.ShowingValue = False
             End Try
             MyBase.UpdateDisplay()
         End Sub
@@ -630,7 +698,7 @@ Namespace Global.DevExpress.XtraEditors
             If pText Is Nothing Then Return
             Dim r = GetTextArea()
             r.Inflate(-2, 0)
-            Dim h = Math.Min(pText.PreferredHeight, Math.Max(1, r.Height))
+            Dim h = Math.Min(If(pText.Multiline, pText.Font.Height + 4, pText.PreferredHeight), Math.Max(1, r.Height))
             pText.SetBounds(r.X, r.Y + Math.Max(0, (r.Height - h) \ 2), Math.Max(0, r.Width), h)
         End Sub
     End Class
@@ -649,6 +717,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
+            DirectCast(pText, InnerTextBox).OneLine = False
             pText.Multiline = True
             pText.AcceptsReturn = True
             pText.ScrollBars = ScrollBars.Vertical

@@ -114,7 +114,10 @@ Namespace Global.DevExpress.XtraEditors.Controls
         End Sub
 
         Private Sub Changed()
-            If Owner IsNot Nothing Then Owner.OnChanged()
+            If Owner IsNot Nothing Then
+                If Owner.DefaultButton Is Me Then Owner.DefaultButton = Nothing
+                Owner.OnChanged()
+            End If
         End Sub
 
         Public Property Kind As ButtonPredefines
@@ -276,7 +279,20 @@ Namespace Global.DevExpress.XtraEditors.Controls
             RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>The button a new editor starts with, while nobody has changed it; a designer's
+        ''' list of buttons takes its place.</summary>
+        Friend DefaultButton As EditorButton
+
+        Friend Sub AddDefault(button As EditorButton)
+            Add(button)
+            DefaultButton = button
+        End Sub
+
         Public Sub AddRange(buttons As EditorButton())
+            If DefaultButton IsNot Nothing AndAlso Count = 1 AndAlso Me(0) Is DefaultButton Then
+                DefaultButton = Nothing
+                RemoveAt(0)
+            End If
             For Each b In buttons
                 Add(b)
             Next

@@ -39,6 +39,10 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Event KeyDown As KeyEventHandler
         Public Event Validating As CancelEventHandler
 
+        Public Sub New()
+            AddHandler pAppearance.Changed, Sub(sender, e) OnPropertiesChanged()
+        End Sub
+
         Friend Sub OnPropertiesChanged()
             RaiseEvent PropertiesChanged(Me, EventArgs.Empty)
         End Sub
@@ -203,6 +207,13 @@ Namespace Global.DevExpress.XtraEditors.Repository
 
         Private Sub pButtons_CollectionChanged(sender As Object, e As EventArgs) Handles pButtons.CollectionChanged
             OnPropertiesChanged()
+        End Sub
+
+        ''' <summary>A new item starts with one button (an ellipsis; a drop-down arrow on list and date editors).</summary>
+        Public Sub New()
+            pButtons.AddDefault(New EditorButton(If(TypeOf Me Is RepositoryItemComboBox OrElse TypeOf Me Is RepositoryItemLookUpEdit OrElse
+                                                    TypeOf Me Is RepositoryItemDateEdit OrElse TypeOf Me Is RepositoryItemPopupContainerEdit OrElse
+                                                    TypeOf Me Is RepositoryItemMemoExEdit, ButtonPredefines.Combo, ButtonPredefines.Ellipsis)))
         End Sub
 
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
