@@ -45,6 +45,11 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The picked row's display text, focused or not (the value is never typed).</summary>
+        Protected Overrides Function GetEditText(value As Object) As String
+            Return GetDisplayText(value)
+        End Function
+
         ''' <summary>Position of the selected row in the data source, or -1.</summary>
         Public Property ItemIndex As Integer
             Get
