@@ -82,8 +82,9 @@ Public Class BLSubNewsEventsImages
         Return True
     End Function
     ''' <summary>
-    ''' Removes every picture under the given parent entry for the current screen type, in one call
-    ''' and without touching loaded rows.
+    ''' Removes every picture under the given parent entry for the current screen type, in one call.
+    ''' The loaded rows unchanged since the fill are then marked Added, so the save that follows
+    ''' writes them back.
     ''' </summary>
     Public Function DeleteAllRows(ByVal NevID As Double) As Boolean
         Try
@@ -93,6 +94,9 @@ Public Class BLSubNewsEventsImages
             pDataParam.AddDataParameter("@intScreenType", SqlDbType.Int, Me.pNewsServices)
             Me.pDataManip.ExecuteSPCommandNonQuery(Me.DataManip.OwnerSP & "spwm_DeleteNewsEventsImages", pDataParam.GetParameterColection)
             pDataParam.Dispose()
+            For Each dr As DataRow In Me.Rows
+                If dr.RowState = DataRowState.Unchanged Then dr.SetAdded()
+            Next
         Catch ex As Exception
             SD.Util.MyUtil.CatchException(ex)
             Return False
