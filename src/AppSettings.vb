@@ -176,8 +176,9 @@ Public Class AppSettings
         Else
             GeneralParams = CType(lGeneralParameters.Rows(0), DSInitialization.spwm_GeneralParametersRow)
             ' This guarantees a trailing backslash: "C:\img" becomes "C:\img\", while "C:\img\"
-            ' stays as it is.
-            GetSettings.ImagesLocalPath = CStr(GeneralParams.gp_ImagesLocalPath.ToString & IIf(Right(GeneralParams.gp_ImagesLocalPath.ToString, 1) = "\", "", "\"))
+            ' stays as it is. Where the separator is "/", backslashes become "/" (images are read by
+            ' System.Drawing, which takes the path as given).
+            GetSettings.ImagesLocalPath = CStr(GeneralParams.gp_ImagesLocalPath.ToString & IIf(Right(GeneralParams.gp_ImagesLocalPath.ToString, 1) = "\", "", "\")).Replace("\"c, IO.Path.DirectorySeparatorChar)
             GetSettings.GeneralParams = CType(lGeneralParameters.Rows(0), DSInitialization.spwm_GeneralParametersRow)
         End If
     End Sub
