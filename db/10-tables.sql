@@ -347,7 +347,7 @@ CREATE TABLE swm_SubNewsEvents (
 );
 
 -- Gallery images; ScreenType 1 news and 2 services (ParentID: the sub-item), 3 about us
--- (ParentID: au_ID), 4 the main banner (ParentID 0).
+-- (ParentID: au_ID), 4 the main banner (one set: ParentID -1, as the gallery writes it).
 CREATE TABLE swm_Images (
     ID         INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
     ScreenType INT NOT NULL,

@@ -5,7 +5,8 @@
 -- intScreenType of the news procedures: 1 news/events (swm_newsevents), 2 services (swm_services).
 -- intScreenType of the image procedures (swm_Images.ScreenType): 1 news and 2 services (images
 -- of the sub-items, ParentID = SubID; a header's images are those of its sub-items), 3 About
--- Us (ParentID = au_ID), 4 the main banner (ParentID 0).
+-- Us (ParentID = au_ID), 4 the main banner: one set, whatever the parent (General Parameters
+-- fills and deletes it with parent 0, its gallery writes the rows with parent -1).
 --
 --   spwm_FillAboutUs()                                  au_ID, au_Description, au_DescriptionHtml, audit
 --   spwm_InsertAboutUs / spwm_UpdateAboutUs(intId, strDescription, strDescriptionHtml)
@@ -212,7 +213,7 @@ BEGIN
     ELSE
         SELECT ID, URL, ParentID AS SubID, OrderNb
           FROM swm_Images
-         WHERE ScreenType = intScreenType AND ParentID = intParentId
+         WHERE ScreenType = intScreenType AND (ParentID = intParentId OR intScreenType = 4)
          ORDER BY OrderNb, ID;
     END IF;
 END
@@ -232,7 +233,7 @@ END
 //
 
 -- Every image of a parent: of all the sub-items of a news or service header, of the About Us
--- row, or of the main banner (parent 0).
+-- row, or of the main banner (all of it).
 CREATE PROCEDURE spwm_DeleteNewsEventsImages(IN intParentId INT, IN intScreenType INT)
 BEGIN
     IF intScreenType IN (1, 2) THEN
@@ -240,7 +241,7 @@ BEGIN
           JOIN swm_SubNewsEvents s ON s.SubID = i.ParentID AND s.ScreenType = i.ScreenType
          WHERE i.ScreenType = intScreenType AND s.ParentID = intParentId;
     ELSE
-        DELETE FROM swm_Images WHERE ScreenType = intScreenType AND ParentID = intParentId;
+        DELETE FROM swm_Images WHERE ScreenType = intScreenType AND (ParentID = intParentId OR intScreenType = 4);
     END IF;
 END
 //

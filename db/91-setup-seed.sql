@@ -21,7 +21,7 @@ INSERT INTO swm_SubNewsEvents (SubID, ParentID, ScreenType, Name, Description, L
      '<p>A merchandiser visits each shop once a week.</p>', NULL);
 
 INSERT INTO swm_Images (ScreenType, ParentID, URL, OrderNb) VALUES
-    (1, 1, 'cola_promo_1.jpg', 1), (1, 1, 'cola_promo_2.jpg', 2), (3, 1, 'warehouse.jpg', 1), (4, 0, 'banner_spring.jpg', 1);
+    (1, 1, 'cola_promo_1.jpg', 1), (1, 1, 'cola_promo_2.jpg', 2), (3, 1, 'warehouse.jpg', 1), (4, -1, 'banner_spring.jpg', 1);
 
 INSERT INTO swm_MenuShortcutsHeader (fk_cmp_seq, msh_id, fk_smod_id, msh_name, msh_addUser, msh_addDate) VALUES
     (1, 1, 1, 'Van Seller Shortcuts', 'seed', NOW());

@@ -3,7 +3,7 @@
 # the named database when that database is missing.
 #   db/load.sh [--fresh] [database]     default database: mobileadmin; --fresh drops it first.
 # The sample uploads the seed's attachment rows name and the news / services / About Us images its
-# rows name (db/files) go to the general parameters' folders.
+# rows name and the banner image (db/files) go to the general parameters' folders.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 fresh=0
@@ -25,7 +25,7 @@ if [ -z "$(mysql -N -e "SHOW DATABASES LIKE '$db'")" ]; then
   done
 fi
 
-for kind in uploads:gp_UploadedImagesLocalPath voice:gp_UploadedVoiceNotesLocalPath images:gp_ImagesLocalPath; do
+for kind in uploads:gp_UploadedImagesLocalPath voice:gp_UploadedVoiceNotesLocalPath images:gp_ImagesLocalPath banners:gp_MainImagesLocalPath; do
   dir=$(mysql -N --database="$db" -e "SELECT ${kind#*:} FROM swm_GeneralParameters LIMIT 1" | tr '\\' /)
   [ -n "$dir" ] && [ "$dir" != NULL ] || continue
   mkdir -p "$dir" && cp -n "$here/files/${kind%%:*}"/* "$dir"/

@@ -366,8 +366,10 @@ Public Class frmGeneralParameters
             .SubNewsEventsImages = pBLMainImages
             .SubNewsEventsID = -1
             ' The path comes from the saved settings. A banner path typed but not yet saved is not
-            ' used here until Save reloads the settings.
-            .ImagePath = AppSettings.GetSettings.GeneralParams.gp_MainImagesLocalPath
+            ' used here until Save reloads the settings. Where the separator is "/", backslashes
+            ' become "/" (the gallery reads the images through System.Drawing, which takes the path
+            ' as given).
+            .ImagePath = AppSettings.GetSettings.GeneralParams.gp_MainImagesLocalPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
             .FormStatus = MyUtil.FormAction
             .NewsServices = BLSubNewsEventsImages.ScreenType.Main
             .ShowDialog(Me)
