@@ -6,6 +6,10 @@
 -- issqlrole 0 user / 1 role) and the profile groups (swm_ProfileGroups, shown as logins with
 -- issqlrole 2); sdn_MenuSecurity.sec_type holds that issqlrole, as spsd_GetUserMenuSecurity reads it.
 --
+--   spwm_GetItemaUdf(intCmpSeq)                         FieldsValues, FieldsDesc: the company's
+--                                                       item-master fields (erp_ItemaUdf)
+--   spwm_GetItemaSdUdf()                                FieldsValues (lower case, as the list looks
+--                                                       the saved keys up), FieldsDesc (erp_ItemaSdUdf)
 --   spwm_getLoginNames(CurrentId, Navtype)              issqlrole, uid, usrname, sqlRole
 --   spwm_GetProfileGroup(intCmpSeq, CurrentId, Navtype) issqlrole, sqlRole, uid, usrname,
 --                                                       fk_SellDor_msh_id, SellDor_msh_name
@@ -689,6 +693,26 @@ BEGIN
     ELSE
         CALL spwm_SaveMobileReports(v_json);
     END IF;
+END
+//
+
+-- ---------------------------------------------------------------------------------------------
+-- Company parameters' item fields (frmCompanyParameters FillDualLists)
+-- ---------------------------------------------------------------------------------------------
+CREATE PROCEDURE spwm_GetItemaUdf(IN intCmpSeq INT)
+BEGIN
+    SELECT iu_field AS FieldsValues, iu_caption AS FieldsDesc
+      FROM erp_ItemaUdf
+     WHERE iu_cmp_seq = intCmpSeq
+     ORDER BY iu_field;
+END
+//
+
+CREATE PROCEDURE spwm_GetItemaSdUdf()
+BEGIN
+    SELECT LOWER(isu_field) AS FieldsValues, isu_caption AS FieldsDesc
+      FROM erp_ItemaSdUdf
+     ORDER BY isu_field;
 END
 //
 

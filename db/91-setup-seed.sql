@@ -1,7 +1,8 @@
 -- Seed rows for the Setup and Initialization screens (after 90-seed.sql): the About Us page, a
 -- news item and a service with their sub-items and images, a banner image, a SellDor menu-shortcut
 -- template given to a profile group, some menu rights, and the standard SellDor reports (one
--- already copied for company 1) with a sub-report. The sequence store continues after them.
+-- already copied for company 1) with a sub-report, the item fields the company parameters offer.
+-- The sequence store continues after them.
 
 INSERT INTO swm_AboutUs (au_ID, au_Description, au_DescriptionHtml, au_AddUser, au_AddDate) VALUES
     (1, 'Cedar Trading distributes beverages and snacks across Lebanon since 1995.',
@@ -65,3 +66,12 @@ INSERT INTO sd_Sequences (seq_table, seq_cmp_seq, seq_value) VALUES
     ('swm_MenuShortcutsHeader', 1, 1), ('swm_MenuShortcutsDetail', 1, 3), ('sdn_SubReportLayout', 1, 1)
     ON DUPLICATE KEY UPDATE seq_value = GREATEST(seq_value, VALUES(seq_value));
 UPDATE sd_Sequences SET seq_value = GREATEST(seq_value, 8) WHERE seq_table = 'swm_ReportLayout' AND seq_cmp_seq = 1;
+
+-- The item fields the company parameters offer; company 1 shows its Flavour and the SD module's
+-- Promotion Tag to the apps.
+INSERT INTO erp_ItemaUdf (iu_cmp_seq, iu_field, iu_caption) VALUES
+    (1, 'ia_udf1', 'Pack Size'), (1, 'ia_udf2', 'Flavour'), (1, 'ia_udf3', 'Country Of Origin'),
+    (2, 'ia_udf1', 'Shelf Life');
+INSERT INTO erp_ItemaSdUdf (isu_field, isu_caption) VALUES
+    ('sd_udf1', 'Promotion Tag'), ('sd_udf2', 'Display Group');
+UPDATE swm_c_param SET par_ItemaUdf = 'ia_udf2', par_ItemaSdUdf = 'sd_udf1' WHERE fk_Cmp_Seq = 1;

@@ -13,6 +13,11 @@ Public Class BLRecMop
         pDataManip = New SD.DataManip(AppSettings.GetSettings)
 
         pMyUtil = New SD.ClassManip.MyUtil(Me)
+        ' The names the company parameters' duplicate checks group the rows by (ValidateForm).
+        Columns.Add("MopName", GetType(String), "mp_name")
+        Columns.Add("Currency", GetType(String), "cura_code1")
+        Columns.Add("Account", GetType(String), "fk_ch_account_no")
+        Columns.Add("AUXILIARY", GetType(String), "fk_ch_account_auxb")
     End Sub
 
     ''' <summary>

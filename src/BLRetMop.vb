@@ -15,6 +15,9 @@ Public Class BLRetMop
         MyBase.New()
         pDataManip = New SD.DataManip(AppSettings.GetSettings)
         pMyUtil = New SD.ClassManip.MyUtil(Me)
+        ' The names the company parameters' duplicate check groups the rows by (ValidateForm).
+        Columns.Add("MOp", GetType(String), "fk_mod_code")
+        Columns.Add("Currency", GetType(String), "cura_code1")
     End Sub
 
     Public Sub SetMainSetting(ByVal SetSettings As SD.MainSettings) Implements SD.ClassManip.IMyUtil.SetMainSetting
