@@ -483,7 +483,7 @@ Namespace Global.DevExpress.XtraBars
                 If Object.Equals(pEditValue, value) Then Return
                 pEditValue = value
                 For Each ed In pEditors
-                    ed.EditValue = value
+                    ed.SetEditValueSilently(value)
                 Next
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
@@ -492,7 +492,7 @@ Namespace Global.DevExpress.XtraBars
         Friend Overrides Function CreateToolStripItem(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             If pEdit Is Nothing Then Return MyBase.CreateToolStripItem(link, inMenu)
             Dim ed = pEdit.CreateEditor()
-            ed.EditValue = pEditValue
+            ed.SetEditValueSilently(pEditValue)
             ed.Width = If(Width > 0, Width, EditWidth)
             pEditors.Add(ed)
             AddHandler ed.EditValueChanged, Sub(s, e)
@@ -672,7 +672,7 @@ Namespace Global.DevExpress.XtraBars
             End Get
             Set(value As Boolean)
                 pBeginGroup = value
-                If pSeparator IsNot Nothing Then pSeparator.Available = value
+                If pItems IsNot Nothing Then UpdateSeparators(pItems)
             End Set
         End Property
 
@@ -703,7 +703,7 @@ Namespace Global.DevExpress.XtraBars
             pTsi.Tag = Me
             AddHandler pTsi.Click, AddressOf Tsi_Click
             pItem.UpdateToolStripItem(pTsi)
-            pSeparator = New ToolStripSeparator With {.Available = pBeginGroup}
+            pSeparator = New ToolStripSeparator With {.Available = False, .Tag = Me}
             Dim at = items.Count
             If Owner IsNot Nothing Then
                 Dim idx = Owner.IndexOf(Me)
@@ -718,12 +718,28 @@ Namespace Global.DevExpress.XtraBars
             If at < 0 Then at = items.Count
             items.Insert(at, pSeparator)
             items.Insert(at + 1, pTsi)
+            UpdateSeparators(items)
+        End Sub
+
+        ''' <summary>A group's separator shows only between shown entries (none first in the list, none for a hidden item).</summary>
+        Friend Shared Sub UpdateSeparators(items As ToolStripItemCollection)
+            Dim seen = False
+            For Each tsi As ToolStripItem In items
+                Dim link = TryCast(tsi.Tag, BarItemLink)
+                If TypeOf tsi Is ToolStripSeparator AndAlso link IsNot Nothing Then
+                    Dim show = seen AndAlso link.pBeginGroup AndAlso link.pTsi IsNot Nothing AndAlso link.pTsi.Available
+                    If tsi.Available <> show Then tsi.Available = show
+                ElseIf tsi.Available Then
+                    seen = True
+                End If
+            Next
         End Sub
 
         Friend Sub Detach()
             If pItems IsNot Nothing Then
                 If pTsi IsNot Nothing Then pItems.Remove(pTsi)
                 If pSeparator IsNot Nothing Then pItems.Remove(pSeparator)
+                UpdateSeparators(pItems)
             End If
             If pTsi IsNot Nothing Then
                 RemoveHandler pTsi.Click, AddressOf Tsi_Click
@@ -741,7 +757,10 @@ Namespace Global.DevExpress.XtraBars
         End Sub
 
         Private Sub Item_Changed(sender As Object, e As EventArgs)
-            If pTsi IsNot Nothing Then pItem.UpdateToolStripItem(pTsi)
+            If pTsi IsNot Nothing Then
+                pItem.UpdateToolStripItem(pTsi)
+                If pItems IsNot Nothing Then UpdateSeparators(pItems)
+            End If
         End Sub
 
         Private Sub Tsi_Click(sender As Object, e As EventArgs)
@@ -964,7 +983,7 @@ Namespace Global.DevExpress.XtraBars
             pStrip.Text = BarName
             If pAppearance.Normal.Font IsNot Nothing Then pStrip.Font = pAppearance.Normal.Font
             For Each l In pLinks
-                l.AttachTo(pStrip.Items, False)
+                l.AttachTo(pStrip.Items, TypeOf pStrip Is MenuStrip)
             Next
             pStrip.Visible = pVisible
             Return pStrip
@@ -973,7 +992,7 @@ Namespace Global.DevExpress.XtraBars
         Private Sub LinksChanged(link As BarItemLink, added As Boolean) Implements ILinksOwner.LinksChanged
             If pStrip Is Nothing Then Return
             If added Then
-                link.AttachTo(pStrip.Items, False)
+                link.AttachTo(pStrip.Items, TypeOf pStrip Is MenuStrip)
             Else
                 link.Detach()
             End If
