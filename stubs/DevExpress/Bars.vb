@@ -395,6 +395,8 @@ Namespace Global.DevExpress.XtraBars
                 If pChecked = value Then Return
                 pChecked = value
                 OnChanged()
+                ' The designer's initial value (inside the manager's BeginInit/EndInit) raises no event.
+                If Manager IsNot Nothing AndAlso Manager.IsInitializing Then Return
                 RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, If(Links.Count > 0, Links(0), Nothing)))
             End Set
         End Property
@@ -1235,6 +1237,12 @@ Namespace Global.DevExpress.XtraBars
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             pInit += 1
         End Sub
+
+        Friend ReadOnly Property IsInitializing As Boolean
+            Get
+                Return pInit > 0
+            End Get
+        End Property
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             pInit = Math.Max(0, pInit - 1)
