@@ -216,7 +216,7 @@ INSERT INTO swm_c_param (fk_Cmp_Seq, par_ItemaUdf, par_ItemaSdUdf, fk_df_wa_code
                          par_nearbyRadius, par_StatisticsUOM, par_WDPrepareAndDeliver, fk_RSRGen_step_seq,
                          fk_WhsDelRet_plate, fk_cashINV_pc_code, par_AddUser, par_AddDate) VALUES
     (1, '', '', 'W01', 'SAL', 'P01', 'karim', 1, 0, 0, 'ACC', 'CASH', 'CARD', 'Thank you for your business', 2,
-     'W04', 1, 'W01', 1, 80, 'CPCL', 3.15, 13, 'CAM', 1, 2, 3, 4, 2, 1, 0, 1, 0, 0, 0, 500.0000, 0, 0, 4,
+     'W04', 1, 'W01', 1, 80, 'CPCL', 3.15, 13, 'B', 1, 2, 3, 4, 2, 1, 0, 1, 0, 0, 0, 500.0000, 0, 0, 4,
      'B-123456', 'PL1', 'seed', NOW());
 
 INSERT INTO swm_RecMop (fk_Cmp_seq, mp_name, fk_cura_seq, fk_ch_account_no, fk_ch_account_auxb, fk_mod_code, mp_type,
