@@ -41,17 +41,15 @@ Namespace SD
 #Region "Layout"
         ''' <summary>
         ''' The report layout row of the menu (columns rptseq, rpttitle, rptpath, rptdatasrc,
-        ''' rptorder): the only one, or the one the user picks among several; Nothing when the
-        ''' menu has none or the pick is cancelled. PrintParam gets this ReportManip as its Report.
+        ''' rptorder): the only one, or the one the user picks among several; Nothing, without a
+        ''' message, when the menu has none or the pick is cancelled (the screens then show
+        ''' nothing). PrintParam gets this ReportManip as its Report.
         ''' </summary>
         Public Function SelectReportLayout(ByVal MenuName As String, ByVal PrintParam As SDPrintReportParam) As DataRow
             Try
                 If PrintParam IsNot Nothing Then PrintParam.Report = Me
                 Dim dtLayouts As DataTable = GetReportLayouts(pSettings, MenuName)
-                If dtLayouts Is Nothing OrElse dtLayouts.Rows.Count = 0 Then
-                    MyUtil.ShowMessage("No report layout is defined for " & MenuName & ".", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Return Nothing
-                End If
+                If dtLayouts Is Nothing OrElse dtLayouts.Rows.Count = 0 Then Return Nothing
                 If dtLayouts.Rows.Count = 1 Then Return dtLayouts.Rows(0)
                 Using frm As New frmSelectReportLayout(dtLayouts)
                     If frm.ShowDialog() <> DialogResult.OK Then Return Nothing
