@@ -1,5 +1,6 @@
--- Seed data: enough to log in, choose a company and open every screen; and the login the
--- program uses, MariaDB user mobileadmin / mobileadmin with every right on this database.
+-- Seed data: enough to log in, choose a company and open every screen; and the logins the
+-- program uses, MariaDB users mobileadmin / mobileadmin (administrator) and supervisor / supervisor
+-- (fewer menu rights), with every right on this database.
 -- No licence rows (swm_wservices): the program runs without them as it is written to.
 
 -- ---------------------------------------------------------------------------------------------
@@ -176,6 +177,10 @@ INSERT INTO sdn_MenuSecurity (sec_cmp_seq, fk_mnu_id, sec_code, sec_type, sec_vi
 INSERT INTO sdn_MenuSecurity (sec_cmp_seq, fk_mnu_id, sec_code, sec_type, sec_viewing, sec_adding, sec_editing, sec_deleting, sec_printing)
     SELECT 1, m.mnu_id, 'MobileAdmins', 1, 1, 1, 1, 0, 1 FROM sdn_Menus m WHERE m.fk_smod_id = 100;
 
+-- supervisor, a member of MobileAdmins, may not see menu security nor the tools in company 1.
+INSERT INTO sdn_MenuSecurity (sec_cmp_seq, fk_mnu_id, sec_code, sec_type, sec_viewing, sec_adding, sec_editing, sec_deleting, sec_printing)
+    SELECT 1, m.mnu_id, 'supervisor', 0, 0, 0, 0, 0, 0 FROM sdn_Menus m WHERE m.mnu_id IN (100104, 100105, 100601, 100602);
+
 -- Report layouts of the screens that print, in both companies (rptdatasrc: the procedure the
 -- report reads, called with the screen's parameters).
 INSERT INTO swm_ReportLayout (rptseq, rptcmpseq, menuid, rptmenuname, rpttitle, rptpath, rptdatasrc, rptorder, rptActive,
@@ -298,7 +303,7 @@ INSERT INTO swm_Vdra (vdra_year, vdra_month, vdra_date) VALUES
     (2024, 1, '2024-01-10 10:00:00'), (2024, 1, '2024-01-20 11:00:00'), (2024, 2, '2024-02-05 09:00:00');
 
 -- ---------------------------------------------------------------------------------------------
--- The program's login
+-- The program's logins
 -- ---------------------------------------------------------------------------------------------
 CREATE USER IF NOT EXISTS 'mobileadmin'@'localhost' IDENTIFIED BY 'mobileadmin';
 CREATE USER IF NOT EXISTS 'mobileadmin'@'127.0.0.1' IDENTIFIED BY 'mobileadmin';
@@ -306,3 +311,9 @@ CREATE USER IF NOT EXISTS 'mobileadmin'@'%' IDENTIFIED BY 'mobileadmin';
 EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''mobileadmin''@''localhost''');
 EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''mobileadmin''@''127.0.0.1''');
 EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''mobileadmin''@''%''');
+CREATE USER IF NOT EXISTS 'supervisor'@'localhost' IDENTIFIED BY 'supervisor';
+CREATE USER IF NOT EXISTS 'supervisor'@'127.0.0.1' IDENTIFIED BY 'supervisor';
+CREATE USER IF NOT EXISTS 'supervisor'@'%' IDENTIFIED BY 'supervisor';
+EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''supervisor''@''localhost''');
+EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''supervisor''@''127.0.0.1''');
+EXECUTE IMMEDIATE CONCAT('GRANT ALL PRIVILEGES ON `', DATABASE(), '`.* TO ''supervisor''@''%''');
