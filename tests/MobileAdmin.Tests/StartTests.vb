@@ -94,6 +94,18 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnotherProcessOpensAScreenThroughTheHook()
+        Using vMain As New Form With {.IsMdiContainer = True}
+            Dim vHook As New SDMultiExe(vMain)
+            ' What another SD program sends to this one (job E4): open the screen of an AppRunForm method.
+            Dim vPid As Integer = Process.GetCurrentProcess.Id
+            Call New SDCGDotNet.ActiveX().GetSharedActiveX().GetChildParam(vPid, vPid, "Action", "OpenFrom", "FormTag", "MnuLoginHistory", "FormID", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "")
+            Assert.Contains(vMain.MdiChildren, Function(f) TypeOf f Is frmLoginHistory)
+            vHook.Dispose()
+        End Using
+    End Sub
+
 #Region "Helpers"
     ''' <summary>The log-in dialog filled and confirmed as a user would, with the seed user.</summary>
     Private Function LogIn(ByVal Password As String) As Boolean
