@@ -9,8 +9,9 @@ Imports System.Windows.Forms
 Public Class PrintTests
 
     Public Sub New()
-        ' The session as the start-up leaves it: rights, company, general and company parameters.
-        If TestDatabase.Connect().MenuSecurity Is Nothing Then Assert.True(AppSettings.GetSettings.LoadMain())
+        ' The session as the start-up leaves it: rights, company 1, general and company parameters.
+        TestDatabase.Connect()
+        Assert.True(AppSettings.GetSettings.LoadMain())
     End Sub
 
     <Fact>
