@@ -2,8 +2,8 @@
 ' TextEdit, ButtonEdit, PopupBaseEdit, MemoEdit, SpinEdit). Each editor is a Control hosting a real
 ' WinForms control; it keeps EditValue, shows it as text, raises the editor events (also through its
 ' repository item, as in-place editors in grids do) and writes EditValue straight to its "EditValue"
-' data bindings on every change (Mono's WinForms neither validates on Form.Validate nor pulls
-' control values on BindingSource.EndEdit).
+' data bindings on every change, typed text to an OnValidation binding once the editor is validated
+' (Mono's WinForms neither validates on Form.Validate nor pulls control values on BindingSource.EndEdit).
 
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -34,6 +34,8 @@ Namespace Global.DevExpress.XtraEditors
         Private pEditValue As Object
         Private pInGrid As Boolean
         Private pPushing As Boolean
+        Private pTyped As Boolean
+        Private pPending As Boolean
         Private pToolTip As New ToolTip
         Private pToolTipText As String = ""
         Private pErrorText As String = ""
@@ -177,7 +179,12 @@ Namespace Global.DevExpress.XtraEditors
             End If
             pEditValue = value
             UpdateDisplay()
-            OnEditValueChanged(EventArgs.Empty)
+            pTyped = byUser AndAlso Not pInGrid AndAlso ContainsFocus
+            Try
+                OnEditValueChanged(EventArgs.Empty)
+            Finally
+                pTyped = False
+            End Try
         End Sub
 
         Protected Overridable Sub OnEditValueChanging(e As ChangingEventArgs)
@@ -200,6 +207,12 @@ Namespace Global.DevExpress.XtraEditors
             If pPushing Then Return
             For Each b As Binding In DataBindings
                 If b.PropertyName <> "EditValue" OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                ' Text typed into an OnValidation binding reaches the row once the editor is
+                ' validated, after the form's Validating handlers (look-ups compare it with the row).
+                If pTyped AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    pPending = True
+                    Continue For
+                End If
                 PushBinding(b, pEditValue, pPushing)
             Next
         End Sub
@@ -370,6 +383,10 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
             pProperties.RaiseValidating(Me, e)
+            If pPending AndAlso Not e.Cancel Then
+                pPending = False
+                PushBindings()
+            End If
         End Sub
 
         ''' <summary>Commits text being typed (editors that parse text override this).</summary>
