@@ -6,7 +6,7 @@
 -- Templates: a template is kept per customer category, customer or activity, as the company
 -- parameter par_ShelfStockCountTemplateBy says (0, 1, 2). Its lines arrive as the JSON TVP
 -- @dtShelfStockTemplateDetail (RS spwm_FillShelfStockTemplateDetail rows) and replace the stored
--- ones: a line keeps its std_seq, a new line (negative std_seq) gets the next free one.
+-- ones: a line keeps its std_seq, new lines (negative std_seq, -1 first) get the next free ones.
 --   spwm_CheckDuplicateShelfStockTemplate   one row per other template of the company for the same
 --                                           category / customer / activity and currency; column 0
 --                                           (Template) names it: "<seq> - <description>"
@@ -73,7 +73,7 @@ BEGIN
     INSERT INTO swm_ShelfStockTemplateDetail (fk_cmp_seq, fk_sth_seq, std_seq, fk_ia_item_id, std_item_price, fk_un_code, std_qty)
     SELECT p_cmp_seq, p_sth_seq,
            CASE WHEN j.std_seq > 0 THEN j.std_seq
-                ELSE v_max + ROW_NUMBER() OVER (PARTITION BY j.std_seq > 0 ORDER BY j.ord) END,
+                ELSE v_max + ROW_NUMBER() OVER (PARTITION BY j.std_seq > 0 ORDER BY j.std_seq DESC, j.ord) END,
            j.fk_ia_item_id, IFNULL(j.std_item_price, 0), j.fk_un_code, IFNULL(j.std_qty, 0)
       FROM JSON_TABLE(p_lines, '$[*]' COLUMNS (
                ord FOR ORDINALITY, std_seq INT PATH '$.std_seq', fk_ia_item_id DECIMAL(18,0) PATH '$.fk_ia_item_id',
