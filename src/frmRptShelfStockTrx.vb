@@ -125,8 +125,9 @@ Public Class frmRptShelfStockTrx
     End Sub
 
     Public Sub LockUnlock(ByVal FromAction As SD.FormManagementStatus) Implements SD.IFormManagement.LockUnlock
-        ' Header filters are unlocked only in Add status.
-        MyUtil.LockUnlockControls(panHeader, FromAction = SD.FormManagementStatus.Add)
+        ' Header filters are locked only while adding (Insert), which this report never does, so
+        ' they stay editable while browsing.
+        MyUtil.LockUnlockControls(panHeader, FromAction = SD.FormManagementStatus.Insert)
     End Sub
 
     Public Function MoveCursor(ByVal MoveStatus As SD.MoveCursorStatus) As Boolean Implements SD.IFormManagement.MoveCursor
