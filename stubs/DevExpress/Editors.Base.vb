@@ -77,9 +77,11 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The value's text as shown.</summary>
+        ''' <summary>The value's text as shown (a password editor's: the password itself).</summary>
         Public Overrides Property Text As String
             Get
+                Dim te = TryCast(pProperties, RepositoryItemTextEdit)
+                If te IsNot Nothing AndAlso te.PasswordChar <> ControlChars.NullChar Then Return Convert.ToString(pEditValue)
                 Return pProperties.GetDisplayText(pEditValue)
             End Get
             Set(value As String)
