@@ -873,6 +873,10 @@ Namespace Global.DevExpress.XtraEditors
             Dim dd = pDropDown
             pDropDown = Nothing
             RaiseEvent Closed(Me, EventArgs.Empty)
+            ' Mono keeps a closed drop-down as the target of the next keys (even once disposed):
+            ' it is let go here.
+            Dim ka = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If ka IsNot Nothing AndAlso dd IsNot Nothing Then ka.SetValue(dd, False, Nothing)
             If dd IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() dd.Dispose()))
             If FocusTarget IsNot Nothing AndAlso FocusTarget.CanFocus Then FocusTarget.Focus()
         End Sub
