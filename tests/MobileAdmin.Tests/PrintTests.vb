@@ -88,12 +88,11 @@ Public Class PrintTests
         Execute("INSERT INTO swm_ShelfStockDetail (fk_cmp_seq, fk_ssh_seq, ssd_seq, fk_ia_item_id, fk_un_code, ssd_price, ssd_qty) VALUES (1, 90, 1, 1004, 'PCS', 9.5, 77), (1, 91, 1, 1004, 'PCS', 9.5, 88)")
         Dim vText As String = PrintedBy(New frmRptShelfStockTrx, "Stock Count Report Report",
             Sub(f)
-                ' The counts of the customer as Browse lists them (the filter panel is locked while
-                ' browsing), then two ticked in the Compare column.
-                Dim vCounts As BLGetShelfStockTrx = CType(f.BLGetShelfStockTrxBindingSource.DataSource, BLGetShelfStockTrx)
-                vCounts.Fill(Today.AddDays(-1), Today, 1, "", 201, 0, "", "", "", "", "", "")
+                ' The customer typed and left (one match: taken), the counts listed, two ticked.
                 f.txtCustomer.EditValue = "Market One"
-                For Each vRow As DataRow In vCounts.Rows
+                GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.txtCustomer, {New System.ComponentModel.CancelEventArgs})
+                f.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Browse)
+                For Each vRow As DataRow In CType(f.BLGetShelfStockTrxGridControl.DataSource, DataTable).Rows
                     vRow("compare") = vRow("ssh_seq") >= 90
                 Next
             End Sub)
