@@ -96,6 +96,9 @@ Public Class PrintTests
                     vRow("compare") = vRow("ssh_seq") >= 90
                 Next
             End Sub)
+        ' The two counts go again, so the other tests of this customer see only their own.
+        Execute("DELETE FROM swm_ShelfStockDetail WHERE fk_cmp_seq = 1 AND fk_ssh_seq IN (90, 91)")
+        Execute("DELETE FROM swm_ShelfStockHeader WHERE fk_cmp_seq = 1 AND ssh_seq IN (90, 91)")
         Assert.Contains("Customer: Market One", vText)
         Assert.Matches("Potato Chips Box.* 77\.0000 .* 88\.0000 ", vText)
     End Sub
