@@ -289,23 +289,27 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>Loads the picture from a file path or URL.</summary>
+        ''' <summary>Loads the picture from a file path or URL; as an asynchronous load, the
+        ''' picture arrives after the caller's code has run (a shown editor gets it through its
+        ''' message loop).</summary>
         Public Sub LoadAsync(url As String)
+            Dim picture As Image = Nothing
             Try
                 If IO.File.Exists(url) Then
                     Using fs As New IO.FileStream(url, IO.FileMode.Open, IO.FileAccess.Read)
-                        EditValue = New Bitmap(Image.FromStream(fs))
+                        picture = New Bitmap(Image.FromStream(fs))
                     End Using
                 Else
                     Using wc As New Net.WebClient
                         Using ms As New IO.MemoryStream(wc.DownloadData(url))
-                            EditValue = New Bitmap(Image.FromStream(ms))
+                            picture = New Bitmap(Image.FromStream(ms))
                         End Using
                     End Using
                 End If
             Catch ex As Exception
-                EditValue = Nothing
+                picture = Nothing
             End Try
+            If IsHandleCreated Then BeginInvoke(Sub() EditValue = picture) Else EditValue = picture
         End Sub
 
         Protected Overrides Sub UpdateDisplay()

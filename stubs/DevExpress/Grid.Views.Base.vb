@@ -411,10 +411,12 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
         Friend Sub RaiseClick(e As EventArgs)
             RaiseEvent Click(Me, e)
+            If IsFocusedView Then pGrid.RaiseViewClick(e, False)
         End Sub
 
         Friend Sub RaiseDoubleClick(e As EventArgs)
             RaiseEvent DoubleClick(Me, e)
+            If IsFocusedView Then pGrid.RaiseViewClick(e, True)
         End Sub
 
         Friend Sub RaiseGotFocus(e As EventArgs)

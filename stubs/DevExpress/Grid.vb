@@ -195,6 +195,11 @@ Namespace Global.DevExpress.XtraGrid
             Size = New Size(400, 200)
         End Sub
 
+        ''' <summary>A click in the main view is a click on the grid control too.</summary>
+        Friend Sub RaiseViewClick(e As EventArgs, isDouble As Boolean)
+            If isDouble Then OnDoubleClick(e) Else OnClick(e)
+        End Sub
+
         Public Property MainView As BaseView
             Get
                 Return pMainView
