@@ -1,7 +1,8 @@
 ' Stand-in for WMPLib.WindowsMediaPlayer, the Windows Media Player COM control (wmp.dll) the program
-' plays voice memos with. No audio here: URL takes the file, controls.play() checks that it is there
-' and reports it playing through playState and status; a missing local file throws, which the caller
-' turns into its "Voice file does not exist !" message.
+' plays voice memos with. No audio here: URL takes the file, controls.play() checks that it is there,
+' reports it playing through playState and status and appends that to WMPLib-played.txt in the temp
+' folder; a missing local file throws, which the caller turns into its "Voice file does not exist !"
+' message.
 Namespace WMPLib
 
     Public Enum WMPPlayState
@@ -62,6 +63,7 @@ Namespace WMPLib
             End If
             pPlayState = WMPPlayState.wmppsPlaying
             pStatus = "Playing '" & IO.Path.GetFileName(pURL) & "'"
+            IO.File.AppendAllText(IO.Path.Combine(IO.Path.GetTempPath(), "WMPLib-played.txt"), Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & pStatus & " (" & pURL & ")" & Environment.NewLine)
         End Sub
 
     End Class
