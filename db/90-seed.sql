@@ -197,13 +197,14 @@ INSERT INTO sd_Sequences (seq_table, seq_cmp_seq, seq_value)
 -- ---------------------------------------------------------------------------------------------
 -- Parameters
 -- ---------------------------------------------------------------------------------------------
+-- The uploaded images / voice folders end with a separator: the screens join folder and file name.
 INSERT INTO swm_GeneralParameters (gp_Seq, gp_WebsiteURL, gp_ImagesLocalPath, gp_MainImagesLocalPath, gp_FacebookURL,
                                    gp_Twitter, gp_TrxCount, gp_ProcessSO, gp_FirstDayOfWeek, gp_UploadedImagesLocalPath,
                                    gp_UploadedVoiceNotesLocalPath, gp_gpsSaveTrx, gp_gpsCheckInOut, gp_InvQrCodeImagesLocalPath,
                                    gp_AddUser, gp_AddDate) VALUES
     (1, 'https://www.cedar-trading.example', '/tmp/mobileadmin/images', '/tmp/mobileadmin/banners',
-     'https://facebook.example/cedar', 'https://twitter.example/cedar', 10, 1, 1, '/tmp/mobileadmin/uploads',
-     '/tmp/mobileadmin/voice', 1, 1, '/tmp/mobileadmin/qrcodes', 'seed', NOW());
+     'https://facebook.example/cedar', 'https://twitter.example/cedar', 10, 1, 1, '/tmp/mobileadmin/uploads/',
+     '/tmp/mobileadmin/voice/', 1, 1, '/tmp/mobileadmin/qrcodes', 'seed', NOW());
 
 INSERT INTO swm_c_param (fk_Cmp_Seq, par_ItemaUdf, par_ItemaSdUdf, fk_df_wa_code, fk_df_bat_code, fk_df_ps_code, par_DfSOUsername,
                          par_AllCust, par_AllowSoEditing, par_ItemUOM, par_dfOnAccountMOP, par_dfCashMOP, par_dfCashMOP2,
@@ -284,7 +285,7 @@ INSERT INTO erp_Attachment (att_cust_note_id, att_cmp_seq, att_cust_aux_id, att_
                             att_type, att_url, att_order) VALUES
     (1, 1, 201, 0, 0, 0, 'A', 'note_1_shelf.jpg', 1),
     (1, 1, 201, 0, 0, 0, 'V', 'note_1_memo.wav', 1),
-    (0, 1, 201, 33, 1, 0, 'A', 'return_1_cans.jpg', 1),
+    (0, 1, 201, 33, 1, 0, 'A', '/tmp/mobileadmin/uploads/return_1_cans.jpg', 1),
     (0, 1, 201, 0, 0, 1, 'S', 'sig_do_1.png', 1);
 
 INSERT INTO swm_ShelfStockHeader (fk_cmp_seq, ssh_seq, fk_rg_id, fk_cl_aux_id, fk_sal_aux_id, fk_cura_seq, ssh_date, ssh_desc) VALUES

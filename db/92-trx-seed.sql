@@ -81,7 +81,8 @@ INSERT INTO swm_OfflineSyncHistory (fk_rg_id, fk_cmp_seq, fk_aux_id, sh_date, sh
 
 -- ---------------------------------------------------------------------------------------------
 -- Uploaded transactions of this month and their files (att_type A image, V voice memo, S
--- signature; bare file names under the general parameters' uploaded images / voice folders)
+-- signature; bare file names under the general parameters' uploaded images / voice folders, a
+-- return's images by full path as the return screen reads them; db/load.sh puts db/files there)
 -- ---------------------------------------------------------------------------------------------
 INSERT INTO erp_SalesNote (sn_id, sn_cmp_seq, sn_aux_id, sn_date, sn_action_date, sn_title, sn_sat_code, sn_time_spent,
                            sn_note, sn_cct_serial, sn_adduser, sn_status) VALUES
@@ -110,7 +111,7 @@ INSERT INTO erp_Attachment (att_cust_note_id, att_cmp_seq, att_cust_aux_id, att_
     (3, 1, 201, 0, 0, 0, 'A', 'note_3_shelf_2.jpg', 2),
     (3, 1, 201, 0, 0, 0, 'V', 'note_3_memo.wav', 1),
     (5, 1, 201, 0, 0, 0, 'A', 'note_5_stand.jpg', 1),
-    (0, 1, 201, 33, 2, 0, 'A', 'return_2_bottles.jpg', 1),
+    (0, 1, 201, 33, 2, 0, 'A', '/tmp/mobileadmin/uploads/return_2_bottles.jpg', 1),
     (0, 1, 201, 0, 0, 501, 'S', 'sig_do_501.png', 1);
 
 -- Yesterday's and today's check-ins and check-outs (Salesman CheckIn report).

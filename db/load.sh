@@ -2,6 +2,7 @@
 # Starts MariaDB when it is not answering, then loads the SQL files of db/ (in name order) into
 # the named database when that database is missing.
 #   db/load.sh [--fresh] [database]     default database: mobileadmin; --fresh drops it first.
+# The sample uploads the seed's attachment rows name (db/files) go to the general parameters' folders.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 fresh=0
@@ -22,3 +23,9 @@ if [ -z "$(mysql -N -e "SHOW DATABASES LIKE '$db'")" ]; then
     mysql --database="$db" --init-command="SET sql_mode='MSSQL'" < "$f" || { echo "db/load.sh: $f failed" >&2; exit 1; }
   done
 fi
+
+for kind in uploads:gp_UploadedImagesLocalPath voice:gp_UploadedVoiceNotesLocalPath; do
+  dir=$(mysql -N --database="$db" -e "SELECT ${kind#*:} FROM swm_GeneralParameters LIMIT 1" | tr '\\' /)
+  [ -n "$dir" ] && [ "$dir" != NULL ] || continue
+  mkdir -p "$dir" && cp -n "$here/files/${kind%%:*}"/* "$dir"/
+done
