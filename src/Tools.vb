@@ -38,9 +38,9 @@ Public Class Tools
     End Function
 
     Public Shared Function GetFileName(ByVal FileNamePath As String) As String
-        ' With no backslash InStrRev returns 0, so the whole string is returned. "C:\a\b.txt"
-        ' gives "b.txt".
-        Return Mid$(FileNamePath, InStrRev(FileNamePath, "\") + 1)
+        ' With no separator InStrRev returns 0, so the whole string is returned. "C:\a\b.txt"
+        ' and "/a/b.txt" give "b.txt".
+        Return Mid$(FileNamePath, Math.Max(InStrRev(FileNamePath, "\"), InStrRev(FileNamePath, "/")) + 1)
     End Function
 
     Public Shared Function GetFilePath(ByVal FileNamePath As String) As String
