@@ -184,22 +184,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowDropDownWhenReadOnly As DefaultBoolean = DefaultBoolean.Default
         Public Property PopupFormMinSize As Size
-        Private pDefaultButton As EditorButton
-
-        ''' <summary>A button editor made in code starts with one ellipsis button (the drop-down
-        ''' and spin editors bring their own); the designer, which adds every button itself
-        ''' between BeginInit and EndInit, starts from none.</summary>
-        Public Sub New()
-            If Me.GetType() Is GetType(RepositoryItemButtonEdit) Then
-                pDefaultButton = New EditorButton(ButtonPredefines.Ellipsis)
-                pButtons.Add(pDefaultButton)
-            End If
-        End Sub
-
-        Public Overrides Sub BeginInit()
-            MyBase.BeginInit()
-            If pButtons.Count = 1 AndAlso pButtons(0) Is pDefaultButton Then pButtons.Clear()
-        End Sub
 
         Public ReadOnly Property Buttons As EditorButtonCollection
             Get
