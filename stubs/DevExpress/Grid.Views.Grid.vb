@@ -950,7 +950,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                 ClearSorting()
                 Dim sorts As New List(Of KeyValuePair(Of Integer, KeyValuePair(Of GridColumn, ColumnSortOrder)))
                 For Each x In doc.Elements("Column")
-                    Dim c = Columns.ColumnByName(CStr(x.Attribute("Name")))
+                    Dim c = If(CStr(x.Attribute("Name")) <> "", Columns.ColumnByName(CStr(x.Attribute("Name"))), Nothing)
                     If c Is Nothing Then c = Columns.ColumnByFieldName(CStr(x.Attribute("FieldName")))
                     If c Is Nothing Then Continue For
                     c.VisibleIndex = CInt(x.Attribute("VisibleIndex"))
