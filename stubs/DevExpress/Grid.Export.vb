@@ -218,7 +218,9 @@ Namespace Global.DevExpress.XtraGrid
                 Dim y = pageH - margin - (lineNo + 1) * lineH
                 For ci = 0 To r.Length - 1
                     Dim t = r(ci)
-                    If t.Length > maxChars Then t = t.Substring(0, maxChars - 1) & "~"
+                    ' A row of one text (a title, a filter line) spans the page width.
+                    Dim fits = If(r.Length = 1, CInt((pageW - 2 * margin) / 4.4), maxChars)
+                    If t.Length > fits Then t = t.Substring(0, fits - 1) & "~"
                     content.Append("1 0 0 1 ").Append(CInt(margin + ci * colW)).Append(" ").Append(y).Append(" Tm (").Append(PdfText(t)).Append(") Tj ")
                 Next
                 lineNo += 1
