@@ -926,10 +926,10 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Private Sub DropDown_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)
-            Dim dd = pDropDown
+            ' The closed drop-down is left to the collector: Mono's message loop may still route
+            ' keys to it (its keyboard capture) and would touch a disposed one.
             pDropDown = Nothing
             RaiseEvent Closed(Me, EventArgs.Empty)
-            If dd IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() dd.Dispose()))
             If FocusTarget IsNot Nothing AndAlso FocusTarget.CanFocus Then FocusTarget.Focus()
         End Sub
 
