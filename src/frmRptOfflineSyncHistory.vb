@@ -86,7 +86,7 @@ Public Class frmRptOfflineSyncHistory
 
   Public Sub LockUnlock(ByVal FromAction As SD.FormManagementStatus) Implements SD.IFormManagement.LockUnlock
     ' Header filters can be edited only while the form is in Browse state.
-    MyUtil.LockUnlockControls(panHeader, FromAction = SD.FormManagementStatus.Browse)
+    MyUtil.LockUnlockControls(panHeader, FromAction <> SD.FormManagementStatus.Browse)
     MyUtil.LockUnlockGrid(BlRptOfflineSyncHistoryGridControl, True, True, Nothing)
     Dim Fields() As String
     MyUtil.LockUnlockGrid(BlRptOfflineSyncHistoryGridControl, FromAction = SD.FormManagementStatus.Add, True, Fields)
