@@ -253,6 +253,14 @@ Partial Public Class frmRptUploadedImages
         ChartControl.CrosshairEnabled = If(checkShowPointLabels.Checked, DefaultBoolean.False, DefaultBoolean.True)
     End Sub
 
+    Private Sub comboChartType_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles comboChartType.SelectedIndexChanged
+        ' The combo lists the ViewType values InitializeChart offers; the designer's text value
+        ' ("Line") is no chart type and is left alone.
+        If TypeOf comboChartType.SelectedItem Is ViewType Then
+            ChartControl.SeriesTemplate.ChangeView(CType(comboChartType.SelectedItem, ViewType))
+        End If
+    End Sub
+
     Private Sub ceChartDataVertical_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ceChartDataVertical.CheckedChanged
         pivotGridControl.OptionsChartDataSource.ProvideDataByColumns = ceChartDataVertical.Checked
     End Sub
