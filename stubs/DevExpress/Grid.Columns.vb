@@ -269,7 +269,10 @@ Namespace Global.DevExpress.XtraGrid.Columns
             End Get
             Set(value As Integer)
                 pGroupIndex = value
-                If pView IsNot Nothing Then pView.OnSortChanged(Me)
+                If pView IsNot Nothing Then
+                    pView.OnSortChanged(Me)
+                    pView.OnColumnsChanged()
+                End If
             End Set
         End Property
 

@@ -493,6 +493,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim hi = CalcHitInfo(ge.Location)
             Dim mt = If(hi.InRow, GridMenuType.Row, If(hi.InColumn, GridMenuType.Column, GridMenuType.User))
             Dim menu As New GridViewMenu(pView)
+            If mt = GridMenuType.Column Then pView.AddGroupMenuItems(menu, hi.Column)
             Dim args As New PopupMenuShowingEventArgs(menu, mt, hi, ge.Location)
             pView.RaisePopupMenuShowing(args)
             If Not args.Allow OrElse args.Menu Is Nothing OrElse args.Menu.Items.Count = 0 Then Return

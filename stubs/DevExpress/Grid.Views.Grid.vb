@@ -607,17 +607,19 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             HideEditor()
             pShownColumns = VisibleColumns
             Inner.BuildColumns(pShownColumns)
-            Dim g = String.Join(",", Columns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).Select(Function(c) c.Name))
+            Dim g = String.Join(",", Columns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).Select(Function(c) c.Name & "|" & c.FieldName))
             If g <> pLastGroupColumns Then
                 pLastGroupColumns = g
                 RaiseEvent EndGrouping(Me, EventArgs.Empty)
             End If
+            If IsFocusedView Then GridControl.ShowGroups()
         End Sub
 
         Friend Overrides Sub OnRowsChanged(reorder As Boolean)
             If Inner Is Nothing Then Return
             If reorder Then Inner.SetRowCount(RowCount)
             Inner.Invalidate()
+            If IsFocusedView Then GridControl.ShowGroups()
         End Sub
 
         Friend Overrides Sub OnFocusedRowMoved()

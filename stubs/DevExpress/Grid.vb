@@ -180,6 +180,7 @@ Namespace Global.DevExpress.XtraGrid
         Private pLevelTree As New GridLevelTree
         Private pToolTipController As ToolTipController
         Private pFilter As New FilterStrip
+        Private pGroups As New GroupStrip
         Private pInit As Integer
         Private pBoundContext As BindingContext
         Private pBoundOnce As Boolean
@@ -192,6 +193,7 @@ Namespace Global.DevExpress.XtraGrid
             pViews = New ViewRepositoryCollection(Me)
             Controls.Add(pFilter)
             pFilter.Visible = False
+            Controls.Add(pGroups)
             Size = New Size(400, 200)
         End Sub
 
@@ -323,6 +325,11 @@ Namespace Global.DevExpress.XtraGrid
             Controls.SetChildIndex(inner, 0)
             inner.AllowDrop = AllowDrop
             If pToolTipController IsNot Nothing Then pToolTipController.Attach(Me, inner)
+        End Sub
+
+        ''' <summary>Lists the main view's groups above its rows.</summary>
+        Friend Sub ShowGroups()
+            pGroups.ShowGroups(TryCast(pMainView, GridView))
         End Sub
 
         Friend Sub ClearFilterTexts()
