@@ -322,6 +322,7 @@ Namespace Global.DevExpress.XtraPivotGrid
         Private pColKeys As New List(Of String)
         Private pInit As Integer
         Private pFieldList As CheckedListBox
+        Private pCustomizationForm As Form
 
         Public Event ShowingCustomizationForm As CustomizationFormShowingEventHandler
         Public Event DataChanged As EventHandler
@@ -542,25 +543,28 @@ Namespace Global.DevExpress.XtraPivotGrid
         ''' <summary>Shows the list of fields (in ParentControl when ShowingCustomizationForm gives one);
         ''' checking a field shows it in its area.</summary>
         Public Sub FieldsCustomization()
-            Dim e As New CustomizationFormShowingEventArgs(Nothing)
-            RaiseEvent ShowingCustomizationForm(Me, e)
-            If e.Cancel Then Return
             If pFieldList Is Nothing Then
                 pFieldList = New CheckedListBox With {.Dock = DockStyle.Fill, .CheckOnClick = True, .IntegralHeight = False}
                 AddHandler pFieldList.ItemCheck, Sub(s, ie)
                                                      Dim f = TryCast(pFieldList.Items(ie.Index), FieldEntry)
                                                      If f IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() f.Field.Visible = (ie.NewValue = CheckState.Checked)))
                                                  End Sub
+                pCustomizationForm = New Form With {.Text = "Fields", .Size = New Size(220, 320), .FormBorderStyle = FormBorderStyle.SizableToolWindow, .ShowInTaskbar = False}
+                pCustomizationForm.Controls.Add(pFieldList)
             End If
-            Dim host = e.ParentControl
-            If host Is Nothing Then
-                Dim frm As New Form With {.Text = "Fields", .Size = New Size(220, 320), .FormBorderStyle = FormBorderStyle.SizableToolWindow, .ShowInTaskbar = False}
-                host = frm
-                frm.Show(FindForm())
-            End If
-            If pFieldList.Parent IsNot host Then
-                If pFieldList.Parent IsNot Nothing Then pFieldList.Parent.Controls.Remove(pFieldList)
-                host.Controls.Add(pFieldList)
+            ' The field list is a form, shown in the control the handler names or on its own.
+            Dim e As New CustomizationFormShowingEventArgs(pCustomizationForm)
+            RaiseEvent ShowingCustomizationForm(Me, e)
+            If e.Cancel Then Return
+            If e.ParentControl IsNot Nothing Then
+                If pCustomizationForm.Parent IsNot e.ParentControl Then
+                    pCustomizationForm.TopLevel = False
+                    pCustomizationForm.FormBorderStyle = FormBorderStyle.None
+                    e.ParentControl.Controls.Add(pCustomizationForm)
+                End If
+                pCustomizationForm.Show()
+            ElseIf Not pCustomizationForm.Visible Then
+                pCustomizationForm.Show(FindForm())
             End If
             UpdateFieldList()
         End Sub
