@@ -98,7 +98,8 @@ Partial Public Class frmRptUploadedImages
         comboChartType.SelectedItem = ViewType.Bar
 
 
-        Dim dv As DataView = CType(Me.grdInquiry.DataSource, DataTable).AsDataView
+        ' A new view of the grid's table (Mono's DataSetExtensions has no AsDataView).
+        Dim dv As DataView = New DataView(CType(Me.grdInquiry.DataSource, DataTable))
         ' Fields are built before the data source is assigned, so the pivot binds straight to the
         ' final field set.
         AdjustPivotGridArea(cur)
