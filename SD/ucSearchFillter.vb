@@ -192,7 +192,10 @@ Namespace SD
             pnlFields.WrapContents = True
             pnlFields.AutoScroll = True
 
-            pnlButtons.Dock = DockStyle.Bottom
+            ' The buttons stand in columns at the right, so the fields get the panel's height.
+            pnlButtons.Dock = DockStyle.Right
+            pnlButtons.FlowDirection = FlowDirection.TopDown
+            pnlButtons.WrapContents = True
             pnlButtons.AutoSize = True
             btnApply.Name = "btnApply"
             btnApply.Text = "Apply"
@@ -206,6 +209,7 @@ Namespace SD
             btnLoad.Text = "Load Filters"
             For Each btn As Button In New Button() {btnApply, btnClear, btnSave, btnUpdate, btnLoad}
                 btn.AutoSize = True
+                btn.Margin = New Padding(2, 1, 2, 1)
                 pnlButtons.Controls.Add(btn)
             Next
 
@@ -321,14 +325,14 @@ Namespace SD
         ''' each group starts on a new line.
         ''' </summary>
         Private Sub BuildEditor(ByVal f As FilterField, ByVal MaxLength As Integer, ByVal IsReadOnly As Boolean, ByVal DateFormat As String)
-            Dim pnlCell As New FlowLayoutPanel With {.Name = "pnl" & f.Key, .AutoSize = True, .WrapContents = False, .Margin = New Padding(0, 0, 12, 0)}
-            Dim lblCaption As New Label With {.Text = f.Caption, .AutoSize = False, .Width = 100, .Height = 21, .TextAlign = ContentAlignment.MiddleLeft}
+            Dim pnlCell As New FlowLayoutPanel With {.Name = "pnl" & f.Key, .AutoSize = True, .WrapContents = False, .Margin = New Padding(0, 0, 4, 0)}
+            Dim lblCaption As New Label With {.Text = f.Caption, .AutoSize = False, .Width = 95, .Height = 21, .TextAlign = ContentAlignment.MiddleLeft}
 
             Select Case f.Type
                 Case DataType.DateField
-                    f.chkDate = New CheckBox With {.Name = "chk" & f.Key, .Text = f.Caption, .AutoSize = False, .Width = 100, .Enabled = Not IsReadOnly}
-                    f.dtFrom = New DateTimePicker With {.Name = "dtFrom" & f.Key, .Width = 110, .Enabled = Not IsReadOnly}
-                    f.dtTill = New DateTimePicker With {.Name = "dtTill" & f.Key, .Width = 110, .Enabled = Not IsReadOnly}
+                    f.chkDate = New CheckBox With {.Name = "chk" & f.Key, .Text = f.Caption, .AutoSize = False, .Width = 95, .Enabled = Not IsReadOnly}
+                    f.dtFrom = New DateTimePicker With {.Name = "dtFrom" & f.Key, .Width = 95, .Enabled = Not IsReadOnly}
+                    f.dtTill = New DateTimePicker With {.Name = "dtTill" & f.Key, .Width = 95, .Enabled = Not IsReadOnly}
                     For Each dtp As DateTimePicker In New DateTimePicker() {f.dtFrom, f.dtTill}
                         If MyUtil.IsStringEmpty(DateFormat) Then
                             dtp.Format = DateTimePickerFormat.Short
@@ -340,14 +344,14 @@ Namespace SD
                     Next
                     pnlCell.Controls.AddRange(New Control() {f.chkDate, f.dtFrom, f.dtTill})
                 Case DataType.ListOfValues
-                    f.cboList = New ComboBox With {.Name = "cbo" & f.Key, .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 200, .Enabled = Not IsReadOnly}
+                    f.cboList = New ComboBox With {.Name = "cbo" & f.Key, .DropDownStyle = ComboBoxStyle.DropDownList, .Width = 140, .Enabled = Not IsReadOnly}
                     If Not f.Mandatory Then f.cboList.Items.Add(New ListItem("", ""))
                     For Each vItem As ListItem In f.Items
                         f.cboList.Items.Add(vItem)
                     Next
                     pnlCell.Controls.AddRange(New Control() {lblCaption, f.cboList})
                 Case Else
-                    f.txtHelp = New TextBox With {.Name = "txt" & f.Key, .Width = 200, .ReadOnly = IsReadOnly}
+                    f.txtHelp = New TextBox With {.Name = "txt" & f.Key, .Width = 140, .ReadOnly = IsReadOnly}
                     If MaxLength > 0 Then f.txtHelp.MaxLength = MaxLength
                     f.btnHelp = New Button With {.Name = "btnHelp" & f.Key, .Text = "...", .Width = 28, .Enabled = Not IsReadOnly}
                     AddHandler f.btnHelp.Click, Sub() OpenHelp(f)
@@ -367,6 +371,10 @@ Namespace SD
                     pnlCell.Controls.AddRange(New Control() {lblCaption, f.txtHelp, f.btnHelp})
             End Select
 
+            ' Tight margins: three lines of fields fit a panel of the designer's height.
+            For Each vCtrl As Control In pnlCell.Controls
+                vCtrl.Margin = New Padding(2, 1, 2, 1)
+            Next
             If pnlFields.Controls.Count > 0 AndAlso Not pGroups.Contains(f.Group) Then
                 pnlFields.SetFlowBreak(pnlFields.Controls(pnlFields.Controls.Count - 1), True)
             End If
