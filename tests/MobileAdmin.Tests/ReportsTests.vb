@@ -177,6 +177,27 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub SearchResultIsExportedWithItsTitleAndFilters()
+        Dim vFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "uploaded-" & Guid.NewGuid.ToString("N") & ".txt")
+        Dim vForm As frmRptUploadedImages = ShowUploadedImages()
+        Try
+            Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
+            AnswerDialog("Save As", Sub(vDialog)
+                                        AllControls(vDialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = vFile
+                                        AllControls(vDialog).OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
+                                    End Sub)
+            vForm.bbrText.PerformClick()
+            Dim vText As String = IO.File.ReadAllText(vFile)
+            Assert.Contains("Uploaded Images", vText)
+            Assert.Contains("Transaction Type: SalesNotes", vText)
+            Assert.Contains("Shelf space review", vText)
+        Finally
+            vForm.Close()
+            IO.File.Delete(vFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReturnsGroupedGetGroupTotalsAndTheChartTakesTheChosenType()
         Dim vForm As frmRptUploadedImages = ShowUploadedImages()
         Try
