@@ -2,8 +2,8 @@
 ' TextEdit, ButtonEdit, PopupBaseEdit, MemoEdit, SpinEdit). Each editor is a Control hosting a real
 ' WinForms control; it keeps EditValue, shows it as text, raises the editor events (also through its
 ' repository item, as in-place editors in grids do) and writes EditValue straight to its "EditValue"
-' data bindings on every change (Mono's WinForms neither validates on Form.Validate nor pulls
-' control values on BindingSource.EndEdit).
+' data bindings on every change, typed text to an OnValidation binding once the editor is validated
+' (Mono's WinForms neither validates on Form.Validate nor pulls control values on BindingSource.EndEdit).
 
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -34,6 +34,8 @@ Namespace Global.DevExpress.XtraEditors
         Private pEditValue As Object
         Private pInGrid As Boolean
         Private pPushing As Boolean
+        Private pTyped As Boolean
+        Private pPending As Boolean
         Private pToolTip As New ToolTip
         Private pToolTipText As String = ""
         Private pErrorText As String = ""
@@ -75,9 +77,11 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The value's text as shown.</summary>
+        ''' <summary>The value's text as shown (a password editor's: the password itself).</summary>
         Public Overrides Property Text As String
             Get
+                Dim te = TryCast(pProperties, RepositoryItemTextEdit)
+                If te IsNot Nothing AndAlso te.PasswordChar <> ControlChars.NullChar Then Return Convert.ToString(pEditValue)
                 Return pProperties.GetDisplayText(pEditValue)
             End Get
             Set(value As String)
@@ -177,7 +181,12 @@ Namespace Global.DevExpress.XtraEditors
             IsModified = True
             pEditValue = value
             UpdateDisplay()
-            OnEditValueChanged(EventArgs.Empty)
+            pTyped = byUser AndAlso Not pInGrid AndAlso ContainsFocus
+            Try
+                OnEditValueChanged(EventArgs.Empty)
+            Finally
+                pTyped = False
+            End Try
         End Sub
 
         ''' <summary>Shows a value without raising the change events (a bar's edit item showing its value).</summary>
@@ -206,6 +215,12 @@ Namespace Global.DevExpress.XtraEditors
             If pPushing Then Return
             For Each b As Binding In DataBindings
                 If b.PropertyName <> "EditValue" OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                ' Text typed into an OnValidation binding reaches the row once the editor is
+                ' validated, after the form's Validating handlers (look-ups compare it with the row).
+                If pTyped AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    pPending = True
+                    Continue For
+                End If
                 PushBinding(b, pEditValue, pPushing)
             Next
         End Sub
@@ -376,6 +391,10 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
             pProperties.RaiseValidating(Me, e)
+            If pPending AndAlso Not e.Cancel Then
+                pPending = False
+                PushBindings()
+            End If
         End Sub
 
         ''' <summary>Commits text being typed (editors that parse text override this).</summary>
@@ -926,10 +945,14 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Private Sub DropDown_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)
-            ' The closed drop-down is left to the collector: Mono's message loop may still route
-            ' keys to it (its keyboard capture) and would touch a disposed one.
+            Dim dd = pDropDown
             pDropDown = Nothing
             RaiseEvent Closed(Me, EventArgs.Empty)
+            ' Mono keeps a closed drop-down as the target of the next keys (even once disposed):
+            ' it is let go here.
+            Dim ka = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If ka IsNot Nothing AndAlso dd IsNot Nothing Then ka.SetValue(dd, False, Nothing)
+            If dd IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() dd.Dispose()))
             If FocusTarget IsNot Nothing AndAlso FocusTarget.CanFocus Then FocusTarget.Focus()
         End Sub
 
