@@ -170,9 +170,12 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Click is raised before the button toggles: its handlers read the state the
+        ''' click changes (Sync Mobile Apps' Fix All sets the others to the opposite of it).</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
-            If GroupIndex < 0 OrElse Not pChecked Then Checked = Not pChecked
+            Dim vToggle As Boolean = GroupIndex < 0 OrElse Not pChecked
             MyBase.OnClick(e)
+            If vToggle Then Checked = Not pChecked
         End Sub
     End Class
 
