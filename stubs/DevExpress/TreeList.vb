@@ -658,6 +658,9 @@ Namespace Global.DevExpress.XtraTreeList
                     drv.Row(pd.Name) = conv
                 Else
                     pd.SetValue(n.Record, conv)
+                    ' A tree list posts a value at once: the edit Mono's CurrencyManager keeps open on
+                    ' the current row is ended, so the row carries the change (Menu Security saved none).
+                    If drv IsNot Nothing AndAlso Not drv.IsNew Then drv.EndEdit()
                 End If
             Else
                 Dim i = pColumns.IndexOf(col)
