@@ -63,6 +63,8 @@ Public Class BLModules
 
     Function Fill(ByVal IsCustom As Boolean) As Boolean
 
+        ' Loads afresh, as the other tables' Fill do (Menu Security refills it on every move).
+        MyUtil.Clear()
         Dim param As DataParam = pDataManip.CreateParameterManip
 
         If IsCustom = True Then
