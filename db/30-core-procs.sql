@@ -536,11 +536,11 @@ BEGIN
 END
 //
 
--- The tree of modules (menu_id = mod_id, no parent) and their mobile apps (menu_id = -smod_id,
--- parent fk_mod_id); finalVersion = major * 10^8 + minor * 10^4 + revision.
+-- The tree of modules (menu_id = mod_id, no parent, smod_id 0: no app) and their mobile apps
+-- (menu_id = -smod_id, parent fk_mod_id); finalVersion = major * 10^8 + minor * 10^4 + revision.
 CREATE PROCEDURE spwm_getModules(IN IsCustom INT)
 BEGIN
-    SELECT m.mod_id, m.mod_name, m.mod_order, CAST(NULL AS INT) AS smod_id, m.mod_id AS menu_id,
+    SELECT m.mod_id, m.mod_name, m.mod_order, 0 AS smod_id, m.mod_id AS menu_id,
            m.mod_name AS smod_name, CAST(NULL AS CHAR(500)) AS smod_path, CAST(NULL AS INT) AS smod_order,
            0 AS fk_mod_id, CAST(NULL AS INT) AS smod_major, CAST(NULL AS INT) AS smod_minor,
            CAST(NULL AS INT) AS smod_revision, CAST(NULL AS DECIMAL(18,0)) AS finalVersion,
