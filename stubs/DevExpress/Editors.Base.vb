@@ -799,6 +799,9 @@ Namespace Global.DevExpress.XtraEditors
     Public Class PopupBaseEdit
         Inherits ButtonEdit
         Private pDropDown As ToolStripDropDown
+        ' The last closed drop-down: mono keeps the keyboard capture on a drop-down closed by
+        ' Close() until another is shown, so it is disposed only once the next one is open.
+        Private pClosedDropDown As ToolStripDropDown
         Private pClosing As Boolean
 
         Public Event Popup As EventHandler
@@ -839,6 +842,7 @@ Namespace Global.DevExpress.XtraEditors
             AddHandler pDropDown.Closed, AddressOf DropDown_Closed
             RaiseEvent Popup(Me, EventArgs.Empty)
             pDropDown.Show(Me, New Point(0, Height))
+            If pClosedDropDown IsNot Nothing Then pClosedDropDown.Dispose() : pClosedDropDown = Nothing
             content.Focus()
         End Sub
 
@@ -854,7 +858,7 @@ Namespace Global.DevExpress.XtraEditors
             Dim dd = pDropDown
             pDropDown = Nothing
             RaiseEvent Closed(Me, EventArgs.Empty)
-            If dd IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() dd.Dispose()))
+            pClosedDropDown = dd
             If FocusTarget IsNot Nothing AndAlso FocusTarget.CanFocus Then FocusTarget.Focus()
         End Sub
 
