@@ -1,7 +1,9 @@
 ' Stand-in for the iPushNotification library, which sends push notifications to the mobile apps
 ' through Apple's (APNs) and Google's (FCM) push services. Those services can't be reached here:
-' a notification with a device token is appended to an outbox file in the system's temp folder
-' (iPushNotification-outbox.txt) and counts as sent; one without a token is refused.
+' nothing is delivered. Each notification is kept as a file of its own in the folder
+' iPushNotification-outbox under the system's temp folder, with the answer the service gives: a
+' blank token, or one that is not a single word of letters, digits, '-', '_' and ':' (the
+' characters of APNs and FCM tokens), is refused; any other counts as sent.
 Namespace iPushNotification
 
     Public Enum DeviceType
@@ -51,25 +53,40 @@ Namespace iPushNotification
 
     Public Class PushNotif
 
-        Public Shared ReadOnly Property OutboxPath() As String
+        Private Shared pSequence As Integer
+
+        ''' <summary>The folder that keeps one file per notification.</summary>
+        Public Shared ReadOnly Property OutboxFolder() As String
             Get
-                Return IO.Path.Combine(IO.Path.GetTempPath(), "iPushNotification-outbox.txt")
+                Return IO.Path.Combine(IO.Path.GetTempPath(), "iPushNotification-outbox")
             End Get
         End Property
 
         Public Function SendPushNotification(ByVal Message As String, ByVal DeviceToken As String, ByVal Type As DeviceType, _
                                              ByVal Protocol As String, ByVal App As MobileAppCode, ByVal AndroidTitle As String, _
                                              ByVal Extra As String) As NotificationStatus
+            Dim vStatus As NotificationStatus
             If String.IsNullOrEmpty(DeviceToken) OrElse DeviceToken.Trim = "" Then
-                Return New NotificationStatus(False, "No device token")
+                vStatus = New NotificationStatus(False, "No device token")
+            ElseIf Not Text.RegularExpressions.Regex.IsMatch(DeviceToken, "^[A-Za-z0-9_:\-]+$") Then
+                vStatus = New NotificationStatus(False, "BadDeviceToken")
+            Else
+                vStatus = New NotificationStatus(True, "Sent")
             End If
             Try
-                IO.File.AppendAllText(OutboxPath, String.Join(vbTab, New String() {Now.ToString("yyyy-MM-dd HH:mm:ss"), getMobileAppName(App), _
-                                      Type.ToString, DeviceToken, AndroidTitle & "", (Message & "").Replace(vbCr, " ").Replace(vbLf, " ")}) & Environment.NewLine)
-                Return New NotificationStatus(True, "Sent")
+                IO.Directory.CreateDirectory(OutboxFolder)
+                Dim vName As String = Now.ToString("yyyyMMdd-HHmmss-fff") & "-" & Threading.Interlocked.Increment(pSequence).ToString("0000") & ".txt"
+                IO.File.WriteAllText(IO.Path.Combine(OutboxFolder, vName), _
+                    "App: " & getMobileAppName(App) & Environment.NewLine & _
+                    "Device: " & Type.ToString & " " & DeviceToken & Environment.NewLine & _
+                    "Protocol: " & Protocol & Environment.NewLine & _
+                    "Title: " & AndroidTitle & Environment.NewLine & _
+                    "Status: " & If(vStatus.Sent, "Sent", "Failed") & " (" & vStatus.Message & ")" & Environment.NewLine & _
+                    "Message: " & Message & Environment.NewLine)
             Catch ex As Exception
                 Return New NotificationStatus(False, ex.Message)
             End Try
+            Return vStatus
         End Function
 
         Public Function getMobileAppName(ByVal App As MobileAppCode) As String
