@@ -203,6 +203,16 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>A cell shows its data row's column error (the row's IDataErrorInfo).</summary>
+        Protected Overrides Sub OnCellErrorTextNeeded(e As DataGridViewCellErrorTextNeededEventArgs)
+            MyBase.OnCellErrorTextNeeded(e)
+            Dim col = ShownColumn(e.ColumnIndex)
+            If col Is Nothing OrElse Not pView.IsValidRowHandle(e.RowIndex) Then Return
+            Dim dr = pView.GetDataRow(e.RowIndex)
+            If dr Is Nothing OrElse dr.RowState = DataRowState.Deleted OrElse dr.RowState = DataRowState.Detached OrElse Not dr.Table.Columns.Contains(col.FieldName) Then Return
+            e.ErrorText = dr.GetColumnError(col.FieldName)
+        End Sub
+
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             Dim col = ShownColumn(e.ColumnIndex)
@@ -366,6 +376,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If fr IsNot Nothing Then
                 If Not fr.BackColor.IsEmpty Then DefaultCellStyle.SelectionBackColor = fr.BackColor
                 If Not fr.ForeColor.IsEmpty Then DefaultCellStyle.SelectionForeColor = fr.ForeColor
+                ' A transparent focused row looks like the others: its text keeps the row's colour.
+                If fr.BackColor.A = 0 AndAlso Not fr.BackColor.IsEmpty AndAlso fr.ForeColor.IsEmpty Then DefaultCellStyle.SelectionForeColor = If(DefaultCellStyle.ForeColor.IsEmpty, ForeColor, DefaultCellStyle.ForeColor)
             End If
             Dim even = ap.Has("EvenRow")
             If even IsNot Nothing AndAlso pView.OptionsView.EnableAppearanceEvenRow Then even.ApplyTo(AlternatingRowsDefaultCellStyle)
