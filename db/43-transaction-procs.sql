@@ -20,7 +20,8 @@
 --                                      service; e-mail, mobile number, first/last name in the same
 --                                      app) and of their company lines (one line per company)
 -- spwm_GetRegProfilesNbUsersEdit       rg_app, rg_nbUsers: registered profiles per app, counting
---                                      the edited profiles under their edited app
+--                                      the edited profiles under their edited app and leaving the
+--                                      deleted ones out
 -- spwm_GetRegProfilesNbUsers           rg_app, rg_nbUsers: registered profiles per app
 -- spwm_GetRegProfilesParams, spwm_InsertRegProfilesParams, spwm_UpdateRegProfilesParams,
 -- spwm_DeleteRegProfilesParams, spwm_ValidateRegProfilesCompanies (missingCompanyParams,
@@ -34,8 +35,9 @@
 --
 -- The edited-row TVPs of spwm_ValidateRegProfiles and spwm_GetRegProfilesNbUsersEdit arrive as
 -- JSON (RS spwm_GetRegistrationsProfiles / spwm_GetRegProfilesParams rows; the params may be
--- NULL). Their @strDelRgId / @strDelRgParamId lists are built by the screen from members its
--- rows do not have, so they carry nothing to act on; they are accepted and not read.
+-- NULL). @strDelRgId / @strDelRgParamId list the rg_id of the profiles and the rgp_id of the
+-- company lines deleted on the screen ("4,7"; '' or NULL when none): those are left out of the
+-- checks and of the user counts, as they will be gone once the save runs.
 
 DELIMITER //
 
@@ -198,7 +200,9 @@ BEGIN
                    rg_wsurl VARCHAR(250) PATH '$.rg_wsurl', rg_email VARCHAR(50) PATH '$.rg_email',
                    rg_mobilenbr VARCHAR(50) PATH '$.rg_mobilenbr', rg_app VARCHAR(100) PATH '$.rg_app')) j),
     o AS (
-        SELECT p.* FROM swm_RegistrationsProfiles p WHERE p.rg_id NOT IN (SELECT e.rg_id FROM e WHERE e.rg_id IS NOT NULL)),
+        SELECT p.* FROM swm_RegistrationsProfiles p
+         WHERE p.rg_id NOT IN (SELECT e.rg_id FROM e WHERE e.rg_id IS NOT NULL)
+           AND NOT wm_InList(p.rg_id, IFNULL(strDelRgId, ''))),
     ep AS (
         SELECT jp.rgp_id, jp.fk_rg_id, jp.fk_cmp_seq
           FROM JSON_TABLE(dtRegProfilesParams, '$[*]' COLUMNS (
@@ -229,6 +233,7 @@ BEGIN
           JOIN swm_RegProfilesParams r ON r.fk_rg_id = ep.fk_rg_id AND r.fk_cmp_seq = ep.fk_cmp_seq AND r.rgp_id <> ep.rgp_id
           LEFT JOIN erp_Company c ON c.cmp_seq = ep.fk_cmp_seq
          WHERE r.rgp_id NOT IN (SELECT ep2.rgp_id FROM ep ep2 WHERE ep2.rgp_id IS NOT NULL)
+           AND NOT wm_InList(r.rgp_id, IFNULL(strDelRgParamId, ''))
       ) x
      ORDER BY x.ord, x.rg_id;
 END
@@ -241,7 +246,8 @@ BEGIN
       FROM (SELECT COALESCE(e.rg_app, p.rg_app) AS rg_app
               FROM swm_RegistrationsProfiles p
               LEFT JOIN JSON_TABLE(dtRegProfiles, '$[*]' COLUMNS (
-                            rg_id INT PATH '$.rg_id', rg_app VARCHAR(100) PATH '$.rg_app')) e ON e.rg_id = p.rg_id) a
+                            rg_id INT PATH '$.rg_id', rg_app VARCHAR(100) PATH '$.rg_app')) e ON e.rg_id = p.rg_id
+             WHERE NOT wm_InList(p.rg_id, IFNULL(strDelRgId, ''))) a
      WHERE IFNULL(a.rg_app, '') <> ''
      GROUP BY a.rg_app
      ORDER BY a.rg_app;

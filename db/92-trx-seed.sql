@@ -39,6 +39,16 @@ INSERT INTO swm_RegProfilesParams (fk_rg_id, fk_cmp_seq, fk_wa_code, fk_ps_code,
     (5, 2, 'W02', 'P01', 'SAL', 111, 'omar', 'Van seller North', 2, 1, 1, 1, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0, 0, 0,
      NULL, 'Zebra', 3, 0, 0, 1, 0, 1, NULL, NULL, 0, 'W02');
 
+-- The database login of the salesman Karim (profile 1, karim / k1234): the Profile Parameters'
+-- connection test (Tools.TestConnection) logs in with a salesman profile's own username and
+-- password. Rami (profile 3, rami / r1234) has no login, so his test fails.
+CREATE USER IF NOT EXISTS 'karim'@'localhost' IDENTIFIED BY 'k1234';
+CREATE USER IF NOT EXISTS 'karim'@'127.0.0.1' IDENTIFIED BY 'k1234';
+CREATE USER IF NOT EXISTS 'karim'@'%' IDENTIFIED BY 'k1234';
+EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''karim''@''localhost''');
+EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''karim''@''127.0.0.1''');
+EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''karim''@''%''');
+
 -- Device tokens; the shared tablet went from Rami to Karim (spwm_BlockOldDeviceTokens blocks Rami's row).
 INSERT INTO swm_RegProfilesTokens (fk_rg_id, rgt_devicetoken, rgt_devicetype, rgt_Blocked, rgt_date) VALUES
     (3, 'c3d4e5f6a1b2', 'iPhone 14', 0, CURDATE() - INTERVAL 45 DAY),
