@@ -28,10 +28,10 @@ Partial Public Class frmRegProfilesParams
 
         'lines with one company multiple times
         Dim SOPriceListsView As DataView = pBLProfilesParams.DefaultView
-        ' Columns are read through late binding on Object, so a renamed column fails at run time,
-        ' not at compile time. Any company code that appears on more than one line gets one error.
+        ' Columns are read by name through the row view's default member (late binding on
+        ' Object), so a renamed column fails at run time, not at compile time. Any company code that appears on more than one line gets one error.
         Dim duplicates = From row In SOPriceListsView.Cast(Of Object)()
-                         Group By CmpCode = row.CmpCode Into Count()
+                         Group By CmpCode = row("CmpCode").ToString Into Count()
                          Where Count > 1
                          Select CmpCode, Count
                          Order By Count, CmpCode
@@ -44,9 +44,9 @@ Partial Public Class frmRegProfilesParams
         ' Only added or modified lines are checked against the profile login. Unchanged lines are
         ' skipped even if they would now fail.
         Dim RegProfileRows = From pl In SOPriceListsView.Cast(Of Object)()
-                         Select RowState = pl.RowState,
-                                CmpCode = pl.CmpCode,
-                                RpauxUsername = pl.RpauxUsername
+                         Select RowState = pl.Row.RowState,
+                                CmpCode = pl("CmpCode").ToString,
+                                RpauxUsername = pl("RpauxUsername")
                          Where RowState = DataRowState.Added Or RowState = DataRowState.Modified
                          Order By CmpCode
 
@@ -76,14 +76,14 @@ Partial Public Class frmRegProfilesParams
             Dim countPrinterTypePaper As Integer = 0
             Dim invalidPrinterTypePaperGroup As String = ""
 
-            Dim invalidPrinterTypePaper = From pl In SOPriceListsView.Cast(Of Object)()
-                         Select RowState = pl.RowState,
-                                CmpCode = pl.CmpCode,
-                                LineNo = pl.LineNo,
-                                regProfiles = pl.rgp_rg_cmp_code,
-                                rg_CmpCode = pl.rg_CmpCode,
-                                printerType = pl.printerType,
-                                paperWidth = pl.paperWidth
+            Dim invalidPrinterTypePaper = From pl In SOPriceListsView.Cast(Of DataRowView)()
+                         Select RowState = pl.Row.RowState,
+                                CmpCode = pl("CmpCode").ToString,
+                                LineNo = pl("rgp_id"),
+                                regProfiles = pl("CmpCode").ToString,
+                                rg_CmpCode = pl("CmpCode").ToString,
+                                printerType = pl.Row.Field(Of String)("rgp_printerType"),
+                                paperWidth = pl.Row.Field(Of Object)("rgp_printerPaperWidth")
                          Where (RowState = DataRowState.Added Or RowState = DataRowState.Modified) And ((printerType Is Nothing Or paperWidth = Nothing) Or getInvalidPaperWidth(printerType, paperWidth))
                          Order By regProfiles
 
@@ -107,7 +107,7 @@ Partial Public Class frmRegProfilesParams
             ' block saving.
             If Not countPrinterTypePaper > 0 Then
                 invalidPrinterTypePaperGroup = ""
-                Array.ForEach((From aux In pBLProfilesParams Select aux Where getInvalidPaperWidth(aux.rgp_printerType, aux.rgp_printerPaperWidth)).ToArray(), Sub(aux)
+                Array.ForEach((From aux In pBLProfilesParams Select aux Where aux.RowState <> DataRowState.Deleted AndAlso Not aux.Isrgp_printerTypeNull AndAlso Not aux.Isrgp_printerPaperWidthNull AndAlso getInvalidPaperWidth(aux.rgp_printerType, aux.rgp_printerPaperWidth)).ToArray(), Sub(aux)
                                                                                                                                                  invalidPrinterTypePaperGroup += aux.CmpCode.ToString()
                                                                                                                                              End Sub)
 

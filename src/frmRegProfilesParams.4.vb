@@ -33,7 +33,7 @@ Partial Public Class frmRegProfilesParams
 
             Dim colCmps As DataView
             colCmps = pBLProfilesParams.DefaultView
-            Dim Ids As String = String.Join(", ", (From p In colCmps Where p Select p("fk_cmp_seq")).ToArray)
+            Dim Ids As String = String.Join(", ", (From p In colCmps Where Not IsDBNull(p("fk_cmp_seq")) Select p("fk_cmp_seq")).ToArray)
             ' Turns the joined sequences into a filter so a company already used in the grid is
             ' not offered again. For example, seqs 3 and 7 give " cmp_seq not in (3, 7)". When no
             ' company is present the filter is empty and every company is listed.

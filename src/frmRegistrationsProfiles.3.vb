@@ -164,24 +164,24 @@ Partial Public Class frmRegistrationsProfiles
             Dim vw As DataView = pBLRegProfiles.DefaultView
 
             ' One error is added for each name pair that occurs more than once.
-            For Each d In From dr In vw Group By a = dr.FirstName, b = dr.LastName Into grp = Group, t = Count() Order By t Where t > 1 Select a, b, t, grp
+            For Each d In From dr In vw Group By a = dr("rg_firstname"), b = dr("rg_lastname") Into grp = Group, t = Count() Order By t Where t > 1 Select a, b, t, grp
                 SdStatus1.AddError("Duplicate Lines For Same First Name/Last Name: " + d.a.ToString + " " + d.b.ToString)
                 Result = False
             Next
 
-            For Each d In From dr In vw Group By a = dr.Email Into grp = Group, t = Count() Order By t Where t > 1 Select a, t, grp
+            For Each d In From dr In vw Group By a = dr("rg_email") Into grp = Group, t = Count() Order By t Where t > 1 Select a, t, grp
                 SdStatus1.AddError("Duplicate Lines For Same Email: " + d.a.ToString)
                 Result = False
             Next
 
             ' Username is grouped together with WsUrl, so the same username under a different
             ' WsUrl is not a duplicate.
-            For Each d In From dr In vw Group By a = dr.Username, b = dr.WsUrl Into grp = Group, t = Count() Order By t Where t > 1 Select a, b, t, grp
+            For Each d In From dr In vw Group By a = dr("rg_username"), b = dr("rg_wsurl") Into grp = Group, t = Count() Order By t Where t > 1 Select a, b, t, grp
                 SdStatus1.AddError("Duplicate Lines For Same Username: " + d.a.ToString)
                 Result = False
             Next
 
-            For Each d In From dr In vw Group By a = dr.mobilenbr Into grp = Group, t = Count() Order By t Where t > 1 Select a, t, grp
+            For Each d In From dr In vw Group By a = dr("rg_mobilenbr") Into grp = Group, t = Count() Order By t Where t > 1 Select a, t, grp
                 SdStatus1.AddError("Duplicate Lines For Same Mobile Nbr.: " + d.a.ToString)
                 Result = False
             Next
