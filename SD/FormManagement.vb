@@ -148,7 +148,13 @@ Namespace SD
                 pPKColumn = PKColumn
                 pStatus = Status
                 If pBindingSource IsNot Nothing AndAlso TypeOf BL Is DataTable Then
+                    ' Mono's BindingSource clears the filter and sort of the table's view when it
+                    ' takes the table; a form may have set them (a dialog showing one profile's lines).
+                    Dim vView As DataView = DirectCast(BL, DataTable).DefaultView
+                    Dim vFilter As String = vView.RowFilter, vSort As String = vView.Sort
                     pBindingSource.DataSource = BL
+                    If vView.RowFilter <> vFilter Then vView.RowFilter = vFilter
+                    If vView.Sort <> vSort Then vView.Sort = vSort
                 End If
                 If pNavigator IsNot Nothing Then RemoveHandler pNavigator.NavigatorAction, AddressOf Navigator_NavigatorAction
                 pNavigator = Navigator
