@@ -234,9 +234,9 @@ Partial Public Class frmRegistrationsProfiles
         FillRegProfileParams(GetGridRow(False))
 
         If ClearThirdParty = True Then
-            ' Clears third-party fields on every parameter that has one: the parameters' third
-            ' parties were picked among the profile's previous type, which now differs.
-            Array.ForEach(Of DataRow)(pBLRegProfilesParams.AsEnumerable.Where(Function(dr) (Not dr.Isfk_aux_idNull)).ToArray(), AddressOf ClearParamsThirdPartyInfo)
+            ' Clears third-party fields on every parameter of this profile that has one: the
+            ' parameters' third parties were picked among the profile's previous type, which now differs.
+            Array.ForEach(Of DataRow)(pBLRegProfilesParams.AsEnumerable.Where(Function(dr) (dr.RowState <> DataRowState.Deleted AndAlso dr.fk_rg_id = GetGridRow(False).rg_id AndAlso Not dr.Isfk_aux_idNull)).ToArray(), AddressOf ClearParamsThirdPartyInfo)
         End If
 
         Dim frm As New frmRegProfilesParams
