@@ -203,15 +203,12 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
-        ''' <summary>A cell shows its data row's column error (the row's IDataErrorInfo).</summary>
-        Protected Overrides Sub OnCellErrorTextNeeded(e As DataGridViewCellErrorTextNeededEventArgs)
-            MyBase.OnCellErrorTextNeeded(e)
-            Dim col = ShownColumn(e.ColumnIndex)
-            If col Is Nothing OrElse Not pView.IsValidRowHandle(e.RowIndex) Then Return
-            Dim dr = pView.GetDataRow(e.RowIndex)
-            If dr Is Nothing OrElse dr.RowState = DataRowState.Deleted OrElse dr.RowState = DataRowState.Detached OrElse Not dr.Table.Columns.Contains(col.FieldName) Then Return
-            e.ErrorText = dr.GetColumnError(col.FieldName)
-        End Sub
+        ''' <summary>The data row's error on a cell's column ("" when none): the grid shows it.</summary>
+        Private Function ColumnErrorOf(rowHandle As Integer, col As GridColumn) As String
+            Dim dr = pView.GetDataRow(rowHandle)
+            If dr Is Nothing OrElse dr.RowState = DataRowState.Deleted OrElse dr.RowState = DataRowState.Detached OrElse Not dr.Table.Columns.Contains(col.FieldName) Then Return ""
+            Return dr.GetColumnError(col.FieldName)
+        End Function
 
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
@@ -302,6 +299,15 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                 For Each kv In be.Buttons.Layout(area)
                     kv.Key.Paint(e.Graphics, kv.Value, False, e.CellStyle.Font)
                 Next
+                e.Handled = True
+            End If
+            Dim err = ColumnErrorOf(h, col)
+            If Not e.Handled AndAlso err <> "" Then
+                ' A column error: the cell with a red mark at its right.
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ErrorIcon)
+                Dim er As New Rectangle(e.CellBounds.Right - 14, e.CellBounds.Y + (e.CellBounds.Height - 11) \ 2, 11, 11)
+                e.Graphics.FillEllipse(Brushes.Red, er)
+                TextRenderer.DrawText(e.Graphics, "!", e.CellStyle.Font, er, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
                 e.Handled = True
             End If
         End Sub
