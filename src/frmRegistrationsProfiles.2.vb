@@ -156,9 +156,9 @@ Partial Public Class frmRegistrationsProfiles
 
     Public Function MoveCursor(ByVal MoveStatus As SD.MoveCursorStatus) As Boolean Implements SD.IFormManagement.MoveCursor
         Dim dv As DataView = pBLRegProfiles.DefaultView
-        ' Joins every item of the default view with ", ". An empty view gives an empty string,
+        ' Joins the rg_id of every row of the default view with ", ". An empty view gives an empty string,
         ' which leaves the grid and the detail lists untouched.
-        Dim SqlWhere As String = String.Join(", ", From row As Object In dv Select row)
+        Dim SqlWhere As String = String.Join(", ", From row As Object In dv Select row("rg_id"))
 
         If SqlWhere <> "" Then
             pBLRegProfiles.Fill(SqlWhere)

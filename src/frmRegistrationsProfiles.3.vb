@@ -112,7 +112,7 @@ Partial Public Class frmRegistrationsProfiles
 
             ' Joins the rg_id of every row in the view, for example "4, 7, 9". The list is empty
             ' when the view has no rows, and then nothing is reloaded or cleared.
-            Dim ProfileIdList As String = String.Join(", ", From dr In vw Select dr.rg_id)
+            Dim ProfileIdList As String = String.Join(", ", From dr In vw Select dr("rg_id"))
             If ProfileIdList <> "" Then
                 If Not pBLRegProfiles.Fill(ProfileIdList) Then
                     Return False
