@@ -25,7 +25,7 @@ Public Class Notification
             Case True
                 Return iPushNotification.DeviceType.IOS
             Case Else
-                Select Case InStr(LCase(strDeviceType), "android", CompareMethod.Binary)
+                Select Case InStr(LCase(strDeviceType), "android", CompareMethod.Binary) > 0
                     Case True
                         Return iPushNotification.DeviceType.Android
                     Case Else
