@@ -426,7 +426,7 @@ CREATE PROCEDURE spwm_NotificationsHistory(
 BEGIN
     SELECT nh.nh_id, nh.fk_rg_id, nh.nh_devicetoken, nh.nh_devicetype, nh.nh_AuxType, nh.nh_NotificationSent,
            nh.nh_Notification, nh.nh_NotificationSentDate, nh.nh_NotificationSentUser, nh.nh_NotificationProtocol,
-           CASE IFNULL(nh.nh_AuxType, p.rg_AuxType) WHEN 0 THEN 'Salesman' WHEN 1 THEN 'Both' WHEN 2 THEN 'Customer'
+           CASE IFNULL(nh.nh_AuxType, p.rg_AuxType) WHEN 0 THEN 'Salesman' WHEN 1 THEN 'Client' WHEN 2 THEN 'Customer'
                 WHEN 3 THEN 'Employee' ELSE '' END AS AuxTypeDesc,
            CASE WHEN nh.nh_NotificationSent = 1 THEN 'Sent' ELSE 'Failed' END AS NotificationSentDesc,
            CASE CAST(SUBSTRING_INDEX(IFNULL(nh.nh_NotificationProtocol, '0'), '///', 1) AS INT)
