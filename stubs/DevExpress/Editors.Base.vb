@@ -2,8 +2,8 @@
 ' TextEdit, ButtonEdit, PopupBaseEdit, MemoEdit, SpinEdit). Each editor is a Control hosting a real
 ' WinForms control; it keeps EditValue, shows it as text, raises the editor events (also through its
 ' repository item, as in-place editors in grids do) and writes EditValue straight to its "EditValue"
-' data bindings on every change (Mono's WinForms neither validates on Form.Validate nor pulls
-' control values on BindingSource.EndEdit).
+' data bindings on every change, typed text to an OnValidation binding once the editor is validated
+' (Mono's WinForms neither validates on Form.Validate nor pulls control values on BindingSource.EndEdit).
 
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -34,6 +34,8 @@ Namespace Global.DevExpress.XtraEditors
         Private pEditValue As Object
         Private pInGrid As Boolean
         Private pPushing As Boolean
+        Private pTyped As Boolean
+        Private pPending As Boolean
         Private pToolTip As New ToolTip
         Private pToolTipText As String = ""
         Private pErrorText As String = ""
@@ -75,9 +77,11 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The value's text as shown.</summary>
+        ''' <summary>The value's text as shown (a password editor's: the password itself).</summary>
         Public Overrides Property Text As String
             Get
+                Dim te = TryCast(pProperties, RepositoryItemTextEdit)
+                If te IsNot Nothing AndAlso te.PasswordChar <> ControlChars.NullChar Then Return Convert.ToString(pEditValue)
                 Return pProperties.GetDisplayText(pEditValue)
             End Get
             Set(value As String)
@@ -173,11 +177,22 @@ Namespace Global.DevExpress.XtraEditors
                     Return
                 End If
                 value = ce.NewValue
-                IsModified = True
             End If
+            IsModified = True
             pEditValue = value
             UpdateDisplay()
-            OnEditValueChanged(EventArgs.Empty)
+            pTyped = byUser AndAlso Not pInGrid AndAlso ContainsFocus
+            Try
+                OnEditValueChanged(EventArgs.Empty)
+            Finally
+                pTyped = False
+            End Try
+        End Sub
+
+        ''' <summary>Shows a value without raising the change events (a bar's edit item showing its value).</summary>
+        Friend Sub SetEditValueSilently(value As Object)
+            pEditValue = value
+            UpdateDisplay()
         End Sub
 
         Protected Overridable Sub OnEditValueChanging(e As ChangingEventArgs)
@@ -200,6 +215,12 @@ Namespace Global.DevExpress.XtraEditors
             If pPushing Then Return
             For Each b As Binding In DataBindings
                 If b.PropertyName <> "EditValue" OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                ' Text typed into an OnValidation binding reaches the row once the editor is
+                ' validated, after the form's Validating handlers (look-ups compare it with the row).
+                If pTyped AndAlso b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then
+                    pPending = True
+                    Continue For
+                End If
                 PushBinding(b, pEditValue, pPushing)
             Next
         End Sub
@@ -370,6 +391,10 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
             pProperties.RaiseValidating(Me, e)
+            If pPending AndAlso Not e.Cancel Then
+                pPending = False
+                PushBindings()
+            End If
         End Sub
 
         ''' <summary>Commits text being typed (editors that parse text override this).</summary>
@@ -441,6 +466,70 @@ Namespace Global.DevExpress.XtraEditors
 #End Region
     End Class
 
+    ''' <summary>The text box inside a text editor. A one-line editor's box is a multi-line box kept to
+    ''' one line (no Enter, line breaks become spaces): Mono's one-line box without a border is as
+    ''' high as its font and cuts the letters' lower parts. Password boxes stay one-line boxes.</summary>
+    Friend Class InnerTextBox
+        Inherits TextBox
+        Private pOneLine As Boolean = True
+        ''' <summary>Set while the editor shows its value (its line breaks are kept then; typed or pasted ones become spaces).</summary>
+        Friend ShowingValue As Boolean
+
+        Public Sub New()
+            UpdateMode()
+        End Sub
+
+        Friend Property OneLine As Boolean
+            Get
+                Return pOneLine
+            End Get
+            Set(value As Boolean)
+                pOneLine = value
+                UpdateMode()
+            End Set
+        End Property
+
+        ''' <summary>Whether this is a one-line box shown as a multi-line one.</summary>
+        Private ReadOnly Property KeptToOneLine As Boolean
+            Get
+                Return pOneLine AndAlso Multiline
+            End Get
+        End Property
+
+        Friend Sub UpdateMode()
+            If Not pOneLine Then Return
+            Dim ml = PasswordChar = ControlChars.NullChar AndAlso Not UseSystemPasswordChar
+            If Multiline <> ml Then Multiline = ml
+            If ml Then
+                WordWrap = False
+                AcceptsReturn = False
+                ScrollBars = ScrollBars.None
+            End If
+        End Sub
+
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            If KeptToOneLine AndAlso (keyData And Keys.KeyCode) = Keys.Enter Then Return False
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If KeptToOneLine AndAlso (e.KeyChar = ControlChars.Cr OrElse e.KeyChar = ControlChars.Lf) Then e.Handled = True
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If KeptToOneLine AndAlso Not ShowingValue Then
+                Dim t = MyBase.Text
+                If t.IndexOf(ControlChars.Cr) >= 0 OrElse t.IndexOf(ControlChars.Lf) >= 0 Then
+                    MyBase.Text = t.Replace(ControlChars.CrLf, " ").Replace(ControlChars.Cr, " ").Replace(ControlChars.Lf, " ")
+                    SelectionStart = TextLength
+                    Return
+                End If
+            End If
+            MyBase.OnTextChanged(e)
+        End Sub
+    End Class
+
     ''' <summary>A one-line text editor over a WinForms TextBox. EditValue follows the text as it
     ''' is typed; the unfocused editor shows the value by DisplayFormat.</summary>
     Public Class TextEdit
@@ -460,7 +549,7 @@ Namespace Global.DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
             SetStyle(ControlStyles.Selectable, False)
-            pText = New TextBox With {.BorderStyle = BorderStyle.None, .BackColor = BackColor}
+            pText = New InnerTextBox With {.BorderStyle = BorderStyle.None, .BackColor = BackColor}
             HostInner(pText)
             ApplySettings()
         End Sub
@@ -534,6 +623,7 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overridable Sub ApplySettings()
             pText.ReadOnly = Not TextEditable
             If Properties.PasswordChar <> ControlChars.NullChar Then pText.PasswordChar = Properties.PasswordChar
+            DirectCast(pText, InnerTextBox).UpdateMode()
             If Properties.MaxLength > 0 Then pText.MaxLength = Properties.MaxLength
             Dim ap = Properties.Appearance
             If Not ap.ForeColor.IsEmpty Then pText.ForeColor = ap.ForeColor
@@ -578,10 +668,13 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub UpdateDisplay()
             If pTyping Then Return
             pUpdating = True
+            Dim box = DirectCast(pText, InnerTextBox)
+            box.ShowingValue = True
             Try
                 pText.Text = If(pText.Focused, GetEditText(EditValue), GetDisplayText(EditValue))
             Finally
                 pUpdating = False
+                box.ShowingValue = False
             End Try
             MyBase.UpdateDisplay()
         End Sub
@@ -624,7 +717,7 @@ Namespace Global.DevExpress.XtraEditors
             If pText Is Nothing Then Return
             Dim r = GetTextArea()
             r.Inflate(-2, 0)
-            Dim h = Math.Min(pText.PreferredHeight, Math.Max(1, r.Height))
+            Dim h = Math.Min(If(pText.Multiline, pText.Font.Height + 4, pText.PreferredHeight), Math.Max(1, r.Height))
             pText.SetBounds(r.X, r.Y + Math.Max(0, (r.Height - h) \ 2), Math.Max(0, r.Width), h)
         End Sub
     End Class
@@ -643,6 +736,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
+            DirectCast(pText, InnerTextBox).OneLine = False
             pText.Multiline = True
             pText.AcceptsReturn = True
             pText.ScrollBars = ScrollBars.Vertical
@@ -799,9 +893,6 @@ Namespace Global.DevExpress.XtraEditors
     Public Class PopupBaseEdit
         Inherits ButtonEdit
         Private pDropDown As ToolStripDropDown
-        ' The last closed drop-down: mono keeps the keyboard capture on a drop-down closed by
-        ' Close() until another is shown, so it is disposed only once the next one is open.
-        Private pClosedDropDown As ToolStripDropDown
         Private pClosing As Boolean
 
         Public Event Popup As EventHandler
@@ -842,7 +933,6 @@ Namespace Global.DevExpress.XtraEditors
             AddHandler pDropDown.Closed, AddressOf DropDown_Closed
             RaiseEvent Popup(Me, EventArgs.Empty)
             pDropDown.Show(Me, New Point(0, Height))
-            If pClosedDropDown IsNot Nothing Then pClosedDropDown.Dispose() : pClosedDropDown = Nothing
             content.Focus()
         End Sub
 
@@ -858,7 +948,11 @@ Namespace Global.DevExpress.XtraEditors
             Dim dd = pDropDown
             pDropDown = Nothing
             RaiseEvent Closed(Me, EventArgs.Empty)
-            pClosedDropDown = dd
+            ' Mono keeps a closed drop-down as the target of the next keys (even once disposed):
+            ' it is let go here.
+            Dim ka = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If ka IsNot Nothing AndAlso dd IsNot Nothing Then ka.SetValue(dd, False, Nothing)
+            If dd IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() dd.Dispose()))
             If FocusTarget IsNot Nothing AndAlso FocusTarget.CanFocus Then FocusTarget.Focus()
         End Sub
 
@@ -905,7 +999,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
-            MyBase.EditValue = 0D
+            SetEditValueSilently(0D)
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
