@@ -1330,7 +1330,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Friend Function CanEditCell(rowHandle As Integer, column As GridColumn) As Boolean
             If column Is Nothing OrElse Not IsValidRowHandle(rowHandle) Then Return False
             If Not pBehavior.Editable OrElse pBehavior.ReadOnly Then Return False
-            If Not column.OptionsColumn.AllowEdit OrElse column.OptionsColumn.ReadOnly Then Return False
+            If Not column.OptionsColumn.AllowEdit Then Return False
+            ' A read-only column opens only a buttons-only editor, which changes no value: its
+            ' buttons still click, as in a read-only DevExpress editor.
+            If column.OptionsColumn.ReadOnly Then
+                Dim be = TryCast(GetRowCellRepositoryItem(rowHandle, column), RepositoryItemButtonEdit)
+                If be Is Nothing OrElse be.GetType IsNot GetType(RepositoryItemButtonEdit) OrElse be.TextEditStyle <> TextEditStyles.HideTextEditor Then Return False
+            End If
             Dim ce As New CancelEventArgs
             RaiseEvent ShowingEditor(Me, ce)
             Return Not ce.Cancel
