@@ -49,8 +49,10 @@ EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''kar
 EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''karim''@''127.0.0.1''');
 EXECUTE IMMEDIATE CONCAT('GRANT SELECT, EXECUTE ON `', DATABASE(), '`.* TO ''karim''@''%''');
 
--- Device tokens; the shared tablet went from Rami to Karim (spwm_BlockOldDeviceTokens blocks Rami's row).
+-- Device tokens; the shared tablet went from Rami to Karim (spwm_BlockOldDeviceTokens blocks Rami's row);
+-- Walid's old iPhone was blocked.
 INSERT INTO swm_RegProfilesTokens (fk_rg_id, rgt_devicetoken, rgt_devicetype, rgt_Blocked, rgt_date) VALUES
+    (2, 'a9b8c7d6e5f4', 'iPhone 11', 1, CURDATE() - INTERVAL 400 DAY),
     (3, 'c3d4e5f6a1b2', 'iPhone 14', 0, CURDATE() - INTERVAL 45 DAY),
     (3, 'b7a8tab1et01', 'Android 11', 0, CURDATE() - INTERVAL 40 DAY),
     (1, 'b7a8tab1et01', 'Android 11', 0, CURDATE() - INTERVAL 5 DAY),

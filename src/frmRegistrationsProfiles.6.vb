@@ -91,7 +91,7 @@ Partial Public Class frmRegistrationsProfiles
                 For Each dr As Object In pBLRegProfilesTokens.Rows
 
                     With dr
-                        If .Item(pBLRegProfilesTokens.rgt_BlockedColumn.ColumnName) = 1 Then
+                        If .Item(pBLRegProfilesTokens.rgt_BlockedColumn.ColumnName) = True Then
                             Continue For
                         End If
 
