@@ -134,6 +134,15 @@ Namespace Global.DevExpress.XtraEditors
             If Not pAppearance.BackColor.IsEmpty Then UseVisualStyleBackColor = False
         End Sub
 
+        ''' <summary>Mono draws no text on a button lower than its font and 8 pixels, where a
+        ''' DevExpress button still shows it: the text is drawn here then.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Text = "" OrElse ClientSize.Height - 8 >= Font.Height Then Return
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+        End Sub
+
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then pToolTip.Dispose()
             MyBase.Dispose(disposing)
