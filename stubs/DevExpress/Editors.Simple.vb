@@ -25,6 +25,27 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>A form (skins are not drawn; the form looks as WinForms draws it).</summary>
     Public Class XtraForm
         Inherits Form
+
+        ''' <summary>Once shown, overlapping controls are stacked again in their Controls order:
+        ''' Mono leaves a control whose window was made early under the ones added after it (Sync
+        ''' Mobile Apps' title hid its module list).</summary>
+        Protected Overrides Sub OnShown(e As EventArgs)
+            Restack(Me)
+            MyBase.OnShown(e)
+        End Sub
+
+        Private Shared Sub Restack(parent As Control)
+            Dim kids = parent.Controls.Cast(Of Control)().ToArray()
+            Dim overlap = kids.Any(Function(a) a.Visible AndAlso kids.Any(Function(b) b IsNot a AndAlso b.Visible AndAlso a.Bounds.IntersectsWith(b.Bounds)))
+            If overlap AndAlso Not TypeOf parent Is TabControl AndAlso Not TypeOf parent Is MdiClient Then
+                For i = kids.Length - 1 To 0 Step -1
+                    kids(i).BringToFront()
+                Next
+            End If
+            For Each k In kids
+                Restack(k)
+            Next
+        End Sub
     End Class
 
     Public Class XtraUserControl
