@@ -536,6 +536,8 @@ Namespace SD
 
         Protected Overrides Sub OnShown(ByVal e As EventArgs)
             MyBase.OnShown(e)
+            ' Mono's grid sizes no column to its cells by itself: fitted columns are sized here.
+            If pHelp.AutoFitColumn Then pGrid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
             SelectStartRow()
             If pSearch.Text = "" AndAlso pGrid.Rows.Count > 0 Then
                 pGrid.Focus()
