@@ -26,7 +26,7 @@ Namespace SD
             Me.MinimizeBox = False
             Me.MaximizeBox = False
 
-            Dim tblFields As New TableLayoutPanel With {.ColumnCount = 2, .Dock = DockStyle.Fill, .Padding = New Padding(8)}
+            Dim tblFields As New TableLayoutPanel With {.ColumnCount = 2, .Dock = DockStyle.Top, .AutoSize = True, .Padding = New Padding(8)}
             txtServer.Name = "txtServer"
             txtDatabase.Name = "txtDatabase"
             txtUserName.Name = "txtUserName"
