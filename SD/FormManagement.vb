@@ -137,9 +137,9 @@ Namespace SD
         End Sub
 
         ''' <summary>
-        ''' Binds the BL table to the binding source, wires the navigator, links the form's tables
-        ''' (SetupFormLink), loads the first record and puts the form in browse status. Any of the
-        ''' arguments may be Nothing.
+        ''' Binds the BL table to the binding source, wires the navigator, makes the form's child
+        ''' tables and links them (FillBlankInForm, SetupFormLink, as an Add does), loads the first
+        ''' record and puts the form in browse status. Any of the arguments may be Nothing.
         ''' </summary>
         Public Sub InitializeForm(ByVal BL As ClassManip.IMyUtil, ByVal BindingSource As BindingSource, ByVal PKColumn As DataColumn, _
                                   ByVal Navigator As SDNavigatorBar, ByVal Status As SDStatus)
@@ -148,6 +148,7 @@ Namespace SD
                 pBindingSource = BindingSource
                 pPKColumn = PKColumn
                 pStatus = Status
+                If pOwner IsNot Nothing Then FormatCheckStates()
                 If pBindingSource IsNot Nothing AndAlso TypeOf BL Is DataTable Then
                     ' Mono's BindingSource clears the filter and sort of the table's view when it
                     ' takes the table; a form may have set them (a dialog showing one profile's lines).
@@ -167,7 +168,10 @@ Namespace SD
                     AddHandler pNavigator.NavigatorAction, AddressOf Navigator_NavigatorAction
                     pNavigator.MenuSecurity = pFormSecurity
                 End If
-                If pForm IsNot Nothing Then pForm.SetupFormLink()
+                If pForm IsNot Nothing Then
+                    pForm.FillBlankInForm()
+                    pForm.SetupFormLink()
+                End If
                 If pSetMaxLength Then ApplyMaxLength()
 
                 If pForm IsNot Nothing AndAlso pMyUtil IsNot Nothing Then
@@ -1016,6 +1020,34 @@ Namespace SD
             Next
             Return Found
         End Function
+
+        ''' <summary>
+        ''' Check boxes bound by CheckState to a Boolean column: Mono's Binding can't convert
+        ''' between the two as .NET's binding formatter does, so the bindings convert here.
+        ''' </summary>
+        Private Sub FormatCheckStates()
+            For Each Ctrl As Control In BoundControls(pOwner)
+                For Each B As Binding In Ctrl.DataBindings
+                    If B.PropertyName <> "CheckState" Then Continue For
+                    AddHandler B.Format, AddressOf CheckState_Format
+                    AddHandler B.Parse, AddressOf CheckState_Parse
+                Next
+            Next
+        End Sub
+
+        Private Shared Sub CheckState_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is Boolean Then
+                e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+            ElseIf e.Value Is Nothing OrElse IsDBNull(e.Value) Then
+                e.Value = CheckState.Indeterminate
+            End If
+        End Sub
+
+        Private Shared Sub CheckState_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is CheckState Then
+                e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, CObj(DBNull.Value), CType(e.Value, CheckState) = CheckState.Checked)
+            End If
+        End Sub
 
         Private Sub ApplyMaxLength()
             Dim Table As DataTable = TryCast(pMyUtil, DataTable)
