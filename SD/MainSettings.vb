@@ -354,6 +354,8 @@ Namespace SD
 #Region "Errors"
         Private Shared Sub ApplicationUnhandledException(ByVal sender As Object, ByVal e As UnhandledExceptionEventArgs)
             If pMySettings IsNot Nothing Then pMySettings.UnhandledException(sender, e)
+            ' Mono's application framework closes the windows but keeps running: the program ends here.
+            If e.ExitApplication Then Environment.Exit(1)
         End Sub
 
         ''' <summary>Logs the exception and shows it; the application goes on.</summary>
