@@ -43,6 +43,7 @@ Namespace SD
         Private pSetMaxLength As Boolean
         Private pSaveDataManip As DataManip
         Private pInTransaction As Boolean
+        Private pReadingValues As Boolean
 #End Region
 
         Public Sub New(ByVal Owner As Form)
@@ -149,6 +150,10 @@ Namespace SD
                 pStatus = Status
                 If pBindingSource IsNot Nothing AndAlso TypeOf BL Is DataTable Then
                     pBindingSource.DataSource = BL
+                End If
+                If pBindingSource IsNot Nothing Then
+                    RemoveHandler pBindingSource.ListChanged, AddressOf BindingSource_ListChanged
+                    AddHandler pBindingSource.ListChanged, AddressOf BindingSource_ListChanged
                 End If
                 If pNavigator IsNot Nothing Then RemoveHandler pNavigator.NavigatorAction, AddressOf Navigator_NavigatorAction
                 pNavigator = Navigator
@@ -484,11 +489,17 @@ Namespace SD
         End Function
 
         ''' <summary>
-        ''' Ends the binding edit and saves the BL's changed rows (MyUtil.Save).
+        ''' Ends the binding edit and saves the BL's changed rows (MyUtil.Save). While adding, the
+        ''' shown record is a new one even when it was filled from another (a duplicate).
         ''' </summary>
         Public Function FormSave(Optional ByVal SaveFlag As Boolean = True) As Boolean
             Try
-                GetCurrentRow(True)
+                Dim Row As DataRow = GetCurrentRow(True)
+                If pFormStatus = FormManagementStatus.Insert AndAlso Row IsNot Nothing _
+                   AndAlso (Row.RowState = DataRowState.Modified OrElse Row.RowState = DataRowState.Unchanged) Then
+                    Row.AcceptChanges()
+                    Row.SetAdded()
+                End If
                 Return pMyUtil.MyUtil().Save(SaveFlag)
             Catch ex As Exception
                 CatchException(ex)
@@ -514,19 +525,20 @@ Namespace SD
         End Function
 
         ''' <summary>
-        ''' Deletes the shown record in its own transaction.
+        ''' Deletes the shown record in its own transaction: the BL's DeleteRow gets it while it
+        ''' still holds its values, then it leaves the table.
         ''' </summary>
         Public Function FormDelete() As Boolean
             Dim Row As DataRow = GetCurrentRow(True)
             If Row Is Nothing Then Return False
             Try
                 If Not BeginSave() Then Return False
-                Row.Delete()
-                If Not pMyUtil.MyUtil().Save(True) OrElse Not EndSave() Then
+                If Not pMyUtil.DeleteRow(Row) OrElse Not EndSave() Then
                     RollbackSave()
                     If TypeOf pMyUtil Is DataTable Then CType(pMyUtil, DataTable).RejectChanges()
                     Return False
                 End If
+                Row.Delete()
                 If TypeOf pMyUtil Is DataTable Then CType(pMyUtil, DataTable).AcceptChanges()
                 Return True
             Catch ex As Exception
@@ -603,6 +615,25 @@ Namespace SD
                 Next
             End If
             If pBindingSource IsNot Nothing Then pBindingSource.EndEdit()
+        End Sub
+
+        ''' <summary>
+        ''' A value the code writes into the shown record (a default, a look-up) reaches its
+        ''' editors: the bindings read the record again (Mono's bindings do not on a changed row).
+        ''' </summary>
+        Private Sub BindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If pReadingValues OrElse pOwner Is Nothing OrElse e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged _
+               OrElse e.NewIndex <> pBindingSource.Position Then Exit Sub
+            pReadingValues = True
+            Try
+                For Each Ctrl As Control In BoundControls(pOwner)
+                    For Each Item As Binding In Ctrl.DataBindings
+                        If Item.DataSource Is pBindingSource AndAlso Item.IsBinding Then Item.ReadValue()
+                    Next
+                Next
+            Finally
+                pReadingValues = False
+            End Try
         End Sub
 
         Private Sub RememberPK()
