@@ -3,6 +3,7 @@
 -- from the mobiles. Conventions as in 30-core-procs.sql.
 --
 -- intScreenType of the news procedures: 1 news/events (swm_newsevents), 2 services (swm_services).
+-- The screens never edit the order: an item or sub-item inserted without one comes last.
 -- intScreenType of the image procedures (swm_Images.ScreenType): 1 news and 2 services (images
 -- of the sub-items, ParentID = SubID; a header's images are those of its sub-items), 3 About
 -- Us (ParentID = au_ID), 4 the main banner (ParentID 0).
@@ -104,12 +105,15 @@ CREATE PROCEDURE spwm_InsertNewsEvents(IN intSeq DECIMAL(18,0), IN strName VARCH
                                        IN strDesc VARCHAR(1000), IN dteDate DATETIME, IN intStatus INT,
                                        IN intOrder INT, IN intScreenType INT)
 BEGIN
+    DECLARE v_ord INT;
     IF intScreenType = 2 THEN
+        SELECT IFNULL(intOrder, IFNULL(MAX(Ord), 0) + 1) INTO v_ord FROM swm_services;
         INSERT INTO swm_services (ID, Name, Logo, Description, Date, Status, Ord, adduser, adddate)
-        VALUES (intSeq, strName, strLogo, strDesc, dteDate, IFNULL(intStatus, 0) <> 0, intOrder, LEFT(suser_sname(), 10), NOW());
+        VALUES (intSeq, strName, strLogo, strDesc, dteDate, IFNULL(intStatus, 0) <> 0, v_ord, LEFT(suser_sname(), 10), NOW());
     ELSE
+        SELECT IFNULL(intOrder, IFNULL(MAX(Ord), 0) + 1) INTO v_ord FROM swm_newsevents;
         INSERT INTO swm_newsevents (ID, Name, Logo, Description, Date, Status, Ord, adduser, adddate)
-        VALUES (intSeq, strName, strLogo, strDesc, dteDate, IFNULL(intStatus, 0) <> 0, intOrder, LEFT(suser_sname(), 10), NOW());
+        VALUES (intSeq, strName, strLogo, strDesc, dteDate, IFNULL(intStatus, 0) <> 0, v_ord, LEFT(suser_sname(), 10), NOW());
     END IF;
 END
 //
@@ -121,12 +125,12 @@ BEGIN
     IF intScreenType = 2 THEN
         UPDATE swm_services
            SET Name = strName, Logo = strLogo, Description = strDesc, Date = dteDate,
-               Status = IFNULL(intStatus, 0) <> 0, Ord = intOrder, upduser = LEFT(suser_sname(), 10), upddate = NOW()
+               Status = IFNULL(intStatus, 0) <> 0, Ord = IFNULL(intOrder, Ord), upduser = LEFT(suser_sname(), 10), upddate = NOW()
          WHERE ID = intSeq;
     ELSE
         UPDATE swm_newsevents
            SET Name = strName, Logo = strLogo, Description = strDesc, Date = dteDate,
-               Status = IFNULL(intStatus, 0) <> 0, Ord = intOrder, upduser = LEFT(suser_sname(), 10), upddate = NOW()
+               Status = IFNULL(intStatus, 0) <> 0, Ord = IFNULL(intOrder, Ord), upduser = LEFT(suser_sname(), 10), upddate = NOW()
          WHERE ID = intSeq;
     END IF;
 END
@@ -172,8 +176,11 @@ CREATE PROCEDURE spwm_InsertSubNewsEvents(IN intParentSeq DECIMAL(18,0), IN strN
                                           IN intOrder INT, IN strDescriptionHtml LONGTEXT, IN intScreenType INT,
                                           IN dteTillDate DATETIME)
 BEGIN
+    DECLARE v_ord INT;
+    SELECT IFNULL(intOrder, IFNULL(MAX(Ord), 0) + 1) INTO v_ord
+      FROM swm_SubNewsEvents WHERE ScreenType = intScreenType AND ParentID = intParentSeq;
     INSERT INTO swm_SubNewsEvents (ParentID, ScreenType, Name, Description, Logo, Date, Status, Ord, DescriptionHtml, TillDate)
-    VALUES (intParentSeq, intScreenType, strName, strDesc, strLogo, dteDate, IFNULL(intStatus, 0) <> 0, intOrder,
+    VALUES (intParentSeq, intScreenType, strName, strDesc, strLogo, dteDate, IFNULL(intStatus, 0) <> 0, v_ord,
             strDescriptionHtml, dteTillDate);
     SELECT CAST(LAST_INSERT_ID() AS INT) AS SubID;
 END
@@ -186,7 +193,7 @@ CREATE PROCEDURE spwm_UpdateSubNewsEvents(IN intSubSeq DECIMAL(18,0), IN intPare
 BEGIN
     UPDATE swm_SubNewsEvents
        SET ParentID = intParentSeq, Name = strName, Description = strDesc, Logo = strLogo, Date = dteDate,
-           Status = IFNULL(intStatus, 0) <> 0, Ord = intOrder, DescriptionHtml = strDescriptionHtml, TillDate = dteTillDate
+           Status = IFNULL(intStatus, 0) <> 0, Ord = IFNULL(intOrder, Ord), DescriptionHtml = strDescriptionHtml, TillDate = dteTillDate
      WHERE SubID = intSubSeq AND ScreenType = intScreenType;
 END
 //
