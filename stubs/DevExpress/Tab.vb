@@ -351,6 +351,7 @@ Namespace Global.DevExpress.XtraTabbedMdi
             For Each c In pParent.MdiChildren
                 RemoveHandler c.FormClosed, AddressOf Child_FormClosed
                 RemoveHandler c.TextChanged, AddressOf Child_TextChanged
+                RemoveHandler c.GotFocus, AddressOf Child_GotFocus
                 If c.WindowState = FormWindowState.Maximized Then c.WindowState = FormWindowState.Normal
             Next
             If pStrip IsNot Nothing Then
@@ -364,8 +365,16 @@ Namespace Global.DevExpress.XtraTabbedMdi
         Private Sub Track(c As Form)
             RemoveHandler c.FormClosed, AddressOf Child_FormClosed
             RemoveHandler c.TextChanged, AddressOf Child_TextChanged
+            RemoveHandler c.GotFocus, AddressOf Child_GotFocus
             AddHandler c.FormClosed, AddressOf Child_FormClosed
             AddHandler c.TextChanged, AddressOf Child_TextChanged
+            AddHandler c.GotFocus, AddressOf Child_GotFocus
+        End Sub
+
+        ''' <summary>A child given the focus (Focus) becomes the shown page, as in Windows' MDI.</summary>
+        Private Sub Child_GotFocus(sender As Object, e As EventArgs)
+            Dim c = DirectCast(sender, Form)
+            If pParent IsNot Nothing AndAlso pParent.ActiveMdiChild IsNot c Then c.Activate()
         End Sub
 
         Private Sub Parent_MdiChildActivate(sender As Object, e As EventArgs)
@@ -382,6 +391,7 @@ Namespace Global.DevExpress.XtraTabbedMdi
             Dim c = DirectCast(sender, Form)
             RemoveHandler c.FormClosed, AddressOf Child_FormClosed
             RemoveHandler c.TextChanged, AddressOf Child_TextChanged
+            RemoveHandler c.GotFocus, AddressOf Child_GotFocus
             If pStrip IsNot Nothing AndAlso pStrip.IsHandleCreated Then pStrip.BeginInvoke(New MethodInvoker(AddressOf RebuildTabs))
             RaiseEvent PageRemoved(Me, EventArgs.Empty)
         End Sub
