@@ -7,18 +7,30 @@ Public Class frmNewsEventsList
     Private pBLNewsEvents As BLNewsEvents
     Private pBLSubNewsEvents As BlSubNewsEvents
 
+    ''' <summary>
+    ''' Set on an open overview (the print preview of frmNewsEvents shows the default instance
+    ''' again), the lists are read again for that type.
+    ''' </summary>
     Public Property NewsServices() As BLNewsEvents.ScreenType
         Get
             Return pNewsServices
         End Get
         Set(ByVal value As BLNewsEvents.ScreenType)
             pNewsServices = value
+            If pBLNewsEvents IsNot Nothing Then FillLists()
         End Set
     End Property
 
     Private Sub frmNewsEventsList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        FillLists()
+    End Sub
+
+    Private Sub FillLists()
         Try
             Me.Text = CStr(IIf(pNewsServices = BLNewsEvents.ScreenType.Services, "Services Overview", "News / Events Overview"))
+            ' As in frmNewsEvents: a till date only for news/events, where the date is the from date.
+            colSubTillDate.Visible = pNewsServices = BLNewsEvents.ScreenType.NewsEvents
+            colSubDate.Caption = CStr(IIf(pNewsServices = BLNewsEvents.ScreenType.NewsEvents, "From Date", "Date"))
             pBLNewsEvents = New BLNewsEvents(pNewsServices)
             pBLSubNewsEvents = New BlSubNewsEvents(CType(pNewsServices, BlSubNewsEvents.ScreenType))
             pBLNewsEvents.Fill(BLNewsEvents.Status.All)
