@@ -37,11 +37,16 @@ Public Class BlSubNewsEvents
         Me.pDataManip = New DataManip(AppSettings.GetSettings)
         Me.pMyUtil = New ClassManip.MyUtil(Me)
         pNewsServices = ScreenType.NewsEvents
+        SubIDColumn.AutoIncrementSeed = -2
     End Sub
+    ''' <summary>
+    ''' New rows take SubIDs from -2 down: the image gallery reads SubID -1 as every sub-item.
+    ''' </summary>
     Public Sub New(ByVal ScreenType As ScreenType)
         Me.pDataManip = New DataManip(AppSettings.GetSettings)
         Me.pMyUtil = New ClassManip.MyUtil(Me)
         pNewsServices = ScreenType
+        SubIDColumn.AutoIncrementSeed = -2
     End Sub
     ''' <summary>
     ''' Only the connection settings are replaced. The screen type and pMyUtil are kept.
