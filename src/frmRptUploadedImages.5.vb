@@ -98,7 +98,8 @@ Partial Public Class frmRptUploadedImages
         comboChartType.SelectedItem = ViewType.Bar
 
 
-        Dim dv As DataView = CType(Me.grdInquiry.DataSource, DataTable).AsDataView
+        ' A new view of the grid's table (Mono's DataSetExtensions has no AsDataView).
+        Dim dv As DataView = New DataView(CType(Me.grdInquiry.DataSource, DataTable))
         ' Fields are built before the data source is assigned, so the pivot binds straight to the
         ' final field set.
         AdjustPivotGridArea(cur)
@@ -251,6 +252,14 @@ Partial Public Class frmRptUploadedImages
         ' off.
         ChartControl.SeriesTemplate.LabelsVisibility = If(checkShowPointLabels.Checked, DefaultBoolean.True, DefaultBoolean.False)
         ChartControl.CrosshairEnabled = If(checkShowPointLabels.Checked, DefaultBoolean.False, DefaultBoolean.True)
+    End Sub
+
+    Private Sub comboChartType_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles comboChartType.SelectedIndexChanged
+        ' The combo lists the ViewType values InitializeChart offers; the designer's text value
+        ' ("Line") is no chart type and is left alone.
+        If TypeOf comboChartType.SelectedItem Is ViewType Then
+            ChartControl.SeriesTemplate.ChangeView(CType(comboChartType.SelectedItem, ViewType))
+        End If
     End Sub
 
     Private Sub ceChartDataVertical_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ceChartDataVertical.CheckedChanged
