@@ -20,7 +20,7 @@ Public Class StartTests
         Assert.Equal("USD", vSettings.Currency.FirstLocal)
         Assert.Equal("MobileAdmins", vSettings.Role)
         Assert.Equal(1, vSettings.UpgradeRelease.MaxVersion)
-        Assert.Equal("/tmp/mobileadmin/images\", vSettings.ImagesLocalPath)
+        Assert.Equal("/tmp/mobileadmin/images/", vSettings.ImagesLocalPath)
         Assert.Equal("karim", vSettings.CompanyParams.par_DfSOUsername)
         Assert.Equal(1, vSettings.CompanyParams.fk_Cmp_Seq)
 
