@@ -203,6 +203,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>The data row's error on a cell's column ("" when none): the grid shows it.</summary>
+        Private Function ColumnErrorOf(rowHandle As Integer, col As GridColumn) As String
+            Dim dr = pView.GetDataRow(rowHandle)
+            If dr Is Nothing OrElse dr.RowState = DataRowState.Deleted OrElse dr.RowState = DataRowState.Detached OrElse Not dr.Table.Columns.Contains(col.FieldName) Then Return ""
+            Return dr.GetColumnError(col.FieldName)
+        End Function
+
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             Dim col = ShownColumn(e.ColumnIndex)
@@ -284,6 +291,15 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                     e.Handled = True
                     Return
                 End If
+            End If
+            Dim err = ColumnErrorOf(h, col)
+            If err <> "" Then
+                ' A column error: the cell with a red mark at its right.
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ErrorIcon)
+                Dim er As New Rectangle(e.CellBounds.Right - 14, e.CellBounds.Y + (e.CellBounds.Height - 11) \ 2, 11, 11)
+                e.Graphics.FillEllipse(Brushes.Red, er)
+                TextRenderer.DrawText(e.Graphics, "!", e.CellStyle.Font, er, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                e.Handled = True
             End If
         End Sub
 
@@ -382,6 +398,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If fr IsNot Nothing Then
                 If Not fr.BackColor.IsEmpty Then DefaultCellStyle.SelectionBackColor = fr.BackColor
                 If Not fr.ForeColor.IsEmpty Then DefaultCellStyle.SelectionForeColor = fr.ForeColor
+                ' A transparent focused row looks like the others: its text keeps the row's colour.
+                If fr.BackColor.A = 0 AndAlso Not fr.BackColor.IsEmpty AndAlso fr.ForeColor.IsEmpty Then DefaultCellStyle.SelectionForeColor = If(DefaultCellStyle.ForeColor.IsEmpty, ForeColor, DefaultCellStyle.ForeColor)
             End If
             Dim even = ap.Has("EvenRow")
             If even IsNot Nothing AndAlso pView.OptionsView.EnableAppearanceEvenRow Then even.ApplyTo(AlternatingRowsDefaultCellStyle)
