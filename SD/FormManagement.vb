@@ -309,7 +309,9 @@ Namespace SD
                     Case SDNavigatorBar.NavigationType.Last
                         MoveTo(MoveCursorStatus.Last)
                     Case SDNavigatorBar.NavigationType.Add
-                        AddRecord()
+                        ' A setup screen shows the product's own records (its BL inserts none): its
+                        ' Add opens the shown record for editing.
+                        If pForm.ScreenType() = SDScreenMap.ScreenType.Setup Then EditRecord() Else AddRecord()
                     Case SDNavigatorBar.NavigationType.Edit
                         EditRecord()
                     Case SDNavigatorBar.NavigationType.Delete
