@@ -32,6 +32,8 @@ Public Class BlAllStdMenusByComp
     End Function
 
     Public Function Fill(ByVal SubModuleId As Double) As Boolean
+        ' Loads afresh, as the other tables' Fill do (Report Layout By Company refills it on every move).
+        MyUtil.Clear()
         Dim pDBParam As SD.DataParam = DataManip.CreateParameterManip()
         pDBParam.AddDataParameter("@fk_smod_id", SqlDbType.Decimal, SubModuleId)
         DataManip.FillDisconnectedDataTable(Me, DataManip.OwnerSP + "spwm_getallstdmenus", CommandType.StoredProcedure, pDBParam.GetParameterColection)
