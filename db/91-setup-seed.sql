@@ -1,8 +1,8 @@
 -- Seed rows for the Setup and Initialization screens (after 90-seed.sql): the About Us page, a
 -- news item and a service with their sub-items and images, a banner image, a SellDor menu-shortcut
 -- template given to a profile group, some menu rights, and the standard SellDor reports (one
--- already copied for company 1) with a sub-report, the item fields the company parameters offer.
--- The sequence store continues after them.
+-- already copied for company 1) with a sub-report, the item fields the company parameters offer,
+-- three more SellDor menus. The sequence store continues after them.
 
 INSERT INTO swm_AboutUs (au_ID, au_Description, au_DescriptionHtml, au_AddUser, au_AddDate) VALUES
     (1, 'Cedar Trading distributes beverages and snacks across Lebanon since 1995.',
@@ -75,3 +75,9 @@ INSERT INTO erp_ItemaUdf (iu_cmp_seq, iu_field, iu_caption) VALUES
 INSERT INTO erp_ItemaSdUdf (isu_field, isu_caption) VALUES
     ('sd_udf1', 'Promotion Tag'), ('sd_udf2', 'Display Group');
 UPDATE swm_c_param SET par_ItemaUdf = 'ia_udf2', par_ItemaSdUdf = 'sd_udf1' WHERE fk_Cmp_Seq = 1;
+
+-- Three more SellDor menus: nine in all, one more than a menu-shortcuts template may hold.
+INSERT INTO sdn_Menus (mnu_id, fk_smod_id, fk_mnu_id, mnu_name, mnu_title, mnu_controlname, mnu_order, mnu_offline, mnu_usertype, mnu_level) VALUES
+    (1006, 1, NULL, 'Returns', 'Returns', 'mnuReturns', 3, 1, 'S', 1),
+    (1007, 1, NULL, 'Collections', 'Collections', 'mnuCollections', 4, 1, 'S', 1),
+    (1008, 1, NULL, 'Visits', 'Visits', 'mnuVisits', 5, 2, 'S', 1);
