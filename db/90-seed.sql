@@ -202,12 +202,13 @@ INSERT INTO sd_Sequences (seq_table, seq_cmp_seq, seq_value)
 -- ---------------------------------------------------------------------------------------------
 -- Parameters
 -- ---------------------------------------------------------------------------------------------
--- The uploaded images / voice folders end with a separator: the screens join folder and file name.
+-- The uploaded images / voice folders and the banner folder end with a separator: the screens join
+-- folder and file name.
 INSERT INTO swm_GeneralParameters (gp_Seq, gp_WebsiteURL, gp_ImagesLocalPath, gp_MainImagesLocalPath, gp_FacebookURL,
                                    gp_Twitter, gp_TrxCount, gp_ProcessSO, gp_FirstDayOfWeek, gp_UploadedImagesLocalPath,
                                    gp_UploadedVoiceNotesLocalPath, gp_gpsSaveTrx, gp_gpsCheckInOut, gp_InvQrCodeImagesLocalPath,
                                    gp_AddUser, gp_AddDate) VALUES
-    (1, 'https://www.cedar-trading.example', '/tmp/mobileadmin/images', '/tmp/mobileadmin/banners',
+    (1, 'https://www.cedar-trading.example', '/tmp/mobileadmin/images', '/tmp/mobileadmin/banners/',
      'https://facebook.example/cedar', 'https://twitter.example/cedar', 10, 1, 1, '/tmp/mobileadmin/uploads/',
      '/tmp/mobileadmin/voice/', 1, 1, '/tmp/mobileadmin/qrcodes', 'seed', NOW());
 

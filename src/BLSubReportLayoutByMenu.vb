@@ -139,6 +139,8 @@ Public Class BLSubReportLayoutByMenu
             prmInsert.AddDataParameter("@bitsubrepisspecial", SqlDbType.Bit, CurrentRow(subrptisspecialColumn.ColumnName))
             prmInsert.AddDataParameter("@intsubrptorder", SqlDbType.Int, CurrentRow(subrptorderColumn.ColumnName))
             prmInsert.AddDataParameter("@numsubrepparentrptid", SqlDbType.Decimal, CurrentRow(subrptparentsubrptColumn.ColumnName))
+            ' Once stored the row is no longer new: a later fill must not mark it for insertion again.
+            CurrentRow(NewRowColumn.ColumnName) = 0
 
             Return pDataManip.ExecuteSPDisconnectCommandNonQuery(pDataManip.OwnerSP & "spWm_insertsubreports", prmInsert.GetParameterColection) > 0
         Catch Ex As Exception

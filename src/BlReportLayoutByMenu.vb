@@ -148,6 +148,8 @@ Public Class BlReportLayoutByMenu
       ObjParam.AddDataParameter("@intPaperWidth", SqlDbType.Int, CurrentRow(rptPaperWidthColumn.ColumnName))
       ObjParam.AddDataParameter("@intActive", SqlDbType.Int, CurrentRow(rptActiveColumn.ColumnName))
       ObjParam.AddDataParameter("@strOfflineLayout", SqlDbType.NVarChar, CurrentRow(rptOfflineLayoutColumn.ColumnName))
+      ' Once stored the row is no longer new: a later fill must not mark it for insertion again.
+      CurrentRow(NewRowColumn.ColumnName) = 0
 
       Return Me.pDataManip.ExecuteSPDisconnectCommandNonQuery( _
               Me.pDataManip.OwnerSP & "spwm_insertreportlayoutbymenu", ObjParam.GetParameterColection) > 0
