@@ -158,9 +158,9 @@ Namespace SD
                     If vView.RowFilter <> vFilter Then vView.RowFilter = vFilter
                     If vView.Sort <> vSort Then vView.Sort = vSort
                 End If
-                If pBindingSource IsNot Nothing Then
-                    RemoveHandler pBindingSource.ListChanged, AddressOf BindingSource_ListChanged
-                    AddHandler pBindingSource.ListChanged, AddressOf BindingSource_ListChanged
+                If TypeOf BL Is DataTable Then
+                    RemoveHandler DirectCast(BL, DataTable).ColumnChanged, AddressOf Table_ColumnChanged
+                    AddHandler DirectCast(BL, DataTable).ColumnChanged, AddressOf Table_ColumnChanged
                 End If
                 If pNavigator IsNot Nothing Then RemoveHandler pNavigator.NavigatorAction, AddressOf Navigator_NavigatorAction
                 pNavigator = Navigator
@@ -631,16 +631,19 @@ Namespace SD
 
         ''' <summary>
         ''' A value the code writes into the shown record (a default, a look-up) reaches its
-        ''' editors: the bindings read the record again (Mono's bindings do not on a changed row).
+        ''' editors: once it is stored, the column's bindings read the record again. Mono's
+        ''' bindings do not on a changed row, or read it while the row is still being changed (a
+        ''' column check's SetColumnError reports the row changed before the value is stored),
+        ''' which showed the old value again and wrote it back.
         ''' </summary>
-        Private Sub BindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-            If pReadingValues OrElse pOwner Is Nothing OrElse e.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged _
-               OrElse e.NewIndex <> pBindingSource.Position Then Exit Sub
+        Private Sub Table_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+            If pReadingValues OrElse pOwner Is Nothing OrElse e.Row IsNot GetCurrentRow() Then Exit Sub
             pReadingValues = True
             Try
                 For Each Ctrl As Control In BoundControls(pOwner)
                     For Each Item As Binding In Ctrl.DataBindings
-                        If Item.DataSource Is pBindingSource AndAlso Item.IsBinding Then Item.ReadValue()
+                        If Item.DataSource Is pBindingSource AndAlso Item.IsBinding _
+                           AndAlso String.Equals(Item.BindingMemberInfo.BindingField, e.Column.ColumnName, StringComparison.OrdinalIgnoreCase) Then Item.ReadValue()
                     Next
                 Next
             Finally
