@@ -41,6 +41,32 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub GeneralParametersKeepAClearedWebsiteUrlWithItsErrorUntilItIsCorrected()
+        Dim vUrl As String = "https://www.example.com/" & Guid.NewGuid.ToString("N")
+        Dim vForm As New frmGeneralParameters
+        vForm.Show()
+        Try
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
+            TypeInto(vForm.Gp_WebsiteURLTextEdit, "", vForm.Gp_FacebookURLTextEdit)
+            Assert.Equal("", vForm.FormManagement.GetCurrentRow(False)("gp_WebsiteURL"))
+
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
+            Assert.Contains("Website Url cannot be empty", vForm.SdStatus1.ErrorList)
+            Assert.Equal(SD.FormManagementStatus.Edit, vForm.FormManagement.FormStatus)
+            Assert.Equal("", vForm.Gp_WebsiteURLTextEdit.Text)
+
+            TypeInto(vForm.Gp_WebsiteURLTextEdit, vUrl, vForm.Gp_FacebookURLTextEdit)
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
+            Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
+        Finally
+            vForm.Close()
+        End Try
+        Dim vSaved As New BLGeneralParameters
+        Assert.True(vSaved.Fill())
+        Assert.Equal(vUrl, vSaved.Rows(0)(vSaved.gp_WebsiteURLColumn))
+    End Sub
+
+    <Fact>
     Public Sub ReceiptModeOfPaymentGridReportsTheFocusedRowAndKeepsTheEditedCell()
         Dim vForm As New frmCompanyParameters
         vForm.Show()
@@ -101,6 +127,15 @@ Public Class FormsTests
         Finally
             vMain.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>Text typed as the user does: into the field, all of it replaced, on to the next field.</summary>
+    Private Shared Sub TypeInto(ByVal Editor As DevExpress.XtraEditors.TextEdit, ByVal Text As String, ByVal NextField As Control)
+        Editor.Focus()
+        Dim vBox As TextBox = Editor.Controls.OfType(Of TextBox).First
+        vBox.SelectAll()
+        vBox.SelectedText = Text
+        NextField.Focus()
     End Sub
 
     ''' <summary>A key pressed in a control, as the keyboard raises it.</summary>

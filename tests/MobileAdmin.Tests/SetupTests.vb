@@ -43,7 +43,7 @@ Public Class SetupTests
         Dim vParameters As New BLGeneralParameters
         vParameters.Fill()
         Dim vRow As DataRow = vParameters.Rows(0)
-        For Each vCheck In {({"gp_WebsiteURL", "Website Url cannot be empty"}), ({"gp_ImagesLocalPath", "Images Local Path cannot be empty"}), ({"gp_MainImagesLocalPath", "Banner Images Local Path cannot be empty"}), ({"gp_UploadedImagesLocalPath", "Uploaded Images Local Path cannot be empty"}), ({"gp_UploadedVoiceNotesLocalPath", "Uploaded VoiceNotes Local Path cannot be empty"})}
+        For Each vCheck In {({"gp_ImagesLocalPath", "Images Local Path cannot be empty"}), ({"gp_MainImagesLocalPath", "Banner Images Local Path cannot be empty"}), ({"gp_UploadedImagesLocalPath", "Uploaded Images Local Path cannot be empty"}), ({"gp_UploadedVoiceNotesLocalPath", "Uploaded VoiceNotes Local Path cannot be empty"})}
             vRow(vCheck(0)) = " "
             Assert.Equal(vCheck(1), vRow.GetColumnError(vCheck(0)))
         Next
