@@ -143,20 +143,4 @@ Public Class FormsTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {New KeyEventArgs(Key)})
     End Sub
 
-    Private Shared Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
-
-    ''' <summary>Acts in the next modal window of that caption once it is shown.</summary>
-    Private Shared Sub AnswerDialog(ByVal Caption As String, ByVal Answer As Action(Of Form))
-        Dim vTimer As New Timer With {.Interval = 100}
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = Caption)
-                                    If vDialog Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    Answer(vDialog)
-                                End Sub
-        vTimer.Start()
-    End Sub
-
 End Class

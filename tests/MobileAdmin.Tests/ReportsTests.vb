@@ -8,10 +8,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' sync and login histories.
 ''' </summary>
 Public Class ReportsTests
-    Implements IDisposable
 
     Private Shared pSessionLoaded As Boolean
-    Private pAnswers As New List(Of Timer)
 
     Public Sub New()
         TestDatabase.Connect()
@@ -263,21 +261,10 @@ Public Class ReportsTests
 #End Region
 
 #Region "Helpers"
-    ''' <summary>Answers a test left waiting (its dialog did not come) end with it.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each vTimer As Timer In pAnswers
-            vTimer.Dispose()
-        Next
-    End Sub
-
     Private Shared Function ShowUploadedImages() As frmRptUploadedImages
         Dim vForm As New frmRptUploadedImages With {.Text = "Uploaded Images", .TrxType = 1, .ModuleId = 1}
         vForm.Show()
         Return vForm
-    End Function
-
-    Private Shared Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
     Private Shared Function Find(Of T As Control)(ByVal Parent As Control, ByVal Name As String) As T
@@ -296,18 +283,6 @@ Public Class ReportsTests
         GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("RaiseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(View, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Acts in the next modal window of that caption (Nothing: a message box) once it is shown.</summary>
-    Private Sub AnswerDialog(ByVal Caption As String, ByVal Answer As Action(Of Form))
-        Dim vTimer As New Timer With {.Interval = 50}
-        pAnswers.Add(vTimer)
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso If(Caption Is Nothing, f.GetType.Name.Contains("MessageBox"), f.Text = Caption))
-                                    If vDialog Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    Answer(vDialog)
-                                End Sub
-        vTimer.Start()
-    End Sub
 #End Region
 
 End Class

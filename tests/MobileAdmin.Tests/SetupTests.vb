@@ -356,46 +356,12 @@ Public Class SetupTests
         Throw New InvalidOperationException(Value & " is not listed")
     End Sub
 
-    ''' <summary>Acts in the next modal window of that caption once it is shown.</summary>
-    Private Shared Sub AnswerDialog(ByVal Caption As String, ByVal Answer As Action(Of Form))
-        Dim vTimer As New Timer With {.Interval = 50}
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = Caption)
-                                    If vDialog Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    Answer(vDialog)
-                                End Sub
-        vTimer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Answers the next message box with that button, ahead of TestDatabase's closer: the closer's
-    ''' overdue tick runs first, then this timer is due as soon as the box shows.
-    ''' </summary>
-    Private Shared Sub AnswerMessage(ByVal Button As String, Optional ByVal Shown As Action(Of String) = Nothing)
-        Application.DoEvents()
-        Dim vTimer As New Timer With {.Interval = 1}
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vBox As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.GetType.Name.Contains("MessageBox"))
-                                    If vBox Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    ' Mono's message box keeps its text in msgbox_text.
-                                    If Shown IsNot Nothing Then Shown(Convert.ToString(vBox.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(vBox)))
-                                    AllControls(vBox).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = Button).PerformClick()
-                                End Sub
-        vTimer.Start()
-    End Sub
-
     ''' <summary>The text of the message box the action shows (answered with OK).</summary>
     Private Shared Function MessageOf(ByVal Action As Action) As String
         Dim vText As String = Nothing
         AnswerMessage("OK", Sub(t) vText = t)
         Action()
         Return vText
-    End Function
-
-    Private Shared Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
     Private Shared Function Query(ByVal Sql As String) As DataTable

@@ -138,6 +138,8 @@ Public Class ShelfDorToolsTests
 
     <Fact>
     Public Sub DiagnosticLogsInAsASellDorProfileThenReportsItsFindings()
+        ' No point-of-sale security in company 1 (other tests save some), so karim's POS may take orders.
+        Query("delete from swm_SecSOPos where fk_cmp_seq = 1")
         Dim vForm As New frmDiagnostic
         vForm.Show()
         Try
@@ -175,38 +177,6 @@ Public Class ShelfDorToolsTests
                               End Sub)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Editor, {New KeyEventArgs(Keys.F2)})
     End Sub
-
-    ''' <summary>Acts in the next modal window of that caption once it is shown.</summary>
-    Private Shared Sub AnswerDialog(ByVal Caption As String, ByVal Answer As Action(Of Form))
-        Dim vTimer As New Timer With {.Interval = 50}
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = Caption)
-                                    If vDialog Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    Answer(vDialog)
-                                End Sub
-        vTimer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Answers the next message box with that button, ahead of TestDatabase's closer: the closer's
-    ''' overdue tick runs first, then this timer is due as soon as the box shows.
-    ''' </summary>
-    Private Shared Sub AnswerMessage(ByVal Button As String)
-        Application.DoEvents()
-        Dim vTimer As New Timer With {.Interval = 1}
-        AddHandler vTimer.Tick, Sub()
-                                    Dim vBox As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.GetType.Name.Contains("MessageBox"))
-                                    If vBox Is Nothing Then Exit Sub
-                                    vTimer.Dispose()
-                                    AllControls(vBox).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = Button).PerformClick()
-                                End Sub
-        vTimer.Start()
-    End Sub
-
-    Private Shared Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
 
     Private Shared Function Query(ByVal Sql As String) As DataTable
         Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text)

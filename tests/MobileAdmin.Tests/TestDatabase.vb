@@ -17,14 +17,14 @@ Friend Module TestDatabase
     End Property
 
     ' Closes the message boxes the program shows on a failure (SD.Util.MyUtil), so that a failing
-    ' test ends with its asserts instead of waiting for a click. The timer ticks in the message
-    ' box's own loop, on the thread of the test that made it.
+    ' test ends with its asserts instead of waiting for a click; a box an answer waits for is left
+    ' to it. The timer ticks in the message box's own loop, on the thread of the test that made it.
     <ThreadStatic> Private pMessageCloser As Timer
 
     ''' <summary>The session, connected; made once and reused by every test.</summary>
     Public Function Connect() As SD.MainSettings
         If pMessageCloser Is Nothing Then
-            pMessageCloser = New Timer With {.Interval = 200}
+            pMessageCloser = New Timer With {.Interval = 50}
             AddHandler pMessageCloser.Tick, Sub() CloseMessageBoxes()
             pMessageCloser.Start()
         End If
@@ -40,9 +40,46 @@ Friend Module TestDatabase
         Return vSettings
     End Function
 
+    ' The dialogs answers wait for: their captions (Nothing for a message box).
+    <ThreadStatic> Private pAwaited As List(Of String)
+
+    ''' <summary>Answers the next modal dialog with that caption (a message box when Caption is
+    ''' Nothing) once it shows; a message box an answer waits for is not closed.</summary>
+    Public Sub AnswerDialog(ByVal Caption As String, ByVal Answer As Action(Of Form))
+        If pAwaited Is Nothing Then pAwaited = New List(Of String)
+        pAwaited.Add(Caption)
+        Dim vTimer As New Timer With {.Interval = 20}
+        AddHandler vTimer.Tick, Sub()
+                                    Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso If(Caption Is Nothing, IsMessageBox(f), f.Text = Caption))
+                                    If vDialog Is Nothing Then Exit Sub
+                                    vTimer.Dispose()
+                                    pAwaited.Remove(Caption)
+                                    Answer(vDialog)
+                                End Sub
+        vTimer.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box with that button; Shown gets its text.</summary>
+    Public Sub AnswerMessage(ByVal Button As String, Optional ByVal Shown As Action(Of String) = Nothing)
+        AnswerDialog(Nothing, Sub(vBox)
+                                  ' Mono's message box keeps its text in msgbox_text.
+                                  If Shown IsNot Nothing Then Shown(Convert.ToString(vBox.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(vBox)))
+                                  AllControls(vBox).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = Button).PerformClick()
+                              End Sub)
+    End Sub
+
+    Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Private Function IsMessageBox(ByVal Dialog As Form) As Boolean
+        Return Dialog.GetType.Name.Contains("MessageBox")
+    End Function
+
     Private Sub CloseMessageBoxes()
+        If pAwaited IsNot Nothing AndAlso pAwaited.Contains(Nothing) Then Exit Sub
         For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToArray
-            If vForm.Modal AndAlso vForm.GetType.Name.Contains("MessageBox") Then vForm.Close()
+            If vForm.Modal AndAlso IsMessageBox(vForm) Then vForm.Close()
         Next
     End Sub
 
