@@ -337,15 +337,18 @@ Namespace SD
         End Sub
 
         ''' <summary>
-        ''' Moves to another record. When there is none (the BL came back empty) the record shown
-        ''' before is loaded again.
+        ''' Moves to another record with fresh child tables (FillBlankInForm, SetupFormLink), so no
+        ''' rows of the record shown before stay. When there is none the record shown before is
+        ''' loaded again.
         ''' </summary>
         Private Sub MoveTo(ByVal MoveStatus As MoveCursorStatus)
             ClearStatusError()
+            pForm.FillBlankInForm()
+            pForm.SetupFormLink()
             If pForm.MoveCursor(MoveStatus) AndAlso GetCurrentRow() IsNot Nothing Then
                 RememberPK()
-            ElseIf GetCurrentRow() Is Nothing Then
-                If pForm.MoveCursor(MoveCursorStatus.Current) Then RememberPK()
+            ElseIf pForm.MoveCursor(MoveCursorStatus.Current) Then
+                RememberPK()
             End If
             AfterRecordChanged()
         End Sub
