@@ -195,6 +195,22 @@ Public Class SetupTests
         Assert.Equal("1000:1|1001:1|1002:1|1003:1|1004:1|1005:0", String.Join("|", Query("select fk_mnu_id, sec_deleting from sdn_MenuSecurity where sec_code = 'Van Sellers' and fk_mnu_id <= 1005 order by fk_mnu_id").AsEnumerable.Select(Function(r) r(0) & ":" & r(1))))
     End Sub
 
+    <Fact>
+    Public Sub ProfileGroupMenuSecurityShowsTheNextGroupsOwnRights()
+        Dim vForm As New frmMenuSecurity With {.UserTypeSec = BLLoginNames.UserType.ProfileGroup}
+        vForm.Show()
+        Try
+            ClickModule(vForm, "SellDor")
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Next)
+            Assert.Equal("Pre-Sellers", vForm.FormManagement.GetCurrentRow()("usrname"))
+            ClickModule(vForm, "SellDor")
+            Dim vRows As DataRow() = CType(vForm.lstMenuByModuleRole.DataSource, DataTable).Select("mnu_name = 'Sales'")
+            Assert.Equal("Pre-Sellers 0", String.Join("|", vRows.Select(Function(r) r("sec_code") & " " & r("sec_viewing"))))
+        Finally
+            vForm.Close()
+        End Try
+    End Sub
+
     Private Shared Sub ClickModule(ByVal Form As frmMenuSecurity, ByVal Name As String)
         Dim vTree As DevExpress.XtraTreeList.TreeList = Form.lstRoleModule
         vTree.FocusedNode = vTree.FindNodeByFieldValue("smod_name", Name)
