@@ -228,6 +228,8 @@ Namespace Global.DevExpress.XtraBars.Docking
             End Select
             Visible = True
             BringToFront()
+            ' The slid-out panel takes the focus, so a click elsewhere in the form hides it again.
+            If Not ContainsFocus Then SelectNextControl(Nothing, True, False, True, False)
         End Sub
 
         Public Sub HideSliding()
@@ -301,6 +303,8 @@ Namespace Global.DevExpress.XtraBars.Docking
             Dock = DockStyle.Right
             Width = 22
             SetStyle(ControlStyles.ResizeRedraw, True)
+            ' A tab click takes no focus: the slid-out panel keeps it and the click slides it back.
+            SetStyle(ControlStyles.Selectable, False)
         End Sub
 
         Public Property Position As DockingStyle
