@@ -20,6 +20,9 @@ Friend Module TestDatabase
     ' test ends with its asserts instead of waiting for a click. The timer ticks in the message
     ' box's own loop, on the thread of the test that made it.
     <ThreadStatic> Private pMessageCloser As Timer
+    ' A box is closed on the closer's second tick that finds it, so a test answering it (its own
+    ' timer, due at once) is never beaten by a closer tick that happens to fall due first.
+    <ThreadStatic> Private pSeenBoxes As List(Of Form)
 
     ''' <summary>The session, connected; made once and reused by every test.</summary>
     Public Function Connect() As SD.MainSettings
@@ -41,9 +44,11 @@ Friend Module TestDatabase
     End Function
 
     Private Sub CloseMessageBoxes()
-        For Each vForm As Form In Application.OpenForms.Cast(Of Form).ToArray
-            If vForm.Modal AndAlso vForm.GetType.Name.Contains("MessageBox") Then vForm.Close()
+        Dim vBoxes As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.GetType.Name.Contains("MessageBox")).ToList
+        For Each vForm As Form In vBoxes
+            If pSeenBoxes IsNot Nothing AndAlso pSeenBoxes.Contains(vForm) Then vForm.Close()
         Next
+        pSeenBoxes = vBoxes
     End Sub
 
 End Module
