@@ -564,16 +564,18 @@ Public Class frmNewsEvents
         Dim dvProTO As DataView = pBLProfilesToSendNot.DefaultView()  'To Export
         Dim [not] As New Notification
         Dim res As iPushNotification.NotificationStatus
+        For Each drvPro As DataRowView In dvProTO
         If pNewsServices = BLNewsEvents.ScreenType.Services Then
             ' The message is "name - description"; e.g. name "Opening" and description "Doors at
             ' 9" give "Opening - Doors at 9". The screen type picks the services or news/events
             ' send method.
-            res = [not].SendServicesNotification(6, "YOUR_DEVICE_REGISTRATION_TOKEN", "android-SM-T585", Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
+            res = [not].SendServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
 
         Else
-            res = [not].SendNewsEventsNotification(6, "YOUR_DEVICE_REGISTRATION_TOKEN", "android-SM-T585", Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
+            res = [not].SendNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
 
         End If
+        Next
 
 
     End Sub
@@ -586,13 +588,15 @@ Public Class frmNewsEvents
             Dim dvProTO As DataView = pBLProfilesToSendNot.DefaultView()  'To Export
             Dim [not] As New Notification
             Dim res As iPushNotification.NotificationStatus
+            For Each drvPro As DataRowView In dvProTO
             If pNewsServices = BLNewsEvents.ScreenType.Services Then
-                res = [not].SendSubServicesNotification(6, "YOUR_DEVICE_REGISTRATION_TOKEN", "android-SM-T585", "SubService - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
+                res = [not].SendSubServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "SubService - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
 
             Else
-                res = [not].SendSubNewsEventsNotification(6, "YOUR_DEVICE_REGISTRATION_TOKEN", "android-SM-T585", "Subnews - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
+                res = [not].SendSubNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "Subnews - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
 
             End If
+            Next
         End If
     End Sub
 End Class

@@ -53,10 +53,17 @@ Public Class InitializationTests
             vForm.BlSubNewsEventsGridView.FocusedRowHandle = 1
             PressKey(vForm.grdSub, Keys.Control Or Keys.R)
             vForm.btnSendNotification.PerformClick()
+            With vForm.BlSubNewsEventsGridView
+                .FocusedColumn = vForm.colSendNotif
+                .ShowEditor()
+                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(.ActiveEditor, {EventArgs.Empty})
+            End With
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal("Tasting Day Beirut 1", SubItems(vId))
-            Assert.Equal("1 3 Sent", Query("select concat(nh_NotificationSent, ' ', nh_NotificationProtocol, ' ', nh_NotificationInfo) from swm_NotificationsHistory " &
-                                           "where nh_Notification = 'Summer Festival - Free tastings in July.'").Rows(0)(0))
+            ' Each unblocked device of company 01's active profiles gets the item's and the sub-item's push.
+            Dim vDevices As String = "1 a1b2c3d4e5f6 Sent,1 b7a8tab1et01 Sent,2 f6e5d4c3b2a1 Sent,3 b7a8tab1et01 Sent,3 c3d4e5f6a1b2 Sent"
+            Assert.Equal("3: " & vDevices, Sends("Summer Festival - Free tastings in July."))
+            Assert.Equal("4: " & vDevices, Sends("Subnews - Tasting Day Beirut"))
 
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
@@ -171,6 +178,14 @@ Public Class InitializationTests
 
     Private Shared Function Query(ByVal Sql As String) As DataTable
         Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text)
+    End Function
+
+    ''' <summary>The pushes of a message in the history: protocol, then profile, device token and answer of each.</summary>
+    Private Shared Function Sends(ByVal Message As String) As String
+        Dim vRows As DataTable = New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(
+            "select nh_NotificationProtocol, concat(fk_rg_id, ' ', nh_devicetoken, ' ', nh_NotificationInfo) from swm_NotificationsHistory where nh_Notification = @Message order by fk_rg_id, nh_devicetoken",
+            CommandType.Text, New List(Of MySqlConnector.MySqlParameter) From {New MySqlConnector.MySqlParameter("@Message", Message)})
+        Return vRows.Rows(0)(0).ToString & ": " & String.Join(",", vRows.AsEnumerable.Select(Function(r) r(1).ToString))
     End Function
 
     ''' <summary>A news item's stored sub-items: title and order, in order.</summary>
