@@ -191,7 +191,7 @@ Public Class frmReportLayoutByCompany
 
     Public Sub SetupFormLink() Implements SD.IFormManagement.SetupFormLink
         Try
-
+            MyUtil.LinkTable("report_subreport", pBLReport.rptseqColumn, pBLSubReport.subrptreportseqColumn)
         Catch ex As Exception
             CatchException(ex, "Error while setting up link")
         End Try

@@ -251,6 +251,8 @@ Public Class SetupTests
             Handler(vForm, "colAddbutton_ButtonClick")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal("True", Scalar("select rptisspecial from swm_ReportLayout where rptcmpseq = 1 and rpttitle = 'Invoice Cedar'"))
+            ' The copied sub-report belongs to the saved layout.
+            Assert.Equal("Invoice Lines", Scalar("select s.subrpttitle from sdn_SubReportLayout s join swm_ReportLayout r on r.rptcmpseq = s.subrptcmpseq and r.rptseq = s.subrptreportseq where r.rpttitle = @strTitle", "Invoice Cedar"))
             Assert.Single(CType(vForm.lstMenusStd.DataSource, DataTable).Select("mnu_name = 'Invoices'"))
 
             ' A company layout is removed with Ctrl+R.
@@ -380,12 +382,14 @@ Public Class SetupTests
         Return vText
     End Function
 
-    Private Shared Function Query(ByVal Sql As String) As DataTable
-        Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text)
+    ''' <summary>Runs the SQL with the values as its parameters, in the order their names first appear.</summary>
+    Private Shared Function Query(ByVal Sql As String, ParamArray Values() As Object) As DataTable
+        Dim vNames = System.Text.RegularExpressions.Regex.Matches(Sql, "@\w+").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Value).Distinct.ToList
+        Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text, Values.Select(Function(v, i) New MySqlConnector.MySqlParameter(vNames(i), v)).ToList)
     End Function
 
-    Private Shared Function Scalar(ByVal Sql As String) As String
-        Dim vTable As DataTable = Query(Sql)
+    Private Shared Function Scalar(ByVal Sql As String, ParamArray Values() As Object) As String
+        Dim vTable As DataTable = Query(Sql, Values)
         If vTable.Rows.Count = 0 Then Return Nothing
         Return Convert.ToString(vTable.Rows(0)(0))
     End Function
