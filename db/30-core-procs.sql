@@ -429,6 +429,8 @@ END
 
 CREATE PROCEDURE spwm_DeleteCompanyParameters(IN intCmpSeq DECIMAL(18,0))
 BEGIN
+    DELETE FROM swm_RecMop WHERE fk_Cmp_seq = intCmpSeq;
+    DELETE FROM swm_RetMop WHERE fk_Cmp_seq = intCmpSeq;
     DELETE FROM swm_c_param WHERE fk_Cmp_Seq = intCmpSeq;
 END
 //

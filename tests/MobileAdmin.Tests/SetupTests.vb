@@ -76,12 +76,15 @@ Public Class SetupTests
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
             Assert.Equal("W01", Scalar("select fk_df_wa_code from swm_c_param where fk_Cmp_Seq = 2"))
 
+            ' Its payment methods go with its parameters.
+            Query("insert into swm_RecMop (fk_Cmp_seq, mp_name) values (@intCmpSeq, @strName); insert into swm_RetMop (fk_Cmp_seq, fk_mod_code) values (@intCmpSeq, @strMop)", 2, "Cash", "CASH")
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
         Finally
             vForm.Close()
         End Try
         Assert.Null(Scalar("select fk_Cmp_Seq from swm_c_param where fk_Cmp_Seq = 2"))
+        Assert.Equal("0", Scalar("select (select count(*) from swm_RecMop where fk_Cmp_seq = @intCmpSeq) + (select count(*) from swm_RetMop where fk_Cmp_seq = @intCmpSeq)", 2))
     End Sub
 
     <Fact>
