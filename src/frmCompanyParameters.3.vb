@@ -29,6 +29,7 @@ Partial Public Class frmCompanyParameters
             ' non-numeric key throws, lands in the Catch, and the move returns False.
             Dim ParSeq As Double = IIf(String.IsNullOrEmpty(SD.Util.MyUtil.GetStringValue(MyUtil.GetFormPKValue("0"))), 0, GetStringValue(MyUtil.GetFormPKValue("0")))
             If MyUtil.CurrentMyUtil.Fill(MoveStatus, ParSeq) Then
+                FillDualLists()
                 DualList1.SetSelectedItemKeys(MyUtil.GetCurrentRow()(pBLParam.par_ItemaUdfColumn.ColumnName).ToString)
                 DualList2.SetSelectedItemKeys(MyUtil.GetCurrentRow()(pBLParam.par_ItemaSdUdfColumn.ColumnName).ToString)
                 ' The counter-invoice controls show only when ExistsCounter reads exactly "1".

@@ -76,6 +76,11 @@ Public Class SetupTests
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
             Assert.Equal("W01", Scalar("select fk_df_wa_code from swm_c_param where fk_Cmp_Seq = 2"))
 
+            ' 02 has no item fields: stepped to from 01, its list shows none of 01's.
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.First)
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Next)
+            Assert.Empty(vForm.DualList1.lstSelected.Items)
+
             ' Its payment methods go with its parameters.
             Query("insert into swm_RecMop (fk_Cmp_seq, mp_name) values (@intCmpSeq, @strName); insert into swm_RetMop (fk_Cmp_seq, fk_mod_code) values (@intCmpSeq, @strMop)", 2, "Cash", "CASH")
             AnswerMessage("Yes")
