@@ -1,8 +1,9 @@
 ' Stand-in for the DevExpress WinForms rich text editor (DevExpress.XtraRichEdit.RichEditControl) and
 ' the wait form (DevExpress.XtraWaitForm: WaitForm, ProgressPanel). The editor is a WinForms
 ' RichTextBox: Text and RtfText are its own; HtmlText keeps the HTML it was given while the text is
-' not edited (shown as its text) and is written as simple paragraphs once the text changes. Its
-' "HtmlText" bindings get every change at once, as the data editors' do.
+' not edited (shown as its text) and is written as simple paragraphs once the text changes, in a
+' document whose head carries a Content-Type meta element, as an HTML export does. Its "HtmlText"
+' bindings get every change at once, as the data editors' do.
 
 Imports System.ComponentModel
 Imports System.Text.RegularExpressions
@@ -232,7 +233,7 @@ Namespace Global.DevExpress.XtraRichEdit
         Friend Shared Function TextToHtml(text As String) As String
             If String.IsNullOrEmpty(text) Then Return ""
             Dim paras = text.Replace(vbCrLf, vbLf).Split(ControlChars.Lf)
-            Return "<html><body>" & String.Join("", paras.Select(Function(p) "<p>" & Net.WebUtility.HtmlEncode(p) & "</p>")) & "</body></html>"
+            Return "<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""></head><body>" & String.Join("", paras.Select(Function(p) "<p>" & Net.WebUtility.HtmlEncode(p) & "</p>")) & "</body></html>"
         End Function
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)

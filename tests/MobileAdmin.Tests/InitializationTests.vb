@@ -35,6 +35,24 @@ Public Class InitializationTests
     End Sub
 
     <Fact>
+    Public Sub AboutUsEditedInTheRichTextEditorIsSavedWithTheMobileViewportTag()
+        Dim vForm As New frmAboutUs
+        vForm.Show()
+        Try
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
+            AnswerDialog("Rich Text Editor", Sub(vEditor)
+                                                 CType(vEditor, frmRichText).rchTxt.Text = "Open daily."
+                                                 vEditor.Close()
+                                             End Sub)
+            vForm.btnEditor.PerformClick()
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
+            Assert.Contains("<meta name=""viewport"" content=""width=device-width; initial-scale=1.0; maximum-scale=3.0;"" />", CStr(Query("select au_DescriptionHtml from swm_AboutUs where au_ID = 1").Rows(0)(0)))
+        Finally
+            vForm.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NewsItemIsMadeWithSubItemsEditedNotifiedAndDeleted()
         Dim vForm As New frmNewsEvents With {.NewsServices = BLNewsEvents.ScreenType.NewsEvents}
         vForm.Show()
