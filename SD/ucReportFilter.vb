@@ -856,8 +856,8 @@ Namespace SD
             Private WithEvents txtValue As TextBox
             Private WithEvents btnPick As Button
             Private WithEvents btnClear As Button
-            Private WithEvents dtFrom As DateTimePicker
-            Private WithEvents dtTill As DateTimePicker
+            Private WithEvents dtFrom As DevExpress.XtraEditors.DateEdit
+            Private WithEvents dtTill As DevExpress.XtraEditors.DateEdit
 
             Public Sub New(ByVal Owner As ucReportFilter, ByVal Key As String, ByVal Definition As SDReportUserControl)
                 pOwner = Owner
@@ -889,13 +889,12 @@ Namespace SD
                 End Select
             End Sub
 
-            Private Function NewDatePicker(ByVal Name As String) As DateTimePicker
-                Dim dt As New DateTimePicker With {.Name = Name, .Width = 130, .Enabled = Not pDef.IsDisabled}
-                If pDef.Format = SDReportFilterFormat.SimpleDate Then
-                    dt.Format = DateTimePickerFormat.Short
-                Else
-                    dt.Format = DateTimePickerFormat.Custom
-                    dt.CustomFormat = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " HH:mm"
+            ''' <summary>A date box that takes a typed date as well as one picked from its calendar.</summary>
+            Private Function NewDatePicker(ByVal Name As String) As DevExpress.XtraEditors.DateEdit
+                Dim dt As New DevExpress.XtraEditors.DateEdit With {.Name = Name, .Width = 130, .Enabled = Not pDef.IsDisabled}
+                If pDef.Format <> SDReportFilterFormat.SimpleDate Then
+                    dt.Properties.DisplayFormat.FormatString = Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " HH:mm"
+                    dt.Properties.EditFormat.FormatString = dt.Properties.DisplayFormat.FormatString
                     dt.Width = 160
                 End If
                 Return dt
@@ -909,8 +908,8 @@ Namespace SD
                 Dim vDefaults As List(Of Object) = If(pDef.DefaultValue, New List(Of Object))
                 Select Case pDef.TypeControl
                     Case SDReportFilterType.DateFromTill
-                        dtFrom.Value = If(vDefaults.Count > 0 AndAlso IsDate(vDefaults(0)), CDate(vDefaults(0)), pOwner.FromDate)
-                        dtTill.Value = If(vDefaults.Count > 1 AndAlso IsDate(vDefaults(1)), CDate(vDefaults(1)), pOwner.TillDate)
+                        dtFrom.DateTime = If(vDefaults.Count > 0 AndAlso IsDate(vDefaults(0)), CDate(vDefaults(0)), pOwner.FromDate)
+                        dtTill.DateTime = If(vDefaults.Count > 1 AndAlso IsDate(vDefaults(1)), CDate(vDefaults(1)), pOwner.TillDate)
                         StoreDates()
                     Case SDReportFilterType.ChoiceSelection
                         If vDefaults.Count = 0 Then Return
@@ -954,8 +953,8 @@ Namespace SD
             End Sub
 
             Private Sub StoreDates()
-                pOwner.SetFieldValue(pDef, 0, If(pDef.Format = SDReportFilterFormat.SimpleDate, dtFrom.Value.Date, dtFrom.Value))
-                pOwner.SetFieldValue(pDef, 1, If(pDef.Format = SDReportFilterFormat.SimpleDate, dtTill.Value.Date, dtTill.Value))
+                pOwner.SetFieldValue(pDef, 0, If(pDef.Format = SDReportFilterFormat.SimpleDate, dtFrom.DateTime.Date, dtFrom.DateTime))
+                pOwner.SetFieldValue(pDef, 1, If(pDef.Format = SDReportFilterFormat.SimpleDate, dtTill.DateTime.Date, dtTill.DateTime))
             End Sub
 
             Private Sub Pick(ByVal FilterText As String)
@@ -996,7 +995,7 @@ Namespace SD
                 If txtValue.Text.Trim = "" AndAlso pDisplay <> "" Then ClearValue()
             End Sub
 
-            Private Sub dtFrom_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dtFrom.ValueChanged, dtTill.ValueChanged
+            Private Sub dtFrom_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dtFrom.EditValueChanged, dtTill.EditValueChanged
                 StoreDates()
             End Sub
 

@@ -37,6 +37,26 @@ Public Class ReportsTests
             vForm.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SalesmanCheckInsFollowATypedFromDate()
+        Dim vForm As New frmrptSalesmanLocation
+        vForm.Show()
+        Try
+            Dim vFrom As Control = Find(Of Control)(vForm, "dtFromFromTillDate")
+            vFrom.Focus()
+            Dim vBox As TextBox = vFrom.Controls.OfType(Of TextBox).First
+            vBox.SelectAll()
+            vBox.SelectedText = Today.ToShortDateString
+            Find(Of Button)(vForm, "btnBrowse").PerformClick()
+            Dim vRows As DataTable = CType(Find(Of DevExpress.XtraGrid.GridControl)(vForm, "grdReport").DataSource, DataTable)
+            Assert.Contains(vRows.AsEnumerable, Function(r) CStr(r("sio_locationName")) = "Corner Shop, Saida")
+            ' Yesterday's check-ins fall before the typed date.
+            Assert.DoesNotContain(vRows.AsEnumerable, Function(r) CStr(r("sio_locationName")) = "Market One, Hamra")
+        Finally
+            vForm.Close()
+        End Try
+    End Sub
 #End Region
 
 #Region "R2 Uploaded images"
