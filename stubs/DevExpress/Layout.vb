@@ -1,8 +1,9 @@
 ' Stand-in for the DevExpress WinForms layout control (DevExpress.XtraLayout: LayoutControl,
 ' LayoutControlGroup, LayoutControlItem, EmptySpaceItem). Items are placed where the designer put
 ' them inside their group; a collapsed or hidden group gives its height to what lies below it, items
-' touching the right or bottom edge of their group take up the group's extra width and height, and a
-' group with a caption can be expanded and collapsed by its button.
+' touching the right or bottom edge of their group take up the group's extra width and height, a label
+' sized to its text that outgrows its item takes the room of the empty space before it, and a group
+' with a caption can be expanded and collapsed by its button.
 
 Imports System.ComponentModel
 Imports System.Xml.Linq
@@ -194,9 +195,19 @@ Namespace Global.DevExpress.XtraLayout
             End If
             If pControl IsNot Nothing Then
                 pControl.Visible = shown
+                ' A label sized to its text, wider than its item, takes the room of the empty space before it.
+                Dim grow = If(TypeOf pControl Is Label AndAlso pControl.AutoSize, Math.Min(pControl.PreferredSize.Width + 4 - r.Width, RoomBefore()), 0)
+                If grow > 0 Then r = New Rectangle(r.X - grow, r.Y, r.Width + grow, r.Height)
                 If shown Then pControl.Bounds = New Rectangle(r.X + 2, r.Y + 2, Math.Max(0, r.Width - 4), Math.Max(0, r.Height - 4))
             End If
         End Sub
+
+        ''' <summary>Width of the empty space item just before this one in its row (0 when there is none).</summary>
+        Private Function RoomBefore() As Integer
+            If ParentGroup Is Nothing Then Return 0
+            Dim e = ParentGroup.Items.OfType(Of EmptySpaceItem).FirstOrDefault(Function(i) i.Location.X + i.Width = Location.X AndAlso i.Location.Y = Location.Y)
+            Return If(e Is Nothing, 0, e.Width)
+        End Function
     End Class
 
     Public Class LayoutItemCollection

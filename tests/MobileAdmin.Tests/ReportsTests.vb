@@ -221,6 +221,7 @@ Public Class ReportsTests
         Try
             Find(Of ComboBox)(vForm.UcSearchFillter, "cboTransactionType").SelectedIndex = 1
             Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
+            Assert.False(vForm.lblTotal.Bounds.IntersectsWith(vForm.lblNbRows.Bounds))
             vForm.grvInquiry.Columns("Customer Name").GroupIndex = 0
             Assert.Equal({"Transaction #", "NetFl", "NetSl"}, vForm.grvInquiry.GroupSummary.Cast(Of DevExpress.XtraGrid.GridGroupSummaryItem).Select(Function(s) s.FieldName).ToArray)
 
