@@ -144,7 +144,7 @@ Public Class frmMenuSecurity
                 ' smod_secByProfileGrp equals the current user type's integer value. For example,
                 ' if that value is 1, a row with menu_id -3 and smod_secByProfileGrp 1 stays,
                 ' while one with 0 is dropped. Rows with menu_id 0 match neither branch.
-                Dim filteredModule() As DataRow = pBLModules.Select("menu_id > 0 Or (menu_id < 0 and smod_secByProfileGrp = " & CType(pUserTypeSec, Integer) & " )")
+                Dim filteredModule() As DataRow = pBLModules.Select("menu_id > 0 Or (menu_id < 0 and smod_secByProfileGrp = " & CType(pUserTypeSec, Integer) & " )", "mod_order, mod_id, smod_order")
 
                 Dim dtModule As New DataTable
                 ' CopyToDataTable throws on an empty array, so an empty filter result leaves

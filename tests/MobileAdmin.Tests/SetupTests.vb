@@ -211,6 +211,20 @@ Public Class SetupTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MenuSecurityKeepsTheModulesInTheirOrderOnEveryMove()
+        Dim vForm As New frmMenuSecurity With {.UserTypeSec = BLLoginNames.UserType.SQL}
+        vForm.Show()
+        Try
+            For i As Integer = 1 To 2
+                Assert.Equal("Calia|JobDor|ShelfDor", String.Join("|", vForm.lstRoleModule.Nodes(0).Nodes.Select(Function(n) n.GetValue("smod_name"))))
+                vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Next)
+            Next
+        Finally
+            vForm.Close()
+        End Try
+    End Sub
+
     Private Shared Sub ClickModule(ByVal Form As frmMenuSecurity, ByVal Name As String)
         Dim vTree As DevExpress.XtraTreeList.TreeList = Form.lstRoleModule
         vTree.FocusedNode = vTree.FindNodeByFieldValue("smod_name", Name)
