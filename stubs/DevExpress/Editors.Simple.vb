@@ -25,6 +25,15 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>A form (skins are not drawn; the form looks as WinForms draws it).</summary>
     Public Class XtraForm
         Inherits Form
+        Private pMinimized As Boolean
+
+        ''' <summary>Mono restores a minimized MDI child to bounds it already counts as its own, so its
+        ''' window kept the icon's size (Window → Restore All): the window is moved off them first.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If pMinimized AndAlso WindowState = FormWindowState.Normal Then MyBase.SetBoundsCore(x, y, width + 1, height, specified)
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+            pMinimized = IsMdiChild AndAlso WindowState = FormWindowState.Minimized
+        End Sub
 
         ''' <summary>Once shown, overlapping controls are stacked again in their Controls order:
         ''' Mono leaves a control whose window was made early under the ones added after it (Sync

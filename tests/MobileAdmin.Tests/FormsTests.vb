@@ -129,6 +129,25 @@ Public Class FormsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MinimizedScreensAreRestoredToTheirSize()
+        ' Window → Minimize All, Restore All in a shown MDI window (frmMain's start would log in).
+        Using vMain As New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1200, 800)}
+            vMain.Show()
+            For Each vScreen As Form In {New frmGeneralParameters, New frmVdraByMonth}
+                vScreen.MdiParent = vMain
+                vScreen.Show()
+            Next
+            Dim vSizes As Drawing.Size() = vMain.MdiChildren.Select(Function(f) f.Size).ToArray
+            For Each vState In {FormWindowState.Minimized, FormWindowState.Normal}
+                For Each vScreen As Form In vMain.MdiChildren
+                    vScreen.WindowState = vState
+                Next
+            Next
+            Assert.Equal(vSizes, vMain.MdiChildren.Select(Function(f) f.Size).ToArray)
+        End Using
+    End Sub
+
     ''' <summary>Text typed as the user does: into the field, all of it replaced, on to the next field.</summary>
     Private Shared Sub TypeInto(ByVal Editor As DevExpress.XtraEditors.TextEdit, ByVal Text As String, ByVal NextField As Control)
         Editor.Focus()
