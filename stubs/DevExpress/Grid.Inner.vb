@@ -680,7 +680,9 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             pView.RaiseGotFocus(e)
         End Sub
 
+        ''' <summary>Leaving the grid posts and closes its open editor before LostFocus.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
+            pView.CloseEditor()
             MyBase.OnLeave(e)
             pView.RaiseLostFocus(e)
         End Sub
