@@ -618,11 +618,20 @@ Namespace SD
         End Sub
 
         ''' <summary>
-        ''' Validates the focused editor and writes what the bound editors show into the row.
+        ''' Validates the focused editor and writes what the bound editors show into the row. Mono's
+        ''' Validate validates nothing, so the focused grid's open cell editor is posted here.
         ''' </summary>
         Private Sub PushEditorValues()
             If pOwner IsNot Nothing Then
                 pOwner.Validate()
+                Dim Focused As Control = pOwner.ActiveControl
+                Do While TypeOf Focused Is ContainerControl AndAlso CType(Focused, ContainerControl).ActiveControl IsNot Nothing
+                    Focused = CType(Focused, ContainerControl).ActiveControl
+                Loop
+                Do While Focused IsNot Nothing AndAlso Not TypeOf Focused Is GridControl
+                    Focused = Focused.Parent
+                Loop
+                If Focused IsNot Nothing AndAlso TypeOf CType(Focused, GridControl).FocusedView Is ColumnView Then CType(CType(Focused, GridControl).FocusedView, ColumnView).CloseEditor()
                 For Each Ctrl As Control In BoundControls(pOwner)
                     For Each Item As Binding In Ctrl.DataBindings
                         If Item.DataSource Is pBindingSource AndAlso Item.IsBinding Then Item.WriteValue()
