@@ -500,6 +500,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                 Dim b = be.ButtonAt(p)
                 If b IsNot Nothing AndAlso b.Enabled Then
                     be.PerformClick(b)
+                    ' A dialog the button showed leaves Mono's keyboard focus nowhere; it comes back
+                    ' to the grid, as Windows gives it back.
+                    Dim f = FindForm()
+                    If f IsNot Nothing AndAlso Not f.ContainsFocus AndAlso (f.ActiveControl Is Nothing OrElse Contains(f.ActiveControl)) _
+                       AndAlso (f.MdiParent Is Nothing OrElse f.MdiParent.ActiveMdiChild Is f) Then
+                        If pView.ActiveEditor IsNot Nothing Then pView.ActiveEditor.Focus() Else Focus()
+                    End If
                 ElseIf TypeOf be Is PopupBaseEdit AndAlso (be.Properties.TextEditStyle <> TextEditStyles.Standard OrElse TypeOf be Is LookUpEdit OrElse TypeOf be Is ImageComboBoxEdit) Then
                     DirectCast(be, PopupBaseEdit).ShowPopup()
                 End If
