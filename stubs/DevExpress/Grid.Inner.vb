@@ -49,6 +49,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
             RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
             DoubleBuffered = False
+            AddHandler HorizontalScrollBar.Scroll, AddressOf HorizontalScrollBar_Scroll
         End Sub
 
         Private ReadOnly Property Banded As BandedGridView
@@ -597,6 +598,23 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             MyBase.OnScroll(e)
             RepositionEditor()
             RaiseEvent ColumnsMoved(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>Mono scrolls sideways by whole columns, showing first the column that holds
+        ''' the scroll value taken as a pixel offset; as the value goes no further than the hidden
+        ''' width, a wide column kept the columns after it out of reach. The first column shown is
+        ''' the one that starts at or past the value, so scrolling to the end shows the last ones.</summary>
+        Private Sub HorizontalScrollBar_Scroll(sender As Object, e As ScrollEventArgs)
+            Dim scroll = GetType(DataGridView).GetMethod("OnHScrollBarScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If scroll Is Nothing OrElse e.NewValue <= 0 Then Return
+            Dim left = 0
+            For Each c As DataGridViewColumn In Columns
+                If left >= e.NewValue Then
+                    scroll.Invoke(Me, {sender, New ScrollEventArgs(e.Type, left)})
+                    Return
+                End If
+                left += c.Width
+            Next
         End Sub
 
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
