@@ -481,7 +481,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>A click on the focused cell: RowCellClick, then the editor opens and takes the
-        ''' click (a button is pressed, a check box toggled).</summary>
+        ''' click: its Click, then what lies under it (a button is pressed, a check box toggled).</summary>
         Private Sub CellClicked(e As MouseEventArgs, row As Integer, ci As Integer)
             Dim col = ShownColumn(ci)
             If col Is Nothing Then Return
@@ -491,6 +491,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim ed = pView.ShowEditorCore()
             If ed Is Nothing Then Return
             Dim p = ed.PointToClient(PointToScreen(e.Location))
+            ed.Properties.RaiseClick(ed, New MouseEventArgs(e.Button, 1, p.X, p.Y, 0))
             Dim chk = TryCast(ed, CheckEdit)
             If chk IsNot Nothing Then
                 chk.Toggle()
