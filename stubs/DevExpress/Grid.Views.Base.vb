@@ -555,10 +555,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Return v(visibleIndex)
         End Function
 
-        ''' <summary>The sorted columns in sort order (grouping columns first).</summary>
+        ''' <summary>The sorted columns in sort order (grouping columns first); a column taken out
+        ''' of the view (Columns.Clear) no longer sorts its rows.</summary>
         Public ReadOnly Property SortedColumns As List(Of GridColumn)
             Get
-                Return pColumns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).Concat(pSorted.Where(Function(c) c.GroupIndex < 0)).ToList()
+                Return pColumns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).Concat(pSorted.Where(Function(c) c.GroupIndex < 0 AndAlso pColumns.Contains(c))).ToList()
             End Get
         End Property
 
