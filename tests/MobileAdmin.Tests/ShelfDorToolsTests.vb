@@ -99,6 +99,10 @@ Public Class ShelfDorToolsTests
 
             vCounts.Rows(0)("compare") = False
             vCounts.Rows(1)("compare") = False
+            vCounts.Rows(4)("compare") = False
+            ' The last tick is still in its cell's editor when the button takes the focus.
+            ClickCell(vForm.BLGetShelfStockTrxGridView, 4, vForm.colcompare)
+            vForm.btnCompare.Focus()
             Dim vItems As String = ""
             AnswerDialog("Compare Shelf Stock Trx", Sub(vCompare)
                                                        Dim vGrid As DevExpress.XtraGrid.GridControl = CType(vCompare, frmCompareShelfStockTrx).BLCompareShelfStockTrxGridControl
@@ -127,7 +131,8 @@ Public Class ShelfDorToolsTests
             vForm.FormManagement.PerformNavigatorAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Contains("The record was not saved.", vForm.SdStatus1.ErrorList)
 
-            vMonths.Rows(0)("deleted") = True
+            ' The tick is still in its cell's editor when the Edit menu saves.
+            ClickCell(vForm.BLVdraByMonthGridView, 0, vForm.coldeleted)
             vForm.FormManagement.PerformNavigatorAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal("2024-2:1", Months(vMonths))
             Assert.Equal(0, CInt(Query("select count(*) from swm_Vdra where vdra_year = 2024 and vdra_month = 1").Rows(0)(0)))

@@ -68,6 +68,17 @@ Friend Module TestDatabase
                               End Sub)
     End Sub
 
+    ''' <summary>A left click on the part of a grid cell the grid shows, given to the grid as the
+    ''' mouse gives it (OnButton: at its right edge, on the cell editor's button).</summary>
+    Public Sub ClickCell(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView, ByVal RowHandle As Integer, ByVal Column As DevExpress.XtraGrid.Columns.GridColumn, Optional ByVal OnButton As Boolean = False)
+        Dim vInner As DataGridView = View.GridControl.Controls.OfType(Of DataGridView).First
+        Dim vCell As Drawing.Rectangle = Drawing.Rectangle.Intersect(vInner.GetCellDisplayRectangle(vInner.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is Column).Index, RowHandle, False), vInner.ClientRectangle)
+        Dim vClick As New MouseEventArgs(MouseButtons.Left, 1, If(OnButton, vCell.Right - 6, vCell.X + vCell.Width \ 2), vCell.Y + vCell.Height \ 2, 0)
+        For Each vName As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(vName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(vInner, {vClick})
+        Next
+    End Sub
+
     Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
