@@ -248,7 +248,9 @@ Public Class SetupTests
                                               vLayout.txtRptTitle.EditValue = "Invoice Cedar"
                                               vLayout.btnOk.PerformClick()
                                           End Sub)
-            Handler(vForm, "colAddbutton_ButtonClick")
+            ClickCell(vForm.GridView1, vForm.GridView1.FocusedRowHandle, vForm.colAdd, True)
+            ' After the dialog the keyboard focus is back in the grid, where Ctrl+S reaches the Save.
+            Assert.True(vForm.GridView1.GridControl.ContainsFocus)
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal("True", Scalar("select rptisspecial from swm_ReportLayout where rptcmpseq = 1 and rpttitle = 'Invoice Cedar'"))
             Assert.Single(CType(vForm.lstMenusStd.DataSource, DataTable).Select("mnu_name = 'Invoices'"))
@@ -320,6 +322,17 @@ Public Class SetupTests
             Dim vId As String = Scalar("select msh_id from swm_MenuShortcutsHeader where msh_name = 'Presales Shortcuts'")
             Assert.Equal(8, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = " & vId).Rows.Count)
             Assert.Equal("7", Scalar("select msd_order from swm_MenuShortcutsDetail where fk_msh_id = " & vId & " and fk_mnu_id = " & vLast))
+
+            ' A shortcut is removed with its Delete button: in the main window the screen is narrower
+            ' and the button lies past the grid's right edge until the grid is scrolled.
+            vForm.Width = 1190
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
+            Dim vBar As HScrollBar = vForm.BLMenuShortcutsDetailGridControl.Controls.OfType(Of DataGridView).First.Controls.OfType(Of HScrollBar).First
+            GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(vBar, {New ScrollEventArgs(ScrollEventType.SmallIncrement, vBar.Maximum - vBar.LargeChange + 1)})
+            AnswerMessage("Yes")
+            ClickCell(vForm.BLMenuShortcutsDetailGridView, 0, vForm.colDelete, True)
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
+            Assert.Equal(7, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = " & vId).Rows.Count)
 
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
