@@ -50,6 +50,9 @@ Public Class InitializationTests
             Assert.Equal("Tasting Day Beirut 1|Tasting Day Saida 2", SubItems(vId))
 
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
+            ' One click on a sub-item's send button sends it.
+            ClickCell(vForm.BlSubNewsEventsGridView, 0, vForm.colSendNotif, True)
+            Assert.Equal(1, CInt(Query("select count(*) from swm_NotificationsHistory where nh_Notification = 'Subnews - Tasting Day Beirut'").Rows(0)(0)))
             vForm.BlSubNewsEventsGridView.FocusedRowHandle = 1
             PressKey(vForm.grdSub, Keys.Control Or Keys.R)
             vForm.btnSendNotification.PerformClick()
