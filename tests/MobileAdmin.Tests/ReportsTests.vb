@@ -180,6 +180,11 @@ Public Class ReportsTests
         Dim vForm As frmRptUploadedImages = ShowUploadedImages()
         Try
             Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
+            ' A search run again after a sort lists its rows afresh; sorted again, the export keeps
+            ' the order the grid shows.
+            vForm.grvInquiry.Columns("Transaction #").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+            Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
+            vForm.grvInquiry.Columns("Transaction #").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
             AnswerDialog("Save As", Sub(vDialog)
                                         AllControls(vDialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = vFile
                                         AllControls(vDialog).OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
@@ -188,7 +193,7 @@ Public Class ReportsTests
             Dim vText As String = IO.File.ReadAllText(vFile)
             Assert.Contains("Uploaded Images", vText)
             Assert.Contains("Transaction Type: SalesNotes", vText)
-            Assert.Contains("Shelf space review", vText)
+            Assert.InRange(vText.IndexOf("Order follow-up"), 0, vText.IndexOf("Shelf space review"))
         Finally
             vForm.Close()
             IO.File.Delete(vFile)
