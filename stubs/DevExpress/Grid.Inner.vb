@@ -49,6 +49,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
             RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
             DoubleBuffered = False
+            AddHandler HorizontalScrollBar.Scroll, AddressOf HorizontalScrollBar_Scroll
         End Sub
 
         Private ReadOnly Property Banded As BandedGridView
@@ -480,7 +481,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>A click on the focused cell: RowCellClick, then the editor opens and takes the
-        ''' click (a button is pressed, a check box toggled).</summary>
+        ''' click: its Click, then what lies under it (a button is pressed, a check box toggled).</summary>
         Private Sub CellClicked(e As MouseEventArgs, row As Integer, ci As Integer)
             Dim col = ShownColumn(ci)
             If col Is Nothing Then Return
@@ -490,6 +491,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim ed = pView.ShowEditorCore()
             If ed Is Nothing Then Return
             Dim p = ed.PointToClient(PointToScreen(e.Location))
+            ed.Properties.RaiseClick(ed, New MouseEventArgs(e.Button, 1, p.X, p.Y, 0))
             Dim chk = TryCast(ed, CheckEdit)
             If chk IsNot Nothing Then
                 chk.Toggle()
@@ -500,6 +502,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
                 Dim b = be.ButtonAt(p)
                 If b IsNot Nothing AndAlso b.Enabled Then
                     be.PerformClick(b)
+                    ' A dialog the button showed leaves Mono's keyboard focus nowhere; it comes back
+                    ' to the grid, as Windows gives it back.
+                    Dim f = FindForm()
+                    If f IsNot Nothing AndAlso Not f.ContainsFocus AndAlso (f.ActiveControl Is Nothing OrElse Contains(f.ActiveControl)) _
+                       AndAlso (f.MdiParent Is Nothing OrElse f.MdiParent.ActiveMdiChild Is f) Then
+                        If pView.ActiveEditor IsNot Nothing Then pView.ActiveEditor.Focus() Else Focus()
+                    End If
                 ElseIf TypeOf be Is PopupBaseEdit AndAlso (be.Properties.TextEditStyle <> TextEditStyles.Standard OrElse TypeOf be Is LookUpEdit OrElse TypeOf be Is ImageComboBoxEdit) Then
                     DirectCast(be, PopupBaseEdit).ShowPopup()
                 End If
@@ -592,6 +601,23 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             RaiseEvent ColumnsMoved(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>Mono scrolls sideways by whole columns, showing first the column that holds
+        ''' the scroll value taken as a pixel offset; as the value goes no further than the hidden
+        ''' width, a wide column kept the columns after it out of reach. The first column shown is
+        ''' the one that starts at or past the value, so scrolling to the end shows the last ones.</summary>
+        Private Sub HorizontalScrollBar_Scroll(sender As Object, e As ScrollEventArgs)
+            Dim scroll = GetType(DataGridView).GetMethod("OnHScrollBarScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If scroll Is Nothing OrElse e.NewValue <= 0 Then Return
+            Dim left = 0
+            For Each c As DataGridViewColumn In Columns
+                If left >= e.NewValue Then
+                    scroll.Invoke(Me, {sender, New ScrollEventArgs(e.Type, left)})
+                    Return
+                End If
+                left += c.Width
+            Next
+        End Sub
+
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
             MyBase.OnSizeChanged(e)
             RepositionEditor()
@@ -680,7 +706,9 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             pView.RaiseGotFocus(e)
         End Sub
 
+        ''' <summary>Leaving the grid posts and closes its open editor before LostFocus.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
+            pView.CloseEditor()
             MyBase.OnLeave(e)
             pView.RaiseLostFocus(e)
         End Sub
