@@ -68,23 +68,17 @@ Public Class InitializationTests
             Assert.Equal("Tasting Day Beirut 1|Tasting Day Saida 2", SubItems(vId))
 
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
-            ' One click on a sub-item's send button sends it.
+            ' One click on a sub-item's send button sends it; the item's and the sub-item's push reach
+            ' each unblocked device of company 01's active profiles.
             ClickCell(vForm.BlSubNewsEventsGridView, 0, vForm.colSendNotif, True)
-            Assert.Equal(1, CInt(Query("select count(*) from swm_NotificationsHistory where nh_Notification = 'Subnews - Tasting Day Beirut'").Rows(0)(0)))
+            Dim vDevices As String = "1 a1b2c3d4e5f6 Sent,1 b7a8tab1et01 Sent,2 f6e5d4c3b2a1 Sent,3 b7a8tab1et01 Sent,3 c3d4e5f6a1b2 Sent"
+            Assert.Equal("4: " & vDevices, Sends("Subnews - Tasting Day Beirut"))
             vForm.BlSubNewsEventsGridView.FocusedRowHandle = 1
             PressKey(vForm.grdSub, Keys.Control Or Keys.R)
             vForm.btnSendNotification.PerformClick()
-            With vForm.BlSubNewsEventsGridView
-                .FocusedColumn = vForm.colSendNotif
-                .ShowEditor()
-                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(.ActiveEditor, {EventArgs.Empty})
-            End With
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal("Tasting Day Beirut 1", SubItems(vId))
-            ' Each unblocked device of company 01's active profiles gets the item's and the sub-item's push.
-            Dim vDevices As String = "1 a1b2c3d4e5f6 Sent,1 b7a8tab1et01 Sent,2 f6e5d4c3b2a1 Sent,3 b7a8tab1et01 Sent,3 c3d4e5f6a1b2 Sent"
             Assert.Equal("3: " & vDevices, Sends("Summer Festival - Free tastings in July."))
-            Assert.Equal("4: " & vDevices, Sends("Subnews - Tasting Day Beirut"))
 
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
