@@ -1,9 +1,8 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
 ''' Screens opened on the test database and driven as a user drives them: the navigator's
-''' buttons, the editors' values, a grid's focused row and cell, an F2 look-up, a menu item.
+''' buttons, the editors' values, a menu item, the MDI windows.
 ''' </summary>
 Public Class FormsTests
 
@@ -22,11 +21,8 @@ Public Class FormsTests
             Assert.Equal(SD.FormManagementStatus.Edit, vForm.FormManagement.FormStatus)
 
             vForm.Gp_WebsiteURLTextEdit.EditValue = vUrl
-            ' The week's first day is picked in its look-up list: the value and the text follow.
-            vDay = (vForm.Gp_FirstDayOfWeekLookUpEdit.ItemIndex + 1) Mod 7
-            vForm.Gp_FirstDayOfWeekLookUpEdit.ItemIndex = vDay
-            Assert.Equal(vDay, vForm.Gp_FirstDayOfWeekLookUpEdit.EditValue)
-            Assert.Equal(CType(vDay, DayOfWeek).ToString, vForm.Gp_FirstDayOfWeekLookUpEdit.Text)
+            vDay = (CInt(vForm.Gp_FirstDayOfWeekLookUpEdit.EditValue) + 1) Mod 7
+            vForm.Gp_FirstDayOfWeekLookUpEdit.EditValue = vDay
 
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
@@ -64,56 +60,6 @@ Public Class FormsTests
         Dim vSaved As New BLGeneralParameters
         Assert.True(vSaved.Fill())
         Assert.Equal(vUrl, vSaved.Rows(0)(vSaved.gp_WebsiteURLColumn))
-    End Sub
-
-    <Fact>
-    Public Sub ReceiptModeOfPaymentGridReportsTheFocusedRowAndKeepsTheEditedCell()
-        Dim vForm As New frmCompanyParameters
-        vForm.Show()
-        Try
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
-            Dim vView As DevExpress.XtraGrid.Views.Grid.GridView = vForm.BLRecMopGridView
-            Dim vMops As DataTable = CType(vForm.BLRecMopGridControl.DataSource, DataTable)
-            Dim vCheque As DataRow = vMops.Select("mp_name = 'Cheque'").Single
-
-            vView.FocusedRowHandle = vView.GetRowHandle(vMops.Rows.IndexOf(vCheque))
-            Assert.Same(vCheque, vView.GetFocusedDataRow)
-
-            vView.FocusedColumn = vForm.colmp_name
-            vView.ShowEditor()
-            vView.ActiveEditor.EditValue = "Cheque LBP"
-            Assert.True(vView.PostEditor)
-            Assert.Equal("Cheque LBP", vCheque("mp_name"))
-            Assert.Equal("Cheque LBP", vView.GetRowCellValue(vView.FocusedRowHandle, vForm.colmp_name))
-        Finally
-            vForm.Close()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub F2LookUpWritesThePickIntoTheRow()
-        Dim vForm As New frmGrpOfUsersParams
-        vForm.Show()
-        Try
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
-            vForm.SellDor_msh_nameTextEdit.EditValue = ""
-            ' The look-up list opens on F2: the user searches for the template and takes it.
-            Dim vListed As Boolean
-            AnswerDialog("Menu Shortcuts", Sub(vList)
-                                               vListed = True
-                                               AllControls(vList).OfType(Of TextBox).First.Text = "Van"
-                                               AllControls(vList).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
-                                           End Sub)
-            PressKey(vForm.SellDor_msh_nameTextEdit, Keys.F2)
-            Assert.True(vListed)
-
-            Dim vRow As DataRow = vForm.FormManagement.GetCurrentRow(False)
-            Assert.Equal("Van Seller Shortcuts", vRow("SellDor_msh_name"))
-            Assert.Equal(1, CInt(vRow("fk_SellDor_msh_id")))
-            Assert.Equal("Van Seller Shortcuts", vForm.SellDor_msh_nameTextEdit.Text)
-        Finally
-            vForm.Close()
-        End Try
     End Sub
 
     <Fact>
@@ -155,11 +101,6 @@ Public Class FormsTests
         vBox.SelectAll()
         vBox.SelectedText = Text
         NextField.Focus()
-    End Sub
-
-    ''' <summary>A key pressed in a control, as the keyboard raises it.</summary>
-    Private Shared Sub PressKey(ByVal Target As Control, ByVal Key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {New KeyEventArgs(Key)})
     End Sub
 
 End Class

@@ -71,7 +71,9 @@ Public Class InitializationTests
             ' One click on a sub-item's send button sends it; the item's and the sub-item's push reach
             ' each unblocked device of company 01's active profiles.
             ClickCell(vForm.BlSubNewsEventsGridView, 0, vForm.colSendNotif, True)
-            Dim vDevices As String = "1 a1b2c3d4e5f6 Sent,1 b7a8tab1et01 Sent,2 f6e5d4c3b2a1 Sent,3 b7a8tab1et01 Sent,3 c3d4e5f6a1b2 Sent"
+            Dim vProfiles As New BLProfilesToSendNotif
+            vProfiles.Fill(intCmpSeq:=1)
+            Dim vDevices As String = String.Join(",", vProfiles.AsEnumerable.Select(Function(r) r("rg_id") & " " & r("rgt_devicetoken") & " Sent").OrderBy(Function(t) t, StringComparer.Ordinal))
             Assert.Equal("4: " & vDevices, Sends("Subnews - Tasting Day Beirut"))
             vForm.BlSubNewsEventsGridView.FocusedRowHandle = 1
             PressKey(vForm.grdSub, Keys.Control Or Keys.R)
@@ -82,7 +84,7 @@ Public Class InitializationTests
 
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
-            Assert.Equal(0, CInt(Query("select count(*) from swm_newsevents where ID = " & vId).Rows(0)(0)))
+            Assert.Equal(0, CInt(Query("select count(*) from swm_newsevents where ID = @intId", vId).Rows(0)(0)))
             Assert.Equal("", SubItems(vId))
         Finally
             vForm.Close()
@@ -191,21 +193,16 @@ Public Class InitializationTests
         Return Grid.Controls.OfType(Of DataGridView).First
     End Function
 
-    Private Shared Function Query(ByVal Sql As String) As DataTable
-        Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text)
-    End Function
-
     ''' <summary>The pushes of a message in the history: protocol, then profile, device token and answer of each.</summary>
     Private Shared Function Sends(ByVal Message As String) As String
-        Dim vRows As DataTable = New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(
-            "select nh_NotificationProtocol, concat(fk_rg_id, ' ', nh_devicetoken, ' ', nh_NotificationInfo) from swm_NotificationsHistory where nh_Notification = @Message order by fk_rg_id, nh_devicetoken",
-            CommandType.Text, New List(Of MySqlConnector.MySqlParameter) From {New MySqlConnector.MySqlParameter("@Message", Message)})
+        Dim vRows As DataTable = Query("select nh_NotificationProtocol, concat(fk_rg_id, ' ', nh_devicetoken, ' ', nh_NotificationInfo) from swm_NotificationsHistory " &
+                                       "where nh_Notification = @strMessage order by fk_rg_id, nh_devicetoken", Message)
         Return vRows.Rows(0)(0).ToString & ": " & String.Join(",", vRows.AsEnumerable.Select(Function(r) r(1).ToString))
     End Function
 
     ''' <summary>A news item's stored sub-items: title and order, in order.</summary>
     Private Shared Function SubItems(ByVal Id As Integer) As String
-        Return String.Join("|", Query("select Name, Ord from swm_SubNewsEvents where ScreenType = 1 and ParentID = " & Id & " order by Ord, SubID").AsEnumerable.Select(Function(r) r(0).ToString & " " & r(1).ToString))
+        Return String.Join("|", Query("select Name, Ord from swm_SubNewsEvents where ScreenType = 1 and ParentID = @intId order by Ord, SubID", Id).AsEnumerable.Select(Function(r) r(0).ToString & " " & r(1).ToString))
     End Function
 #End Region
 

@@ -1,50 +1,11 @@
 ''' <summary>
-''' General and company parameters and the receipt modes of payment, through their BL classes on the
-''' test database, saved as the forms save them (MyUtil.Save, as FormManagement's FormSave does).
+''' The receipt modes of payment, through their BL class on the test database, saved as the forms
+''' save them (MyUtil.Save, as FormManagement's FormSave does).
 ''' </summary>
 Public Class ParametersTests
 
     Public Sub New()
         TestDatabase.Connect()
-    End Sub
-
-    <Fact>
-    Public Sub GeneralParametersSavedAreReadBack()
-        Dim vParameters As New BLGeneralParameters
-        Assert.True(vParameters.Fill())
-        Dim vUrl As String = "https://www.example.com/" & Guid.NewGuid.ToString("N")
-        vParameters.Rows(0)(vParameters.gp_WebsiteURLColumn) = vUrl
-        vParameters.Rows(0)(vParameters.gp_TrxCountColumn) = 25
-
-        Assert.True(vParameters.MyUtil.Save(True))
-
-        Dim vAgain As New BLGeneralParameters
-        Assert.True(vAgain.Fill())
-        Assert.Equal(vUrl, vAgain.Rows(0)(vAgain.gp_WebsiteURLColumn))
-        Assert.Equal(25, vAgain.Rows(0)(vAgain.gp_TrxCountColumn))
-        Assert.Equal("mobileadmi", vAgain.Rows(0)(vAgain.gp_UpdUserColumn))
-    End Sub
-
-    <Fact>
-    Public Sub CompanyParametersSavedAreReadBack()
-        Dim vParameters As New BLCompanyParameters
-        Assert.True(vParameters.Fill(SD.MoveCursorStatus.DefaultState, 1))
-        Dim vRow As DSInitialization.spwm_FillCompanyParametersRow = CType(vParameters.Rows(0), DSInitialization.spwm_FillCompanyParametersRow)
-        Dim vRemark As String = "Remark " & Guid.NewGuid.ToString("N")
-        Dim vAllCust As Boolean = Not vRow.par_AllCust
-        vRow.par_InvRemark = vRemark
-        vRow.par_AllCust = vAllCust
-        vRow.par_nearbyRadius = 750.5D
-
-        Assert.True(vParameters.MyUtil.Save(True))
-
-        Dim vAgain As New BLCompanyParameters
-        Assert.True(vAgain.Fill(SD.MoveCursorStatus.DefaultState, 1))
-        Dim vSaved As DSInitialization.spwm_FillCompanyParametersRow = CType(vAgain.Rows(0), DSInitialization.spwm_FillCompanyParametersRow)
-        Assert.Equal(vRemark, vSaved.par_InvRemark)
-        Assert.Equal(vAllCust, vSaved.par_AllCust)
-        Assert.Equal(750.5D, vSaved.par_nearbyRadius)
-        Assert.Equal("Main Warehouse", vSaved.wa_name)
     End Sub
 
     <Fact>

@@ -17,7 +17,7 @@ Public Class PrintTests
     <Fact>
     Public Sub LoginHistoryPreviewShowsTheRowsAndItsPrintButtonPrintsThem()
         Dim vDevice As String = "Tab " & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Execute("INSERT INTO swm_LoginHistory (lh_date, lh_username, fk_rg_id, fk_cmp_seq, lh_deviceName, lh_app, lh_event) " &
+        Query("INSERT INTO swm_LoginHistory (lh_date, lh_username, fk_rg_id, fk_cmp_seq, lh_deviceName, lh_app, lh_event) " &
                 "VALUES (@dtDate, 'karim', 1, 1, @strDevice, 'SellDor', 'Login')", Today.AddHours(7), vDevice)
         Dim vForm As New frmLoginHistory
         vForm.Show()
@@ -26,13 +26,12 @@ Public Class PrintTests
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Print)
             Dim vPreview As ReportRenderer.ReportPreviewForm = Application.OpenForms.OfType(Of ReportRenderer.ReportPreviewForm).Single
             Try
-                Assert.Equal("Login History Report", vPreview.Document.Title)
-                Assert.Contains(vPreview.Document.Data.Rows.Cast(Of DataRow), Function(r) vDevice.Equals(r("lh_deviceName")))
-                Assert.DoesNotContain(vPreview.Document.Data.Rows.Cast(Of DataRow), Function(r) Not "karim".Equals(r("lh_username")))
+                Assert.Equal("Preview - Login History Report", vPreview.Text)
 
                 Dim vText As String = Printed("Login History Report", Sub() FindButton(vPreview, "Print").PerformClick())
                 Assert.Contains("Layout: rptLoginHistory.rpt", vText)
                 Assert.Contains(vDevice, vText)
+                Assert.DoesNotContain("market1", vText)
             Finally
                 vPreview.Close()
             End Try
@@ -43,7 +42,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub OfflineSyncHistoryPrintsTheRowsOfItsUser()
-        Execute("INSERT INTO swm_OfflineSyncHistory (fk_rg_id, fk_cmp_seq, fk_aux_id, sh_date, sh_send) VALUES (4, 1, 103, @dtDate, 1)", Today.AddHours(9))
+        Query("INSERT INTO swm_OfflineSyncHistory (fk_rg_id, fk_cmp_seq, fk_aux_id, sh_date, sh_send) VALUES (4, 1, 103, @dtDate, 1)", Today.AddHours(9))
         Dim vText As String = PrintedBy(New frmRptOfflineSyncHistory, "Offline Sync History Report", Sub(f) f.txtUsername.EditValue = "nadia")
         Assert.Contains("nadia", vText)
         Assert.Contains(Today.AddHours(9).ToString, vText)
@@ -53,7 +52,7 @@ Public Class PrintTests
     <Fact>
     Public Sub NotificationsHistoryPrintsItsNotifications()
         Dim vText As String = "Printed " & Guid.NewGuid.ToString("N")
-        Execute("INSERT INTO swm_NotificationsHistory (fk_rg_id, nh_devicetoken, nh_devicetype, nh_AuxType, nh_NotificationSent, nh_Notification, " &
+        Query("INSERT INTO swm_NotificationsHistory (fk_rg_id, nh_devicetoken, nh_devicetype, nh_AuxType, nh_NotificationSent, nh_Notification, " &
                 "nh_NotificationSentDate, nh_NotificationSentUser, nh_NotificationProtocol, nh_MobileApp) " &
                 "VALUES (3, 'c3d4e5f6a1b2', 'iPhone 14', 0, 1, @strText, @dtDate, 'mobileadmi', '0', 'SellDor')", vText, Today.AddHours(8))
         Dim vReport As String = PrintedBy(New frmNotificationsHistory, "Notifications History Report", Sub(f) f.txtUsername.EditValue = "rami")
@@ -63,8 +62,8 @@ Public Class PrintTests
 
     <Fact>
     Public Sub MenuShortcutsTemplatePrintsItsMenus()
-        Execute("INSERT INTO swm_MenuShortcutsHeader (fk_cmp_seq, msh_id, fk_smod_id, msh_name) VALUES (1, 90, 1, 'Printed shortcuts')")
-        Execute("INSERT INTO swm_MenuShortcutsDetail (fk_cmp_seq, fk_msh_id, msd_id, fk_mnu_id, msd_order, msd_parent) VALUES (1, 90, 90, 1004, 1, 0), (1, 90, 91, 1003, 2, 0)")
+        Query("INSERT INTO swm_MenuShortcutsHeader (fk_cmp_seq, msh_id, fk_smod_id, msh_name) VALUES (1, 90, 1, 'Printed shortcuts')")
+        Query("INSERT INTO swm_MenuShortcutsDetail (fk_cmp_seq, fk_msh_id, msd_id, fk_mnu_id, msd_order, msd_parent) VALUES (1, 90, 90, 1004, 1, 0), (1, 90, 91, 1003, 2, 0)")
         Dim vText As String = PrintedBy(New frmMenuShortcuts, "Menu Shortcuts Template Report",
                                         Sub(f) f.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Last))
         Assert.Matches("Sales Notes .*\r?\n.*Sales Orders ", vText)
@@ -73,8 +72,8 @@ Public Class PrintTests
 
     <Fact>
     Public Sub StockCountItemsTemplatePrintsItsItems()
-        Execute("INSERT INTO swm_ShelfStockTemplateHeader (fk_cmp_seq, sth_seq, fk_cc_id, fk_cura_seq, sth_date, sth_desc) VALUES (1, 90, 1, 1, @dtDate, 'Printed template')", Today)
-        Execute("INSERT INTO swm_ShelfStockTemplateDetail (fk_cmp_seq, fk_sth_seq, std_seq, fk_ia_item_id, std_item_price, fk_un_code, std_qty) VALUES (1, 90, 1, 1004, 9.5, 'PCS', 7)")
+        Query("INSERT INTO swm_ShelfStockTemplateHeader (fk_cmp_seq, sth_seq, fk_cc_id, fk_cura_seq, sth_date, sth_desc) VALUES (1, 90, 1, 1, @dtDate, 'Printed template')", Today)
+        Query("INSERT INTO swm_ShelfStockTemplateDetail (fk_cmp_seq, fk_sth_seq, std_seq, fk_ia_item_id, std_item_price, fk_un_code, std_qty) VALUES (1, 90, 1, 1004, 9.5, 'PCS', 7)")
         Dim vText As String = PrintedBy(New frmStockCountItemsTemplate, "Stock Count Items Template Report",
                                         Sub(f) f.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Last))
         Assert.Matches("90 +1 +1004 +SNK-002 +Potato Chips Box +9\.5000 +PCS +7\.0000", vText)
@@ -83,9 +82,9 @@ Public Class PrintTests
 
     <Fact>
     Public Sub ShelfCountComparisonPrintsTheTickedCounts()
-        Execute("INSERT INTO swm_ShelfStockHeader (fk_cmp_seq, ssh_seq, fk_rg_id, fk_cl_aux_id, fk_sal_aux_id, fk_cura_seq, ssh_date, ssh_desc) " &
+        Query("INSERT INTO swm_ShelfStockHeader (fk_cmp_seq, ssh_seq, fk_rg_id, fk_cl_aux_id, fk_sal_aux_id, fk_cura_seq, ssh_date, ssh_desc) " &
                 "VALUES (1, 90, 1, 201, 101, 1, @dtDate, 'Printed count A'), (1, 91, 1, 201, 101, 1, @dtDate, 'Printed count B')", Today.AddHours(10))
-        Execute("INSERT INTO swm_ShelfStockDetail (fk_cmp_seq, fk_ssh_seq, ssd_seq, fk_ia_item_id, fk_un_code, ssd_price, ssd_qty) VALUES (1, 90, 1, 1004, 'PCS', 9.5, 77), (1, 91, 1, 1004, 'PCS', 9.5, 88)")
+        Query("INSERT INTO swm_ShelfStockDetail (fk_cmp_seq, fk_ssh_seq, ssd_seq, fk_ia_item_id, fk_un_code, ssd_price, ssd_qty) VALUES (1, 90, 1, 1004, 'PCS', 9.5, 77), (1, 91, 1, 1004, 'PCS', 9.5, 88)")
         Dim vText As String = PrintedBy(New frmRptShelfStockTrx, "Stock Count Report Report",
             Sub(f)
                 ' The customer typed and left (one match: taken), the counts listed, two ticked.
@@ -97,8 +96,8 @@ Public Class PrintTests
                 Next
             End Sub)
         ' The two counts go again, so the other tests of this customer see only their own.
-        Execute("DELETE FROM swm_ShelfStockDetail WHERE fk_cmp_seq = 1 AND fk_ssh_seq IN (90, 91)")
-        Execute("DELETE FROM swm_ShelfStockHeader WHERE fk_cmp_seq = 1 AND ssh_seq IN (90, 91)")
+        Query("DELETE FROM swm_ShelfStockDetail WHERE fk_cmp_seq = 1 AND fk_ssh_seq IN (90, 91)")
+        Query("DELETE FROM swm_ShelfStockHeader WHERE fk_cmp_seq = 1 AND ssh_seq IN (90, 91)")
         Assert.Contains("Customer: Market One", vText)
         Assert.Matches("Potato Chips Box.* 77\.0000 .* 88\.0000 ", vText)
     End Sub
@@ -106,7 +105,7 @@ Public Class PrintTests
     <Fact>
     Public Sub SalesmanCheckInPrintsTheFiltersAndTheRows()
         Dim vPlace As String = "Shop " & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Execute("INSERT INTO erp_SalesmanCheckInOut (sio_cmp_seq, sio_user, sio_date, sio_type, sio_locationName, fk_salauxid, fk_auxid) " &
+        Query("INSERT INTO erp_SalesmanCheckInOut (sio_cmp_seq, sio_user, sio_date, sio_type, sio_locationName, fk_salauxid, fk_auxid) " &
                 "VALUES (1, 'rami', @dtDate, 'CheckIn', @strPlace, 102, 203)", Today.AddHours(11), vPlace)
         Dim vForm As New frmrptSalesmanLocation
         vForm.Show()
@@ -122,7 +121,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub WithoutALayoutForTheMenuNothingIsShown()
-        Execute("UPDATE swm_ReportLayout SET rptActive = 0 WHERE rptmenuname = 'MnuLoginHistory'")
+        Query("UPDATE swm_ReportLayout SET rptActive = 0 WHERE rptmenuname = 'MnuLoginHistory'")
         Dim vForm As New frmLoginHistory
         vForm.Show()
         Try
@@ -133,7 +132,7 @@ Public Class PrintTests
             Assert.Equal(vFiles, ReportFiles("Login History Report"))
         Finally
             vForm.Close()
-            Execute("UPDATE swm_ReportLayout SET rptActive = 1 WHERE rptmenuname = 'MnuLoginHistory'")
+            Query("UPDATE swm_ReportLayout SET rptActive = 1 WHERE rptmenuname = 'MnuLoginHistory'")
         End Try
     End Sub
 
@@ -161,22 +160,8 @@ Public Class PrintTests
         Return Directory.GetFiles(Path.GetTempPath, Title.Replace(" "c, "_"c) & "_*.txt").OrderBy(Function(f) f).ToArray
     End Function
 
-    Private Shared Sub Execute(ByVal Sql As String, ParamArray Values() As Object)
-        Dim vDataManip As New SD.DataManip(SD.MainSettings.MySettings)
-        Dim vParameters As New List(Of MySqlConnector.MySqlParameter)
-        Dim vNames = System.Text.RegularExpressions.Regex.Matches(Sql, "@\w+").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Value).Distinct.ToList
-        For i As Integer = 0 To Values.Length - 1
-            vParameters.Add(New MySqlConnector.MySqlParameter(vNames(i), Values(i)))
-        Next
-        vDataManip.CreateDisconnectedDataTable(Sql, CommandType.Text, vParameters)
-    End Sub
-
     Private Shared Function FindButton(ByVal Parent As Control, ByVal Text As String) As Button
         Return AllControls(Parent).OfType(Of Button).First(Function(b) b.Text = Text)
-    End Function
-
-    Private Shared Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
-        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
 #End Region

@@ -66,7 +66,7 @@ Public Class ReportsTests
         Try
             Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
             Dim vNotes As DataTable = CType(vForm.grdInquiry.DataSource, DataTable)
-            vForm.grvInquiry.FocusedRowHandle = vForm.grvInquiry.GetRowHandle(vNotes.Rows.IndexOf(vNotes.Select("Id = 3").Single))
+            vForm.grvInquiry.FocusedRowHandle = FindRow(vForm.grvInquiry, "Id", "3")
 
             Dim vImages As Integer = -1
             Dim vPlayed As String = IO.Path.Combine(IO.Path.GetTempPath(), "WMPLib-played.txt")

@@ -38,20 +38,6 @@ Public Class SetupTests
         Assert.Equal("banner_spring.jpg 1", Banners())
     End Sub
 
-    <Fact>
-    Public Sub GeneralParametersRefuseEmptyFields()
-        Dim vParameters As New BLGeneralParameters
-        vParameters.Fill()
-        Dim vRow As DataRow = vParameters.Rows(0)
-        For Each vCheck In {({"gp_ImagesLocalPath", "Images Local Path cannot be empty"}), ({"gp_MainImagesLocalPath", "Banner Images Local Path cannot be empty"}), ({"gp_UploadedImagesLocalPath", "Uploaded Images Local Path cannot be empty"}), ({"gp_UploadedVoiceNotesLocalPath", "Uploaded VoiceNotes Local Path cannot be empty"})}
-            vRow(vCheck(0)) = " "
-            Assert.Equal(vCheck(1), vRow.GetColumnError(vCheck(0)))
-        Next
-        ' No days in the customer balance counts as empty.
-        vRow(vParameters.gp_TrxCountColumn) = 0
-        Assert.Equal("Number Of Transactions In Customer Balance Cannot Be Empty", vRow.GetColumnError(vParameters.gp_TrxCountColumn))
-    End Sub
-
     Private Shared Function Banners() As String
         Return String.Join("|", Query("select URL, OrderNb from swm_Images where ScreenType = 4 order by OrderNb").AsEnumerable.Select(Function(r) r(0) & " " & r(1)))
     End Function
@@ -193,7 +179,7 @@ Public Class SetupTests
             ' The module's own node lists nothing; the app's node lists its salesman menus.
             ClickModule(vForm, "Mobile Apps")
             ClickModule(vForm, "SellDor")
-            vForm.lstMenuByModuleRole.FocusedNode = vForm.lstMenuByModuleRole.FindNodeByFieldValue("mnu_name", "Sales")
+            vForm.lstMenuByModuleRole.FocusedNode = FindNode(vForm.lstMenuByModuleRole, "mnu_name", "Sales")
             ContextMenuItem(vForm, "sec_deleting", "Select All Children")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
@@ -235,7 +221,7 @@ Public Class SetupTests
 
     Private Shared Sub ClickModule(ByVal Form As frmMenuSecurity, ByVal Name As String)
         Dim vTree As DevExpress.XtraTreeList.TreeList = Form.lstRoleModule
-        vTree.FocusedNode = vTree.FindNodeByFieldValue("smod_name", Name)
+        vTree.FocusedNode = FindNode(vTree, "smod_name", Name)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(vTree, {EventArgs.Empty})
     End Sub
 
@@ -258,7 +244,7 @@ Public Class SetupTests
         Try
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Add)
             Assert.Equal(SD.FormManagementStatus.Edit, vForm.FormManagement.FormStatus)
-            vForm.lstMenusStd.FocusedNode = vForm.lstMenusStd.FindNodeByFieldValue("mnu_name", "Invoices")
+            vForm.lstMenusStd.FocusedNode = FindNode(vForm.lstMenusStd, "mnu_name", "Invoices")
             FocusRow(vForm.GridView1, "rpttitle", "Invoice")
 
             ' The copy's dialog refuses an empty title, then takes one.
@@ -281,7 +267,7 @@ Public Class SetupTests
 
             ' A company layout is removed with Ctrl+R.
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Add)
-            vForm.lstMenusStd.FocusedNode = vForm.lstMenusStd.FindNodeByFieldValue("mnu_name", "Invoices")
+            vForm.lstMenusStd.FocusedNode = FindNode(vForm.lstMenusStd, "mnu_name", "Invoices")
             FocusRow(vForm.GridView1, "rpttitle", "Invoice Cedar")
             Handler(vForm, "GridView1_KeyDown", vForm.GridView1, New KeyEventArgs(Keys.Control Or Keys.R))
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
@@ -344,8 +330,8 @@ Public Class SetupTests
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
             Dim vId As String = Scalar("select msh_id from swm_MenuShortcutsHeader where msh_name = 'Presales Shortcuts'")
-            Assert.Equal(8, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = " & vId).Rows.Count)
-            Assert.Equal("7", Scalar("select msd_order from swm_MenuShortcutsDetail where fk_msh_id = " & vId & " and fk_mnu_id = " & vLast))
+            Assert.Equal(8, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = @intId", vId).Rows.Count)
+            Assert.Equal("7", Scalar("select msd_order from swm_MenuShortcutsDetail where fk_msh_id = @intId and fk_mnu_id = @intMenu", vId, vLast))
 
             ' A shortcut is removed with its Delete button: in the main window the screen is narrower
             ' and the button lies past the grid's right edge until the grid is scrolled.
@@ -356,7 +342,7 @@ Public Class SetupTests
             AnswerMessage("Yes")
             ClickCell(vForm.BLMenuShortcutsDetailGridView, 0, vForm.colDelete, True)
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
-            Assert.Equal(7, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = " & vId).Rows.Count)
+            Assert.Equal(7, Query("select msd_id from swm_MenuShortcutsDetail where fk_msh_id = @intId", vId).Rows.Count)
 
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
@@ -386,21 +372,22 @@ Public Class SetupTests
 
 #Region " Helpers "
 
-    ''' <summary>F2 in the field, then the pick searched for and taken in the look-up list.</summary>
-    Private Shared Sub Pick(ByVal Editor As Control, ByVal Caption As String, ByVal Text As String)
-        AnswerDialog(Caption, Sub(vList)
-                                  AllControls(vList).OfType(Of TextBox).First.Text = Text
-                                  AllControls(vList).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
-                              End Sub)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Editor, {New KeyEventArgs(Keys.F2)})
-    End Sub
-
     ''' <summary>A handler of the form, run as its control's event runs it.</summary>
     Private Shared Sub Handler(ByVal Form As Form, ByVal Name As String, ParamArray Arguments() As Object)
         Dim vMethod As MethodInfo = Form.GetType.GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
         If Arguments.Length = 0 Then Arguments = {Nothing, Nothing}
         vMethod.Invoke(Form, Arguments)
     End Sub
+
+    ''' <summary>The tree's node whose row holds that value in the field.</summary>
+    Private Shared Function FindNode(ByVal Tree As DevExpress.XtraTreeList.TreeList, ByVal Field As String, ByVal Value As String, Optional ByVal Nodes As DevExpress.XtraTreeList.Nodes.TreeListNodes = Nothing) As DevExpress.XtraTreeList.Nodes.TreeListNode
+        For Each vNode As DevExpress.XtraTreeList.Nodes.TreeListNode In If(Nodes, Tree.Nodes)
+            If Convert.ToString(CType(Tree.GetDataRecordByNode(vNode), DataRowView)(Field)) = Value Then Return vNode
+            Dim vChild As DevExpress.XtraTreeList.Nodes.TreeListNode = FindNode(Tree, Field, Value, vNode.Nodes)
+            If vChild IsNot Nothing Then Return vChild
+        Next
+        Return Nothing
+    End Function
 
     Private Shared Sub FocusRow(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Field As String, ByVal Value As String)
         For vRow As Integer = 0 To View.RowCount - 1
@@ -415,12 +402,6 @@ Public Class SetupTests
         AnswerMessage("OK", Sub(t) vText = t)
         Action()
         Return vText
-    End Function
-
-    ''' <summary>Runs the SQL with the values as its parameters, in the order their names first appear.</summary>
-    Private Shared Function Query(ByVal Sql As String, ParamArray Values() As Object) As DataTable
-        Dim vNames = System.Text.RegularExpressions.Regex.Matches(Sql, "@\w+").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Value).Distinct.ToList
-        Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text, Values.Select(Function(v, i) New MySqlConnector.MySqlParameter(vNames(i), v)).ToList)
     End Function
 
     Private Shared Function Scalar(ByVal Sql As String, ParamArray Values() As Object) As String

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -36,7 +35,7 @@ Public Class ShelfDorToolsTests
             AnswerMessage("Yes")
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Delete)
             Assert.Equal("", Lines(vSeq))
-            Assert.Equal(0, CInt(Query("select count(*) from swm_ShelfStockTemplateHeader where sth_seq = " & vSeq).Rows(0)(0)))
+            Assert.Equal(0, CInt(Query("select count(*) from swm_ShelfStockTemplateHeader where sth_seq = @intSeq", vSeq).Rows(0)(0)))
         Finally
             vForm.Close()
         End Try
@@ -174,22 +173,9 @@ Public Class ShelfDorToolsTests
     End Sub
 
 #Region " Helpers "
-    ''' <summary>F2 in the field, then the pick searched for and taken in the look-up list.</summary>
-    Private Shared Sub Pick(ByVal Editor As Control, ByVal Caption As String, ByVal Text As String)
-        AnswerDialog(Caption, Sub(vList)
-                                  AllControls(vList).OfType(Of TextBox).First.Text = Text
-                                  AllControls(vList).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
-                              End Sub)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Editor, {New KeyEventArgs(Keys.F2)})
-    End Sub
-
-    Private Shared Function Query(ByVal Sql As String) As DataTable
-        Return New SD.DataManip(TestDatabase.Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text)
-    End Function
-
     ''' <summary>A template's stored lines: item, price and quantity, in line order.</summary>
     Private Shared Function Lines(ByVal Seq As Integer) As String
-        Return String.Join("|", Query("select fk_ia_item_id, std_item_price, std_qty from swm_ShelfStockTemplateDetail where fk_sth_seq = " & Seq & " order by std_seq").AsEnumerable.Select(Function(r) r(0).ToString & " " & r(1).ToString & " " & r(2).ToString))
+        Return String.Join("|", Query("select fk_ia_item_id, std_item_price, std_qty from swm_ShelfStockTemplateDetail where fk_sth_seq = @intSeq order by std_seq", Seq).AsEnumerable.Select(Function(r) r(0).ToString & " " & r(1).ToString & " " & r(2).ToString))
     End Function
 
     Private Shared Function Months(ByVal Table As DataTable) As String

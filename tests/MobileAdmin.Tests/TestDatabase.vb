@@ -79,6 +79,22 @@ Friend Module TestDatabase
         Next
     End Sub
 
+    ''' <summary>F2 in the field, then the pick searched for and taken in the look-up list.</summary>
+    Public Sub Pick(ByVal Editor As Control, ByVal Caption As String, ByVal Text As String)
+        AnswerDialog(Caption, Sub(vList)
+                                  AllControls(vList).OfType(Of TextBox).First.Text = Text
+                                  AllControls(vList).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                              End Sub)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Editor, {New KeyEventArgs(Keys.F2)})
+    End Sub
+
+    ''' <summary>Runs the SQL on the test database with the values as its parameters, in the order
+    ''' their names first appear.</summary>
+    Public Function Query(ByVal Sql As String, ParamArray Values() As Object) As DataTable
+        Dim vNames = System.Text.RegularExpressions.Regex.Matches(Sql, "@\w+").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Value).Distinct.ToList
+        Return New SD.DataManip(Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text, Values.Select(Function(v, i) New MySqlConnector.MySqlParameter(vNames(i), v)).ToList)
+    End Function
+
     Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function

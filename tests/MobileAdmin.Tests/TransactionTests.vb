@@ -29,7 +29,7 @@ Public Class TransactionTests
 
             vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
             Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
-            Dim vSaved As DataRow = Query("select rg_id, rg_app, fk_grp_seq, rg_AuxType from swm_RegistrationsProfiles where rg_username = '" & vUser & "'").Rows(0)
+            Dim vSaved As DataRow = Query("select rg_id, rg_app, fk_grp_seq, rg_AuxType from swm_RegistrationsProfiles where rg_username = @strUser", vUser).Rows(0)
             Assert.Equal("SellDor", vSaved("rg_app"))
             Assert.Equal(2, CInt(vSaved("fk_grp_seq")))
             ' The grid is read back from the database with the new id.
@@ -158,7 +158,7 @@ Public Class TransactionTests
 
             Assert.Equal("Sent", vForm.BLProfilesGridView.GetDataRow(0)("Sending"))
             Assert.True(IsDBNull(vForm.BLProfilesGridView.GetDataRow(1)("Sending")) OrElse vForm.BLProfilesGridView.GetDataRow(1)("Sending") = "")
-            Dim vHistory As DataTable = Query("select fk_rg_id, nh_NotificationSent, nh_MobileApp from swm_NotificationsHistory where nh_Notification = '" & vText & "'")
+            Dim vHistory As DataTable = Query("select fk_rg_id, nh_NotificationSent, nh_MobileApp from swm_NotificationsHistory where nh_Notification = @strText", vText)
             Assert.Equal(1, vHistory.Rows.Count)
             Assert.Equal("SellDor", vHistory.Rows(0)("nh_MobileApp"))
             Assert.Equal(1, CInt(vHistory.Rows(0)("nh_NotificationSent")))
@@ -270,10 +270,6 @@ Public Class TransactionTests
         Dim vFolder As String = iPushNotification.PushNotif.OutboxFolder
         If Not IO.Directory.Exists(vFolder) Then Return {}
         Return IO.Directory.GetFiles(vFolder).Where(Function(f) IO.File.GetLastWriteTime(f) >= Since).Select(Function(f) IO.File.ReadAllText(f)).ToArray
-    End Function
-
-    Private Shared Function Query(ByVal Sql As String) As DataTable
-        Return New SD.DataManip(SD.MainSettings.MySettings).CreateDisconnectedDataTable(Sql, CommandType.Text)
     End Function
 #End Region
 
