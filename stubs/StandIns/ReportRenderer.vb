@@ -208,12 +208,6 @@ Namespace ReportRenderer
             Me.Controls.Add(pnlButtons)
         End Sub
 
-        Public ReadOnly Property Document() As ReportDocument
-            Get
-                Return pDocument
-            End Get
-        End Property
-
         Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs)
             Dim vPath As String = pDocument.PrintToFile()
             MessageBox.Show(Me, "The report was printed to " & vPath, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)

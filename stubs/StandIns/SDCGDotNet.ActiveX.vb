@@ -1,8 +1,8 @@
 ' Stand-in for SDCGDotNet.ActiveX, the maker's inter-process hook ("Crystal and Grid multiexe") through
 ' which SD programs pass name/value parameters to their parent or child processes and get answers back.
-' Here it is plain and in-process: one shared instance keeps the registered hooks and their last
-' parameters in memory, and a call made in this process raises CallEvent on that instance, where the
-' handler may answer through the ByRef values.
+' Here it is plain and in-process: one shared instance keeps the registered hooks in memory, and a
+' call made in this process raises CallEvent on that instance, where the handler may answer through
+' the ByRef values.
 Namespace SDCGDotNet
 
     Public Class ActiveX
@@ -14,8 +14,6 @@ Namespace SDCGDotNet
         ' Processes that registered to the hook (parents) and the children added to it.
         Private pRegistered As New List(Of Long)
         Private pChildren As New Dictionary(Of Long, Long)
-        ' The last parameters exchanged with each process, by process id.
-        Private pLastParams As New Dictionary(Of Long, String())
 
         Public Event CallEvent(ByRef FromChild As Boolean, ByRef CallerProcessID As Integer, ByRef Param1 As String, ByRef Param1Value As String, ByRef Param2 As String, ByRef Param2Value As String, ByRef Param3 As String, ByRef Param3Value As String, ByRef Param4 As String, ByRef Param4Value As String, ByRef Param5 As String, ByRef Param5Value As String, ByRef Param6 As String, ByRef Param6Value As String, ByRef Param7 As String, ByRef Param7Value As String, ByRef Param8 As String, ByRef Param8Value As String, ByRef Param9 As String, ByRef Param9Value As String, ByRef Param10 As String, ByRef Param10Value As String)
 #End Region
@@ -67,7 +65,6 @@ Namespace SDCGDotNet
             Dim vFromChild As Boolean = False
             Dim vCaller As Integer = MyProcessID
             RaiseEvent CallEvent(vFromChild, vCaller, Param1, Param1Value, Param2, Param2Value, Param3, Param3Value, Param4, Param4Value, Param5, Param5Value, Param6, Param6Value, Param7, Param7Value, Param8, Param8Value, Param9, Param9Value, Param10, Param10Value)
-            KeepParams(ChildProcessID, Param1, Param1Value, Param2, Param2Value, Param3, Param3Value, Param4, Param4Value, Param5, Param5Value, Param6, Param6Value, Param7, Param7Value, Param8, Param8Value, Param9, Param9Value, Param10, Param10Value)
         End Sub
 
         ''' <summary>
@@ -77,13 +74,6 @@ Namespace SDCGDotNet
             Dim vFromChild As Boolean = True
             Dim vCaller As Integer = MyProcessID
             RaiseEvent CallEvent(vFromChild, vCaller, Param1, Param1Value, Param2, Param2Value, Param3, Param3Value, Param4, Param4Value, Param5, Param5Value, Param6, Param6Value, Param7, Param7Value, Param8, Param8Value, Param9, Param9Value, Param10, Param10Value)
-            KeepParams(ChildProcessID, Param1, Param1Value, Param2, Param2Value, Param3, Param3Value, Param4, Param4Value, Param5, Param5Value, Param6, Param6Value, Param7, Param7Value, Param8, Param8Value, Param9, Param9Value, Param10, Param10Value)
-        End Sub
-
-        Private Sub KeepParams(ByVal ProcessID As Long, ByVal ParamArray Values() As String)
-            SyncLock pLock
-                pLastParams(ProcessID) = Values
-            End SyncLock
         End Sub
 #End Region
 
