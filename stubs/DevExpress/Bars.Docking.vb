@@ -39,10 +39,6 @@ Namespace Global.DevExpress.XtraBars.Docking
                 pOwner.Invalidate()
             End Set
         End Property
-
-        Public Property ShowAutoHideButton As Boolean = True
-        Public Property ShowMaximizeButton As Boolean = True
-        Public Property AllowFloating As Boolean = True
     End Class
 
     ''' <summary>The client area of a dock panel.</summary>
@@ -80,10 +76,8 @@ Namespace Global.DevExpress.XtraBars.Docking
 
         Public Property ID As Guid
         Public Property FloatSize As Size
-        Public Property FloatLocation As Point
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
-        Public Property SavedParent As DockPanel
         Public Property Manager As DockManager
 
         Public ReadOnly Property Options As DockPanelOptions
@@ -183,14 +177,6 @@ Namespace Global.DevExpress.XtraBars.Docking
                 ShowSliding()
             Else
                 Visibility = DockVisibility.Visible
-            End If
-        End Sub
-
-        Public Overloads Sub Hide()
-            If pVisibility = DockVisibility.AutoHide Then
-                HideSliding()
-            Else
-                Visibility = DockVisibility.Hidden
             End If
         End Sub
 
@@ -307,8 +293,6 @@ Namespace Global.DevExpress.XtraBars.Docking
             SetStyle(ControlStyles.Selectable, False)
         End Sub
 
-        Public Property Position As DockingStyle
-
         ''' <summary>Takes a panel in as a tab; the panel itself is hidden until slid out.</summary>
         Friend Sub Adopt(p As DockPanel)
             If Not pPanels.Contains(p) Then pPanels.Add(p)
@@ -400,16 +384,12 @@ Namespace Global.DevExpress.XtraBars.Docking
         Private pAutoHide As New AutoHideContainerCollection
         Private pTopZ As New TopZIndexControlCollection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
 
         Public Property Form As Control
         Public Property MenuManager As Object
-        Public Property Controller As BarAndDockingController
 
         Public ReadOnly Property HiddenPanels As DockPanelCollection
             Get
