@@ -14,9 +14,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
     Public Enum RibbonItemStyles
         [Default] = 0
         Large = 1
-        SmallWithText = 2
-        SmallWithoutText = 4
-        All = 7
     End Enum
 
     ''' <summary>A form with a ribbon at the top and a ribbon status bar at the bottom.</summary>
@@ -29,9 +26,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
     Public Class RibbonMiniToolbar
         Inherits Component
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             container.Add(Me)
@@ -54,14 +48,8 @@ Namespace Global.DevExpress.XtraBars.Ribbon
             pLinks = New BarItemLinkCollection(Me)
         End Sub
 
-        Public Sub New(text As String)
-            Me.New()
-            Me.Text = text
-        End Sub
-
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public Property ShowCaptionButton As Boolean = True
 
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
             Get
@@ -103,11 +91,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Public Sub New()
             pGroups = New RibbonPageGroupCollection(Me)
-        End Sub
-
-        Public Sub New(text As String)
-            Me.New()
-            Me.Text = text
         End Sub
 
         Public Property Name As String = ""
@@ -205,9 +188,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
         Public Property MaxItemId As Integer
         Public Property StatusBar As RibbonStatusBar
         Public Property TransparentEditors As Boolean
-        Public Property ApplicationIcon As Image
-        Public Property ShowPageHeadersMode As Integer
-        Public Property ToolbarLocation As Integer
 
         ''' <summary>Shows the groups' links again.</summary>
         Friend Sub Rebuild()
@@ -276,16 +256,9 @@ Namespace Global.DevExpress.XtraBars.Ribbon
         Public Sub New()
         End Sub
 
-        Public Sub New(image As Image, caption As String, description As String)
-            Me.Image = image
-            Me.Caption = caption
-            Me.Description = description
-        End Sub
-
         Public Property Image As Image
         Public Property HoverImage As Image
         Public Property Caption As String = ""
-        Public Property Description As String = ""
         Public Property Tag As Object
         Public Property Checked As Boolean
 
@@ -306,12 +279,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Friend Sub New(group As GalleryItemGroup)
             pGroup = group
-        End Sub
-
-        Public Sub AddRange(items As GalleryItem())
-            For Each i In items
-                Add(i)
-            Next
         End Sub
 
         Private Sub Changed()
@@ -671,8 +638,6 @@ End Namespace
 Namespace Global.DevExpress.XtraBars.Ribbon.Gallery
     Public Enum ItemCheckMode
         None
-        SingleCheck
-        SingleRadio
         Multiple
     End Enum
 End Namespace
