@@ -13,22 +13,15 @@ Namespace Global.DevExpress.XtraBars
 
 #Region "Enums"
     Public Enum BarCanDockStyle
-        Left = 1
-        Top = 2
-        Right = 4
         Bottom = 8
-        Floating = 16
-        Standalone = 32
         All = 63
     End Enum
 
     Public Enum BarDockStyle
-        None
         Left
         Top
         Right
         Bottom
-        Standalone
     End Enum
 
     Public Enum BarItemLinkAlignment
@@ -40,15 +33,7 @@ Namespace Global.DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always
         Never
-        OnlyInCustomizing
         OnlyInRuntime
-    End Enum
-
-    Public Enum BarButtonStyle
-        [Default]
-        Check
-        DropDown
-        CheckDropDown
     End Enum
 #End Region
 
@@ -56,22 +41,14 @@ Namespace Global.DevExpress.XtraBars
     Public Class ItemClickEventArgs
         Inherits EventArgs
         Private pItem As BarItem
-        Private pLink As BarItemLink
 
-        Public Sub New(item As BarItem, link As BarItemLink)
+        Public Sub New(item As BarItem)
             pItem = item
-            pLink = link
         End Sub
 
         Public ReadOnly Property Item As BarItem
             Get
                 Return pItem
-            End Get
-        End Property
-
-        Public ReadOnly Property Link As BarItemLink
-            Get
-                Return pLink
             End Get
         End Property
     End Class
@@ -87,19 +64,9 @@ Namespace Global.DevExpress.XtraBars
             pKey = key
         End Sub
 
-        Public Sub New(key1 As Keys, key2 As Keys)
-            pKey = key1
-        End Sub
-
         Public ReadOnly Property Key As Keys
             Get
                 Return pKey
-            End Get
-        End Property
-
-        Public Shared ReadOnly Property Empty As BarShortcut
-            Get
-                Return New BarShortcut(Keys.None)
             End Get
         End Property
     End Class
@@ -111,8 +78,6 @@ Namespace Global.DevExpress.XtraBars
         Public Property DrawDragBorder As Boolean = True
         Public Property MultiLine As Boolean
         Public Property UseWholeRow As Boolean
-        Public Property AllowRename As Boolean
-        Public Property DrawSizeGrip As Boolean
     End Class
 
     Public Class BarAppearances
@@ -187,11 +152,8 @@ Namespace Global.DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Id As Integer
         Public Property Tag As Object
-        Public Property Description As String = ""
-        Public Property SuperTip As SuperToolTip
         Public Property Alignment As BarItemLinkAlignment = BarItemLinkAlignment.Default
         Public Property RibbonStyle As Ribbon.RibbonItemStyles = Ribbon.RibbonItemStyles.Default
-        Public Property PaintStyle As Integer
         Public Property Width As Integer
 
         Public Property Caption As String
@@ -307,12 +269,12 @@ Namespace Global.DevExpress.XtraBars
 
         ''' <summary>Runs the item's command as a click on it does.</summary>
         Public Sub PerformClick()
-            OnClick(If(pLinks.Count > 0, pLinks(0), Nothing))
+            OnClick()
         End Sub
 
-        Friend Overridable Sub OnClick(link As BarItemLink)
+        Friend Overridable Sub OnClick()
             If Not pEnabled Then Return
-            Dim e As New ItemClickEventArgs(Me, link)
+            Dim e As New ItemClickEventArgs(Me)
             RaiseEvent ItemClick(Me, e)
             If pManager IsNot Nothing Then pManager.RaiseItemClick(e)
         End Sub
@@ -361,15 +323,6 @@ Namespace Global.DevExpress.XtraBars
             Me.Manager = manager
             Me.Caption = caption
         End Sub
-
-        Public Sub New(manager As BarManager, caption As String, imageIndex As Integer)
-            Me.New(manager, caption)
-            Me.ImageIndex = imageIndex
-        End Sub
-
-        Public Property ButtonStyle As BarButtonStyle = BarButtonStyle.Default
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
     End Class
 
     ''' <summary>A command that stays checked or unchecked; a click toggles it.</summary>
@@ -382,11 +335,6 @@ Namespace Global.DevExpress.XtraBars
         Public Sub New()
         End Sub
 
-        Public Sub New(manager As BarManager, caption As String)
-            Me.Manager = manager
-            Me.Caption = caption
-        End Sub
-
         Public Property Checked As Boolean
             Get
                 Return pChecked
@@ -397,14 +345,14 @@ Namespace Global.DevExpress.XtraBars
                 OnChanged()
                 ' The designer's initial value (inside the manager's BeginInit/EndInit) raises no event.
                 If Manager IsNot Nothing AndAlso Manager.IsInitializing Then Return
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, If(Links.Count > 0, Links(0), Nothing)))
+                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me))
             End Set
         End Property
 
-        Friend Overrides Sub OnClick(link As BarItemLink)
+        Friend Overrides Sub OnClick()
             If Not Enabled Then Return
             Checked = Not pChecked
-            MyBase.OnClick(link)
+            MyBase.OnClick()
         End Sub
 
         Friend Overrides Sub UpdateToolStripItem(tsi As ToolStripItem)
@@ -425,8 +373,6 @@ Namespace Global.DevExpress.XtraBars
 
         Public Property TextAlignment As StringAlignment = StringAlignment.Near
         Public Property AutoSize As BarStaticItemSize = BarStaticItemSize.Content
-        Public Property LeftIndent As Integer
-        Public Property RightIndent As Integer
 
         Friend Overrides Function CreateToolStripItem(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             If inMenu Then Return New ToolStripMenuItem With {.Enabled = False}
@@ -532,12 +478,6 @@ Namespace Global.DevExpress.XtraBars
             pPersist = New LinksInfo(pLinks)
         End Sub
 
-        Public Sub New(manager As BarManager, caption As String)
-            Me.New()
-            Me.Manager = manager
-            Me.Caption = caption
-        End Sub
-
         Public ReadOnly Property ItemLinks As BarItemLinkCollection
             Get
                 Return pLinks
@@ -553,16 +493,6 @@ Namespace Global.DevExpress.XtraBars
         Public Function AddItem(item As BarItem) As BarItemLink
             Return pLinks.Add(item)
         End Function
-
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                pLinks.Add(i)
-            Next
-        End Sub
-
-        Public Sub ClearLinks()
-            pLinks.Clear()
-        End Sub
 
         Friend Overrides Function CreateToolStripItem(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim dd As ToolStripDropDownItem
@@ -668,28 +598,6 @@ Namespace Global.DevExpress.XtraBars
             End Get
         End Property
 
-        Public Property BeginGroup As Boolean
-            Get
-                Return pBeginGroup
-            End Get
-            Set(value As Boolean)
-                pBeginGroup = value
-                If pItems IsNot Nothing Then UpdateSeparators(pItems)
-            End Set
-        End Property
-
-        Public ReadOnly Property Caption As String
-            Get
-                Return pItem.Caption
-            End Get
-        End Property
-
-        Public ReadOnly Property Visible As Boolean
-            Get
-                Return pItem.Visibility = BarItemVisibility.Always OrElse pItem.Visibility = BarItemVisibility.OnlyInRuntime
-            End Get
-        End Property
-
         ''' <summary>The strip entry showing this link (Nothing while not shown).</summary>
         Friend ReadOnly Property ToolStripItem As ToolStripItem
             Get
@@ -767,7 +675,7 @@ Namespace Global.DevExpress.XtraBars
 
         Private Sub Tsi_Click(sender As Object, e As EventArgs)
             If TypeOf pItem Is BarSubItem OrElse TypeOf pTsi Is ToolStripControlHost Then Return
-            pItem.OnClick(Me)
+            pItem.OnClick()
         End Sub
     End Class
 
@@ -786,12 +694,6 @@ Namespace Global.DevExpress.XtraBars
         Public Overloads Function Add(item As BarItem, beginGroup As Boolean) As BarItemLink
             Dim l As New BarItemLink(item, beginGroup)
             MyBase.Add(l)
-            Return l
-        End Function
-
-        Public Overloads Function Insert(index As Integer, item As BarItem) As BarItemLink
-            Dim l As New BarItemLink(item, False)
-            MyBase.Insert(index, l)
             Return l
         End Function
 
@@ -876,12 +778,6 @@ Namespace Global.DevExpress.XtraBars
             pPersist = New LinksInfo(pLinks)
         End Sub
 
-        Public Sub New(manager As BarManager, name As String)
-            Me.New()
-            BarName = name
-            manager.Bars.Add(Me)
-        End Sub
-
         Public Property BarName As String = ""
         Public Property Text As String = ""
         Public Property DockCol As Integer
@@ -889,7 +785,6 @@ Namespace Global.DevExpress.XtraBars
         Public Property FloatLocation As Point
         Public Property FloatSize As Size
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
-        Public Property Tag As Object
 
         Public Property DockStyle As BarDockStyle
             Get
@@ -944,26 +839,9 @@ Namespace Global.DevExpress.XtraBars
             End Set
         End Property
 
-        ''' <summary>The strip showing this bar (Nothing until the manager's form is known).</summary>
-        Public ReadOnly Property ToolStrip As ToolStrip
-            Get
-                Return pStrip
-            End Get
-        End Property
-
         Public Function AddItem(item As BarItem) As BarItemLink
             Return pLinks.Add(item)
         End Function
-
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                pLinks.Add(i)
-            Next
-        End Sub
-
-        Public Sub ClearLinks()
-            pLinks.Clear()
-        End Sub
 
         Private ReadOnly Property IsMenu As Boolean
             Get
@@ -1103,10 +981,6 @@ Namespace Global.DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Class StandaloneBarDockControl
-        Inherits BarDockControl
-    End Class
-
     ''' <summary>Holds a form's bars and items; shows the bars on Form once it is known.</summary>
     Public Class BarManager
         Inherits Component
@@ -1198,12 +1072,7 @@ Namespace Global.DevExpress.XtraBars
 
         Public Property DockManager As Docking.DockManager
         Public Property Images As Object
-        Public Property LargeImages As Object
         Public Property MaxItemId As Integer
-        Public Property AllowCustomization As Boolean = True
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property AllowShowToolbarsPopup As Boolean = True
-        Public Property ShowFullMenus As Boolean
 
         ''' <summary>The editor of a bar edit item the user worked with last.</summary>
         Public Property ActiveEditor As XtraEditors.BaseEdit
@@ -1267,12 +1136,6 @@ Namespace Global.DevExpress.XtraBars
             pInit = Math.Max(0, pInit - 1)
             If pInit = 0 Then Build()
         End Sub
-
-        Public Sub BeginUpdate()
-        End Sub
-
-        Public Sub EndUpdate()
-        End Sub
     End Class
 #End Region
 
@@ -1303,29 +1166,9 @@ Namespace Global.DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Property Ribbon As Ribbon.RibbonControl
 
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-            Get
-                Return pLinks
-            End Get
-        End Property
-
         Public ReadOnly Property LinksPersistInfo As LinksInfo
             Get
                 Return pPersist
-            End Get
-        End Property
-
-        Public Function AddItem(item As BarItem) As BarItemLink
-            Return pLinks.Add(item)
-        End Function
-
-        Public Sub ClearLinks()
-            pLinks.Clear()
-        End Sub
-
-        Public ReadOnly Property Opened As Boolean
-            Get
-                Return pMenu IsNot Nothing AndAlso pMenu.Visible
             End Get
         End Property
 
@@ -1353,14 +1196,6 @@ Namespace Global.DevExpress.XtraBars
             If ce.Cancel Then Return
             RaiseEvent Popup(Me, EventArgs.Empty)
             GetMenu().Show(screenPoint)
-        End Sub
-
-        Public Sub ShowPopup(manager As BarManager, screenPoint As Point)
-            ShowPopup(screenPoint)
-        End Sub
-
-        Public Sub HidePopup()
-            If pMenu IsNot Nothing Then pMenu.Close()
         End Sub
 
         Private Sub LinksChanged(link As BarItemLink, added As Boolean) Implements ILinksOwner.LinksChanged
