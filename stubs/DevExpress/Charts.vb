@@ -85,7 +85,6 @@ Namespace Global.DevExpress.XtraCharts
 
     Public Class LineSeriesView
         Inherits SeriesViewBase
-        Public Property MarkerVisibility As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     Public Class StackedLineSeriesView
@@ -109,8 +108,6 @@ Namespace Global.DevExpress.XtraCharts
     Public Class SeriesLabelBase
         Inherits InitSupport
         Public Property LineVisible As Boolean
-        Public Property Visible As Boolean = True
-        Public Property TextPattern As String = ""
     End Class
 
     Public Class PointSeriesLabel
@@ -122,23 +119,12 @@ Namespace Global.DevExpress.XtraCharts
     End Class
 
     Public Class SeriesPoint
-        Public Sub New(argument As Object, ParamArray values As Double())
-            Me.Argument = Convert.ToString(argument)
-            Me.Values = values
-        End Sub
-
         Public Property Argument As String
         Public Property Values As Double()
     End Class
 
     Public Class SeriesPointCollection
         Inherits System.Collections.ObjectModel.Collection(Of SeriesPoint)
-
-        Public Sub AddRange(points As SeriesPoint())
-            For Each p In points
-                Add(p)
-            Next
-        End Sub
     End Class
 
     ''' <summary>Settings shared by series (the template of generated series).</summary>
@@ -149,8 +135,6 @@ Namespace Global.DevExpress.XtraCharts
 
         Public Property Label As SeriesLabelBase = New PointSeriesLabel
         Public Property LabelsVisibility As DefaultBoolean = DefaultBoolean.Default
-        Public Property ArgumentDataMember As String = ""
-        Public Property ValueDataMembersSerializable As String = ""
 
         Public Property View As SeriesViewBase
             Get
@@ -181,11 +165,6 @@ Namespace Global.DevExpress.XtraCharts
         Private pPoints As New SeriesPointCollection
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(name As String, viewType As ViewType)
-            Me.Name = name
-            ChangeView(viewType)
         End Sub
 
         Public Property Name As String = ""
@@ -223,7 +202,6 @@ Namespace Global.DevExpress.XtraCharts
         Private pScrolling As ScrollingRange
 
         Public Property SideMarginsEnabled As Boolean = True
-        Public Property Auto As Boolean = True
 
         Public ReadOnly Property ScrollingRange As ScrollingRange
             Get
@@ -247,7 +225,6 @@ Namespace Global.DevExpress.XtraCharts
         End Property
 
         Public Property VisibleInPanesSerializable As String = ""
-        Public Property Visible As Boolean = True
     End Class
 
     Public Class Diagram
@@ -290,13 +267,6 @@ Namespace Global.DevExpress.XtraCharts
 
         Public Property Diagram As Diagram = New XYDiagram
         Public Property CrosshairEnabled As DefaultBoolean = DefaultBoolean.Default
-        Public Property SeriesDataMember As String = ""
-
-        Public ReadOnly Property Series As SeriesCollection
-            Get
-                Return pSeries
-            End Get
-        End Property
 
         Public Property SeriesSerializable As Series()
             Get
@@ -416,10 +386,6 @@ Namespace Global.DevExpress.XtraCharts
             Next
             Return t
         End Function
-
-        Public Sub RefreshData()
-            Invalidate()
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
