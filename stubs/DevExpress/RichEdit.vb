@@ -13,7 +13,6 @@ Namespace Global.DevExpress.XtraRichEdit
 
     Public Enum RichEditViewType
         PrintLayout
-        Draft
         Simple
     End Enum
 
@@ -63,42 +62,6 @@ Namespace Global.DevExpress.XtraRichEdit
         End Property
     End Class
 
-    ''' <summary>The editor's document: its text.</summary>
-    Public Class Document
-        Private pOwner As RichEditControl
-
-        Friend Sub New(owner As RichEditControl)
-            pOwner = owner
-        End Sub
-
-        Public Property Text As String
-            Get
-                Return pOwner.Text
-            End Get
-            Set(value As String)
-                pOwner.Text = value
-            End Set
-        End Property
-
-        Public Property HtmlText As String
-            Get
-                Return pOwner.HtmlText
-            End Get
-            Set(value As String)
-                pOwner.HtmlText = value
-            End Set
-        End Property
-
-        Public Property RtfText As String
-            Get
-                Return pOwner.RtfText
-            End Get
-            Set(value As String)
-                pOwner.RtfText = value
-            End Set
-        End Property
-    End Class
-
     ''' <summary>A rich text editor over a WinForms RichTextBox.</summary>
     Public Class RichEditControl
         Inherits Control
@@ -108,31 +71,22 @@ Namespace Global.DevExpress.XtraRichEdit
         Private pSetting As Boolean
         Private pPushing As Boolean
         Private pOptions As New RichEditControlOptions
-        Private pDocument As Document
 
         Public Event HtmlTextChanged As EventHandler
         Public Event RtfTextChanged As EventHandler
         Public Event ContentChanged As EventHandler
 
         Public Sub New()
-            pDocument = New Document(Me)
             Controls.Add(pBox)
             Size = New Size(200, 150)
         End Sub
 
         Public Property ActiveViewType As RichEditViewType = RichEditViewType.PrintLayout
-        Public Property MenuManager As Object
         Public Property Modified As Boolean
 
         Public ReadOnly Property Options As RichEditControlOptions
             Get
                 Return pOptions
-            End Get
-        End Property
-
-        Public ReadOnly Property Document As Document
-            Get
-                Return pDocument
             End Get
         End Property
 
