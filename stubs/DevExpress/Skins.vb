@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms skins and look-and-feel (DevExpress.Skins.SkinManager,
 ' DevExpress.LookAndFeel.UserLookAndFeel, DevExpress.UserSkins.OfficeSkins). The skins are names
-' only: choosing one is recorded (SkinName, StyleChanged); forms are drawn as WinForms draws them.
+' only: choosing one raises StyleChanged; forms are drawn as WinForms draws them.
 
 Namespace Global.DevExpress.Skins
 
@@ -35,7 +35,6 @@ Namespace Global.DevExpress.Skins
     ''' <summary>The registered skins.</summary>
     Public Class SkinManager
         Private Shared pDefault As New SkinManager
-        Private Shared pFormSkins As Boolean
         Private pSkins As New SkinContainerCollection
 
         Private Sub New()
@@ -55,19 +54,8 @@ Namespace Global.DevExpress.Skins
             End Get
         End Property
 
-        Public Shared ReadOnly Property AllowFormSkins As Boolean
-            Get
-                Return pFormSkins
-            End Get
-        End Property
-
-        ''' <summary>Lets forms take the chosen skin (recorded; forms keep the WinForms look).</summary>
+        ''' <summary>Lets forms take the chosen skin (forms keep the WinForms look).</summary>
         Public Shared Sub EnableFormSkins()
-            pFormSkins = True
-        End Sub
-
-        Public Shared Sub DisableFormSkins()
-            pFormSkins = False
         End Sub
 
         Friend Sub RegisterSkin(name As String)
@@ -79,19 +67,9 @@ End Namespace
 
 Namespace Global.DevExpress.LookAndFeel
 
-    Public Enum LookAndFeelStyle
-        Flat
-        UltraFlat
-        Style3D
-        Office2003
-        Skin
-    End Enum
-
     ''' <summary>The look chosen for the application's controls.</summary>
     Public Class UserLookAndFeel
         Private Shared pDefault As New UserLookAndFeel
-        Private pSkinName As String = "Default"
-        Private pStyle As LookAndFeelStyle = LookAndFeelStyle.Skin
 
         Public Event StyleChanged As EventHandler
 
@@ -101,35 +79,8 @@ Namespace Global.DevExpress.LookAndFeel
             End Get
         End Property
 
-        Public ReadOnly Property SkinName As String
-            Get
-                Return pSkinName
-            End Get
-        End Property
-
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                Return pSkinName
-            End Get
-        End Property
-
-        Public Property Style As LookAndFeelStyle
-            Get
-                Return pStyle
-            End Get
-            Set(value As LookAndFeelStyle)
-                pStyle = value
-                RaiseEvent StyleChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
-
         ''' <summary>Chooses a skin by name.</summary>
         Public Sub SetSkinStyle(skinName As String)
-            pSkinName = If(skinName, "")
-            pStyle = LookAndFeelStyle.Skin
             RaiseEvent StyleChanged(Me, EventArgs.Empty)
         End Sub
     End Class
