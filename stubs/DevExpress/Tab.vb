@@ -11,15 +11,12 @@ Namespace Global.DevExpress.XtraTab
 
     Public Enum ClosePageButtonShowMode
         [Default]
-        InActiveTabPageHeader
         InAllTabPageHeaders
-        InActiveTabPageHeaderAndOnMouseHover
         InTabControlHeader
     End Enum
 
     <Flags>
     Public Enum TabButtons
-        None = 0
         Prev = 1
         [Next] = 2
         Close = 4
@@ -59,12 +56,6 @@ Namespace Global.DevExpress.XtraTab
             End Get
         End Property
 
-        Public ReadOnly Property HeaderDisabled As AppearanceObject
-            Get
-                Return Get_("HeaderDisabled")
-            End Get
-        End Property
-
         Public ReadOnly Property PageClient As AppearanceObject
             Get
                 Return Get_("PageClient")
@@ -90,19 +81,6 @@ Namespace Global.DevExpress.XtraTab
             End Get
         End Property
 
-        Public Property Image As Image
-        Public Property ShowCloseButton As DefaultBoolean = DefaultBoolean.Default
-        Public Property TooltipText As String = ""
-
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(value As Boolean)
-                Enabled = value
-            End Set
-        End Property
-
         Public Property PageVisible As Boolean
             Get
                 Return pPageVisible
@@ -125,35 +103,12 @@ Namespace Global.DevExpress.XtraTab
 
     Public Class TabPageChangedEventArgs
         Inherits EventArgs
-        Private pPrev As XtraTabPage
-        Private pPage As XtraTabPage
-
-        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
-            pPrev = prevPage
-            pPage = page
-        End Sub
-
-        Public ReadOnly Property PrevPage As XtraTabPage
-            Get
-                Return pPrev
-            End Get
-        End Property
-
-        Public ReadOnly Property Page As XtraTabPage
-            Get
-                Return pPage
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
 
     Public Class TabPageChangingEventArgs
         Inherits TabPageChangedEventArgs
-
-        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
-            MyBase.New(prevPage, page)
-        End Sub
 
         Public Property Cancel As Boolean
     End Class
@@ -171,12 +126,6 @@ Namespace Global.DevExpress.XtraTab
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
         Public Event SelectedPageChanging As TabPageChangingEventHandler
-        Public Event CloseButtonClick As EventHandler
-
-        Public Property ClosePageButtonShowMode As ClosePageButtonShowMode = ClosePageButtonShowMode.Default
-        Public Property HeaderButtons As TabButtons = TabButtons.Default
-        Public Property HeaderLocation As Integer
-        Public Property LookAndFeel As Object
 
         Public Property SelectedTabPage As XtraTabPage
             Get
@@ -188,15 +137,6 @@ Namespace Global.DevExpress.XtraTab
                     Return
                 End If
                 SelectedTab = value
-            End Set
-        End Property
-
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
             End Set
         End Property
 
@@ -241,7 +181,7 @@ Namespace Global.DevExpress.XtraTab
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)
             MyBase.OnSelecting(e)
             If e.Cancel Then Return
-            Dim ce As New TabPageChangingEventArgs(pLastSelected, TryCast(e.TabPage, XtraTabPage))
+            Dim ce As New TabPageChangingEventArgs()
             RaiseEvent SelectedPageChanging(Me, ce)
             e.Cancel = ce.Cancel
         End Sub
@@ -250,9 +190,8 @@ Namespace Global.DevExpress.XtraTab
             MyBase.OnSelectedIndexChanged(e)
             Dim cur = SelectedTabPage
             If cur Is pLastSelected Then Return
-            Dim prev = pLastSelected
             pLastSelected = cur
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, cur))
+            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs())
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -278,11 +217,7 @@ Namespace Global.DevExpress.XtraTabbedMdi
         Private pPending As Form
 
         Public Event SelectedPageChanged As EventHandler
-        Public Event PageAdded As EventHandler
         Public Event PageRemoved As EventHandler
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(container As IContainer)
             container.Add(Me)
@@ -290,7 +225,6 @@ Namespace Global.DevExpress.XtraTabbedMdi
 
         Public Property ClosePageButtonShowMode As XtraTab.ClosePageButtonShowMode = XtraTab.ClosePageButtonShowMode.Default
         Public Property HeaderButtons As XtraTab.TabButtons = XtraTab.TabButtons.Default
-        Public Property Controller As Object
 
         Public Property MdiParent As Form
             Get
@@ -305,24 +239,6 @@ Namespace Global.DevExpress.XtraTabbedMdi
                 Detach()
                 pParent = value
                 If value IsNot Nothing Then Attach()
-            End Set
-        End Property
-
-        ''' <summary>The children shown as tabs, in tab order.</summary>
-        Public ReadOnly Property Pages As List(Of Form)
-            Get
-                If pParent Is Nothing Then Return New List(Of Form)
-                Return pParent.MdiChildren.ToList()
-            End Get
-        End Property
-
-        Public Property SelectedPage As Form
-            Get
-                If pParent Is Nothing Then Return Nothing
-                Return pParent.ActiveMdiChild
-            End Get
-            Set(value As Form)
-                If value IsNot Nothing Then value.Activate()
             End Set
         End Property
 
