@@ -15,23 +15,18 @@ Namespace Global.DevExpress.XtraLayout
     Public Enum TextAlignModeItem
         UseParentOptions
         AutoSize
-        CustomSize
-        AutoSizeInGroups
     End Enum
 
     Public Class OptionsToolTip
         Public Property ToolTip As String = ""
-        Public Property ToolTipTitle As String = ""
     End Class
 
     Public Class OptionsItemText
         Public Property TextToControlDistance As Integer = 5
-        Public Property TextAlignMode As Integer
     End Class
 
     Public Class LayoutOptionsView
         Public Property UseDefaultDragAndDropRendering As Boolean = True
-        Public Property AllowHotTrack As Boolean
     End Class
 
     Public Class OptionsCustomizationForm
@@ -54,7 +49,6 @@ Namespace Global.DevExpress.XtraLayout
         Public Property Size As Size
         Public Property TextSize As Size
         Public Property AllowHotTrack As Boolean = True
-        Public Property Tag As Object
 
         Public Property Text As String
             Get
@@ -86,12 +80,6 @@ Namespace Global.DevExpress.XtraLayout
         Public ReadOnly Property Width As Integer
             Get
                 Return Size.Width
-            End Get
-        End Property
-
-        Public ReadOnly Property Height As Integer
-            Get
-                Return Size.Height
             End Get
         End Property
 
@@ -139,10 +127,6 @@ Namespace Global.DevExpress.XtraLayout
         Inherits BaseLayoutItem
     End Class
 
-    Public Class SplitterItem
-        Inherits BaseLayoutItem
-    End Class
-
     ''' <summary>A control with an optional caption at its left.</summary>
     Public Class LayoutControlItem
         Inherits BaseLayoutItem
@@ -152,9 +136,6 @@ Namespace Global.DevExpress.XtraLayout
 
         Public Property TextToControlDistance As Integer = 5
         Public Property TextAlignMode As TextAlignModeItem = TextAlignModeItem.UseParentOptions
-        Public Property MinSize As Size
-        Public Property MaxSize As Size
-        Public Property SizeConstraintsType As Integer
 
         Public Property Control As Control
             Get
@@ -268,7 +249,6 @@ Namespace Global.DevExpress.XtraLayout
         Public Property ExpandButtonLocation As GroupElementLocation = GroupElementLocation.Default
         Public Property ExpandButtonVisible As Boolean
         Public Property ExpandOnDoubleClick As Boolean
-        Public Property GroupBordersVisible As Boolean = True
 
         Public Property TextVisible As Boolean
             Get
@@ -543,10 +523,6 @@ Namespace Global.DevExpress.XtraLayout.Utils
     End Enum
 
     Public Structure Padding
-        Public Sub New(all As Integer)
-            Me.New(all, all, all, all)
-        End Sub
-
         Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer)
             Me.Left = left
             Me.Right = right
