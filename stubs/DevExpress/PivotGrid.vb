@@ -23,34 +23,21 @@ Namespace Global.DevExpress.XtraPivotGrid
         [Date]
         DateDay
         DateDayOfWeek
-        DateDayOfYear
         DateWeekOfMonth
         DateWeekOfYear
         DateMonth
         DateQuarter
         DateYear
-        YearAge
-        MonthAge
-        WeekAge
-        DayAge
-        Alphabetical
-        Numeric
-        Hour
-        Custom
     End Enum
 
     Public Enum PivotTotalsVisibility
         AutomaticTotals
-        CustomTotals
         None
     End Enum
 
     Public Enum PivotSummaryType
         Count
         Sum
-        Min
-        Max
-        Average
     End Enum
 
     Public Enum PivotChartDataProvideMode
@@ -103,17 +90,10 @@ Namespace Global.DevExpress.XtraPivotGrid
 
         Public Property ShowColumnGrandTotalHeader As Boolean = True
         Public Property ShowRowGrandTotalHeader As Boolean = True
-        Public Property ShowColumnTotals As Boolean = True
-        Public Property ShowRowTotals As Boolean = True
-        Public Property ShowFilterHeaders As Boolean = True
-        Public Property ShowDataHeaders As Boolean = True
     End Class
 
     Public Class PivotGridOptionsCustomization
         Public Property CustomizationFormStyle As CustomizationFormStyle = CustomizationFormStyle.Simple
-        Public Property AllowDrag As Boolean = True
-        Public Property AllowFilter As Boolean = True
-        Public Property AllowSort As Boolean = True
     End Class
 
     ''' <summary>The selected cells of the pivot's data area.</summary>
@@ -141,7 +121,6 @@ Namespace Global.DevExpress.XtraPivotGrid
 
     Public Class PivotGridPrefilter
         Public Property CriteriaString As String = ""
-        Public Property Enabled As Boolean = True
     End Class
 
     Public Class CustomizationFormShowingEventArgs
@@ -173,9 +152,6 @@ Namespace Global.DevExpress.XtraPivotGrid
         Private pArea As PivotArea
         Friend Owner As PivotGridControl
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(fieldName As String, area As PivotArea)
             Me.FieldName = fieldName
             Me.Caption = fieldName
@@ -190,9 +166,6 @@ Namespace Global.DevExpress.XtraPivotGrid
         Public Property GroupInterval As PivotGroupInterval = PivotGroupInterval.Default
         Public Property TotalsVisibility As PivotTotalsVisibility = PivotTotalsVisibility.AutomaticTotals
         Public Property SummaryType As PivotSummaryType = PivotSummaryType.Sum
-        Public Property Width As Integer = 100
-        Public Property CellFormat As New FormatInfo
-        Public Property ValueFormat As New FormatInfo
 
         Public Property Area As PivotArea
             Get
@@ -216,9 +189,6 @@ Namespace Global.DevExpress.XtraPivotGrid
         End Property
 
         Public Sub CollapseAll()
-        End Sub
-
-        Public Sub ExpandAll()
         End Sub
 
         ''' <summary>The value a row has for this field, grouped as GroupInterval says.</summary>
@@ -263,18 +233,6 @@ Namespace Global.DevExpress.XtraPivotGrid
         Friend Sub New(owner As PivotGridControl)
             pOwner = owner
         End Sub
-
-        Public Sub AddRange(fields As PivotGridField())
-            For Each f In fields
-                Add(f)
-            Next
-        End Sub
-
-        Public Overloads Function Add(fieldName As String, area As PivotArea) As PivotGridField
-            Dim f As New PivotGridField(fieldName, area)
-            Add(f)
-            Return f
-        End Function
 
         Default Public Overloads ReadOnly Property Item(fieldName As String) As PivotGridField
             Get
@@ -391,13 +349,6 @@ Namespace Global.DevExpress.XtraPivotGrid
         Friend ReadOnly Property DataRowCount As Integer
             Get
                 Return pResult.Rows.Count
-            End Get
-        End Property
-
-        ''' <summary>The pivot's output: the row fields' values, then one column per column key and data field.</summary>
-        Friend ReadOnly Property ResultTable As DataTable
-            Get
-                Return pResult
             End Get
         End Property
 
@@ -595,19 +546,6 @@ Namespace Global.DevExpress.XtraPivotGrid
 
         Public Sub BestFitRowArea()
             BestFit()
-        End Sub
-
-        Public Sub BestFit(field As PivotGridField)
-            BestFit()
-        End Sub
-
-        Public Sub BeginUpdate()
-            pInit += 1
-        End Sub
-
-        Public Sub EndUpdate()
-            pInit = Math.Max(0, pInit - 1)
-            RefreshData()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
