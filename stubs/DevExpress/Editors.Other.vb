@@ -12,7 +12,6 @@ Namespace Global.DevExpress.XtraEditors
     Public Class CheckEdit
         Inherits BaseEdit
         Private WithEvents pCheck As CheckBox
-        Private pUpdating As Boolean
 
         Public Sub New()
             Me.New(New RepositoryItemCheckEdit, False)
@@ -102,9 +101,7 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub UpdateDisplay()
-            pUpdating = True
             pCheck.CheckState = CheckState
-            pUpdating = False
             MyBase.UpdateDisplay()
         End Sub
 
@@ -138,7 +135,6 @@ Namespace Global.DevExpress.XtraEditors
     Public Class RadioGroup
         Inherits BaseEdit
         Private pButtons As New List(Of RadioButton)
-        Private pUpdating As Boolean
         Private pLastIndex As Integer = -1
 
         Public Sub New()
@@ -221,12 +217,10 @@ Namespace Global.DevExpress.XtraEditors
 
         Protected Overrides Sub UpdateDisplay()
             If pButtons Is Nothing Then Return
-            pUpdating = True
             Dim sel = SelectedIndex
             For i = 0 To pButtons.Count - 1
                 pButtons(i).Checked = (i = sel)
             Next
-            pUpdating = False
             MyBase.UpdateDisplay()
         End Sub
 
@@ -373,10 +367,6 @@ Namespace Global.DevExpress.XtraEditors
         Inherits BaseEdit
         Private WithEvents pTrack As TrackBar
         Private pUpdating As Boolean
-
-        Public Sub New()
-            Me.New(New RepositoryItemTrackBar, False)
-        End Sub
 
         Friend Sub New(item As RepositoryItem)
             Me.New(item, True)
