@@ -50,33 +50,6 @@ Namespace Global.DevExpress.XtraEditors
             Return GetDisplayText(value)
         End Function
 
-        ''' <summary>Position of the selected row in the data source, or -1.</summary>
-        Public Property ItemIndex As Integer
-            Get
-                Return Properties.FindRowIndex(EditValue)
-            End Get
-            Set(value As Integer)
-                Dim list = Properties.GetList()
-                If list Is Nothing OrElse value < 0 OrElse value >= list.Count Then
-                    EditValue = Nothing
-                Else
-                    EditValue = Properties.GetFieldValue(list(value), Properties.ValueMember)
-                End If
-            End Set
-        End Property
-
-        ''' <summary>The selected row of the data source (a DataRowView for tables and views).</summary>
-        Public Function GetSelectedDataRow() As Object
-            Return Properties.GetDataSourceRowByKeyValue(EditValue)
-        End Function
-
-        ''' <summary>A field of the selected row.</summary>
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim row = GetSelectedDataRow()
-            If row Is Nothing Then Return Nothing
-            Return Properties.GetFieldValue(row, fieldName)
-        End Function
-
         Protected Overrides Sub OnPropertiesChanged()
             HookList()
             MyBase.OnPropertiesChanged()
@@ -303,10 +276,6 @@ Namespace Global.DevExpress.XtraEditors
     ''' the text its Description, with its image from SmallImages.</summary>
     Public Class ImageComboBoxEdit
         Inherits ComboBoxEdit
-
-        Public Sub New()
-            Me.New(New RepositoryItemImageComboBox, False)
-        End Sub
 
         Friend Sub New(item As RepositoryItem)
             Me.New(item, True)
