@@ -16,7 +16,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
 
     Public Class MaskProperties
         Public Property EditMask As String = ""
-        Public Property UseMaskAsDisplayFormat As Boolean
     End Class
 
     ''' <summary>Settings shared by every editor kind.</summary>
@@ -72,7 +71,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Property BorderStyle As BorderStyles = BorderStyles.Default
         Public Property UseParentBackground As Boolean
         Public Property NullText As String = ""
-        Public Property Tag As Object
 
         Public ReadOnly Property Appearance As AppearanceObject
             Get
@@ -417,12 +415,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
             Return GetList()(i)
         End Function
 
-        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
-            Dim list = GetList()
-            If list Is Nothing OrElse rowIndex < 0 OrElse rowIndex >= list.Count Then Return Nothing
-            Return GetFieldValue(list(rowIndex), fieldName)
-        End Function
-
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return NullText
             Dim row = GetDataSourceRowByKeyValue(value)
@@ -499,8 +491,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
                 Return pVista
             End Get
         End Property
-
-        Public Property EditMask As String = ""
 
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return NullText
@@ -643,7 +633,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         End Property
 
         Public Property ShowMenu As Boolean = True
-        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
 
         Public Overrides Function GetDisplayText(value As Object) As String
             Return ""
@@ -721,7 +710,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
 
         Public Property ProgressViewStyle As ProgressViewStyle = ProgressViewStyle.Broken
         Public Property ProgressAnimationMode As Utils.Drawing.ProgressAnimationMode = Utils.Drawing.ProgressAnimationMode.Default
-        Public Property ShowTitle As Boolean
 
         Friend Overrides Function CreateEditor() As BaseEdit
             Return New MarqueeProgressBarControl(Me)
