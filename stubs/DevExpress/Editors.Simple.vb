@@ -1,7 +1,7 @@
 ' Stand-in for the DevExpress WinForms forms, labels, buttons, panels and lists
-' (DevExpress.XtraEditors.XtraForm, XtraUserControl, LabelControl, SimpleButton, CheckButton,
-' DropDownButton, PanelControl, GroupControl, SplitContainerControl, ListBoxControl), built on the
-' matching WinForms controls.
+' (DevExpress.XtraEditors.XtraForm, LabelControl, SimpleButton, CheckButton, DropDownButton,
+' PanelControl, GroupControl, SplitContainerControl, ListBoxControl), built on the matching WinForms
+' controls.
 
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -55,10 +55,6 @@ Namespace Global.DevExpress.XtraEditors
                 Restack(k)
             Next
         End Sub
-    End Class
-
-    Public Class XtraUserControl
-        Inherits UserControl
     End Class
 
     ''' <summary>A label whose colours and font come from Appearance.</summary>
@@ -278,7 +274,6 @@ Namespace Global.DevExpress.XtraEditors
         Inherits Panel
         Implements ISupportInitialize
         Private pBorderStyle As BorderStyles = BorderStyles.Default
-        Private WithEvents pAppearance As New AppearanceObject
 
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw, True)
@@ -293,18 +288,6 @@ Namespace Global.DevExpress.XtraEditors
                 Invalidate()
             End Set
         End Property
-
-        Public ReadOnly Property Appearance As AppearanceObject
-            Get
-                Return pAppearance
-            End Get
-        End Property
-
-        Public Property LookAndFeel As Object
-
-        Private Sub pAppearance_Changed(sender As Object, e As EventArgs) Handles pAppearance.Changed
-            pAppearance.ApplyTo(Me)
-        End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
@@ -321,17 +304,10 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>A panel with a caption bar showing Text.</summary>
     Public Class GroupControl
         Inherits PanelControl
-        Private WithEvents pAppearanceCaption As New AppearanceObject
 
         Public Sub New()
             Padding = New Padding(2, 22, 2, 2)
         End Sub
-
-        Public ReadOnly Property AppearanceCaption As AppearanceObject
-            Get
-                Return pAppearanceCaption
-            End Get
-        End Property
 
         Public Property ShowCaption As Boolean = True
 
@@ -340,19 +316,13 @@ Namespace Global.DevExpress.XtraEditors
             Invalidate()
         End Sub
 
-        Private Sub pAppearanceCaption_Changed(sender As Object, e As EventArgs) Handles pAppearanceCaption.Changed
-            Invalidate()
-        End Sub
-
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If Not ShowCaption Then Return
             Dim r As New Rectangle(1, 1, Width - 2, 19)
-            Using b As New SolidBrush(If(pAppearanceCaption.BackColor.IsEmpty, SystemColors.ControlLight, pAppearanceCaption.BackColor))
-                e.Graphics.FillRectangle(b, r)
-            End Using
-            Using f As New Font(If(pAppearanceCaption.Font, Font), FontStyle.Bold)
-                TextRenderer.DrawText(e.Graphics, Text, f, New Rectangle(6, 1, Width - 10, 19), If(pAppearanceCaption.ForeColor.IsEmpty, ForeColor, pAppearanceCaption.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            e.Graphics.FillRectangle(SystemBrushes.ControlLight, r)
+            Using f As New Font(Font, FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, Text, f, New Rectangle(6, 1, Width - 10, 19), ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
             End Using
         End Sub
     End Class
@@ -375,7 +345,6 @@ Namespace Global.DevExpress.XtraEditors
         Private pHorizontal As Boolean = True
         Private pSplitterPosition As Integer = 100
         Private pFixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
-        Private pCollapsed As SplitFixedPanel = SplitFixedPanel.None
         Private pDragging As Boolean
         Private Const SplitterWidth As Integer = 5
 
@@ -428,27 +397,6 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The panel hidden so that the other fills the control (None: both shown).</summary>
-        Public Property PanelVisibility As SplitFixedPanel
-            Get
-                Return pCollapsed
-            End Get
-            Set(value As SplitFixedPanel)
-                pCollapsed = value
-                PerformLayout()
-            End Set
-        End Property
-
-        Public Property Collapsed As Boolean
-            Get
-                Return pCollapsed <> SplitFixedPanel.None
-            End Get
-            Set(value As Boolean)
-                pCollapsed = If(value, If(pFixedPanel = SplitFixedPanel.None, SplitFixedPanel.Panel1, pFixedPanel), SplitFixedPanel.None)
-                PerformLayout()
-            End Set
-        End Property
-
         Private ReadOnly Property Extent As Integer
             Get
                 Return If(pHorizontal, ClientSize.Width, ClientSize.Height)
@@ -466,15 +414,6 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
             Dim r = ClientRectangle
-            pPanel1.Visible = pCollapsed <> SplitFixedPanel.Panel1
-            pPanel2.Visible = pCollapsed <> SplitFixedPanel.Panel2
-            If pCollapsed = SplitFixedPanel.Panel1 Then
-                pPanel2.Bounds = r
-                Return
-            ElseIf pCollapsed = SplitFixedPanel.Panel2 Then
-                pPanel1.Bounds = r
-                Return
-            End If
             Dim s = SplitterOffset
             If pHorizontal Then
                 pPanel1.Bounds = New Rectangle(0, 0, s, r.Height)
@@ -486,7 +425,6 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Private Function OnSplitter(p As Point) As Boolean
-            If pCollapsed <> SplitFixedPanel.None Then Return False
             Dim s = SplitterOffset
             Dim v = If(pHorizontal, p.X, p.Y)
             Return v >= s AndAlso v < s + SplitterWidth
@@ -592,59 +530,7 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        Public ReadOnly Property SelectedItems As ListBox.SelectedObjectCollection
-            Get
-                Return pList.SelectedItems
-            End Get
-        End Property
-
-        Public Property SelectionMode As SelectionMode
-            Get
-                Return pList.SelectionMode
-            End Get
-            Set(value As SelectionMode)
-                pList.SelectionMode = value
-            End Set
-        End Property
-
-        Public Property DataSource As Object
-            Get
-                Return pList.DataSource
-            End Get
-            Set(value As Object)
-                pList.DataSource = value
-            End Set
-        End Property
-
-        Public Property DisplayMember As String
-            Get
-                Return pList.DisplayMember
-            End Get
-            Set(value As String)
-                pList.DisplayMember = value
-            End Set
-        End Property
-
-        Public Property ValueMember As String
-            Get
-                Return pList.ValueMember
-            End Get
-            Set(value As String)
-                pList.ValueMember = value
-            End Set
-        End Property
-
-        Public Property SelectedValue As Object
-            Get
-                Return pList.SelectedValue
-            End Get
-            Set(value As Object)
-                pList.SelectedValue = value
-            End Set
-        End Property
-
         Public Property IncrementalSearch As Boolean
-        Public Property HotTrackItems As Boolean
 
         Public Overrides Property AllowDrop As Boolean
             Get
@@ -661,10 +547,6 @@ Namespace Global.DevExpress.XtraEditors
             Dim i = pList.IndexFromPoint(p)
             If i = ListBox.NoMatches Then Return -1
             Return i
-        End Function
-
-        Public Function GetItemText(index As Integer) As String
-            Return pList.GetItemText(pList.Items(index))
         End Function
 
         Private Sub pList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles pList.SelectedIndexChanged
