@@ -15,14 +15,10 @@ Namespace Global.DevExpress.XtraEditors
     Public Enum ImageLocation
         [Default]
         TopCenter
-        TopLeft
-        TopRight
         MiddleCenter
         MiddleLeft
         MiddleRight
         BottomCenter
-        BottomLeft
-        BottomRight
     End Enum
 
     ''' <summary>Base of the data editors.</summary>
@@ -39,10 +35,6 @@ Namespace Global.DevExpress.XtraEditors
         Private pToolTip As New ToolTip
         Private pToolTipText As String = ""
         Private pErrorText As String = ""
-
-        Public Sub New()
-            Me.New(New RepositoryItem, False)
-        End Sub
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             pProperties = item
@@ -99,8 +91,6 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property SuperTip As SuperToolTip
-
         ''' <summary>An error shown beside the editor while not empty.</summary>
         Public Property ErrorText As String
             Get
@@ -120,15 +110,6 @@ Namespace Global.DevExpress.XtraEditors
         Public Property StyleController As Object
         Public Property MenuManager As Object
         Public Property IsModified As Boolean
-
-        Public Property [ReadOnly] As Boolean
-            Get
-                Return pProperties.ReadOnly
-            End Get
-            Set(value As Boolean)
-                pProperties.ReadOnly = value
-            End Set
-        End Property
 #End Region
 
 #Region "Events"
@@ -170,7 +151,7 @@ Namespace Global.DevExpress.XtraEditors
                 Return
             End If
             If byUser Then
-                Dim ce As New ChangingEventArgs(pEditValue, value)
+                Dim ce As New ChangingEventArgs(value)
                 OnEditValueChanging(ce)
                 If ce.Cancel Then
                     UpdateDisplay()
@@ -409,11 +390,6 @@ Namespace Global.DevExpress.XtraEditors
             OnPropertiesChanged()
         End Sub
 
-        Public Sub SelectAll()
-            Dim tb = TryCast(FocusTarget, TextBoxBase)
-            If tb IsNot Nothing Then tb.SelectAll()
-        End Sub
-
         Private Sub pProperties_PropertiesChanged(sender As Object, e As EventArgs) Handles pProperties.PropertiesChanged
             OnPropertiesChanged()
         End Sub
@@ -574,33 +550,6 @@ Namespace Global.DevExpress.XtraEditors
             End Get
             Set(value As String)
                 MyBase.Text = value
-            End Set
-        End Property
-
-        Public Property SelectionStart As Integer
-            Get
-                Return pText.SelectionStart
-            End Get
-            Set(value As Integer)
-                pText.SelectionStart = value
-            End Set
-        End Property
-
-        Public Property SelectionLength As Integer
-            Get
-                Return pText.SelectionLength
-            End Get
-            Set(value As Integer)
-                pText.SelectionLength = value
-            End Set
-        End Property
-
-        Public Property SelectedText As String
-            Get
-                Return pText.SelectedText
-            End Get
-            Set(value As String)
-                pText.SelectedText = value
             End Set
         End Property
 
@@ -802,18 +751,6 @@ Namespace Global.DevExpress.XtraEditors
             End RaiseEvent
         End Event
 
-        Public Custom Event ButtonPressed As ButtonPressedEventHandler
-            AddHandler(value As ButtonPressedEventHandler)
-                AddHandler Properties.ButtonPressed, value
-            End AddHandler
-            RemoveHandler(value As ButtonPressedEventHandler)
-                RemoveHandler Properties.ButtonPressed, value
-            End RemoveHandler
-            RaiseEvent(sender As Object, e As ButtonPressedEventArgs)
-                Properties.RaiseButtonClick(sender, e)
-            End RaiseEvent
-        End Event
-
         Protected Overrides ReadOnly Property TextEditable As Boolean
             Get
                 Return MyBase.TextEditable AndAlso Properties.TextEditStyle = TextEditStyles.Standard
@@ -893,14 +830,9 @@ Namespace Global.DevExpress.XtraEditors
     Public Class PopupBaseEdit
         Inherits ButtonEdit
         Private pDropDown As ToolStripDropDown
-        Private pClosing As Boolean
 
         Public Event Popup As EventHandler
         Public Event Closed As EventHandler
-
-        Public Sub New()
-            Me.New(New RepositoryItemButtonEdit, False)
-        End Sub
 
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
@@ -938,10 +870,6 @@ Namespace Global.DevExpress.XtraEditors
 
         Public Sub ClosePopup()
             If pDropDown IsNot Nothing AndAlso pDropDown.Visible Then pDropDown.Close()
-        End Sub
-
-        Public Sub CancelPopup()
-            ClosePopup()
         End Sub
 
         Private Sub DropDown_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)

@@ -9,12 +9,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Enum ButtonPredefines
@@ -26,8 +20,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
         Down
         Ellipsis
         Combo
-        Undo
-        Redo
         Plus
         Minus
         Delete
@@ -37,7 +29,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
         SpinLeft
         SpinRight
         DropDown
-        Search
         Clear
     End Enum
 
@@ -52,8 +43,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
         Clip
         Stretch
         Zoom
-        StretchHorizontal
-        StretchVertical
         Squeeze
     End Enum
 
@@ -64,9 +53,7 @@ Namespace Global.DevExpress.XtraEditors.Controls
 
     Public Enum StyleIndeterminate
         Unchecked
-        Checked
         Grayed
-        Inactive
     End Enum
 
     Public Enum TextEditStyles
@@ -86,8 +73,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
         Private pVisible As Boolean = True
         Private pIsLeft As Boolean
         Private pImage As Image
-        Private pImageLocation As ImageLocation = ImageLocation.MiddleCenter
-        Private pToolTip As String = ""
         Friend Owner As EditorButtonCollection
 
         Public Sub New()
@@ -106,10 +91,8 @@ Namespace Global.DevExpress.XtraEditors.Controls
             pEnabled = enabled
             pVisible = visible
             pIsLeft = isLeft
-            pImageLocation = imageLocation
             pImage = image
             Me.Shortcut = shortcut
-            pToolTip = If(toolTip, "")
             Me.Tag = tag
         End Sub
 
@@ -126,26 +109,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
             End Get
             Set(value As ButtonPredefines)
                 pKind = value
-                Changed()
-            End Set
-        End Property
-
-        Public Property Caption As String
-            Get
-                Return pCaption
-            End Get
-            Set(value As String)
-                pCaption = value
-                Changed()
-            End Set
-        End Property
-
-        Public Property Width As Integer
-            Get
-                Return pWidth
-            End Get
-            Set(value As Integer)
-                pWidth = value
                 Changed()
             End Set
         End Property
@@ -187,24 +150,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
             Set(value As Image)
                 pImage = value
                 Changed()
-            End Set
-        End Property
-
-        Public Property ImageLocation As ImageLocation
-            Get
-                Return pImageLocation
-            End Get
-            Set(value As ImageLocation)
-                pImageLocation = value
-            End Set
-        End Property
-
-        Public Property ToolTip As String
-            Get
-                Return pToolTip
-            End Get
-            Set(value As String)
-                pToolTip = value
             End Set
         End Property
 
@@ -366,18 +311,10 @@ Namespace Global.DevExpress.XtraEditors.Controls
 #Region "Value change and validation arguments"
     Public Class ChangingEventArgs
         Inherits System.ComponentModel.CancelEventArgs
-        Private pOldValue As Object
 
-        Public Sub New(oldValue As Object, newValue As Object)
-            pOldValue = oldValue
+        Public Sub New(newValue As Object)
             Me.NewValue = newValue
         End Sub
-
-        Public ReadOnly Property OldValue As Object
-            Get
-                Return pOldValue
-            End Get
-        End Property
 
         Public Property NewValue As Object
     End Class
@@ -403,9 +340,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
 #Region "Look-up columns"
     ''' <summary>A column of a look-up editor's drop-down list.</summary>
     Public Class LookUpColumnInfo
-        Public Sub New()
-        End Sub
-
         Public Sub New(fieldName As String)
             Me.FieldName = fieldName
             Me.Caption = fieldName
@@ -499,17 +433,10 @@ Namespace Global.DevExpress.XtraEditors.Controls
     ''' <summary>An entry of an image combo box: a description shown for a value, with an image
     ''' picked by index from the editor's SmallImages.</summary>
     Public Class ImageComboBoxItem
-        Public Sub New()
-        End Sub
-
         Public Sub New(description As String, value As Object, imageIndex As Integer)
             Me.Description = description
             Me.Value = value
             Me.ImageIndex = imageIndex
-        End Sub
-
-        Public Sub New(description As String, value As Object)
-            Me.New(description, value, -1)
         End Sub
 
         Public Property Description As String = ""
@@ -547,9 +474,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
 
     ''' <summary>An option of a radio group: the value it stands for and its caption.</summary>
     Public Class RadioGroupItem
-        Public Sub New()
-        End Sub
-
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
