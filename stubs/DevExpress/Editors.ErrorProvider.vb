@@ -15,12 +15,7 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
     End Enum
 
     Public Enum ErrorType
-        None
         [Default]
-        Information
-        Warning
-        Critical
-        User1
     End Enum
 
     ''' <summary>Shows error texts beside controls.</summary>
@@ -30,7 +25,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
         Private pErrors As New Dictionary(Of Control, String)
         Private pWinErrors As New ErrorProvider With {.BlinkStyle = ErrorBlinkStyle.NeverBlink}
         Private pDataSource As Object
-        Private pDataMember As String = ""
         Private pContainer As ContainerControl
         Private pCM As CurrencyManager
         Private pTable As DataTable
@@ -41,10 +35,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
 
         Public Sub New(container As IContainer)
             container.Add(Me)
-        End Sub
-
-        Public Sub New(parentControl As ContainerControl)
-            pContainer = parentControl
         End Sub
 
         Public Property ContainerControl As ContainerControl
@@ -67,22 +57,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
             End Set
         End Property
 
-        Public Property DataMember As String
-            Get
-                Return pDataMember
-            End Get
-            Set(value As String)
-                pDataMember = If(value, "")
-                Hook()
-            End Set
-        End Property
-
-        Public ReadOnly Property HasErrors As Boolean
-            Get
-                Return pErrors.Values.Any(Function(s) s <> "")
-            End Get
-        End Property
-
         Public Sub SetError(control As Control, errorText As String)
             SetError(control, errorText, ErrorType.Default)
         End Sub
@@ -98,20 +72,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
                 pWinErrors.SetError(control, errorText)
             End If
         End Sub
-
-        Public Function GetError(control As Control) As String
-            Dim s As String = Nothing
-            If control IsNot Nothing AndAlso pErrors.TryGetValue(control, s) Then Return s
-            Return ""
-        End Function
-
-        Public Function GetErrorType(control As Control) As ErrorType
-            Return If(GetError(control) = "", ErrorType.None, ErrorType.Default)
-        End Function
-
-        Public Function GetControlsWithError() As IList(Of Control)
-            Return pErrors.Where(Function(kv) kv.Value <> "").Select(Function(kv) kv.Key).ToList()
-        End Function
 
         Public Sub ClearErrors()
             For Each c In pErrors.Keys.ToList()
@@ -130,7 +90,7 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
             pTable = Nothing
             If pDataSource Is Nothing OrElse pContainer Is Nothing Then Return
             Try
-                pCM = TryCast(pContainer.BindingContext(pDataSource, pDataMember), CurrencyManager)
+                pCM = TryCast(pContainer.BindingContext(pDataSource), CurrencyManager)
             Catch ex As ArgumentException
                 pCM = Nothing
             End Try
@@ -200,92 +160,20 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
         End Function
     End Class
 
-    Public Enum ConditionOperator
-        None
-        Equals
-        NotEquals
-        Between
-        NotBetween
-        Less
-        Greater
-        GreaterOrEqual
-        LessOrEqual
-        BeginsWith
-        EndsWith
-        Contains
-        NotContains
-        [Like]
-        NotLike
-        IsBlank
-        IsNotBlank
-        AnyOf
-        NotAnyOf
-    End Enum
-
-    ''' <summary>A rule comparing the value with Value1 (and Value2) by ConditionOperator.</summary>
-    Public Class ConditionValidationRule
-        Inherits ValidationRuleBase
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(conditionOperator As ConditionOperator, value1 As Object)
-            Me.ConditionOperator = conditionOperator
-            Me.Value1 = value1
-        End Sub
-
-        Public Property ConditionOperator As ConditionOperator = ConditionOperator.None
-        Public Property Value1 As Object
-        Public Property Value2 As Object
-        Public Property CaseSensitive As Boolean
-
-        Public Overrides Function Validate(control As Control, value As Object) As Boolean
-            Dim blank = value Is Nothing OrElse IsDBNull(value) OrElse Convert.ToString(value).Trim() = ""
-            Dim s = If(blank, "", Convert.ToString(value))
-            Dim cmp = StringComparison.CurrentCultureIgnoreCase
-            If CaseSensitive Then cmp = StringComparison.CurrentCulture
-            Select Case ConditionOperator
-                Case ConditionOperator.IsBlank : Return blank
-                Case ConditionOperator.IsNotBlank : Return Not blank
-                Case ConditionOperator.Equals : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) = 0
-                Case ConditionOperator.NotEquals : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) <> 0
-                Case ConditionOperator.Less : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) < 0
-                Case ConditionOperator.LessOrEqual : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) <= 0
-                Case ConditionOperator.Greater : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) > 0
-                Case ConditionOperator.GreaterOrEqual : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) >= 0
-                Case ConditionOperator.Between : Return XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) >= 0 AndAlso XtraGrid.Views.Base.ColumnView.CompareValues(value, Value2) <= 0
-                Case ConditionOperator.NotBetween : Return Not (XtraGrid.Views.Base.ColumnView.CompareValues(value, Value1) >= 0 AndAlso XtraGrid.Views.Base.ColumnView.CompareValues(value, Value2) <= 0)
-                Case ConditionOperator.BeginsWith : Return s.StartsWith(Convert.ToString(Value1), cmp)
-                Case ConditionOperator.EndsWith : Return s.EndsWith(Convert.ToString(Value1), cmp)
-                Case ConditionOperator.Contains : Return s.IndexOf(Convert.ToString(Value1), cmp) >= 0
-                Case ConditionOperator.NotContains : Return s.IndexOf(Convert.ToString(Value1), cmp) < 0
-                Case Else : Return True
-            End Select
-        End Function
-    End Class
-
     Public Class ValidationFailedEventArgs
         Inherits EventArgs
-        Private pControl As Control
 
-        Public Sub New(control As Control, errorText As String)
-            pControl = control
+        Public Sub New(errorText As String)
             Me.ErrorText = errorText
         End Sub
-
-        Public ReadOnly Property InvalidControl As Control
-            Get
-                Return pControl
-            End Get
-        End Property
 
         Public Property ErrorText As String
     End Class
 
     Public Delegate Sub ValidationFailedEventHandler(sender As Object, e As ValidationFailedEventArgs)
 
-    ''' <summary>Checks controls against their rules (on leaving them in Auto mode, on Validate()
-    ''' always) and shows the failing rules' texts beside them.</summary>
+    ''' <summary>Checks controls against their rules on Validate() and shows the failing rules'
+    ''' texts beside them.</summary>
     Public Class DXValidationProvider
         Inherits Component
         Implements ISupportInitialize
@@ -313,17 +201,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
             End Set
         End Property
 
-        Public Sub SetValidationRule(control As Control, rule As ValidationRuleBase)
-            If control Is Nothing Then Return
-            If rule Is Nothing Then
-                If pRules.Remove(control) Then RemoveHandler control.Validating, AddressOf Control_Validating
-                RemoveControlError(control)
-                Return
-            End If
-            If Not pRules.ContainsKey(control) Then AddHandler control.Validating, AddressOf Control_Validating
-            pRules(control) = rule
-        End Sub
-
         Public Function GetValidationRule(control As Control) As ValidationRuleBase
             Dim r As ValidationRuleBase = Nothing
             If control IsNot Nothing AndAlso pRules.TryGetValue(control, r) Then Return r
@@ -341,10 +218,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
                 If Not ValidateControl(c) Then ok = False
             Next
             Return ok
-        End Function
-
-        Public Function Validate(control As Control) As Boolean
-            Return ValidateControl(control)
         End Function
 
         Private Function ValueOf(c As Control) As Object
@@ -366,17 +239,13 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
             End If
             If Not pInvalid.Contains(c) Then pInvalid.Add(c)
             pErrors.SetError(c, rule.ErrorText, rule.ErrorType)
-            RaiseEvent ValidationFailed(Me, New ValidationFailedEventArgs(c, rule.ErrorText))
+            RaiseEvent ValidationFailed(Me, New ValidationFailedEventArgs(rule.ErrorText))
             Return False
         End Function
 
         Public Sub RemoveControlError(control As Control)
             pInvalid.Remove(control)
             pErrors.SetError(control, "")
-        End Sub
-
-        Private Sub Control_Validating(sender As Object, e As CancelEventArgs)
-            If pMode = ValidationMode.Auto Then ValidateControl(DirectCast(sender, Control))
         End Sub
 
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
