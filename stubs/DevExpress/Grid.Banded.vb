@@ -32,11 +32,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         Friend Sub SetOwnerBand(band As GridBand)
             pOwnerBand = band
         End Sub
-
-        Public Property ColVIndex As Integer
-        Public Property RowIndex As Integer
-        Public Property RowCount As Integer = 1
-        Public Property AutoFillDown As Boolean
     End Class
 
     Public Class GridBandColumnCollection
@@ -45,12 +40,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
 
         Friend Sub New(band As GridBand)
             pBand = band
-        End Sub
-
-        Public Sub AddRange(columns As BandedGridColumn())
-            For Each c In columns
-                Add(c)
-            Next
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As BandedGridColumn)
@@ -66,15 +55,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         End Sub
     End Class
 
-    Public Class OptionsBand
-        Public Property AllowMove As Boolean = True
-        Public Property AllowSize As Boolean = True
-        Public Property AllowHotTrack As Boolean = True
-        Public Property AllowPress As Boolean = True
-        Public Property ShowInCustomizationForm As Boolean = True
-        Public Property FixedWidth As Boolean
-    End Class
-
     ''' <summary>A caption over a set of columns.</summary>
     <ToolboxItem(False)>
     Public Class GridBand
@@ -83,8 +63,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         Private pVisible As Boolean = True
         Private pCaption As String = ""
         Private WithEvents pAppearanceHeader As New AppearanceObject
-        Private pOptions As New OptionsBand
-        Private pChildren As GridBandCollection
         Friend View As BandedGridView
 
         Public Sub New()
@@ -96,14 +74,8 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         End Sub
 
         Public Property Name As String = ""
-        Public Property Tag As Object
         Public Property Width As Integer = 75
-        Public Property MinWidth As Integer = 10
-        Public Property RowCount As Integer = 1
-        Public Property ImageIndex As Integer = -1
         Public Property ImageAlignment As StringAlignment = StringAlignment.Near
-        Public Property ToolTip As String = ""
-        Public Property Fixed As Integer
 
         Public Property Caption As String
             Get
@@ -135,19 +107,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         Public ReadOnly Property AppearanceHeader As AppearanceObject
             Get
                 Return pAppearanceHeader
-            End Get
-        End Property
-
-        Public ReadOnly Property OptionsBand As OptionsBand
-            Get
-                Return pOptions
-            End Get
-        End Property
-
-        Public ReadOnly Property Children As GridBandCollection
-            Get
-                If pChildren Is Nothing Then pChildren = New GridBandCollection(View)
-                Return pChildren
             End Get
         End Property
 
@@ -189,12 +148,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
             Next
         End Sub
 
-        Public Overloads Function AddBand(caption As String) As GridBand
-            Dim b As New GridBand With {.Caption = caption}
-            Add(b)
-            Return b
-        End Function
-
         Protected Overrides Sub InsertItem(index As Integer, item As GridBand)
             item.View = pView
             MyBase.InsertItem(index, item)
@@ -215,11 +168,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         Public Sub New()
             MyBase.New()
             pBands = New GridBandCollection(Me)
-        End Sub
-
-        Public Sub New(grid As GridControl)
-            Me.New()
-            GridControl = grid
         End Sub
 
         Public ReadOnly Property Bands As GridBandCollection
@@ -261,10 +209,6 @@ Namespace Global.DevExpress.XtraGrid.Views.BandedGrid
         Public Sub New()
             MyBase.New()
         End Sub
-
-        Public Sub New(grid As GridControl)
-            MyBase.New(grid)
-        End Sub
     End Class
 
 End Namespace
@@ -277,7 +221,5 @@ Namespace Global.DevExpress.XtraGrid.Views.Card
         Public Property FocusedCardTopFieldIndex As Integer
         Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property CardCaptionFormat As String = ""
-        Public Property CardWidth As Integer = 200
     End Class
 End Namespace
