@@ -11,12 +11,10 @@ Imports DevExpress.XtraGrid.Views.Base
 Namespace Global.DevExpress.XtraGrid.Columns
 
     Public Class OptionsColumn
-        Private pOwner As GridColumn
         Private pAllowEdit As Boolean = True
         Private pReadOnly As Boolean
 
-        Friend Sub New(owner As GridColumn)
-            pOwner = owner
+        Friend Sub New()
         End Sub
 
         Public Property AllowEdit As Boolean
@@ -39,13 +37,8 @@ Namespace Global.DevExpress.XtraGrid.Columns
 
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowMove As Boolean = True
         Public Property AllowSize As Boolean = True
-        Public Property AllowFocus As Boolean = True
         Public Property FixedWidth As Boolean
-        Public Property ShowInCustomizationForm As Boolean = True
-        Public Property ShowCaption As Boolean = True
-        Public Property TabStop As Boolean = True
     End Class
 
     ''' <summary>A summary of a column's values over the view's rows (shown in the footer).</summary>
@@ -64,7 +57,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
         Public Property SummaryType As SummaryItemType = SummaryItemType.None
         Public Property FieldName As String = ""
         Public Property DisplayFormat As String = ""
-        Public Property Tag As Object
 
         ''' <summary>The summary of the field over the view's rows (Nothing when there is none).</summary>
         Public ReadOnly Property SummaryValue As Object
@@ -88,11 +80,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
                 Return Nothing
             End Get
         End Property
-
-        Public Function GetDisplayText(value As Object, isFooter As Boolean) As String
-            If DisplayFormat <> "" Then Return FormatInfo.FormatValue(value, DisplayFormat)
-            Return If(value Is Nothing, "", Convert.ToString(value))
-        End Function
     End Class
 
     Public Class GridColumnSummaryItemCollection
@@ -106,12 +93,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
         ''' <summary>Adds a summary like the column's SummaryItem.</summary>
         Public Overloads Function Add() As GridColumnSummaryItem
             Dim it As New GridColumnSummaryItem(pColumn.SummaryItem.SummaryType, pColumn.SummaryItem.FieldName, pColumn.SummaryItem.DisplayFormat)
-            Add(it)
-            Return it
-        End Function
-
-        Public Overloads Function Add(summaryType As SummaryItemType, fieldName As String, displayFormat As String) As GridColumnSummaryItem
-            Dim it As New GridColumnSummaryItem(summaryType, fieldName, displayFormat)
             Add(it)
             Return it
         End Function
@@ -145,7 +126,7 @@ Namespace Global.DevExpress.XtraGrid.Columns
         Private pSummary As GridColumnSummaryItemCollection
 
         Public Sub New()
-            pOptions = New OptionsColumn(Me)
+            pOptions = New OptionsColumn()
             pSummaryItem = New GridColumnSummaryItem With {.Column = Me}
             pSummary = New GridColumnSummaryItemCollection(Me)
         End Sub
@@ -177,14 +158,8 @@ Namespace Global.DevExpress.XtraGrid.Columns
         End Sub
 
         Public Property Name As String = ""
-        Public Property Tag As Object
-        Public Property ToolTip As String = ""
         Public Property UnboundType As UnboundColumnType = UnboundColumnType.Bound
-        Public Property UnboundExpression As String = ""
         Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
-        Public Property MinWidth As Integer = 20
-        Public Property ImageIndex As Integer = -1
-        Public Property ImageAlignment As StringAlignment = StringAlignment.Near
 
         Public Property FieldName As String
             Get
@@ -343,18 +318,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        ''' <summary>Position in the view's Columns.</summary>
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                If pView Is Nothing Then Return -1
-                Return pView.Columns.IndexOf(Me)
-            End Get
-        End Property
-
-        Public Sub BestFit()
-            If pView IsNot Nothing Then pView.BestFitColumn(Me)
-        End Sub
-
         Private Sub Appearance_Changed(sender As Object, e As EventArgs) Handles pAppearanceCell.Changed, pAppearanceHeader.Changed
             If pView IsNot Nothing Then pView.OnAppearanceChanged()
         End Sub
@@ -446,10 +409,6 @@ Namespace Global.DevExpress.XtraGrid.Columns
             For Each i In infos
                 Add(i)
             Next
-        End Sub
-
-        Public Overloads Sub Add(column As GridColumn, order As ColumnSortOrder)
-            Add(New GridColumnSortInfo(column, order))
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumnSortInfo)
