@@ -12,19 +12,11 @@ Namespace Global.DevExpress.XtraPrinting
     <Flags>
     Public Enum BorderSide
         None = 0
-        Left = 1
-        Top = 2
-        Right = 4
-        Bottom = 8
-        All = 15
     End Enum
 
     Public Enum PageInfo
-        None
         Number
         NumberOfTotal
-        RomanLowNumber
-        RomanHiNumber
         DateTime
         UserName
     End Enum
@@ -46,9 +38,6 @@ Namespace Global.DevExpress.XtraPrinting
         Private pTexts As New List(Of String)
 
         Public Property ClientPageSize As SizeF = New SizeF(780, 1100)
-        Public Property Font As Font
-        Public Property BackColor As Color
-        Public Property ForeColor As Color
 
         Friend ReadOnly Property Texts As List(Of String)
             Get
@@ -59,19 +48,6 @@ Namespace Global.DevExpress.XtraPrinting
         Public Function DrawBrick(brick As TextBrick) As TextBrick
             If brick IsNot Nothing Then pTexts.Add(If(brick.Text, ""))
             Return brick
-        End Function
-
-        Public Function DrawBrick(brick As TextBrick, rect As RectangleF) As TextBrick
-            If brick IsNot Nothing Then brick.Rect = rect
-            Return DrawBrick(brick)
-        End Function
-
-        Public Function DrawString(text As String, rect As RectangleF) As TextBrick
-            Return DrawBrick(New TextBrick With {.Text = text, .Rect = rect})
-        End Function
-
-        Public Function DrawString(text As String, foreColor As Color, rect As RectangleF, sides As BorderSide) As TextBrick
-            Return DrawBrick(New TextBrick With {.Text = text, .ForeColor = foreColor, .Rect = rect, .Sides = sides})
         End Function
 
         ''' <summary>Draws page information (the date and time by a format such as "{MMMM dd, yyyy}").</summary>
@@ -145,9 +121,6 @@ Namespace Global.DevExpress.XtraPrinting
             End Set
         End Property
 
-        Public Property Landscape As Boolean
-        Public Property PaperKind As Integer
-        Public Property Margins As Printing.Margins
         Public Property EnablePageDialog As Boolean
 
         ''' <summary>The texts one area's handlers draw.</summary>
@@ -190,13 +163,6 @@ Namespace Global.DevExpress.XtraPrinting
             Return t
         End Function
 
-        Public Sub CreateDocument()
-        End Sub
-
-        Public Sub CreateDocument(ps As PrintingSystem)
-            pPS = ps
-        End Sub
-
         Public Sub ExportToPdf(filePath As String)
             BuildTable().WritePdf(filePath, "")
         End Sub
@@ -224,27 +190,6 @@ Namespace Global.DevExpress.XtraPrinting
         Public Sub ExportToText(filePath As String)
             BuildTable().WriteText(filePath)
         End Sub
-
-        Public Sub ExportToCsv(filePath As String)
-            BuildTable().WriteCsv(filePath)
-        End Sub
-
-        ''' <summary>Shows the document as text in a window.</summary>
-        Public Sub ShowPreview()
-            Dim t = BuildTable()
-            Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "preview_" & Guid.NewGuid().ToString("N") & ".txt")
-            t.WriteText(path)
-            Using frm As New Form With {.Text = "Print Preview", .Size = New Size(800, 600), .StartPosition = FormStartPosition.CenterParent}
-                frm.Controls.Add(New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Dock = DockStyle.Fill,
-                                                   .Font = New Font(FontFamily.GenericMonospace, 9), .Text = IO.File.ReadAllText(path)})
-                frm.ShowDialog()
-            End Using
-            IO.File.Delete(path)
-        End Sub
-
-        Public Sub ShowPreviewDialog()
-            ShowPreview()
-        End Sub
     End Class
 
     ''' <summary>A link printing a control's data (grid rows, pivot sums, chart values).</summary>
@@ -253,10 +198,6 @@ Namespace Global.DevExpress.XtraPrinting
         Private pImages As New ImageCollection
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ps As PrintingSystem)
-            MyBase.New(ps)
         End Sub
 
         Public Sub New(container As IContainer)
@@ -329,12 +270,6 @@ End Namespace
 Namespace Global.DevExpress.XtraPrintingLinks
     Public Class CompositeLinkCollection
         Inherits System.Collections.ObjectModel.Collection(Of XtraPrinting.Link)
-
-        Public Sub AddRange(links As XtraPrinting.Link())
-            For Each l In links
-                Add(l)
-            Next
-        End Sub
     End Class
 
     ''' <summary>A document made of several links one after the other.</summary>
@@ -342,15 +277,8 @@ Namespace Global.DevExpress.XtraPrintingLinks
         Inherits XtraPrinting.Link
         Private pLinks As New CompositeLinkCollection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ps As XtraPrinting.PrintingSystem)
             MyBase.New(ps)
-        End Sub
-
-        Public Sub New(container As IContainer)
-            MyBase.New(container)
         End Sub
 
         Public ReadOnly Property Links As CompositeLinkCollection
