@@ -240,9 +240,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim item = pView.GetRowCellRepositoryItem(h, col)
             Dim value = pView.GetRowCellValue(h, col)
             If pView.HasCustomDrawCell() Then
-                Dim ap = pView.GetCellAppearance(h, col)
                 e.PaintBackground(e.ClipBounds, Rows(h).Selected)
-                Dim ce As New RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, h, col, value, Convert.ToString(e.FormattedValue), ap)
+                Dim ce As New RowCellCustomDrawEventArgs(Convert.ToString(e.FormattedValue))
                 If pView.RaiseCustomDrawCell(ce) Then
                     e.Handled = True
                     Return
@@ -475,17 +474,17 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim ht = HitTest(e.X, e.Y)
             If e.Button = MouseButtons.Left AndAlso ht.Type = DataGridViewHitTestType.Cell AndAlso ht.RowIndex = pDownRow AndAlso ht.ColumnIndex = pDownCol _
                AndAlso CurrentCellAddress.Y = pDownRow AndAlso CurrentCellAddress.X = pDownCol Then
-                CellClicked(e, pDownRow, pDownCol)
+                CellClicked(e, pDownCol)
             End If
             pDownRow = -1
         End Sub
 
         ''' <summary>A click on the focused cell: RowCellClick, then the editor opens and takes the
         ''' click: its Click, then what lies under it (a button is pressed, a check box toggled).</summary>
-        Private Sub CellClicked(e As MouseEventArgs, row As Integer, ci As Integer)
+        Private Sub CellClicked(e As MouseEventArgs, ci As Integer)
             Dim col = ShownColumn(ci)
             If col Is Nothing Then Return
-            Dim rc As New RowCellClickEventArgs(ToGrid(e), row, col, pView.GetRowCellValue(row, col))
+            Dim rc As New RowCellClickEventArgs(ToGrid(e))
             pView.RaiseRowCellClick(rc)
             If rc.Handled Then Return
             Dim ed = pView.ShowEditorCore()
@@ -519,9 +518,9 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim ge = ToGrid(e)
             Dim hi = CalcHitInfo(ge.Location)
             Dim mt = If(hi.InRow, GridMenuType.Row, If(hi.InColumn, GridMenuType.Column, GridMenuType.User))
-            Dim menu As New GridViewMenu(pView)
+            Dim menu As New GridViewMenu()
             If mt = GridMenuType.Column Then pView.AddGroupMenuItems(menu, hi.Column)
-            Dim args As New PopupMenuShowingEventArgs(menu, mt, hi, ge.Location)
+            Dim args As New PopupMenuShowingEventArgs(menu, mt, hi)
             pView.RaisePopupMenuShowing(args)
             If Not args.Allow OrElse args.Menu Is Nothing OrElse args.Menu.Items.Count = 0 Then Return
             args.Menu.CreateContextMenu().Show(Me, e.Location)

@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms grid views' data side (DevExpress.XtraGrid.Views.Base:
 ' BaseView, ColumnView, their event arguments and options). A column view reads the rows of its grid's
-' DataSource (DataTable, DataView, BindingSource or list, with DataMember) through the form's
+' DataSource (DataTable, DataView, BindingSource or list) through the form's
 ' CurrencyManager, keeps its own row order (sorted and grouped columns first, new rows last), keeps
 ' its focused row in step with the CurrencyManager's Position, and reads and writes cell values.
 ' Row handles are positions in that order.
@@ -17,7 +17,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
 #Region "Enums"
     Public Enum ScrollVisibility
-        Never
         Always
         Auto
     End Enum
@@ -26,7 +25,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         [Default]
         ShowAlways
         ShowForFocusedRow
-        ShowForFocusedCell
         ShowOnlyInEditor
     End Enum
 #End Region
@@ -34,71 +32,25 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 #Region "Event arguments"
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-        Private pPrev As Integer
-        Private pNew As Integer
-
-        Public Sub New(prevFocusedRowHandle As Integer, focusedRowHandle As Integer)
-            pPrev = prevFocusedRowHandle
-            pNew = focusedRowHandle
-        End Sub
-
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-            Get
-                Return pPrev
-            End Get
-        End Property
-
-        Public ReadOnly Property FocusedRowHandle As Integer
-            Get
-                Return pNew
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub FocusedRowChangedEventHandler(sender As Object, e As FocusedRowChangedEventArgs)
 
     Public Class FocusedColumnChangedEventArgs
         Inherits EventArgs
-        Private pPrev As GridColumn
-        Private pNew As GridColumn
-
-        Public Sub New(prevFocusedColumn As GridColumn, focusedColumn As GridColumn)
-            pPrev = prevFocusedColumn
-            pNew = focusedColumn
-        End Sub
-
-        Public ReadOnly Property PrevFocusedColumn As GridColumn
-            Get
-                Return pPrev
-            End Get
-        End Property
-
-        Public ReadOnly Property FocusedColumn As GridColumn
-            Get
-                Return pNew
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub FocusedColumnChangedEventHandler(sender As Object, e As FocusedColumnChangedEventArgs)
 
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
-        Private pRowHandle As Integer
         Private pColumn As GridColumn
         Private pValue As Object
 
-        Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
-            pRowHandle = rowHandle
+        Public Sub New(column As GridColumn, value As Object)
             pColumn = column
             pValue = value
         End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
 
         Public ReadOnly Property Column As GridColumn
             Get
@@ -117,19 +69,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
     Public Class RowObjectEventArgs
         Inherits EventArgs
-        Private pRowHandle As Integer
         Private pRow As Object
 
-        Public Sub New(rowHandle As Integer, row As Object)
-            pRowHandle = rowHandle
+        Public Sub New(row As Object)
             pRow = row
         End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
 
         Public ReadOnly Property Row As Object
             Get
@@ -141,8 +85,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
     Public Class ValidateRowEventArgs
         Inherits RowObjectEventArgs
 
-        Public Sub New(rowHandle As Integer, row As Object)
-            MyBase.New(rowHandle, row)
+        Public Sub New(row As Object)
+            MyBase.New(row)
         End Sub
 
         Public Property Valid As Boolean = True
@@ -154,8 +98,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
     Public Class InvalidRowExceptionEventArgs
         Inherits RowObjectEventArgs
 
-        Public Sub New(rowHandle As Integer, row As Object, errorText As String)
-            MyBase.New(rowHandle, row)
+        Public Sub New(row As Object, errorText As String)
+            MyBase.New(row)
             Me.ErrorText = errorText
         End Sub
 
@@ -166,85 +110,14 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
     Public Delegate Sub InvalidRowExceptionEventHandler(sender As Object, e As InvalidRowExceptionEventArgs)
 
-    Public Class InitNewRowEventArgs
-        Inherits EventArgs
-        Private pRowHandle As Integer
-
-        Public Sub New(rowHandle As Integer)
-            pRowHandle = rowHandle
-        End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub InitNewRowEventHandler(sender As Object, e As InitNewRowEventArgs)
-
-    ''' <summary>Arguments of CustomDrawCell: draw the cell in Bounds and set Handled, or change
-    ''' DisplayText / Appearance and leave the drawing to the grid.</summary>
+    ''' <summary>Arguments of CustomDrawCell: the cell's text; a handler that sets Handled keeps the
+    ''' grid from drawing the cell.</summary>
     Public Class RowCellCustomDrawEventArgs
         Inherits EventArgs
-        Private pGraphics As Graphics
-        Private pBounds As Rectangle
-        Private pRowHandle As Integer
-        Private pColumn As GridColumn
-        Private pCellValue As Object
-        Private pAppearance As AppearanceObject
 
-        Public Sub New(g As Graphics, bounds As Rectangle, rowHandle As Integer, column As GridColumn, cellValue As Object, displayText As String, appearance As AppearanceObject)
-            pGraphics = g
-            pBounds = bounds
-            pRowHandle = rowHandle
-            pColumn = column
-            pCellValue = cellValue
+        Public Sub New(displayText As String)
             Me.DisplayText = displayText
-            pAppearance = appearance
         End Sub
-
-        Public ReadOnly Property Graphics As Graphics
-            Get
-                Return pGraphics
-            End Get
-        End Property
-
-        Public ReadOnly Property Cache As Drawing.GraphicsCache
-            Get
-                Return New Drawing.GraphicsCache(pGraphics)
-            End Get
-        End Property
-
-        Public ReadOnly Property Bounds As Rectangle
-            Get
-                Return pBounds
-            End Get
-        End Property
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
-
-        Public ReadOnly Property Column As GridColumn
-            Get
-                Return pColumn
-            End Get
-        End Property
-
-        Public ReadOnly Property CellValue As Object
-            Get
-                Return pCellValue
-            End Get
-        End Property
-
-        Public ReadOnly Property Appearance As AppearanceObject
-            Get
-                Return pAppearance
-            End Get
-        End Property
 
         Public Property DisplayText As String
         Public Property Handled As Boolean
@@ -283,27 +156,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             End Set
         End Property
 
-        Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
         Public Property AutoExpandAllGroups As Boolean
-        Public Property AutoMoveRowFocus As Boolean = True
-        Public Property KeepSelectedOnClick As Boolean = True
-        Public Property PopulateServiceColumns As Boolean
         Public Property AutoPopulateColumns As Boolean = True
-        Public Property AllowIncrementalSearch As Boolean
-        Public Property EditorShowMode As Integer
-        Public Property FocusLeaveOnTab As Boolean
-        Public Property AutoSelectAllInEditor As Boolean = True
-        Public Property ImmediateUpdateRowPosition As Boolean = True
     End Class
 
     ''' <summary>Which columns' settings a saved layout keeps.</summary>
     Public Class OptionsColumnLayout
         Public Property StoreAllOptions As Boolean
-        Public Property StoreAppearance As Boolean
-        Public Property StoreLayout As Boolean = True
-        Public Property AddNewColumns As Boolean = True
-        Public Property RemoveOldColumns As Boolean = True
     End Class
 
     Public Class OptionsLayoutGrid
@@ -314,11 +173,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 Return pColumns
             End Get
         End Property
-
-        Public Property StoreDataSettings As Boolean = True
-        Public Property StoreVisualOptions As Boolean = True
-        Public Property StoreAllOptions As Boolean
-        Public Property StoreAppearance As Boolean
     End Class
 #End Region
 
@@ -345,9 +199,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Public Event MouseLeave As EventHandler
 
         Public Property Name As String = ""
-        Public Property Tag As Object
-        Public Property ViewCaption As String = ""
-        Public Property LevelName As String = ""
 
         Public Property GridControl As GridControl
             Get
@@ -384,7 +235,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         End Sub
 
         ''' <summary>Binds the view to the grid's data.</summary>
-        Friend Overridable Sub DataBind(dataSource As Object, dataMember As String)
+        Friend Overridable Sub DataBind(dataSource As Object)
         End Sub
 
         Public Overridable Sub RefreshData()
@@ -396,17 +247,10 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public Overridable Sub LayoutChanged()
-        End Sub
-
         Public Overridable Sub BeginUpdate()
         End Sub
 
         Public Overridable Sub EndUpdate()
-        End Sub
-
-        Public Overridable Sub Focus()
-            If pGrid IsNot Nothing Then pGrid.Focus()
         End Sub
 
         Friend Sub RaiseClick(e As EventArgs)
@@ -478,7 +322,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Private pSorted As New List(Of GridColumn)
         Private pBehavior As ColumnViewOptionsBehavior
         Private pDataSource As Object
-        Private pDataMember As String = ""
         Private pCM As CurrencyManager
         Private pList As IList
         Private pHookedList As IBindingList
@@ -507,7 +350,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Public Event ShowingEditor As CancelEventHandler
         Public Event ShownEditor As EventHandler
         Public Event HiddenEditor As EventHandler
-        Public Event InitNewRow As InitNewRowEventHandler
         Public Event RowCountChanged As EventHandler
         Public Event ColumnFilterChanged As EventHandler
         Public Event DataSourceChanged As EventHandler
@@ -516,11 +358,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             pColumns = New GridColumnCollection(Me)
             pSortInfo = New GridColumnSortInfoCollection(Me)
             pBehavior = New ColumnViewOptionsBehavior(Me)
-        End Sub
-
-        Public Sub New(grid As GridControl)
-            Me.New()
-            GridControl = grid
         End Sub
 
 #Region "Columns and sorting"
@@ -548,12 +385,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 Return pColumns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ThenBy(Function(c) pColumns.IndexOf(c)).ToList()
             End Get
         End Property
-
-        Public Function GetVisibleColumn(visibleIndex As Integer) As GridColumn
-            Dim v = VisibleColumns
-            If visibleIndex < 0 OrElse visibleIndex >= v.Count Then Return Nothing
-            Return v(visibleIndex)
-        End Function
 
         ''' <summary>The sorted columns in sort order (grouping columns first); a column taken out
         ''' of the view (Columns.Clear) no longer sorts its rows.</summary>
@@ -617,14 +448,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             If pSortLock = 0 Then RebuildRows(True)
         End Sub
 
-        Public Sub BeginDataUpdate()
-            BeginSort()
-        End Sub
-
-        Public Sub EndDataUpdate()
-            EndSort()
-        End Sub
-
         ''' <summary>Called when columns or their settings changed.</summary>
         Friend Overridable Sub OnColumnsChanged()
         End Sub
@@ -641,14 +464,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             If pProps Is Nothing Then Return
             For Each pd As PropertyDescriptor In pProps
                 If GetType(IList).IsAssignableFrom(pd.PropertyType) Then Continue For
-                pColumns.AddField(pd.Name)
-            Next
-        End Sub
-
-        Public Sub PopulateColumns(dataSource As Object)
-            Dim props = ListBindingHelper.GetListItemProperties(dataSource)
-            pColumns.Clear()
-            For Each pd As PropertyDescriptor In props
                 pColumns.AddField(pd.Name)
             Next
         End Sub
@@ -682,26 +497,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Return pProps.Find(fieldName, True)
         End Function
 
-        Friend ReadOnly Property DataList As IList
-            Get
-                Return pList
-            End Get
-        End Property
-
-        Friend ReadOnly Property CurrencyManager As CurrencyManager
-            Get
-                Return pCM
-            End Get
-        End Property
-
-        Public ReadOnly Property DataSource As Object
-            Get
-                Return pDataSource
-            End Get
-        End Property
-
         ''' <summary>Binds to the grid's data through the grid's binding context.</summary>
-        Friend Overrides Sub DataBind(dataSource As Object, dataMember As String)
+        Friend Overrides Sub DataBind(dataSource As Object)
             CloseEditorSilently()
             If pCM IsNot Nothing Then
                 RemoveHandler pCM.PositionChanged, AddressOf CM_PositionChanged
@@ -712,13 +509,12 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             pList = Nothing
             pProps = Nothing
             pDataSource = dataSource
-            pDataMember = If(dataMember, "")
             pRowModified = False
             If dataSource IsNot Nothing Then
                 Dim bc = If(GridControl IsNot Nothing, GridControl.BindingContext, Nothing)
                 If bc IsNot Nothing Then
                     Try
-                        pCM = TryCast(bc(dataSource, pDataMember), CurrencyManager)
+                        pCM = TryCast(bc(dataSource), CurrencyManager)
                     Catch ex As ArgumentException
                         pCM = Nothing
                     End Try
@@ -728,7 +524,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                     pProps = pCM.GetItemProperties()
                     AddHandler pCM.PositionChanged, AddressOf CM_PositionChanged
                 Else
-                    pList = TryCast(ListBindingHelper.GetList(dataSource, pDataMember), IList)
+                    pList = TryCast(ListBindingHelper.GetList(dataSource), IList)
                     pProps = ListBindingHelper.GetListItemProperties(pList)
                 End If
                 pHookedList = TryCast(pList, IBindingList)
@@ -742,11 +538,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Dim h = If(pCM IsNot Nothing AndAlso pCM.Count > 0, HandleOfListIndex(pCM.Position), If(pRows.Count > 0, 0, InvalidHandle))
             SetFocusedRowInternal(h, True, prev)
             RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Private Sub CM_MetaDataChanged(sender As Object, e As EventArgs)
-            If pCM IsNot Nothing Then pProps = pCM.GetItemProperties()
-            OnColumnsChanged()
         End Sub
 
         Private Sub List_Changed(sender As Object, e As ListChangedEventArgs)
@@ -855,7 +646,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
         Public Overrides Sub RefreshData()
             If pList Is Nothing AndAlso pDataSource IsNot Nothing Then
-                DataBind(pDataSource, pDataMember)
+                DataBind(pDataSource)
             Else
                 RebuildRows(True)
             End If
@@ -893,28 +684,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Return pList IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < pRows.Count AndAlso pRows(rowHandle) < pList.Count
         End Function
 
-        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Return rowHandle = NewItemHandle OrElse (IsValidRowHandle(rowHandle) AndAlso IsNewRow(pList(pRows(rowHandle))))
-        End Function
-
-        Public Function IsDataRow(rowHandle As Integer) As Boolean
-            Return IsValidRowHandle(rowHandle)
-        End Function
-
-        Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
-        End Function
-
-        ''' <summary>Position in the data source of the row with a handle (-1: none).</summary>
-        Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
-            If Not IsValidRowHandle(rowHandle) Then Return -1
-            Return pRows(rowHandle)
-        End Function
-
-        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
-            Return HandleOfListIndex(dataSourceIndex)
-        End Function
-
         ''' <summary>The row object (a DataRowView for tables and views).</summary>
         Public Function GetRow(rowHandle As Integer) As Object
             If Not IsValidRowHandle(rowHandle) Then Return Nothing
@@ -925,10 +694,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Dim drv = TryCast(GetRow(rowHandle), DataRowView)
             If drv Is Nothing Then Return TryCast(GetRow(rowHandle), DataRow)
             Return drv.Row
-        End Function
-
-        Public Function GetFocusedRow() As Object
-            Return GetRow(pFocusedRow)
         End Function
 
         Public Function GetFocusedDataRow() As DataRow
@@ -965,21 +730,9 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(pFocusedRow, column)
         End Function
 
-        Public Function GetFocusedRowCellValue(fieldName As String) As Object
-            Return GetRowCellValue(pFocusedRow, ColumnOf(fieldName))
-        End Function
-
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             If column Is Nothing Then Return ""
             Return GetCellDisplayText(rowHandle, column, GetRowCellValue(rowHandle, column))
-        End Function
-
-        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
-            Return GetRowCellDisplayText(rowHandle, ColumnOf(fieldName))
-        End Function
-
-        Public Function GetFocusedDisplayText() As String
-            Return GetRowCellDisplayText(pFocusedRow, pFocusedColumn)
         End Function
 
         ''' <summary>The text a cell shows: the column's DisplayFormat, else its editor's text.</summary>
@@ -1016,7 +769,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 drv.Row(pd.Name) = converted
             End If
             OnRowsChanged(False)
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(column, value))
         End Sub
 
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
@@ -1027,22 +780,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             SetRowCellValue(pFocusedRow, column, value)
         End Sub
 
-        Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
-            SetRowCellValue(pFocusedRow, ColumnOf(fieldName), value)
-        End Sub
-
-        Public Sub SetFocusedValue(value As Object)
-            SetRowCellValue(pFocusedRow, pFocusedColumn, value)
-        End Sub
-
-        Public ReadOnly Property FocusedValue As Object
-            Get
-                Return GetRowCellValue(pFocusedRow, pFocusedColumn)
-            End Get
-        End Property
-
         Friend Sub RaiseCellValueChanging(rowHandle As Integer, column As GridColumn, value As Object)
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(column, value))
         End Sub
 #End Region
 
@@ -1082,7 +821,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             OnFocusedRowMoved()
             If h <> prev Then
                 pRowModified = False
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
+                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs())
             End If
         End Sub
 
@@ -1123,7 +862,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             If prev Is value Then Return
             pFocusedColumn = value
             OnFocusedColumnMoved()
-            RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, value))
+            RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs())
         End Sub
 
         Friend Overridable Sub OnFocusedColumnMoved()
@@ -1140,22 +879,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 Return pFocusedRow = pRows.Count - 1
             End Get
         End Property
-
-        Public Sub MoveFirst()
-            FocusedRowHandle = 0
-        End Sub
-
-        Public Sub MoveLast()
-            FocusedRowHandle = pRows.Count - 1
-        End Sub
-
-        Public Sub MoveNext()
-            If pFocusedRow < pRows.Count - 1 Then FocusedRowHandle = pFocusedRow + 1
-        End Sub
-
-        Public Sub MovePrev()
-            If pFocusedRow > 0 Then FocusedRowHandle = pFocusedRow - 1
-        End Sub
 
         Public Sub MoveBy(delta As Integer)
             FocusedRowHandle = Math.Max(0, Math.Min(pRows.Count - 1, pFocusedRow + delta))
@@ -1183,13 +906,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         ''' fails; True when focus may leave the row.</summary>
         Friend Function ValidateFocusedRow() As Boolean
             If Not pRowModified OrElse Not IsValidRowHandle(pFocusedRow) Then Return True
-            Dim e As New ValidateRowEventArgs(pFocusedRow, GetRow(pFocusedRow))
+            Dim e As New ValidateRowEventArgs(GetRow(pFocusedRow))
             RaiseEvent ValidateRow(Me, e)
             If e.Valid Then
                 pRowModified = False
                 Return True
             End If
-            Dim ie As New InvalidRowExceptionEventArgs(pFocusedRow, e.Row, If(e.ErrorText <> "", e.ErrorText, "Invalid row."))
+            Dim ie As New InvalidRowExceptionEventArgs(e.Row, If(e.ErrorText <> "", e.ErrorText, "Invalid row."))
             RaiseEvent InvalidRowException(Me, ie)
             Select Case ie.ExceptionMode
                 Case ExceptionMode.DisplayError
@@ -1238,30 +961,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             OnRowsChanged(False)
         End Sub
 
-        ''' <summary>Adds a row to the data source and focuses it.</summary>
-        Public Sub AddNewRow()
-            If Not LeaveRow() Then Return
-            If pCM IsNot Nothing Then
-                pCM.EndCurrentEdit()
-                pCM.AddNew()
-            ElseIf TypeOf pList Is IBindingList Then
-                DirectCast(pList, IBindingList).AddNew()
-            Else
-                Return
-            End If
-            RebuildRows(False)
-            Dim h = InvalidHandle
-            If pCM IsNot Nothing Then
-                h = HandleOfListIndex(pCM.Position)
-            ElseIf pRows.Count > 0 Then
-                h = pRows.Count - 1
-            End If
-            SetFocusedRowInternal(h, False, pFocusedRow)
-            pRowModified = True
-            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(h))
-            OnRowsChanged(False)
-        End Sub
-
         ''' <summary>Deletes a row from the data source.</summary>
         Public Sub DeleteRow(rowHandle As Integer)
             Dim row = GetRow(rowHandle)
@@ -1279,29 +978,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 pList.RemoveAt(pRows(rowHandle))
             End If
             RebuildRows(False)
-        End Sub
-
-        Public Sub DeleteSelectedRows()
-            For Each h In GetSelectedRows().OrderByDescending(Function(x) x)
-                DeleteRow(h)
-            Next
-        End Sub
-
-        Public Overridable Function GetSelectedRows() As Integer()
-            If IsValidRowHandle(pFocusedRow) Then Return {pFocusedRow}
-            Return New Integer() {}
-        End Function
-
-        Public Overridable Sub SelectRow(rowHandle As Integer)
-        End Sub
-
-        Public Overridable Sub UnselectRow(rowHandle As Integer)
-        End Sub
-
-        Public Overridable Sub ClearSelection()
-        End Sub
-
-        Public Overridable Sub SelectAll()
         End Sub
 #End Region
 
@@ -1427,13 +1103,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Get
                 If pFilters.Count = 0 Then Return Nothing
                 Return New FilterCriteria(pFilters.Select(Function(kv) New KeyValuePair(Of String, String)(kv.Key.FieldName, kv.Value)))
-            End Get
-        End Property
-
-        Public ReadOnly Property ActiveFilterString As String
-            Get
-                Dim c = ActiveFilterCriteria
-                Return If(c Is Nothing, "", c.ToString())
             End Get
         End Property
 

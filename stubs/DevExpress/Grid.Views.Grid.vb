@@ -22,22 +22,13 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 #Region "Enums, options"
     Public Enum GridMenuType
         User
-        Summary
         Column
-        Group
         Row
     End Enum
 
     Public Enum GroupFooterShowMode
-        Hidden
         VisibleIfExpanded
         VisibleAlways
-    End Enum
-
-    Public Enum NewItemRowPosition
-        None
-        Top
-        Bottom
     End Enum
 
     Public Class GridOptionsView
@@ -93,85 +84,36 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 
         Public Property ShowGroupPanel As Boolean = True
         Public Property ShowFooter As Boolean
-        Public Property ShowGroupedColumns As Boolean
         Public Property RowAutoHeight As Boolean
-        Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
-        Public Property NewItemRowPosition As NewItemRowPosition = NewItemRowPosition.None
-        Public Property UseDefaultDragAndDropRendering As Boolean = True
-        Public Property ShowDetailButtons As Boolean = True
-        Public Property ShowViewCaption As Boolean
-        Public Property AllowCellMerge As Boolean
         Public Property ShowBands As Boolean = True
-        Public Property ShowFilterPanelMode As Integer
     End Class
 
     Public Class GridOptionsCustomization
         Public Property AllowSort As Boolean = True
         Public Property AllowGroup As Boolean = True
-        Public Property AllowFilter As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
-        Public Property AllowColumnResizing As Boolean = True
-        Public Property AllowQuickHideColumns As Boolean = True
-        Public Property AllowBandMoving As Boolean = True
-        Public Property AllowBandResizing As Boolean = True
-        Public Property AllowChangeColumnParent As Boolean
-        Public Property CustomizationFormStyle As Integer
-        Public Property ShowBandsInCustomizationForm As Boolean = True
-    End Class
-
-    Public Class GridOptionsSelection
-        Public Property MultiSelect As Boolean
-        Public Property EnableAppearanceFocusedCell As Boolean = True
-        Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property EnableAppearanceHideSelection As Boolean = True
-        Public Property InvertSelection As Boolean
-        Public Property MultiSelectMode As Integer
     End Class
 
     Public Class GridOptionsNavigation
         Public Property EnterMoveNextColumn As Boolean
-        Public Property AutoMoveRowFocus As Boolean = True
-        Public Property AutoFocusNewRow As Boolean
         Public Property UseTabKey As Boolean = True
     End Class
 
     Public Class GridOptionsMenu
         Public Property EnableColumnMenu As Boolean = True
-        Public Property EnableGroupPanelMenu As Boolean = True
-        Public Property EnableFooterMenu As Boolean = True
         Public Property ShowGroupSummaryEditorItem As Boolean
-        Public Property ShowAutoFilterRowItem As Boolean = True
     End Class
 
     Public Class GridOptionsPrint
         Public Property AutoWidth As Boolean = True
-        Public Property PrintHeader As Boolean = True
-        Public Property PrintFooter As Boolean = True
-        Public Property PrintGroupFooter As Boolean = True
-        Public Property ExpandAllDetails As Boolean
-        Public Property PrintDetails As Boolean
     End Class
 
     Public Class GridOptionsDetail
         Public Property EnableMasterViewMode As Boolean = True
-        Public Property ShowDetailTabs As Boolean = True
-        Public Property AllowZoomDetail As Boolean = True
-        Public Property SmartDetailExpand As Boolean = True
     End Class
 
     Public Class GridOptionsHint
         Public Property ShowColumnHeaderHints As Boolean = True
-        Public Property ShowCellHints As Boolean = True
-        Public Property ShowFooterHints As Boolean = True
-    End Class
-
-    Public Class GridOptionsFilter
-        Public Property AllowFilterEditor As Boolean = True
-        Public Property AllowColumnMRUFilterList As Boolean = True
-        Public Property AllowMRUFilterList As Boolean = True
     End Class
 
     ''' <summary>Appearances of the parts of a grid view.</summary>
@@ -199,81 +141,15 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property EvenRow As AppearanceObject
-            Get
-                Return Get_("EvenRow")
-            End Get
-        End Property
-
-        Public ReadOnly Property OddRow As AppearanceObject
-            Get
-                Return Get_("OddRow")
-            End Get
-        End Property
-
         Public ReadOnly Property FocusedRow As AppearanceObject
             Get
                 Return Get_("FocusedRow")
             End Get
         End Property
 
-        Public ReadOnly Property FocusedCell As AppearanceObject
-            Get
-                Return Get_("FocusedCell")
-            End Get
-        End Property
-
         Public ReadOnly Property SelectedRow As AppearanceObject
             Get
                 Return Get_("SelectedRow")
-            End Get
-        End Property
-
-        Public ReadOnly Property HideSelectionRow As AppearanceObject
-            Get
-                Return Get_("HideSelectionRow")
-            End Get
-        End Property
-
-        Public ReadOnly Property HeaderPanel As AppearanceObject
-            Get
-                Return Get_("HeaderPanel")
-            End Get
-        End Property
-
-        Public ReadOnly Property BandPanel As AppearanceObject
-            Get
-                Return Get_("BandPanel")
-            End Get
-        End Property
-
-        Public ReadOnly Property GroupRow As AppearanceObject
-            Get
-                Return Get_("GroupRow")
-            End Get
-        End Property
-
-        Public ReadOnly Property GroupPanel As AppearanceObject
-            Get
-                Return Get_("GroupPanel")
-            End Get
-        End Property
-
-        Public ReadOnly Property FooterPanel As AppearanceObject
-            Get
-                Return Get_("FooterPanel")
-            End Get
-        End Property
-
-        Public ReadOnly Property Empty As AppearanceObject
-            Get
-                Return Get_("Empty")
-            End Get
-        End Property
-
-        Public ReadOnly Property ViewCaption As AppearanceObject
-            Get
-                Return Get_("ViewCaption")
             End Get
         End Property
 
@@ -288,34 +164,10 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 #Region "Event arguments"
     Public Class RowCellClickEventArgs
         Inherits MouseEventArgs
-        Private pRowHandle As Integer
-        Private pColumn As GridColumn
-        Private pValue As Object
 
-        Public Sub New(e As MouseEventArgs, rowHandle As Integer, column As GridColumn, cellValue As Object)
+        Public Sub New(e As MouseEventArgs)
             MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-            pRowHandle = rowHandle
-            pColumn = column
-            pValue = cellValue
         End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
-
-        Public ReadOnly Property Column As GridColumn
-            Get
-                Return pColumn
-            End Get
-        End Property
-
-        Public ReadOnly Property CellValue As Object
-            Get
-                Return pValue
-            End Get
-        End Property
 
         Public Property Handled As Boolean
     End Class
@@ -387,17 +239,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
     ''' <summary>The context menu a grid view is about to show.</summary>
     Public Class GridViewMenu
         Inherits DXPopupMenu
-        Private pView As GridView
-
-        Public Sub New(view As GridView)
-            pView = view
-        End Sub
-
-        Public ReadOnly Property View As GridView
-            Get
-                Return pView
-            End Get
-        End Property
     End Class
 
     Public Class PopupMenuShowingEventArgs
@@ -405,13 +246,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Private pMenu As GridViewMenu
         Private pMenuType As GridMenuType
         Private pHitInfo As GridHitInfo
-        Private pPoint As Point
 
-        Public Sub New(menu As GridViewMenu, menuType As GridMenuType, hitInfo As GridHitInfo, point As Point)
+        Public Sub New(menu As GridViewMenu, menuType As GridMenuType, hitInfo As GridHitInfo)
             pMenu = menu
             pMenuType = menuType
             pHitInfo = hitInfo
-            pPoint = point
         End Sub
 
         Public Property Menu As GridViewMenu
@@ -435,12 +274,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property Point As Point
-            Get
-                Return pPoint
-            End Get
-        End Property
-
         Public Property Allow As Boolean = True
     End Class
 
@@ -453,13 +286,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Friend Inner As GridInner
         Private pOptionsView As GridOptionsView
         Private pCustomization As New GridOptionsCustomization
-        Private pSelection As New GridOptionsSelection
         Private pNavigation As New GridOptionsNavigation
         Private pMenu As New GridOptionsMenu
         Private pPrint As New GridOptionsPrint
         Private pDetail As New GridOptionsDetail
         Private pHint As New GridOptionsHint
-        Private pFilter As New GridOptionsFilter
         Private pAppearance As GridViewAppearances
         Private pGroupSummary As New GridGroupSummaryItemCollection
         Private pGroupFormat As String = "{0}: [#image]{1} {2}"
@@ -477,7 +308,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public Event CustomRowCellEdit As CustomRowCellEditEventHandler
         Public Event CustomRowCellEditForEditing As CustomRowCellEditEventHandler
         Public Event PopupMenuShowing As PopupMenuShowingEventHandler
-        Public Event StartGrouping As EventHandler
         Public Event EndGrouping As EventHandler
 
         Public Sub New()
@@ -501,12 +331,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsCustomization As GridOptionsCustomization
             Get
                 Return pCustomization
-            End Get
-        End Property
-
-        Public ReadOnly Property OptionsSelection As GridOptionsSelection
-            Get
-                Return pSelection
             End Get
         End Property
 
@@ -540,12 +364,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property OptionsFilter As GridOptionsFilter
-            Get
-                Return pFilter
-            End Get
-        End Property
-
         Public ReadOnly Property Appearance As GridViewAppearances
             Get
                 Return pAppearance
@@ -570,14 +388,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
         Public Property ShowButtonMode As ShowButtonModeEnum = ShowButtonModeEnum.Default
         Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
         Public Property BestFitMaxRowCount As Integer = -1
-        Public Property FocusRectStyle As Integer
-        Public Property RowHeight As Integer = -1
-        Public Property IndicatorWidth As Integer = -1
-        Public Property LevelIndent As Integer = -1
-        Public Property PreviewFieldName As String = ""
-        Public Property ScrollStyle As Integer
 
         Friend Overrides Sub OnAppearanceChanged()
             Inner.ApplyAppearance()
@@ -630,11 +441,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             If Inner IsNot Nothing Then Inner.ShowFocus(FocusedRowHandle, FocusedColumn)
         End Sub
 
-        Public Overrides Sub LayoutChanged()
-            OnColumnsChanged()
-            Inner.Invalidate()
-        End Sub
-
         Public Overrides Sub RefreshRow(rowHandle As Integer)
             If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.InvalidateRow(rowHandle) Else Inner.Invalidate()
         End Sub
@@ -666,63 +472,10 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Public Sub CollapseAllGroups()
         End Sub
 
-        Public Sub ExpandGroupRow(rowHandle As Integer)
-        End Sub
-
-        Public Sub CollapseGroupRow(rowHandle As Integer)
-        End Sub
-
         ''' <summary>What lies at a point of the grid control.</summary>
         Public Function CalcHitInfo(pt As Point) As GridHitInfo
             Return Inner.CalcHitInfo(pt)
         End Function
-
-        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
-        End Function
-
-        Public Overrides Sub Focus()
-            If Inner.CanFocus Then Inner.Focus()
-        End Sub
-
-        Public Sub MakeRowVisible(rowHandle As Integer)
-            Inner.ShowFocus(rowHandle, FocusedColumn)
-        End Sub
-
-        Public Property TopRowIndex As Integer
-            Get
-                Return Math.Max(0, Inner.FirstDisplayedScrollingRowIndex)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < Inner.RowCount Then Inner.FirstDisplayedScrollingRowIndex = value
-            End Set
-        End Property
-#End Region
-
-#Region "Selection"
-        Public Overrides Function GetSelectedRows() As Integer()
-            If pSelection.MultiSelect Then
-                Dim rows = Inner.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).OrderBy(Function(i) i).ToArray()
-                If rows.Length > 0 Then Return rows
-            End If
-            Return MyBase.GetSelectedRows()
-        End Function
-
-        Public Overrides Sub SelectRow(rowHandle As Integer)
-            If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.Rows(rowHandle).Selected = True
-        End Sub
-
-        Public Overrides Sub UnselectRow(rowHandle As Integer)
-            If rowHandle >= 0 AndAlso rowHandle < Inner.RowCount Then Inner.Rows(rowHandle).Selected = False
-        End Sub
-
-        Public Overrides Sub ClearSelection()
-            Inner.ClearSelection()
-        End Sub
-
-        Public Overrides Sub SelectAll()
-            If pSelection.MultiSelect Then Inner.SelectAll()
-        End Sub
 #End Region
 
 #Region "Cells"
@@ -764,7 +517,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 
         Friend Sub RaiseRowCellClick(e As RowCellClickEventArgs)
             RaiseEvent RowCellClick(Me, e)
-            RaiseEvent RowClick(Me, New RowClickEventArgs(e, e.RowHandle))
+            RaiseEvent RowClick(Me, New RowClickEventArgs(e))
         End Sub
 
         Friend Sub RaisePopupMenuShowing(e As PopupMenuShowingEventArgs)
@@ -920,11 +673,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 #End Region
 
 #Region "Layout"
-        ''' <summary>Writes the columns' order, width, visibility, sort and grouping as XML.</summary>
-        Public Sub SaveLayoutToStream(stream As IO.Stream)
-            SaveLayoutToStream(stream, OptionsLayoutBase.FullLayout)
-        End Sub
-
         Public Sub SaveLayoutToStream(stream As IO.Stream, options As OptionsLayoutBase)
             Dim root As New XElement("GridLayout")
             For Each c In Columns
@@ -934,10 +682,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Next
             root.Save(stream)
             stream.Flush()
-        End Sub
-
-        Public Sub RestoreLayoutFromStream(stream As IO.Stream)
-            RestoreLayoutFromStream(stream, OptionsLayoutBase.FullLayout)
         End Sub
 
         Public Sub RestoreLayoutFromStream(stream As IO.Stream, options As OptionsLayoutBase)
@@ -993,57 +737,15 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Next
             Return t
         End Function
-
-        Public Sub ExportToXls(filePath As String)
-            GetExportTable().WriteXls(filePath)
-        End Sub
-
-        Public Sub ExportToXlsx(filePath As String)
-            GetExportTable().WriteXlsx(filePath)
-        End Sub
-
-        Public Sub ExportToPdf(filePath As String)
-            GetExportTable().WritePdf(filePath, ViewCaption)
-        End Sub
-
-        Public Sub ExportToHtml(filePath As String)
-            GetExportTable().WriteHtml(filePath, ViewCaption)
-        End Sub
-
-        Public Sub ExportToMht(filePath As String)
-            GetExportTable().WriteMht(filePath, ViewCaption)
-        End Sub
-
-        Public Sub ExportToRtf(filePath As String)
-            GetExportTable().WriteRtf(filePath)
-        End Sub
-
-        Public Sub ExportToText(filePath As String)
-            GetExportTable().WriteText(filePath)
-        End Sub
-
-        Public Sub ExportToCsv(filePath As String)
-            GetExportTable().WriteCsv(filePath)
-        End Sub
 #End Region
     End Class
 
     Public Class RowClickEventArgs
         Inherits MouseEventArgs
-        Private pRowHandle As Integer
 
-        Public Sub New(e As MouseEventArgs, rowHandle As Integer)
+        Public Sub New(e As MouseEventArgs)
             MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-            pRowHandle = rowHandle
         End Sub
-
-        Public ReadOnly Property RowHandle As Integer
-            Get
-                Return pRowHandle
-            End Get
-        End Property
-
-        Public Property Handled As Boolean
     End Class
 
     Public Delegate Sub RowClickEventHandler(sender As Object, e As RowClickEventArgs)
@@ -1059,7 +761,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid.ViewInfo
         Column
         ColumnPanel
         Band
-        BandPanel
         EmptyRow
     End Enum
 
@@ -1111,30 +812,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid.ViewInfo
         Public ReadOnly Property InColumnPanel As Boolean
             Get
                 Return HitTest = GridHitTest.Column OrElse HitTest = GridHitTest.ColumnPanel
-            End Get
-        End Property
-
-        Public ReadOnly Property InBandPanel As Boolean
-            Get
-                Return HitTest = GridHitTest.Band OrElse HitTest = GridHitTest.BandPanel
-            End Get
-        End Property
-
-        Public ReadOnly Property InGroupPanel As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public ReadOnly Property InGroupRow As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public ReadOnly Property IsValid As Boolean
-            Get
-                Return HitTest <> GridHitTest.None
             End Get
         End Property
     End Class

@@ -1,7 +1,7 @@
 ' Stand-in for the DevExpress WinForms grid control (DevExpress.XtraGrid.GridControl, level tree,
-' group summary items). The control binds its main view to DataSource/DataMember through its binding
-' context, shows the view's DataGridView (and an auto-filter row when the view asks for one) and
-' passes the view's keys, drags and exports on.
+' group summary items). The control binds its main view to DataSource through its binding
+' context, shows the view's DataGridView (and an auto-filter row when the view asks for one), passes
+' the view's keys and drags on and gives the view's rows to the printing links that export it.
 
 Imports System.ComponentModel
 Imports DevExpress.Data
@@ -21,7 +21,6 @@ Namespace Global.DevExpress.XtraGrid
         End Sub
 
         Public Property RelationName As String = ""
-        Public Property LevelTemplate As BaseView
 
         Public ReadOnly Property Nodes As GridLevelNodeCollection
             Get
@@ -50,34 +49,14 @@ Namespace Global.DevExpress.XtraGrid
         Public Sub New()
         End Sub
 
-        Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As GridColumn, displayFormat As String)
-            Me.SummaryType = summaryType
-            Me.FieldName = fieldName
-            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
-            Me.DisplayFormat = displayFormat
-        End Sub
-
         Public Property FieldName As String = ""
         Public Property SummaryType As SummaryItemType = SummaryItemType.None
         Public Property DisplayFormat As String = ""
         Public Property ShowInGroupColumnFooter As GridColumn
-        Public Property Tag As Object
     End Class
 
     Public Class GridGroupSummaryItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of GridGroupSummaryItem)
-
-        Public Sub AddRange(items As GridGroupSummaryItem())
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
-
-        Public Overloads Function Add(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As GridColumn, displayFormat As String) As GridGroupSummaryItem
-            Dim it As New GridGroupSummaryItem(summaryType, fieldName, showInGroupColumnFooter, displayFormat)
-            Add(it)
-            Return it
-        End Function
     End Class
 
     Public Class ViewRepositoryCollection
@@ -169,13 +148,10 @@ Namespace Global.DevExpress.XtraGrid
     Public Class GridControl
         Inherits Control
         Implements ISupportInitialize
-        Public Const InvalidRowHandle As Integer = Integer.MinValue
         Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Public Const AutoFilterRowHandle As Integer = Integer.MinValue + 2
         Private pMainView As BaseView
         Private pViews As ViewRepositoryCollection
         Private pDataSource As Object
-        Private pDataMember As String = ""
         Private pRepositoryItems As New RepositoryItemCollection
         Private pLevelTree As New GridLevelTree
         Private pToolTipController As ToolTipController
@@ -186,8 +162,6 @@ Namespace Global.DevExpress.XtraGrid
         Private pBoundOnce As Boolean
 
         Public Event EditorKeyDown As KeyEventHandler
-        Public Event EditorKeyPress As KeyPressEventHandler
-        Public Event EditorKeyUp As KeyEventHandler
 
         Public Sub New()
             pViews = New ViewRepositoryCollection(Me)
@@ -226,12 +200,6 @@ Namespace Global.DevExpress.XtraGrid
             End Get
         End Property
 
-        Public ReadOnly Property Views As ViewRepositoryCollection
-            Get
-                Return pViews
-            End Get
-        End Property
-
         Public ReadOnly Property FocusedView As BaseView
             Get
                 Return pMainView
@@ -257,9 +225,6 @@ Namespace Global.DevExpress.XtraGrid
         End Property
 
         Public Property ShowOnlyPredefinedDetails As Boolean
-        Public Property UseEmbeddedNavigator As Boolean
-        Public Property LookAndFeel As Object
-        Public Property MenuManager As Object
 
         Public Property ToolTipController As ToolTipController
             Get
@@ -284,16 +249,6 @@ Namespace Global.DevExpress.XtraGrid
             End Set
         End Property
 
-        Public Property DataMember As String
-            Get
-                Return pDataMember
-            End Get
-            Set(value As String)
-                pDataMember = If(value, "")
-                Bind(True)
-            End Set
-        End Property
-
         ''' <summary>Binds the main view (again when forced or when the binding context changed).</summary>
         Private Sub Bind(force As Boolean)
             If pInit > 0 OrElse pMainView Is Nothing Then Return
@@ -301,7 +256,7 @@ Namespace Global.DevExpress.XtraGrid
             If Not force AndAlso pBoundOnce AndAlso bc Is pBoundContext Then Return
             pBoundContext = bc
             pBoundOnce = True
-            pMainView.DataBind(pDataSource, pDataMember)
+            pMainView.DataBind(pDataSource)
         End Sub
 
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
@@ -373,22 +328,6 @@ Namespace Global.DevExpress.XtraGrid
             If gv IsNot Nothing AndAlso gv.Inner.CanFocus Then gv.Inner.Focus()
         End Sub
 
-        Public Sub RefreshDataSource()
-            If pMainView IsNot Nothing Then pMainView.RefreshData()
-        End Sub
-
-        Public Sub ForceInitialize()
-            Bind(False)
-        End Sub
-
-        Public Sub BeginUpdate()
-            If pMainView IsNot Nothing Then pMainView.BeginUpdate()
-        End Sub
-
-        Public Sub EndUpdate()
-            If pMainView IsNot Nothing Then pMainView.EndUpdate()
-        End Sub
-
 #Region "Export"
         Private ReadOnly Property MainGridView As GridView
             Get
@@ -401,38 +340,6 @@ Namespace Global.DevExpress.XtraGrid
         Friend Function GetExportTable() As ExportTable
             Return MainGridView.GetExportTable()
         End Function
-
-        Public Sub ExportToXls(filePath As String)
-            MainGridView.ExportToXls(filePath)
-        End Sub
-
-        Public Sub ExportToXlsx(filePath As String)
-            MainGridView.ExportToXlsx(filePath)
-        End Sub
-
-        Public Sub ExportToPdf(filePath As String)
-            MainGridView.ExportToPdf(filePath)
-        End Sub
-
-        Public Sub ExportToHtml(filePath As String)
-            MainGridView.ExportToHtml(filePath)
-        End Sub
-
-        Public Sub ExportToMht(filePath As String)
-            MainGridView.ExportToMht(filePath)
-        End Sub
-
-        Public Sub ExportToRtf(filePath As String)
-            MainGridView.ExportToRtf(filePath)
-        End Sub
-
-        Public Sub ExportToText(filePath As String)
-            MainGridView.ExportToText(filePath)
-        End Sub
-
-        Public Sub ExportToCsv(filePath As String)
-            MainGridView.ExportToCsv(filePath)
-        End Sub
 #End Region
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
