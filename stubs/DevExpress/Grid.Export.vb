@@ -1,7 +1,8 @@
-' Part of the stand-in for the DevExpress WinForms grid and printing exports (ExportToXls, ExportToXlsx,
-' ExportToPdf, ExportToHtml, ExportToMht, ExportToRtf, ExportToText): a table of captions and cell
-' texts written plainly in each format (SpreadsheetML for .xls, a minimal Office Open XML workbook
-' for .xlsx, a text-only PDF, HTML, MHT, an RTF table, tab-separated text).
+' Part of the stand-in for the DevExpress WinForms printing exports (a link's ExportToXls, ExportToXlsx,
+' ExportToPdf, ExportToHtml, ExportToMht, ExportToRtf, ExportToText of grids, pivot grids and charts):
+' a table of captions and cell texts written plainly in each format (SpreadsheetML for .xls, a
+' minimal Office Open XML workbook for .xlsx, a text-only PDF, HTML, MHT, an RTF table, tab-separated
+' text).
 
 Imports System.IO
 Imports System.IO.Compression
@@ -40,14 +41,6 @@ Namespace Global.DevExpress.XtraGrid
             Using w As New StreamWriter(path, False, New UTF8Encoding(True))
                 For Each r In AllRows()
                     w.WriteLine(String.Join(vbTab, r.Select(Function(c) c.Replace(vbTab, " ").Replace(vbCr, " ").Replace(vbLf, " "))))
-                Next
-            End Using
-        End Sub
-
-        Public Sub WriteCsv(path As String)
-            Using w As New StreamWriter(path, False, New UTF8Encoding(True))
-                For Each r In AllRows()
-                    w.WriteLine(String.Join(",", r.Select(Function(c) """" & c.Replace("""", """""") & """")))
                 Next
             End Using
         End Sub
