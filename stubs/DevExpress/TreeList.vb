@@ -26,24 +26,15 @@ Namespace Global.DevExpress.XtraTreeList
     Public Class TreeListOptionsView
         Public Property ShowColumns As Boolean = True
         Public Property ShowIndicator As Boolean = True
-        Public Property ShowCheckBoxes As Boolean
         Public Property AutoWidth As Boolean = True
         Public Property ShowHorzLines As Boolean = True
         Public Property ShowVertLines As Boolean = True
-        Public Property ShowRoot As Boolean = True
-    End Class
-
-    Public Class TreeListOptionsSelection
-        Public Property MultiSelect As Boolean
-        Public Property EnableAppearanceFocusedCell As Boolean = True
     End Class
 
     Public Class TreeListAppearanceCollection
         Private pFocusedCell As New AppearanceObject
         Private pFocusedRow As New AppearanceObject
         Private pRow As New AppearanceObject
-        Private pHeaderPanel As New AppearanceObject
-        Private pSelectedRow As New AppearanceObject
 
         Public ReadOnly Property FocusedCell As AppearanceObject
             Get
@@ -57,51 +48,14 @@ Namespace Global.DevExpress.XtraTreeList
             End Get
         End Property
 
-        Public ReadOnly Property SelectedRow As AppearanceObject
-            Get
-                Return pSelectedRow
-            End Get
-        End Property
-
         Public ReadOnly Property Row As AppearanceObject
             Get
                 Return pRow
             End Get
         End Property
-
-        Public ReadOnly Property HeaderPanel As AppearanceObject
-            Get
-                Return pHeaderPanel
-            End Get
-        End Property
     End Class
 
     Public Class FocusedNodeChangedEventArgs
-        Inherits EventArgs
-        Private pOld As TreeListNode
-        Private pNode As TreeListNode
-
-        Public Sub New(oldNode As TreeListNode, node As TreeListNode)
-            pOld = oldNode
-            pNode = node
-        End Sub
-
-        Public ReadOnly Property OldNode As TreeListNode
-            Get
-                Return pOld
-            End Get
-        End Property
-
-        Public ReadOnly Property Node As TreeListNode
-            Get
-                Return pNode
-            End Get
-        End Property
-    End Class
-
-    Public Delegate Sub FocusedNodeChangedEventHandler(sender As Object, e As FocusedNodeChangedEventArgs)
-
-    Public Class NodeEventArgs
         Inherits EventArgs
         Private pNode As TreeListNode
 
@@ -116,56 +70,23 @@ Namespace Global.DevExpress.XtraTreeList
         End Property
     End Class
 
+    Public Delegate Sub FocusedNodeChangedEventHandler(sender As Object, e As FocusedNodeChangedEventArgs)
+
+    Public Class NodeEventArgs
+        Inherits EventArgs
+    End Class
+
     Public Delegate Sub NodeEventHandler(sender As Object, e As NodeEventArgs)
 
     Public Class CellValueChangedEventArgs
         Inherits NodeEventArgs
-        Private pColumn As TreeListColumn
-        Private pValue As Object
-
-        Public Sub New(node As TreeListNode, column As TreeListColumn, value As Object)
-            MyBase.New(node)
-            pColumn = column
-            pValue = value
-        End Sub
-
-        Public ReadOnly Property Column As TreeListColumn
-            Get
-                Return pColumn
-            End Get
-        End Property
-
-        Public ReadOnly Property Value As Object
-            Get
-                Return pValue
-            End Get
-        End Property
     End Class
 
     Public Delegate Sub CellValueChangedEventHandler(sender As Object, e As CellValueChangedEventArgs)
 
-    ''' <summary>The tree's context menu about to show (items may be added to Menu).</summary>
+    ''' <summary>The tree's context menu about to show.</summary>
     Public Class TreeListMenuEventArgs
         Inherits EventArgs
-        Private pMenu As Utils.Menu.DXPopupMenu
-        Private pPoint As Point
-
-        Public Sub New(menu As Utils.Menu.DXPopupMenu, point As Point)
-            pMenu = menu
-            pPoint = point
-        End Sub
-
-        Public ReadOnly Property Menu As Utils.Menu.DXPopupMenu
-            Get
-                Return pMenu
-            End Get
-        End Property
-
-        Public ReadOnly Property Point As Point
-            Get
-                Return pPoint
-            End Get
-        End Property
 
         Public Property Allow As Boolean = True
     End Class
@@ -174,19 +95,6 @@ Namespace Global.DevExpress.XtraTreeList
 
     Public Class TreeListMenuItemClickEventArgs
         Inherits EventArgs
-        Private pItem As Utils.Menu.DXMenuItem
-
-        Public Sub New(item As Utils.Menu.DXMenuItem)
-            pItem = item
-        End Sub
-
-        Public ReadOnly Property MenuItem As Utils.Menu.DXMenuItem
-            Get
-                Return pItem
-            End Get
-        End Property
-
-        Public Property Handled As Boolean
     End Class
 
     Public Delegate Sub TreeListMenuItemClickEventHandler(sender As Object, e As TreeListMenuItemClickEventArgs)
@@ -234,11 +142,9 @@ Namespace Global.DevExpress.XtraTreeList
         Private pFormatConditions As New StyleFormatConditions.StyleFormatConditionCollection
         Private pBehavior As New TreeListOptionsBehavior
         Private pView As New TreeListOptionsView
-        Private pSelection As New TreeListOptionsSelection
         Private pAppearance As New TreeListAppearanceCollection
         Private pViewInfo As TreeListViewInfo
         Private pDataSource As Object
-        Private pDataMember As String = ""
         Private pKeyField As String = "ID"
         Private pParentField As String = "ParentID"
         Private pCM As CurrencyManager
@@ -273,7 +179,7 @@ Namespace Global.DevExpress.XtraTreeList
 
         Public Sub New()
             pColumns = New TreeListColumnCollection(Me)
-            pNodes = New TreeListNodes(Me, Nothing)
+            pNodes = New TreeListNodes(Nothing)
             pViewInfo = New TreeListViewInfo(Me)
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.Selectable, True)
             BackColor = SystemColors.Window
@@ -319,18 +225,6 @@ Namespace Global.DevExpress.XtraTreeList
             End Get
         End Property
 
-        Public ReadOnly Property OptionsView As TreeListOptionsView
-            Get
-                Return pView
-            End Get
-        End Property
-
-        Public ReadOnly Property OptionsSelection As TreeListOptionsSelection
-            Get
-                Return pSelection
-            End Get
-        End Property
-
         Public ReadOnly Property Appearance As TreeListAppearanceCollection
             Get
                 Return pAppearance
@@ -345,9 +239,6 @@ Namespace Global.DevExpress.XtraTreeList
 
         Public Property PreviewFieldName As String = ""
         Public Property RootValue As Object
-        Public Property ImageIndexFieldName As String = ""
-        Public Property MenuManager As Object
-        Public Property LookAndFeel As Object
 
         Public Property KeyFieldName As String
             Get
@@ -380,16 +271,6 @@ Namespace Global.DevExpress.XtraTreeList
             End Set
         End Property
 
-        Public Property DataMember As String
-            Get
-                Return pDataMember
-            End Get
-            Set(value As String)
-                pDataMember = If(value, "")
-                Rebind()
-            End Set
-        End Property
-
         Public Property FocusedNode As TreeListNode
             Get
                 Return pFocused
@@ -411,12 +292,6 @@ Namespace Global.DevExpress.XtraTreeList
                 Invalidate()
                 RaiseEvent FocusedColumnChanged(Me, EventArgs.Empty)
             End Set
-        End Property
-
-        Public ReadOnly Property AllNodesCount As Integer
-            Get
-                Return AllNodes().Count()
-            End Get
         End Property
 #End Region
 
@@ -448,10 +323,6 @@ Namespace Global.DevExpress.XtraTreeList
             Return n
         End Function
 
-        Public Function AppendNode(nodeData As Object, parentNodeId As Integer) As TreeListNode
-            Return AppendNode(nodeData, FindNodeByID(parentNodeId))
-        End Function
-
         Public Sub ClearNodes()
             CloseEditor()
             pNodes.ClearNodes()
@@ -459,19 +330,11 @@ Namespace Global.DevExpress.XtraTreeList
             Dim old = pFocused
             pFocused = Nothing
             RefreshShown()
-            If old IsNot Nothing Then RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, Nothing))
+            If old IsNot Nothing Then RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(Nothing))
         End Sub
 
         Public Function FindNodeByID(id As Integer) As TreeListNode
             Return AllNodes().FirstOrDefault(Function(n) n.Id = id)
-        End Function
-
-        Public Function FindNodeByKeyID(keyValue As Object) As TreeListNode
-            Return AllNodes().FirstOrDefault(Function(n) Repository.RepositoryItemLookUpEditKeyEquals(n.GetValue(pKeyField), keyValue))
-        End Function
-
-        Public Function FindNodeByFieldValue(fieldName As String, value As Object) As TreeListNode
-            Return AllNodes().FirstOrDefault(Function(n) Repository.RepositoryItemLookUpEditKeyEquals(n.GetValue(fieldName), value))
         End Function
 
         ''' <summary>The row a bound node stands for (a DataRowView for tables), or an unbound node's values.</summary>
@@ -479,15 +342,6 @@ Namespace Global.DevExpress.XtraTreeList
             If node Is Nothing Then Return Nothing
             If node.Record IsNot Nothing Then Return node.Record
             Return node.Values
-        End Function
-
-        Public Function GetNodeByVisibleIndex(index As Integer) As TreeListNode
-            If index < 0 OrElse index >= pShown.Count Then Return Nothing
-            Return pShown(index)
-        End Function
-
-        Public Function GetVisibleIndexByNode(node As TreeListNode) As Integer
-            Return pShown.IndexOf(node)
         End Function
 
         Friend Function FindProperty(field As String) As PropertyDescriptor
@@ -510,7 +364,7 @@ Namespace Global.DevExpress.XtraTreeList
             End If
             If BindingContext IsNot Nothing Then
                 Try
-                    pCM = TryCast(BindingContext(pDataSource, pDataMember), CurrencyManager)
+                    pCM = TryCast(BindingContext(pDataSource), CurrencyManager)
                 Catch ex As ArgumentException
                     pCM = Nothing
                 End Try
@@ -520,7 +374,7 @@ Namespace Global.DevExpress.XtraTreeList
                 pProps = pCM.GetItemProperties()
                 AddHandler pCM.PositionChanged, AddressOf CM_PositionChanged
             Else
-                pList = TryCast(ListBindingHelper.GetList(pDataSource, pDataMember), IList)
+                pList = TryCast(ListBindingHelper.GetList(pDataSource), IList)
                 pProps = ListBindingHelper.GetListItemProperties(pList)
             End If
             pHooked = TryCast(pList, IBindingList)
@@ -589,7 +443,7 @@ Namespace Global.DevExpress.XtraTreeList
             RaiseEvent NodesReloaded(Me, EventArgs.Empty)
             If pFocused IsNot old Then
                 SyncPosition()
-                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, pFocused))
+                RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(pFocused))
             End If
         End Sub
 
@@ -624,7 +478,7 @@ Namespace Global.DevExpress.XtraTreeList
             RefreshShown()
             EnsureVisible(node)
             SyncPosition()
-            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, node))
+            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(node))
         End Sub
 
         Public Sub ExpandAll()
@@ -634,16 +488,9 @@ Namespace Global.DevExpress.XtraTreeList
             RefreshShown()
         End Sub
 
-        Public Sub CollapseAll()
-            For Each n In AllNodes()
-                n.SetExpandedSilently(False)
-            Next
-            RefreshShown()
-        End Sub
-
         Friend Sub OnExpandedChanged(n As TreeListNode)
             RefreshShown()
-            If n.Expanded Then RaiseEvent AfterExpand(Me, New NodeEventArgs(n)) Else RaiseEvent AfterCollapse(Me, New NodeEventArgs(n))
+            If n.Expanded Then RaiseEvent AfterExpand(Me, New NodeEventArgs()) Else RaiseEvent AfterCollapse(Me, New NodeEventArgs())
         End Sub
 
         ''' <summary>Writes a node's cell (into its row when bound) and raises CellValueChanged.</summary>
@@ -673,7 +520,7 @@ Namespace Global.DevExpress.XtraTreeList
                 n.Values(i) = value
             End If
             Invalidate()
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(n, col, value))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs())
         End Sub
 
         Friend Function GetNodeValue(n As TreeListNode, col As TreeListColumn) As Object
@@ -880,10 +727,6 @@ Namespace Global.DevExpress.XtraTreeList
             Return hi
         End Function
 
-        Public Function CalcHitInfo(x As Integer, y As Integer) As TreeListHitInfo
-            Return CalcHitInfo(New Point(x, y))
-        End Function
-
         Private Function CanEdit(col As TreeListColumn) As Boolean
             Return col IsNot Nothing AndAlso pBehavior.Editable AndAlso Not pBehavior.ReadOnly AndAlso col.OptionsColumn.AllowEdit AndAlso Not col.OptionsColumn.ReadOnly
         End Function
@@ -924,12 +767,12 @@ Namespace Global.DevExpress.XtraTreeList
             MyBase.OnMouseUp(e)
             If e.Button <> MouseButtons.Right OrElse ContextMenuStrip IsNot Nothing Then Return
             Dim menu As New Utils.Menu.DXPopupMenu
-            Dim args As New TreeListMenuEventArgs(menu, e.Location)
+            Dim args As New TreeListMenuEventArgs()
             RaiseEvent ShowTreeListMenu(Me, args)
             If Not args.Allow OrElse menu.Items.Count = 0 Then Return
             For Each it In menu.Items
                 Dim item = it
-                AddHandler item.Click, Sub() RaiseEvent TreeListMenuItemClick(Me, New TreeListMenuItemClickEventArgs(item))
+                AddHandler item.Click, Sub() RaiseEvent TreeListMenuItemClick(Me, New TreeListMenuItemClickEventArgs())
             Next
             menu.CreateContextMenu().Show(Me, e.Location)
         End Sub
@@ -979,12 +822,6 @@ Namespace Global.DevExpress.XtraTreeList
             e.Handled = True
         End Sub
 
-        Public ReadOnly Property ActiveEditor As BaseEdit
-            Get
-                Return pEditor
-            End Get
-        End Property
-
         ''' <summary>Opens the focused cell's editor over the cell.</summary>
         Public Sub ShowEditor()
             If pEditor IsNot Nothing OrElse pFocused Is Nothing Then Return
@@ -1016,7 +853,7 @@ Namespace Global.DevExpress.XtraTreeList
                                                                        End Sub))
                                      End Sub
             AddHandler ed.EditValueChanged, Sub()
-                                                If ed.IsModified Then RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(pEditorNode, pEditorColumn, ed.EditValue))
+                                                If ed.IsModified Then RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs())
                                             End Sub
             Controls.Add(ed)
             ed.BringToFront()
@@ -1039,13 +876,6 @@ Namespace Global.DevExpress.XtraTreeList
             RemoveEditorControl(ed)
         End Sub
 
-        Public Sub PostEditor()
-            If pEditor IsNot Nothing AndAlso pEditor.DoValidate() AndAlso pEditor.IsModified Then
-                SetNodeValue(pEditorNode, pEditorColumn, pEditor.EditValue)
-                pEditor.IsModified = False
-            End If
-        End Sub
-
         Private Sub RemoveEditorControl(ed As BaseEdit)
             Dim hadFocus = ed.ContainsFocus
             Controls.Remove(ed)
@@ -1056,7 +886,7 @@ Namespace Global.DevExpress.XtraTreeList
 
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
-            If pDataSource IsNot Nothing AndAlso (pCM Is Nothing OrElse BindingContext Is Nothing OrElse Not Object.ReferenceEquals(BindingContext(pDataSource, pDataMember), pCM)) Then Rebind()
+            If pDataSource IsNot Nothing AndAlso (pCM Is Nothing OrElse BindingContext Is Nothing OrElse Not Object.ReferenceEquals(BindingContext(pDataSource), pCM)) Then Rebind()
         End Sub
 
         Protected Overrides Sub OnParentChanged(e As EventArgs)
@@ -1073,36 +903,11 @@ Namespace Global.DevExpress.XtraTreeList
             pInit = Math.Max(0, pInit - 1)
             If pInit = 0 Then Rebind()
         End Sub
-
-        Public Sub BeginUpdate()
-        End Sub
-
-        Public Sub EndUpdate()
-            Invalidate()
-        End Sub
-
-        Public Sub RefreshDataSource()
-            BuildNodes()
-        End Sub
-
-        Public Sub PopulateColumns()
-            pColumns.Clear()
-            If pProps Is Nothing Then Return
-            For Each pd As PropertyDescriptor In pProps
-                pColumns.Add(New TreeListColumn With {.FieldName = pd.Name, .Caption = pd.Name, .Visible = True, .VisibleIndex = pColumns.Count})
-            Next
-        End Sub
     End Class
 
 End Namespace
 
 Namespace Global.DevExpress.XtraTreeList.Repository
-    Friend Module KeyCompare
-        ''' <summary>Whether two key values are the same (DBNull as Nothing, else by text when types differ).</summary>
-        Friend Function RepositoryItemLookUpEditKeyEquals(a As Object, b As Object) As Boolean
-            Return XtraEditors.Controls.ImageComboBoxItemCollection.ValuesEqual(a, b)
-        End Function
-    End Module
 End Namespace
 
 Namespace Global.DevExpress.XtraTreeList.ViewInfo
@@ -1124,19 +929,6 @@ End Namespace
 Namespace Global.DevExpress.XtraTreeList.StyleFormatConditions
     ''' <summary>A conditional appearance of a tree's cells (recorded).</summary>
     Public Class StyleFormatCondition
-        Private pAppearance As New AppearanceObject
-
-        Public ReadOnly Property Appearance As AppearanceObject
-            Get
-                Return pAppearance
-            End Get
-        End Property
-
-        Public Property Column As Columns.TreeListColumn
-        Public Property Condition As Integer
-        Public Property Value1 As Object
-        Public Property Value2 As Object
-        Public Property ApplyToRow As Boolean
     End Class
 
     Public Class StyleFormatConditionCollection
@@ -1156,8 +948,6 @@ Namespace Global.DevExpress.XtraTreeList.Columns
         Public Property AllowSort As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property ShowInCustomizationForm As Boolean = True
-        Public Property AllowFocus As Boolean = True
-        Public Property FixedWidth As Boolean
     End Class
 
     ''' <summary>A column of a tree list: the FieldName field (unbound: the value at its position).</summary>
@@ -1176,10 +966,6 @@ Namespace Global.DevExpress.XtraTreeList.Columns
         Public Property Caption As String = ""
         Public Property Width As Integer = 75
         Public Property ColumnEdit As RepositoryItem
-        Public Property Tag As Object
-        Public Property SortOrder As SortOrder = SortOrder.None
-        Public Property Format As New FormatInfo
-        Public Property UnboundType As Integer
 
         Public Function GetCaption() As String
             Return If(Caption <> "", Caption, FieldName)
@@ -1253,12 +1039,6 @@ Namespace Global.DevExpress.XtraTreeList.Columns
             Next
         End Sub
 
-        Public Function AddField(fieldName As String) As TreeListColumn
-            Dim c As New TreeListColumn With {.FieldName = fieldName, .Caption = fieldName}
-            Add(c)
-            Return c
-        End Function
-
         Public Function ColumnByFieldName(fieldName As String) As TreeListColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
         End Function
@@ -1302,18 +1082,12 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
         Friend Sub New(tree As TreeList, id As Integer)
             pTree = tree
             pId = id
-            pNodes = New TreeListNodes(tree, Me)
+            pNodes = New TreeListNodes(Me)
         End Sub
 
         Public ReadOnly Property Id As Integer
             Get
                 Return pId
-            End Get
-        End Property
-
-        Public ReadOnly Property TreeList As TreeList
-            Get
-                Return pTree
             End Get
         End Property
 
@@ -1363,10 +1137,6 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
             pExpanded = value
         End Sub
 
-        Public Property Checked As Boolean
-        Public Property Tag As Object
-        Public Property Selected As Boolean
-
         Public Function GetValue(column As Object) As Object
             Dim c = TryCast(column, Columns.TreeListColumn)
             If c IsNot Nothing Then Return pTree.GetNodeValue(Me, c)
@@ -1377,14 +1147,6 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
                 Return Nothing
             End If
             Return pTree.GetNodeValue(Me, Convert.ToString(column))
-        End Function
-
-        Public Function GetDisplayText(column As Object) As String
-            Dim v = GetValue(column)
-            Dim c = TryCast(column, Columns.TreeListColumn)
-            If c Is Nothing AndAlso TypeOf column Is Integer AndAlso CInt(column) < pTree.Columns.Count Then c = pTree.Columns(CInt(column))
-            If c IsNot Nothing AndAlso c.ColumnEdit IsNot Nothing Then Return c.ColumnEdit.GetDisplayText(v)
-            Return If(v Is Nothing OrElse IsDBNull(v), "", Convert.ToString(v))
         End Function
 
         ''' <summary>Sets a cell (column, column position or field name).</summary>
@@ -1407,44 +1169,20 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
                 SetValue(column, value)
             End Set
         End Property
-
-        Public Sub ExpandAll()
-            pExpanded = True
-            For Each n In pNodes
-                n.ExpandAll()
-            Next
-            pTree.RefreshShown()
-        End Sub
-
-        Public Sub Collapse()
-            Expanded = False
-        End Sub
-
-        Public Sub Expand()
-            Expanded = True
-        End Sub
     End Class
 
     Public Class TreeListNodes
         Implements IEnumerable(Of TreeListNode)
         Private pList As New List(Of TreeListNode)
-        Private pTree As TreeList
         Private pParent As TreeListNode
 
-        Friend Sub New(tree As TreeList, parent As TreeListNode)
-            pTree = tree
+        Friend Sub New(parent As TreeListNode)
             pParent = parent
         End Sub
 
         Public ReadOnly Property ParentNode As TreeListNode
             Get
                 Return pParent
-            End Get
-        End Property
-
-        Public ReadOnly Property TreeList As TreeList
-            Get
-                Return pTree
             End Get
         End Property
 
@@ -1466,16 +1204,6 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
             End Get
         End Property
 
-        Public ReadOnly Property LastNode As TreeListNode
-            Get
-                Return pList.LastOrDefault()
-            End Get
-        End Property
-
-        Public Function IndexOf(node As TreeListNode) As Integer
-            Return pList.IndexOf(node)
-        End Function
-
         Friend Sub AddNode(n As TreeListNode)
             n.Owner = Me
             pList.Add(n)
@@ -1483,11 +1211,6 @@ Namespace Global.DevExpress.XtraTreeList.Nodes
 
         Friend Sub ClearNodes()
             pList.Clear()
-        End Sub
-
-        Public Sub Remove(node As TreeListNode)
-            pList.Remove(node)
-            pTree.RefreshShown()
         End Sub
 
         ''' <summary>These nodes and all below them, depth first.</summary>
