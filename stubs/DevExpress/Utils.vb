@@ -27,16 +27,8 @@ Namespace Global.DevExpress.Utils
         Far
     End Enum
 
-    Public Enum VertAlignment
-        [Default]
-        Top
-        Center
-        Bottom
-    End Enum
-
     Public Enum GroupElementLocation
         [Default]
-        BeforeText
         AfterText
     End Enum
 #End Region
@@ -49,13 +41,11 @@ Namespace Global.DevExpress.Utils
         Public Property UseFont As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Private pOwner As AppearanceObject
         Private pHAlignment As HorzAlignment = HorzAlignment.Default
-        Private pVAlignment As VertAlignment = VertAlignment.Default
 
         Friend Sub New(owner As AppearanceObject)
             pOwner = owner
@@ -70,16 +60,6 @@ Namespace Global.DevExpress.Utils
                 pOwner.OnChanged()
             End Set
         End Property
-
-        Public Property VAlignment As VertAlignment
-            Get
-                Return pVAlignment
-            End Get
-            Set(value As VertAlignment)
-                pVAlignment = value
-                pOwner.OnChanged()
-            End Set
-        End Property
     End Class
 
     ''' <summary>Colours, font and text alignment of a part of a control. Owners listen to Changed
@@ -91,7 +71,6 @@ Namespace Global.DevExpress.Utils
         Private pBorderColor As Color = Color.Empty
         Private pFont As Font
         Private pGradientMode As System.Drawing.Drawing2D.LinearGradientMode
-        Private pImage As Image
         Private pOptions As New AppearanceOptions
         Private pTextOptions As TextOptions
 
@@ -161,16 +140,6 @@ Namespace Global.DevExpress.Utils
             End Get
             Set(value As System.Drawing.Drawing2D.LinearGradientMode)
                 pGradientMode = value
-            End Set
-        End Property
-
-        Public Property Image As Image
-            Get
-                Return pImage
-            End Get
-            Set(value As Image)
-                pImage = value
-                OnChanged()
             End Set
         End Property
 
@@ -250,17 +219,8 @@ Namespace Global.DevExpress.Utils
 
 #Region "Shortcuts, layout options"
     Public Class KeyShortcut
-        Private pKey As Keys
-
         Public Sub New(key As Keys)
-            pKey = key
         End Sub
-
-        Public ReadOnly Property Key As Keys
-            Get
-                Return pKey
-            End Get
-        End Property
     End Class
 
     ''' <summary>Which parts of a layout are saved and restored.</summary>
@@ -363,19 +323,11 @@ Namespace Global.DevExpress.Utils
 
         Public Event GetActiveObjectInfo As ToolTipControllerGetActiveObjectInfoEventHandler
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As System.ComponentModel.IContainer)
             container.Add(Me)
         End Sub
 
         Private pSources As New Dictionary(Of Control, Control)
-
-        ''' <summary>Called by controls whose ToolTipController is set to this one.</summary>
-        Friend Sub Attach(ctl As Control)
-            Attach(ctl, ctl)
-        End Sub
 
         ''' <summary>Shows tips for a control whose mouse moves are seen on one of its parts.</summary>
         Friend Sub Attach(reported As Control, source As Control)
@@ -428,18 +380,8 @@ Namespace Global.DevExpress.Utils
         Implements ISerializable
         Private pImages As New List(Of Image)
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(images As IEnumerable(Of Image))
             pImages.AddRange(images)
-        End Sub
-
-        Protected Sub New(info As SerializationInfo, context As StreamingContext)
-            Dim n = info.GetInt32("Count")
-            For i = 0 To n - 1
-                pImages.Add(DirectCast(info.GetValue("Image" & i, GetType(Bitmap)), Image))
-            Next
         End Sub
 
         Public Sub GetObjectData(info As SerializationInfo, context As StreamingContext) Implements ISerializable.GetObjectData
@@ -552,21 +494,7 @@ Namespace Global.DevExpress.Utils.Menu
             pClick = click
         End Sub
 
-        Public Sub New(caption As String, click As EventHandler, image As Image)
-            Me.New(caption, click)
-            Me.Image = image
-        End Sub
-
         Public Event Click As EventHandler
-
-        Public Property Caption As String
-            Get
-                Return pCaption
-            End Get
-            Set(value As String)
-                pCaption = value
-            End Set
-        End Property
 
         Public Property Tag As Object
         Public Property Image As Image
@@ -598,10 +526,6 @@ Namespace Global.DevExpress.Utils.Menu
         Private pItems As New DXMenuItemCollection
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(caption As String)
-            MyBase.New(caption)
         End Sub
 
         Public ReadOnly Property Items As DXMenuItemCollection
@@ -639,7 +563,6 @@ End Namespace
 Namespace Global.DevExpress.Utils.Drawing
     Public Enum ProgressAnimationMode
         [Default]
-        Cycle
         PingPong
     End Enum
 
@@ -678,11 +601,6 @@ Namespace Global.DevExpress.Data
 
     Public Enum UnboundColumnType
         Bound
-        [Integer]
-        [Decimal]
-        [DateTime]
-        [String]
-        [Boolean]
         [Object]
     End Enum
 
