@@ -63,10 +63,6 @@ Namespace Global.DevExpress.XtraBars.Docking
         Private pSliding As Boolean
         Private Const CaptionHeight As Integer = 20
 
-        Public Event VisibilityChanged As EventHandler
-        Public Event ClosingPanel As CancelEventHandler
-        Public Event ClosedPanel As EventHandler
-
         Public Sub New()
             pOptions = New DockPanelOptions(Me)
             Padding = New Padding(1, CaptionHeight + 1, 1, 1)
@@ -141,7 +137,6 @@ Namespace Global.DevExpress.XtraBars.Docking
                     Case DockVisibility.AutoHide
                         If pAutoHideHome IsNot Nothing Then pAutoHideHome.Adopt(Me)
                 End Select
-                RaiseEvent VisibilityChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -181,11 +176,7 @@ Namespace Global.DevExpress.XtraBars.Docking
         End Sub
 
         Public Sub Close()
-            Dim ce As New CancelEventArgs
-            RaiseEvent ClosingPanel(Me, ce)
-            If ce.Cancel Then Return
             Visibility = DockVisibility.Hidden
-            RaiseEvent ClosedPanel(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Slides an auto-hidden panel out over the form beside its container.</summary>
