@@ -403,7 +403,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Public Event CustomDrawItemImage As GalleryItemCustomDrawEventHandler
         Public Event ItemCheckedChanged As GalleryItemEventHandler
-        Public Event ItemClick As GalleryItemEventHandler
 
         Friend Sub New(owner As GalleryControl)
             pOwner = owner
@@ -475,10 +474,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Public Sub CancelUpdate()
             pUpdate = Math.Max(0, pUpdate - 1)
-        End Sub
-
-        Friend Sub RaiseItemClick(item As GalleryItem)
-            RaiseEvent ItemClick(Me, New GalleryItemEventArgs(item))
         End Sub
 
         Friend Function RaiseCustomDraw(g As Graphics, item As GalleryItem, info As GalleryItemViewInfo) As Boolean
@@ -597,7 +592,6 @@ Namespace Global.DevExpress.XtraBars.Ribbon
             Focus()
             Dim it = ItemAt(e.Location)
             If it Is Nothing Then Return
-            pGallery.RaiseItemClick(it)
             Select Case pGallery.ItemCheckMode
                 Case Gallery.ItemCheckMode.None
                 Case Gallery.ItemCheckMode.Multiple
