@@ -274,9 +274,7 @@ Namespace Global.DevExpress.XtraBars
 
         Friend Overridable Sub OnClick()
             If Not pEnabled Then Return
-            Dim e As New ItemClickEventArgs(Me)
-            RaiseEvent ItemClick(Me, e)
-            If pManager IsNot Nothing Then pManager.RaiseItemClick(e)
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         ''' <summary>Makes the strip entry of a link: a menu entry in menus, else a button.</summary>
@@ -406,8 +404,6 @@ Namespace Global.DevExpress.XtraBars
         Private pEditValue As Object
         Private pEditors As New List(Of XtraEditors.BaseEdit)
 
-        Public Event EditValueChanged As EventHandler
-
         Public Sub New()
         End Sub
 
@@ -433,7 +429,6 @@ Namespace Global.DevExpress.XtraBars
                 For Each ed In pEditors
                     ed.SetEditValueSilently(value)
                 Next
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -934,16 +929,6 @@ Namespace Global.DevExpress.XtraBars
 
     Public Class BarDockControls
         Inherits System.Collections.ObjectModel.Collection(Of BarDockControl)
-        Private pManager As BarManager
-
-        Friend Sub New(manager As BarManager)
-            pManager = manager
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BarDockControl)
-            MyBase.InsertItem(index, item)
-            item.Manager = pManager
-        End Sub
     End Class
 
     ''' <summary>The strip area at one side of a form; holds the bars docked there and takes their size.</summary>
@@ -954,8 +939,6 @@ Namespace Global.DevExpress.XtraBars
         Public Sub New()
             TabStop = False
         End Sub
-
-        Public Property Manager As BarManager
 
         ''' <summary>Puts a bar's strip into this area.</summary>
         Friend Sub AddStrip(strip As ToolStrip)
@@ -996,12 +979,10 @@ Namespace Global.DevExpress.XtraBars
         Private pInit As Integer
         Private pBuilt As Boolean
 
-        Public Event ItemClick As ItemClickEventHandler
-
         Public Sub New()
             pBars = New Bars(Me)
             pItems = New BarItems(Me)
-            pDockControls = New BarDockControls(Me)
+            pDockControls = New BarDockControls()
         End Sub
 
         Public Sub New(container As IContainer)
@@ -1087,10 +1068,6 @@ Namespace Global.DevExpress.XtraBars
             Build()
         End Sub
 
-        Friend Sub RaiseItemClick(e As ItemClickEventArgs)
-            RaiseEvent ItemClick(Me, e)
-        End Sub
-
         Private Sub Build()
             If pForm Is Nothing Then Return
             pBuilt = True
@@ -1148,10 +1125,6 @@ Namespace Global.DevExpress.XtraBars
         Private pPersist As LinksInfo
         Private pMenu As ContextMenuStrip
 
-        Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
-        Public Event BeforePopup As CancelEventHandler
-
         Public Sub New()
             pLinks = New BarItemLinkCollection(Me)
             pPersist = New LinksInfo(pLinks)
@@ -1184,17 +1157,12 @@ Namespace Global.DevExpress.XtraBars
                                                   If mdi IsNot Nothing Then mdi.FillWindowList(pMenu.Items, l)
                                               Next
                                           End Sub
-                AddHandler pMenu.Closed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             End If
             Return pMenu
         End Function
 
         ''' <summary>Shows the menu at a screen point.</summary>
         Public Sub ShowPopup(screenPoint As Point)
-            Dim ce As New CancelEventArgs
-            RaiseEvent BeforePopup(Me, ce)
-            If ce.Cancel Then Return
-            RaiseEvent Popup(Me, EventArgs.Empty)
             GetMenu().Show(screenPoint)
         End Sub
 
