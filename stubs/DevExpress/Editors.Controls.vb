@@ -92,8 +92,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
             pVisible = visible
             pIsLeft = isLeft
             pImage = image
-            Me.Shortcut = shortcut
-            Me.Tag = tag
         End Sub
 
         Private Sub Changed()
@@ -152,9 +150,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
                 Changed()
             End Set
         End Property
-
-        Public Property Tag As Object
-        Public Property Shortcut As KeyShortcut
 
         ''' <summary>Position of the button in its collection.</summary>
         Public ReadOnly Property Index As Integer
@@ -360,7 +355,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
             Me.FormatType = formatType
             Me.FormatString = formatString
             Me.Visible = visible
-            Me.Alignment = alignment
         End Sub
 
         Public Property FieldName As String = ""
@@ -369,7 +363,6 @@ Namespace Global.DevExpress.XtraEditors.Controls
         Public Property Visible As Boolean = True
         Public Property FormatType As FormatType = FormatType.None
         Public Property FormatString As String = ""
-        Public Property Alignment As HorzAlignment = HorzAlignment.Default
 
         Friend Function GetText(value As Object) As String
             If FormatType = FormatType.None Then Return If(value Is Nothing OrElse IsDBNull(value), "", Convert.ToString(value))
