@@ -354,24 +354,13 @@ Namespace Global.DevExpress.XtraEditors
             If t IsNot Nothing AndAlso Not t.Focused AndAlso t.CanFocus Then t.Focus()
         End Sub
 
-        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            pProperties.RaiseKeyDown(Me, e)
-        End Sub
-
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             pProperties.RaiseClick(Me, e)
         End Sub
 
-        Protected Overrides Sub OnDoubleClick(e As EventArgs)
-            MyBase.OnDoubleClick(e)
-            pProperties.RaiseDoubleClick(Me, e)
-        End Sub
-
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
-            pProperties.RaiseValidating(Me, e)
             If pPending AndAlso Not e.Cancel Then
                 pPending = False
                 PushBindings()
@@ -831,9 +820,6 @@ Namespace Global.DevExpress.XtraEditors
         Inherits ButtonEdit
         Private pDropDown As ToolStripDropDown
 
-        Public Event Popup As EventHandler
-        Public Event Closed As EventHandler
-
         Friend Sub New(item As RepositoryItem, inGrid As Boolean)
             MyBase.New(item, inGrid)
         End Sub
@@ -863,7 +849,6 @@ Namespace Global.DevExpress.XtraEditors
             Dim host As New ToolStripControlHost(content) With {.AutoSize = False, .Size = content.Size, .Margin = Padding.Empty, .Padding = Padding.Empty}
             pDropDown.Items.Add(host)
             AddHandler pDropDown.Closed, AddressOf DropDown_Closed
-            RaiseEvent Popup(Me, EventArgs.Empty)
             pDropDown.Show(Me, New Point(0, Height))
             content.Focus()
         End Sub
@@ -875,7 +860,6 @@ Namespace Global.DevExpress.XtraEditors
         Private Sub DropDown_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)
             Dim dd = pDropDown
             pDropDown = Nothing
-            RaiseEvent Closed(Me, EventArgs.Empty)
             ' Mono keeps a closed drop-down as the target of the next keys (even once disposed):
             ' it is let go here.
             Dim ka = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)

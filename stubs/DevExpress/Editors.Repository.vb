@@ -34,9 +34,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
         Public Event Click As EventHandler
-        Public Event DoubleClick As EventHandler
-        Public Event KeyDown As KeyEventHandler
-        Public Event Validating As CancelEventHandler
 
         Public Sub New()
             AddHandler pAppearance.Changed, Sub(sender, e) OnPropertiesChanged()
@@ -113,18 +110,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
             RaiseEvent Click(sender, e)
         End Sub
 
-        Friend Sub RaiseDoubleClick(sender As Object, e As EventArgs)
-            RaiseEvent DoubleClick(sender, e)
-        End Sub
-
-        Friend Sub RaiseKeyDown(sender As Object, e As KeyEventArgs)
-            RaiseEvent KeyDown(sender, e)
-        End Sub
-
-        Friend Sub RaiseValidating(sender As Object, e As CancelEventArgs)
-            RaiseEvent Validating(sender, e)
-        End Sub
-
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -181,7 +166,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Private pTextEditStyle As TextEditStyles = TextEditStyles.Standard
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowDropDownWhenReadOnly As DefaultBoolean = DefaultBoolean.Default
@@ -215,7 +199,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
         End Sub
 
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
         End Sub
 
