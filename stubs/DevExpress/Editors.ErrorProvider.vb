@@ -160,18 +160,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
         End Function
     End Class
 
-    Public Class ValidationFailedEventArgs
-        Inherits EventArgs
-
-        Public Sub New(errorText As String)
-            Me.ErrorText = errorText
-        End Sub
-
-        Public Property ErrorText As String
-    End Class
-
-    Public Delegate Sub ValidationFailedEventHandler(sender As Object, e As ValidationFailedEventArgs)
-
     ''' <summary>Checks controls against their rules on Validate() and shows the failing rules'
     ''' texts beside them.</summary>
     Public Class DXValidationProvider
@@ -181,9 +169,6 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
         Private pInvalid As New List(Of Control)
         Private pErrors As New DXErrorProvider
         Private pMode As ValidationMode = ValidationMode.Auto
-
-        Public Event ValidationFailed As ValidationFailedEventHandler
-        Public Event ValidationSucceeded As EventHandler
 
         Public Sub New()
         End Sub
@@ -234,12 +219,10 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
             If rule Is Nothing Then Return True
             If rule.Validate(c, ValueOf(c)) Then
                 RemoveControlError(c)
-                RaiseEvent ValidationSucceeded(Me, EventArgs.Empty)
                 Return True
             End If
             If Not pInvalid.Contains(c) Then pInvalid.Add(c)
             pErrors.SetError(c, rule.ErrorText, rule.ErrorType)
-            RaiseEvent ValidationFailed(Me, New ValidationFailedEventArgs(rule.ErrorText))
             Return False
         End Function
 
