@@ -17,7 +17,6 @@ Namespace Global.DevExpress.XtraEditors
     End Enum
 
     Public Enum SplitFixedPanel
-        None
         Panel1
         Panel2
     End Enum
@@ -465,7 +464,6 @@ Namespace Global.DevExpress.XtraEditors
         Private WithEvents pItems As New ListBoxItemCollection
 
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Public Sub New()
             pList = CreateList()
@@ -551,10 +549,6 @@ Namespace Global.DevExpress.XtraEditors
 
         Private Sub pList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles pList.SelectedIndexChanged
             RaiseEvent SelectedIndexChanged(Me, e)
-        End Sub
-
-        Private Sub pList_SelectedValueChanged(sender As Object, e As EventArgs) Handles pList.SelectedValueChanged
-            RaiseEvent SelectedValueChanged(Me, e)
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
