@@ -522,19 +522,10 @@ Namespace Global.DevExpress.XtraLayout.Utils
         OnlyInRuntime
     End Enum
 
-    Public Structure Padding
+    Public Class Padding
         Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer)
-            Me.Left = left
-            Me.Right = right
-            Me.Top = top
-            Me.Bottom = bottom
         End Sub
-
-        Public Property Left As Integer
-        Public Property Right As Integer
-        Public Property Top As Integer
-        Public Property Bottom As Integer
-    End Structure
+    End Class
 
     Public Class LayoutGroupEventArgs
         Inherits EventArgs
