@@ -28,9 +28,7 @@ Namespace Global.DevExpress.XtraPrinting
         Public Property Rect As RectangleF
         Public Property BorderWidth As Single
         Public Property BackColor As Color
-        Public Property ForeColor As Color = Color.Black
         Public Property HorzAlignment As HorzAlignment = HorzAlignment.Default
-        Public Property Sides As BorderSide = BorderSide.None
     End Class
 
     ''' <summary>What a link's area handlers draw on: the texts are kept in order.</summary>
@@ -59,7 +57,7 @@ Namespace Global.DevExpress.XtraPrinting
                 Case PageInfo.Number, PageInfo.NumberOfTotal : text = "1"
                 Case Else : text = ""
             End Select
-            Return DrawBrick(New TextBrick With {.Text = text, .ForeColor = foreColor, .Rect = rect, .Sides = sides})
+            Return DrawBrick(New TextBrick With {.Text = text, .Rect = rect})
         End Function
     End Class
 
@@ -87,10 +85,7 @@ Namespace Global.DevExpress.XtraPrinting
         Private pPS As PrintingSystem
 
         Public Event CreateDetailArea As CreateAreaEventHandler
-        Public Event CreateReportHeaderArea As CreateAreaEventHandler
         Public Event CreateMarginalHeaderArea As CreateAreaEventHandler
-        Public Event CreateMarginalFooterArea As CreateAreaEventHandler
-        Public Event CreateReportFooterArea As CreateAreaEventHandler
 
         Public Sub New()
         End Sub
@@ -130,20 +125,11 @@ Namespace Global.DevExpress.XtraPrinting
             Return g.Texts
         End Function
 
-        ''' <summary>The link's content as a table: header texts, then the detail, then footers.</summary>
+        ''' <summary>The link's content as a table: header texts, then the detail.</summary>
         Friend Overridable Function BuildTable() As ExportTable
             Dim t As New ExportTable
-            Dim lines As New List(Of String)
-            lines.AddRange(Area(Sub(e) RaiseEvent CreateMarginalHeaderArea(Me, e)))
-            lines.AddRange(Area(Sub(e) RaiseEvent CreateReportHeaderArea(Me, e)))
-            Dim detail = BuildDetail(lines)
-            lines.Clear()
-            lines.AddRange(Area(Sub(e) RaiseEvent CreateReportFooterArea(Me, e)))
-            lines.AddRange(Area(Sub(e) RaiseEvent CreateMarginalFooterArea(Me, e)))
+            Dim detail = BuildDetail(Area(Sub(e) RaiseEvent CreateMarginalHeaderArea(Me, e)))
             If detail IsNot Nothing Then t.Append(detail)
-            For Each l In lines
-                t.Rows.Add(New String() {l})
-            Next
             Return t
         End Function
 
