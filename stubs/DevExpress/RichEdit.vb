@@ -73,8 +73,6 @@ Namespace Global.DevExpress.XtraRichEdit
         Private pOptions As New RichEditControlOptions
 
         Public Event HtmlTextChanged As EventHandler
-        Public Event RtfTextChanged As EventHandler
-        Public Event ContentChanged As EventHandler
 
         Public Sub New()
             Controls.Add(pBox)
@@ -82,7 +80,6 @@ Namespace Global.DevExpress.XtraRichEdit
         End Sub
 
         Public Property ActiveViewType As RichEditViewType = RichEditViewType.PrintLayout
-        Public Property Modified As Boolean
 
         Public ReadOnly Property Options As RichEditControlOptions
             Get
@@ -154,15 +151,12 @@ Namespace Global.DevExpress.XtraRichEdit
         Private Sub pBox_TextChanged(sender As Object, e As EventArgs) Handles pBox.TextChanged
             If pSetting Then Return
             pHtml = Nothing
-            Modified = True
             Changed()
             OnTextChanged(EventArgs.Empty)
         End Sub
 
         Private Sub Changed()
             RaiseEvent HtmlTextChanged(Me, EventArgs.Empty)
-            RaiseEvent RtfTextChanged(Me, EventArgs.Empty)
-            RaiseEvent ContentChanged(Me, EventArgs.Empty)
             If pPushing Then Return
             For Each b As Binding In DataBindings
                 If b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
