@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms skins and look-and-feel (DevExpress.Skins.SkinManager,
 ' DevExpress.LookAndFeel.UserLookAndFeel, DevExpress.UserSkins.OfficeSkins). The skins are names
-' only: choosing one raises StyleChanged; forms are drawn as WinForms draws them.
+' only: choosing one changes nothing; forms are drawn as WinForms draws them.
 
 Namespace Global.DevExpress.Skins
 
@@ -71,17 +71,14 @@ Namespace Global.DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Private Shared pDefault As New UserLookAndFeel
 
-        Public Event StyleChanged As EventHandler
-
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
             Get
                 Return pDefault
             End Get
         End Property
 
-        ''' <summary>Chooses a skin by name.</summary>
+        ''' <summary>Chooses a skin by name (the controls keep their look).</summary>
         Public Sub SetSkinStyle(skinName As String)
-            RaiseEvent StyleChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
