@@ -101,31 +101,13 @@ Namespace Global.DevExpress.XtraTab
         End Sub
     End Class
 
-    Public Class TabPageChangedEventArgs
-        Inherits EventArgs
-    End Class
-
-    Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
-
-    Public Class TabPageChangingEventArgs
-        Inherits TabPageChangedEventArgs
-
-        Public Property Cancel As Boolean
-    End Class
-
-    Public Delegate Sub TabPageChangingEventHandler(sender As Object, e As TabPageChangingEventArgs)
-
     ''' <summary>A tab control whose pages can be hidden and shown again in their place.</summary>
     Public Class XtraTabControl
         Inherits TabControl
         Implements ISupportInitialize
         Private pAll As New List(Of XtraTabPage)
         Private pPendingSelected As XtraTabPage
-        Private pLastSelected As XtraTabPage
         Private pShowing As Boolean
-
-        Public Event SelectedPageChanged As TabPageChangedEventHandler
-        Public Event SelectedPageChanging As TabPageChangingEventHandler
 
         Public Property SelectedTabPage As XtraTabPage
             Get
@@ -178,22 +160,6 @@ Namespace Global.DevExpress.XtraTab
             End Try
         End Sub
 
-        Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)
-            MyBase.OnSelecting(e)
-            If e.Cancel Then Return
-            Dim ce As New TabPageChangingEventArgs()
-            RaiseEvent SelectedPageChanging(Me, ce)
-            e.Cancel = ce.Cancel
-        End Sub
-
-        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
-            Dim cur = SelectedTabPage
-            If cur Is pLastSelected Then Return
-            pLastSelected = cur
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs())
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -215,9 +181,6 @@ Namespace Global.DevExpress.XtraTabbedMdi
         Private pStrip As ToolStrip
         Private pInit As Integer
         Private pPending As Form
-
-        Public Event SelectedPageChanged As EventHandler
-        Public Event PageRemoved As EventHandler
 
         Public Sub New(container As IContainer)
             container.Add(Me)
@@ -300,7 +263,6 @@ Namespace Global.DevExpress.XtraTabbedMdi
                 If c.WindowState <> FormWindowState.Maximized Then c.WindowState = FormWindowState.Maximized
             End If
             RebuildTabs()
-            RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Sub Child_FormClosed(sender As Object, e As FormClosedEventArgs)
@@ -309,7 +271,6 @@ Namespace Global.DevExpress.XtraTabbedMdi
             RemoveHandler c.TextChanged, AddressOf Child_TextChanged
             RemoveHandler c.GotFocus, AddressOf Child_GotFocus
             If pStrip IsNot Nothing AndAlso pStrip.IsHandleCreated Then pStrip.BeginInvoke(New MethodInvoker(AddressOf RebuildTabs))
-            RaiseEvent PageRemoved(Me, EventArgs.Empty)
         End Sub
 
         Private Sub Child_TextChanged(sender As Object, e As EventArgs)
