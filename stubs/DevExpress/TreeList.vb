@@ -72,18 +72,6 @@ Namespace Global.DevExpress.XtraTreeList
 
     Public Delegate Sub FocusedNodeChangedEventHandler(sender As Object, e As FocusedNodeChangedEventArgs)
 
-    Public Class NodeEventArgs
-        Inherits EventArgs
-    End Class
-
-    Public Delegate Sub NodeEventHandler(sender As Object, e As NodeEventArgs)
-
-    Public Class CellValueChangedEventArgs
-        Inherits NodeEventArgs
-    End Class
-
-    Public Delegate Sub CellValueChangedEventHandler(sender As Object, e As CellValueChangedEventArgs)
-
     ''' <summary>The tree's context menu about to show.</summary>
     Public Class TreeListMenuEventArgs
         Inherits EventArgs
@@ -113,7 +101,6 @@ Namespace Global.DevExpress.XtraTreeList
         Public Property HitInfoType As HitInfoType = HitInfoType.None
         Public Property Node As TreeListNode
         Public Property Column As TreeListColumn
-        Public Property MousePoint As Point
     End Class
 #End Region
 
@@ -168,14 +155,8 @@ Namespace Global.DevExpress.XtraTreeList
         Private Const Indent As Integer = 16
 
         Public Event FocusedNodeChanged As FocusedNodeChangedEventHandler
-        Public Event FocusedColumnChanged As EventHandler
-        Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event ShowTreeListMenu As TreeListMenuEventHandler
         Public Event TreeListMenuItemClick As TreeListMenuItemClickEventHandler
-        Public Event AfterExpand As NodeEventHandler
-        Public Event AfterCollapse As NodeEventHandler
-        Public Event NodesReloaded As EventHandler
 
         Public Sub New()
             pColumns = New TreeListColumnCollection(Me)
@@ -290,7 +271,6 @@ Namespace Global.DevExpress.XtraTreeList
                 CloseEditor()
                 pFocusedColumn = value
                 Invalidate()
-                RaiseEvent FocusedColumnChanged(Me, EventArgs.Empty)
             End Set
         End Property
 #End Region
@@ -440,7 +420,6 @@ Namespace Global.DevExpress.XtraTreeList
             If pFocused Is Nothing AndAlso pCM IsNot Nothing AndAlso pCM.Count > 0 AndAlso pCM.Position >= 0 Then pFocused = all.FirstOrDefault(Function(n) n.ListIndex = pCM.Position)
             If pFocused Is Nothing AndAlso pNodes.Count > 0 Then pFocused = pNodes(0)
             RefreshShown()
-            RaiseEvent NodesReloaded(Me, EventArgs.Empty)
             If pFocused IsNot old Then
                 SyncPosition()
                 RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(pFocused))
@@ -490,10 +469,9 @@ Namespace Global.DevExpress.XtraTreeList
 
         Friend Sub OnExpandedChanged(n As TreeListNode)
             RefreshShown()
-            If n.Expanded Then RaiseEvent AfterExpand(Me, New NodeEventArgs()) Else RaiseEvent AfterCollapse(Me, New NodeEventArgs())
         End Sub
 
-        ''' <summary>Writes a node's cell (into its row when bound) and raises CellValueChanged.</summary>
+        ''' <summary>Writes a node's cell (into its row when bound).</summary>
         Friend Sub SetNodeValue(n As TreeListNode, col As TreeListColumn, value As Object)
             If n.Record IsNot Nothing Then
                 Dim pd = FindProperty(col.FieldName)
@@ -520,7 +498,6 @@ Namespace Global.DevExpress.XtraTreeList
                 n.Values(i) = value
             End If
             Invalidate()
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs())
         End Sub
 
         Friend Function GetNodeValue(n As TreeListNode, col As TreeListColumn) As Object
@@ -700,7 +677,7 @@ Namespace Global.DevExpress.XtraTreeList
 
 #Region "Mouse, keys, editing"
         Public Function CalcHitInfo(pt As Point) As TreeListHitInfo
-            Dim hi As New TreeListHitInfo With {.MousePoint = pt}
+            Dim hi As New TreeListHitInfo
             Dim rects = ColumnRects()
             For Each kv In rects
                 If pt.X >= kv.Value.Left AndAlso pt.X < kv.Value.Right Then hi.Column = kv.Key
@@ -852,9 +829,6 @@ Namespace Global.DevExpress.XtraTreeList
                                                                            If pEditor Is ed AndAlso Not ed.ContainsFocus AndAlso (pe Is Nothing OrElse Not pe.IsPopupOpen) Then CloseEditor()
                                                                        End Sub))
                                      End Sub
-            AddHandler ed.EditValueChanged, Sub()
-                                                If ed.IsModified Then RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs())
-                                            End Sub
             Controls.Add(ed)
             ed.BringToFront()
             ed.Focus()
