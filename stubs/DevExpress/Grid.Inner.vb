@@ -239,14 +239,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim h = e.RowIndex
             Dim item = pView.GetRowCellRepositoryItem(h, col)
             Dim value = pView.GetRowCellValue(h, col)
-            If pView.HasCustomDrawCell() Then
-                e.PaintBackground(e.ClipBounds, Rows(h).Selected)
-                Dim ce As New RowCellCustomDrawEventArgs(Convert.ToString(e.FormattedValue))
-                If pView.RaiseCustomDrawCell(ce) Then
-                    e.Handled = True
-                    Return
-                End If
-            End If
             Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0 OrElse Rows(h).Selected
             Dim chk = TryCast(item, RepositoryItemCheckEdit)
             If chk IsNot Nothing Then
@@ -466,7 +458,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
-            pView.RaiseMouseUp(ToGrid(e))
             If e.Button = MouseButtons.Right Then
                 ShowMenu(e)
                 Return
@@ -479,14 +470,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             pDownRow = -1
         End Sub
 
-        ''' <summary>A click on the focused cell: RowCellClick, then the editor opens and takes the
-        ''' click: its Click, then what lies under it (a button is pressed, a check box toggled).</summary>
+        ''' <summary>A click on the focused cell: the editor opens and takes the click: its Click,
+        ''' then what lies under it (a button is pressed, a check box toggled).</summary>
         Private Sub CellClicked(e As MouseEventArgs, ci As Integer)
             Dim col = ShownColumn(ci)
             If col Is Nothing Then Return
-            Dim rc As New RowCellClickEventArgs(ToGrid(e))
-            pView.RaiseRowCellClick(rc)
-            If rc.Handled Then Return
             Dim ed = pView.ShowEditorCore()
             If ed Is Nothing Then Return
             Dim p = ed.PointToClient(PointToScreen(e.Location))
@@ -534,7 +522,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)
             If pView.ActiveEditor IsNot Nothing Then pView.CloseEditor()
             MyBase.OnMouseWheel(e)
-            pView.RaiseMouseWheel(ToGrid(e))
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)
@@ -545,16 +532,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             pView.RaiseDoubleClick(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseEnter(e As EventArgs)
-            MyBase.OnMouseEnter(e)
-            pView.RaiseMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(e As EventArgs)
-            MyBase.OnMouseLeave(e)
-            pView.RaiseMouseLeave(e)
         End Sub
 
         ''' <summary>A header click sorts by the column (Shift keeps the other sorted columns).</summary>
@@ -684,13 +661,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
             pKeyRaised = Keys.None
             MyBase.OnKeyUp(e)
-            pView.RaiseKeyUp(e)
         End Sub
 
         ''' <summary>A character typed on a cell opens its editor with that character.</summary>
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
-            pView.RaiseKeyPress(e)
             If e.Handled OrElse Char.IsControl(e.KeyChar) OrElse e.KeyChar = " "c AndAlso TypeOf pView.ActiveEditor Is CheckEdit Then Return
             If pView.ActiveEditor IsNot Nothing Then Return
             Dim te = TryCast(pView.ShowEditorCore(), TextEdit)
@@ -705,11 +680,10 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             pView.RaiseGotFocus(e)
         End Sub
 
-        ''' <summary>Leaving the grid posts and closes its open editor before LostFocus.</summary>
+        ''' <summary>Leaving the grid posts and closes its open editor.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
             pView.CloseEditor()
             MyBase.OnLeave(e)
-            pView.RaiseLostFocus(e)
         End Sub
 
         Protected Overrides Sub OnDragEnter(drgevent As DragEventArgs)

@@ -36,12 +36,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
 
     Public Delegate Sub FocusedRowChangedEventHandler(sender As Object, e As FocusedRowChangedEventArgs)
 
-    Public Class FocusedColumnChangedEventArgs
-        Inherits EventArgs
-    End Class
-
-    Public Delegate Sub FocusedColumnChangedEventHandler(sender As Object, e As FocusedColumnChangedEventArgs)
-
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
         Private pColumn As GridColumn
@@ -109,21 +103,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
     End Class
 
     Public Delegate Sub InvalidRowExceptionEventHandler(sender As Object, e As InvalidRowExceptionEventArgs)
-
-    ''' <summary>Arguments of CustomDrawCell: the cell's text; a handler that sets Handled keeps the
-    ''' grid from drawing the cell.</summary>
-    Public Class RowCellCustomDrawEventArgs
-        Inherits EventArgs
-
-        Public Sub New(displayText As String)
-            Me.DisplayText = displayText
-        End Sub
-
-        Public Property DisplayText As String
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub RowCellCustomDrawEventHandler(sender As Object, e As RowCellCustomDrawEventArgs)
 #End Region
 
 #Region "Options"
@@ -184,19 +163,11 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Private pGrid As GridControl
         Private pLayout As New OptionsLayoutGrid
 
-        Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
         Public Event GotFocus As EventHandler
-        Public Event LostFocus As EventHandler
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyUp As KeyEventHandler
-        Public Event KeyPress As KeyPressEventHandler
         Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
         Public Event MouseMove As MouseEventHandler
-        Public Event MouseWheel As MouseEventHandler
-        Public Event MouseEnter As EventHandler
-        Public Event MouseLeave As EventHandler
 
         Public Property Name As String = ""
 
@@ -254,7 +225,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Sub RaiseClick(e As EventArgs)
-            RaiseEvent Click(Me, e)
             If IsFocusedView Then pGrid.RaiseViewClick(e, False)
         End Sub
 
@@ -267,44 +237,16 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             RaiseEvent GotFocus(Me, e)
         End Sub
 
-        Friend Sub RaiseLostFocus(e As EventArgs)
-            RaiseEvent LostFocus(Me, e)
-        End Sub
-
         Friend Sub RaiseKeyDown(e As KeyEventArgs)
             RaiseEvent KeyDown(Me, e)
-        End Sub
-
-        Friend Sub RaiseKeyUp(e As KeyEventArgs)
-            RaiseEvent KeyUp(Me, e)
-        End Sub
-
-        Friend Sub RaiseKeyPress(e As KeyPressEventArgs)
-            RaiseEvent KeyPress(Me, e)
         End Sub
 
         Friend Sub RaiseMouseDown(e As MouseEventArgs)
             RaiseEvent MouseDown(Me, e)
         End Sub
 
-        Friend Sub RaiseMouseUp(e As MouseEventArgs)
-            RaiseEvent MouseUp(Me, e)
-        End Sub
-
         Friend Sub RaiseMouseMove(e As MouseEventArgs)
             RaiseEvent MouseMove(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseWheel(e As MouseEventArgs)
-            RaiseEvent MouseWheel(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseEnter(e As EventArgs)
-            RaiseEvent MouseEnter(Me, e)
-        End Sub
-
-        Friend Sub RaiseMouseLeave(e As EventArgs)
-            RaiseEvent MouseLeave(Me, e)
         End Sub
 
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -340,19 +282,12 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         Friend Const NewItemHandle As Integer = Integer.MinValue + 1
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
-        Public Event FocusedColumnChanged As FocusedColumnChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
         Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event ValidateRow As ValidateRowEventHandler
         Public Event InvalidRowException As InvalidRowExceptionEventHandler
         Public Event ValidatingEditor As BaseContainerValidateEditorEventHandler
-        Public Event InvalidValueException As InvalidValueExceptionEventHandler
         Public Event ShowingEditor As CancelEventHandler
-        Public Event ShownEditor As EventHandler
-        Public Event HiddenEditor As EventHandler
-        Public Event RowCountChanged As EventHandler
-        Public Event ColumnFilterChanged As EventHandler
-        Public Event DataSourceChanged As EventHandler
 
         Public Sub New()
             pColumns = New GridColumnCollection(Me)
@@ -537,7 +472,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             RebuildRows(False)
             Dim h = If(pCM IsNot Nothing AndAlso pCM.Count > 0, HandleOfListIndex(pCM.Position), If(pRows.Count > 0, 0, InvalidHandle))
             SetFocusedRowInternal(h, True, prev)
-            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Sub List_Changed(sender As Object, e As ListChangedEventArgs)
@@ -614,7 +548,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             If newFocus < 0 AndAlso pRows.Count > 0 Then newFocus = 0
             If pRows.Count = 0 Then newFocus = InvalidHandle
             OnRowsChanged(True)
-            RaiseEvent RowCountChanged(Me, EventArgs.Empty)
             SetFocusedRowInternal(newFocus, True, pFocusedRow)
         End Sub
 
@@ -862,7 +795,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             If prev Is value Then Return
             pFocusedColumn = value
             OnFocusedColumnMoved()
-            RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs())
         End Sub
 
         Friend Overridable Sub OnFocusedColumnMoved()
@@ -1021,14 +953,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             Return Not ce.Cancel
         End Function
 
-        Friend Sub RaiseShownEditor()
-            RaiseEvent ShownEditor(Me, EventArgs.Empty)
-        End Sub
-
-        Friend Sub RaiseHiddenEditor()
-            RaiseEvent HiddenEditor(Me, EventArgs.Empty)
-        End Sub
-
         ''' <summary>Raises ValidatingEditor for a value about to be posted; the handler may change
         ''' it. Returns the (possibly changed) value, or False when it is refused.</summary>
         Friend Function ValidateEditorValue(ByRef value As Object) As Boolean
@@ -1038,15 +962,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 value = e.Value
                 Return True
             End If
-            Dim ie As New InvalidValueExceptionEventArgs(If(e.ErrorText <> "", e.ErrorText, "Invalid value"), e.Value)
-            RaiseEvent InvalidValueException(Me, ie)
-            If ie.ExceptionMode = ExceptionMode.DisplayError Then
-                MessageBox.Show(ie.ErrorText, ie.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ElseIf ie.ExceptionMode = ExceptionMode.Ignore Then
-                HideEditor()
-            ElseIf ie.ExceptionMode = ExceptionMode.ThrowException Then
-                Throw New InvalidOperationException(ie.ErrorText)
-            End If
+            MessageBox.Show(If(e.ErrorText <> "", e.ErrorText, "Invalid value"), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Function
 
@@ -1089,7 +1005,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
                 pFilters(column) = text
             End If
             RebuildRows(True)
-            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
         End Sub
 
         Friend Function GetColumnFilter(column As GridColumn) As String
@@ -1111,7 +1026,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
             pFilters.Clear()
             OnFiltersCleared()
             RebuildRows(True)
-            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
         End Sub
 
         Friend Overridable Sub OnFiltersCleared()
@@ -1145,22 +1059,4 @@ Namespace Global.DevExpress.XtraGrid.Views.Base
         End Function
     End Class
 
-End Namespace
-
-Namespace Global.DevExpress.XtraEditors.Controls
-    Public Class InvalidValueExceptionEventArgs
-        Inherits EventArgs
-
-        Public Sub New(errorText As String, value As Object)
-            Me.ErrorText = errorText
-            Me.Value = value
-        End Sub
-
-        Public Property ErrorText As String
-        Public Property Value As Object
-        Public Property WindowCaption As String = "Error"
-        Public Property ExceptionMode As ExceptionMode = ExceptionMode.DisplayError
-    End Class
-
-    Public Delegate Sub InvalidValueExceptionEventHandler(sender As Object, e As InvalidValueExceptionEventArgs)
 End Namespace

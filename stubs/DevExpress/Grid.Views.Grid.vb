@@ -162,18 +162,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
 #End Region
 
 #Region "Event arguments"
-    Public Class RowCellClickEventArgs
-        Inherits MouseEventArgs
-
-        Public Sub New(e As MouseEventArgs)
-            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-        End Sub
-
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub RowCellClickEventHandler(sender As Object, e As RowCellClickEventArgs)
-
     Public Class RowCellStyleEventArgs
         Inherits EventArgs
         Private pRowHandle As Integer
@@ -301,12 +289,8 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Private pShownColumns As New List(Of GridColumn)
         Private pLastGroupColumns As String = ""
 
-        Public Event RowCellClick As RowCellClickEventHandler
-        Public Event RowClick As RowClickEventHandler
         Public Event RowCellStyle As RowCellStyleEventHandler
-        Public Event CustomDrawCell As RowCellCustomDrawEventHandler
         Public Event CustomRowCellEdit As CustomRowCellEditEventHandler
-        Public Event CustomRowCellEditForEditing As CustomRowCellEditEventHandler
         Public Event PopupMenuShowing As PopupMenuShowingEventHandler
         Public Event EndGrouping As EventHandler
 
@@ -487,13 +471,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Return If(e.RepositoryItem, item)
         End Function
 
-        Friend Function GetEditingRepositoryItem(rowHandle As Integer, column As GridColumn) As RepositoryItem
-            Dim item = GetRowCellRepositoryItem(rowHandle, column)
-            Dim e As New CustomRowCellEditEventArgs(rowHandle, column, item)
-            RaiseEvent CustomRowCellEditForEditing(Me, e)
-            Return If(e.RepositoryItem, item)
-        End Function
-
         ''' <summary>The appearance a cell is drawn with (column's, then RowCellStyle's changes).</summary>
         Friend Function GetCellAppearance(rowHandle As Integer, column As GridColumn) As AppearanceObject
             Dim a As New AppearanceObject
@@ -505,20 +482,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(rowHandle, column, a))
             Return a
         End Function
-
-        Friend Function HasCustomDrawCell() As Boolean
-            Return CustomDrawCellEvent IsNot Nothing
-        End Function
-
-        Friend Function RaiseCustomDrawCell(e As RowCellCustomDrawEventArgs) As Boolean
-            RaiseEvent CustomDrawCell(Me, e)
-            Return e.Handled
-        End Function
-
-        Friend Sub RaiseRowCellClick(e As RowCellClickEventArgs)
-            RaiseEvent RowCellClick(Me, e)
-            RaiseEvent RowClick(Me, New RowClickEventArgs(e))
-        End Sub
 
         Friend Sub RaisePopupMenuShowing(e As PopupMenuShowingEventArgs)
             RaiseEvent PopupMenuShowing(Me, e)
@@ -555,7 +518,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim ci = pShownColumns.IndexOf(col)
             If ci < 0 OrElse h >= Inner.RowCount Then Return Nothing
             Inner.ShowFocus(h, col)
-            Dim item = GetEditingRepositoryItem(h, col)
+            Dim item = GetRowCellRepositoryItem(h, col)
             If item Is Nothing Then Return Nothing
             Dim ed = item.CreateEditor()
             ed.EditValue = GetRowCellValue(h, col)
@@ -576,7 +539,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Inner.Controls.Add(ed)
             ed.BringToFront()
             ed.Focus()
-            RaiseShownEditor()
             Return ed
         End Function
 
@@ -592,7 +554,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             ed.Dispose()
             If hadFocus AndAlso Inner.CanFocus Then Inner.Focus()
             Inner.Invalidate()
-            RaiseHiddenEditor()
         End Sub
 
         Public Overrides Sub HideEditor()
@@ -739,16 +700,6 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         End Function
 #End Region
     End Class
-
-    Public Class RowClickEventArgs
-        Inherits MouseEventArgs
-
-        Public Sub New(e As MouseEventArgs)
-            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-        End Sub
-    End Class
-
-    Public Delegate Sub RowClickEventHandler(sender As Object, e As RowClickEventArgs)
 
 End Namespace
 
