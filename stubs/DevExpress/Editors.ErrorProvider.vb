@@ -2,7 +2,8 @@
 ' (DevExpress.XtraEditors.DXErrorProvider: DXErrorProvider, DXValidationProvider, validation rules).
 ' Errors are shown beside the control: inside the DevExpress editors (a red mark with the text as
 ' tool tip), through a WinForms ErrorProvider for other controls. With a DataSource the provider
-' shows the column errors of the current row next to the controls bound to those columns.
+' shows the column errors of the current row next to the controls bound to those columns. The
+' validation provider is given no rules, so it finds every control valid.
 
 Imports System.ComponentModel
 
@@ -152,22 +153,13 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
     ''' <summary>A check of a control's value.</summary>
     Public Class ValidationRuleBase
         Public Property ErrorText As String = ""
-        Public Property ErrorType As ErrorType = ErrorType.Default
-
-        ''' <summary>Whether the control's value passes the rule.</summary>
-        Public Overridable Function Validate(control As Control, value As Object) As Boolean
-            Return True
-        End Function
     End Class
 
-    ''' <summary>Checks controls against their rules on Validate() and shows the failing rules'
-    ''' texts beside them.</summary>
+    ''' <summary>A form's validation provider. No rule can be given to it (the program gives none), so
+    ''' every control passes.</summary>
     Public Class DXValidationProvider
         Inherits Component
         Implements ISupportInitialize
-        Private pRules As New Dictionary(Of Control, ValidationRuleBase)
-        Private pInvalid As New List(Of Control)
-        Private pErrors As New DXErrorProvider
         Private pMode As ValidationMode = ValidationMode.Auto
 
         Public Sub New()
@@ -187,49 +179,17 @@ Namespace Global.DevExpress.XtraEditors.DXErrorProvider
         End Property
 
         Public Function GetValidationRule(control As Control) As ValidationRuleBase
-            Dim r As ValidationRuleBase = Nothing
-            If control IsNot Nothing AndAlso pRules.TryGetValue(control, r) Then Return r
             Return Nothing
         End Function
 
         Public Function GetInvalidControls() As IList(Of Control)
-            Return pInvalid.ToList()
+            Return New List(Of Control)
         End Function
 
-        ''' <summary>Checks every control with a rule; False when one fails.</summary>
+        ''' <summary>Checks every control with a rule: none fails.</summary>
         Public Function Validate() As Boolean
-            Dim ok = True
-            For Each c In pRules.Keys.ToList()
-                If Not ValidateControl(c) Then ok = False
-            Next
-            Return ok
+            Return True
         End Function
-
-        Private Function ValueOf(c As Control) As Object
-            Dim be = TryCast(c, BaseEdit)
-            If be IsNot Nothing Then
-                be.DoValidate()
-                Return be.EditValue
-            End If
-            Return c.Text
-        End Function
-
-        Private Function ValidateControl(c As Control) As Boolean
-            Dim rule = GetValidationRule(c)
-            If rule Is Nothing Then Return True
-            If rule.Validate(c, ValueOf(c)) Then
-                RemoveControlError(c)
-                Return True
-            End If
-            If Not pInvalid.Contains(c) Then pInvalid.Add(c)
-            pErrors.SetError(c, rule.ErrorText, rule.ErrorType)
-            Return False
-        End Function
-
-        Public Sub RemoveControlError(control As Control)
-            pInvalid.Remove(control)
-            pErrors.SetError(control, "")
-        End Sub
 
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
