@@ -72,11 +72,9 @@ Namespace Global.DevExpress.XtraTreeList
 
     Public Delegate Sub FocusedNodeChangedEventHandler(sender As Object, e As FocusedNodeChangedEventArgs)
 
-    ''' <summary>The tree's context menu about to show.</summary>
+    ''' <summary>Arguments of ShowTreeListMenu, raised on a right click (the tree shows no menu of its own).</summary>
     Public Class TreeListMenuEventArgs
         Inherits EventArgs
-
-        Public Property Allow As Boolean = True
     End Class
 
     Public Delegate Sub TreeListMenuEventHandler(sender As Object, e As TreeListMenuEventArgs)
@@ -743,15 +741,7 @@ Namespace Global.DevExpress.XtraTreeList
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
             If e.Button <> MouseButtons.Right OrElse ContextMenuStrip IsNot Nothing Then Return
-            Dim menu As New Utils.Menu.DXPopupMenu
-            Dim args As New TreeListMenuEventArgs()
-            RaiseEvent ShowTreeListMenu(Me, args)
-            If Not args.Allow OrElse menu.Items.Count = 0 Then Return
-            For Each it In menu.Items
-                Dim item = it
-                AddHandler item.Click, Sub() RaiseEvent TreeListMenuItemClick(Me, New TreeListMenuItemClickEventArgs())
-            Next
-            menu.CreateContextMenu().Show(Me, e.Location)
+            RaiseEvent ShowTreeListMenu(Me, New TreeListMenuEventArgs())
         End Sub
 
         Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)

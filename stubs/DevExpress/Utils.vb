@@ -494,8 +494,6 @@ Namespace Global.DevExpress.Utils.Menu
             pClick = click
         End Sub
 
-        Public Event Click As EventHandler
-
         Public Property Tag As Object
         Public Property Image As Image
         Public Property Enabled As Boolean = True
@@ -513,7 +511,6 @@ Namespace Global.DevExpress.Utils.Menu
 
         Public Sub OnClick()
             If pClick IsNot Nothing Then pClick(Me, EventArgs.Empty)
-            RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
     End Class
 
