@@ -66,7 +66,7 @@ Public Class ReportsTests
         Try
             Find(Of Button)(vForm.UcSearchFillter, "btnApply").PerformClick()
             Dim vNotes As DataTable = CType(vForm.grdInquiry.DataSource, DataTable)
-            vForm.grvInquiry.FocusedRowHandle = FindRow(vForm.grvInquiry, "Id", "3")
+            FocusRow(vForm.grvInquiry, "Id", "3")
 
             Dim vImages As Integer = -1
             Dim vPlayed As String = IO.Path.Combine(IO.Path.GetTempPath(), "WMPLib-played.txt")
@@ -111,7 +111,7 @@ Public Class ReportsTests
             vType.SelectedIndex = 0
             AnswerDialog("Load Filter", Sub(vDialog)
                                             Dim vView As GridView = CType(vDialog, frmLoadMonitoringFilter).grvFilters
-                                            vView.FocusedRowHandle = FindRow(vView, "mf_name", vName)
+                                            FocusRow(vView, "mf_name", vName)
                                             DoubleClick(vView)
                                         End Sub)
             Find(Of Button)(vForm.UcSearchFillter, "btnLoad").PerformClick()
@@ -152,7 +152,7 @@ Public Class ReportsTests
             vCustomer.SortOrder = DevExpress.Data.ColumnSortOrder.None
             AnswerDialog("Load Layout", Sub(vDialog)
                                             Dim vView As GridView = CType(vDialog, frmLoadMonitoringLayout).grvLayouts
-                                            vView.FocusedRowHandle = FindRow(vView, "mlh_name", vName)
+                                            FocusRow(vView, "mlh_name", vName)
                                             DoubleClick(vView)
                                         End Sub)
             vForm.btnloadLayout.PerformClick()
@@ -160,7 +160,7 @@ Public Class ReportsTests
 
             AnswerDialog("Load Layout", Sub(vDialog)
                                             Dim vView As GridView = CType(vDialog, frmLoadMonitoringLayout).grvLayouts
-                                            vView.FocusedRowHandle = FindRow(vView, "mlh_name", vName)
+                                            FocusRow(vView, "mlh_name", vName)
                                             ' Ctrl+R deletes the focused layout.
                                             GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("RaiseKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vView, {New KeyEventArgs(Keys.Control Or Keys.R)})
                                             vDialog.Close()
@@ -295,13 +295,6 @@ Public Class ReportsTests
 
     Private Shared Function Find(Of T As Control)(ByVal Parent As Control, ByVal Name As String) As T
         Return AllControls(Parent).OfType(Of T).First(Function(c) c.Name = Name)
-    End Function
-
-    Private Shared Function FindRow(ByVal View As GridView, ByVal Column As String, ByVal Value As String) As Integer
-        For h As Integer = 0 To View.RowCount - 1
-            If CStr(View.GetRowCellValue(h, Column)) = Value Then Return h
-        Next
-        Return -1
     End Function
 
     ''' <summary>A double click on the view's focused row.</summary>

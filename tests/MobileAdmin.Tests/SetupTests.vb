@@ -389,13 +389,6 @@ Public Class SetupTests
         Return Nothing
     End Function
 
-    Private Shared Sub FocusRow(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Field As String, ByVal Value As String)
-        For vRow As Integer = 0 To View.RowCount - 1
-            If Convert.ToString(View.GetRowCellValue(vRow, Field)) = Value Then View.FocusedRowHandle = vRow : Exit Sub
-        Next
-        Throw New InvalidOperationException(Value & " is not listed")
-    End Sub
-
     ''' <summary>The text of the message box the action shows (answered with OK).</summary>
     Private Shared Function MessageOf(ByVal Action As Action) As String
         Dim vText As String = Nothing

@@ -95,6 +95,14 @@ Friend Module TestDatabase
         Return New SD.DataManip(Connect()).CreateDisconnectedDataTable(Sql, CommandType.Text, Values.Select(Function(v, i) New MySqlConnector.MySqlParameter(vNames(i), v)).ToList)
     End Function
 
+    ''' <summary>Focuses the view's row that shows that value in the field.</summary>
+    Public Sub FocusRow(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Field As String, ByVal Value As String)
+        For vRow As Integer = 0 To View.RowCount - 1
+            If Convert.ToString(View.GetRowCellValue(vRow, Field)) = Value Then View.FocusedRowHandle = vRow : Exit Sub
+        Next
+        Throw New InvalidOperationException(Value & " is not listed")
+    End Sub
+
     Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
