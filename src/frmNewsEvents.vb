@@ -565,16 +565,16 @@ Public Class frmNewsEvents
         Dim [not] As New Notification
         Dim res As iPushNotification.NotificationStatus
         For Each drvPro As DataRowView In dvProTO
-        If pNewsServices = BLNewsEvents.ScreenType.Services Then
-            ' The message is "name - description"; e.g. name "Opening" and description "Doors at
-            ' 9" give "Opening - Doors at 9". The screen type picks the services or news/events
-            ' send method.
-            res = [not].SendServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
+            If pNewsServices = BLNewsEvents.ScreenType.Services Then
+                ' The message is "name - description"; e.g. name "Opening" and description "Doors at
+                ' 9" give "Opening - Doors at 9". The screen type picks the services or news/events
+                ' send method.
+                res = [not].SendServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
 
-        Else
-            res = [not].SendNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
+            Else
+                res = [not].SendNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), Nev_nameTextEdit.Text + " - " + Nev_descTextEdit.Text, iPushNotification.MobileAppCode.All)
 
-        End If
+            End If
         Next
 
 
@@ -589,13 +589,13 @@ Public Class frmNewsEvents
             Dim [not] As New Notification
             Dim res As iPushNotification.NotificationStatus
             For Each drvPro As DataRowView In dvProTO
-            If pNewsServices = BLNewsEvents.ScreenType.Services Then
-                res = [not].SendSubServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "SubService - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
+                If pNewsServices = BLNewsEvents.ScreenType.Services Then
+                    res = [not].SendSubServicesNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "SubService - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
 
-            Else
-                res = [not].SendSubNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "Subnews - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
+                Else
+                    res = [not].SendSubNewsEventsNotification(drvPro("rg_id"), drvPro("rgt_devicetoken"), drvPro("rgt_devicetype"), "Subnews - " + BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.NameColumn).ToString(), iPushNotification.MobileAppCode.All)
 
-            End If
+                End If
             Next
         End If
     End Sub

@@ -373,7 +373,9 @@ Namespace Global.DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function CreatePopupControl() As Control
-            Dim mc As New MonthCalendar With {.MaxSelectionCount = 1}
+            ' The calendar is sized in the font of the drop-down it is shown in (the menu font), so
+            ' the drop-down gets the size of the calendar it shows.
+            Dim mc As New MonthCalendar With {.MaxSelectionCount = 1, .Font = SystemFonts.MenuFont}
             If TypeOf EditValue Is Date Then mc.SetDate(CDate(EditValue))
             AddHandler mc.DateSelected, Sub(s, e) AcceptPopupValue(e.Start.Date)
             AddHandler mc.KeyDown, Sub(s, e)

@@ -26,6 +26,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
         Private pDownCol As Integer = -1
         Friend Syncing As Boolean
         Friend Building As Boolean
+        Friend Leaving As Boolean
 
         ''' <summary>Raised when columns were laid out, resized or scrolled (the filter row follows).</summary>
         Friend Event ColumnsMoved As EventHandler
@@ -680,9 +681,15 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             pView.RaiseGotFocus(e)
         End Sub
 
-        ''' <summary>Leaving the grid posts and closes its open editor.</summary>
+        ''' <summary>Leaving the grid posts and closes its open editor; the focus goes on where it
+        ''' was going (a slid-out dock panel keeps it).</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
-            pView.CloseEditor()
+            Leaving = True
+            Try
+                pView.CloseEditor()
+            Finally
+                Leaving = False
+            End Try
             MyBase.OnLeave(e)
         End Sub
 

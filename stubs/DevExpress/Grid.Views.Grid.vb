@@ -552,7 +552,7 @@ Namespace Global.DevExpress.XtraGrid.Views.Grid
             Dim hadFocus = ed.ContainsFocus
             Inner.Controls.Remove(ed)
             ed.Dispose()
-            If hadFocus AndAlso Inner.CanFocus Then Inner.Focus()
+            If hadFocus AndAlso Inner.CanFocus AndAlso Not Inner.Leaving Then Inner.Focus()
             Inner.Invalidate()
         End Sub
 

@@ -75,6 +75,10 @@ Public Class InitializationTests
             vProfiles.Fill(intCmpSeq:=1)
             Dim vDevices As String = String.Join(",", vProfiles.AsEnumerable.Select(Function(r) r("rg_id") & " " & r("rgt_devicetoken") & " Sent").OrderBy(Function(t) t, StringComparer.Ordinal))
             Assert.Equal("4: " & vDevices, Sends("Subnews - Tasting Day Beirut"))
+            ' The logo cell's View button slides the image viewer out with the sub-item's logo.
+            vForm.BlSubNewsEventsGridView.GetDataRow(0)("Logo") = "cola.png"
+            ClickCell(vForm.BlSubNewsEventsGridView, 0, vForm.colsne_logo, True)
+            Assert.True(vForm.DockPanImgViewer.Visible AndAlso vForm.picEditDock.Image IsNot Nothing)
             vForm.BlSubNewsEventsGridView.FocusedRowHandle = 1
             PressKey(vForm.grdSub, Keys.Control Or Keys.R)
             vForm.btnSendNotification.PerformClick()
