@@ -15,41 +15,14 @@ Public Class InitializationTests
 
     <Fact>
     Public Sub AboutUsEditedAsHtmlIsSavedAndKeepsItsImages()
-        Dim vForm As New frmAboutUs
-        vForm.Show()
-        Try
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
-            AnswerDialog("HTML", Sub(vHtml)
-                                     CType(vHtml, frmHtml).txtHtml.Text = "<html><body><p>Open on Sundays.</p></body></html>"
-                                     vHtml.Close()
-                                 End Sub)
-            vForm.btnHtml.PerformClick()
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
-            Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
-            Assert.Equal("<html><body><p>Open on Sundays.</p></body></html>", Query("select au_DescriptionHtml from swm_AboutUs where au_ID = 1").Rows(0)(0))
-            ' The gallery was not opened: the images deleted before the save are written back.
-            Assert.Equal("warehouse.jpg", Query("select group_concat(URL) from swm_Images where ScreenType = 3 and ParentID = 1").Rows(0)(0))
-        Finally
-            vForm.Close()
-        End Try
+        Assert.Equal("<html><body><p>Open on Sundays.</p></body></html>", SaveAboutUsEditedIn("HTML", Function(f) f.btnHtml, Sub(vHtml) CType(vHtml, frmHtml).txtHtml.Text = "<html><body><p>Open on Sundays.</p></body></html>"))
+        ' The gallery was not opened: the images deleted before the save are written back.
+        Assert.Equal("warehouse.jpg", Query("select group_concat(URL) from swm_Images where ScreenType = 3 and ParentID = 1").Rows(0)(0))
     End Sub
 
     <Fact>
     Public Sub AboutUsEditedInTheRichTextEditorIsSavedWithTheMobileViewportTag()
-        Dim vForm As New frmAboutUs
-        vForm.Show()
-        Try
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
-            AnswerDialog("Rich Text Editor", Sub(vEditor)
-                                                 CType(vEditor, frmRichText).rchTxt.Text = "Open daily."
-                                                 vEditor.Close()
-                                             End Sub)
-            vForm.btnEditor.PerformClick()
-            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
-            Assert.Contains("<meta name=""viewport"" content=""width=device-width; initial-scale=1.0; maximum-scale=3.0;"" />", CStr(Query("select au_DescriptionHtml from swm_AboutUs where au_ID = 1").Rows(0)(0)))
-        Finally
-            vForm.Close()
-        End Try
+        Assert.Contains("<meta name=""viewport"" content=""width=device-width; initial-scale=1.0; maximum-scale=3.0;"" />", SaveAboutUsEditedIn("Rich Text Editor", Function(f) f.btnEditor, Sub(vEditor) CType(vEditor, frmRichText).rchTxt.Text = "Open daily."))
     End Sub
 
     <Fact>
@@ -178,6 +151,26 @@ Public Class InitializationTests
     End Sub
 
 #Region " Helpers "
+    ''' <summary>About Us edited: Edit, the text set in the dialog the button opens, then Save;
+    ''' gives the stored HTML.</summary>
+    Private Shared Function SaveAboutUsEditedIn(ByVal Caption As String, ByVal Button As Func(Of frmAboutUs, DevExpress.XtraEditors.SimpleButton), ByVal Answer As Action(Of Form)) As String
+        Dim vForm As New frmAboutUs
+        vForm.Show()
+        Try
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Edit)
+            AnswerDialog(Caption, Sub(vDialog)
+                                      Answer(vDialog)
+                                      vDialog.Close()
+                                  End Sub)
+            Button(vForm).PerformClick()
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Save)
+            Assert.Equal(SD.FormManagementStatus.Browse, vForm.FormManagement.FormStatus)
+            Return CStr(Query("select au_DescriptionHtml from swm_AboutUs where au_ID = 1").Rows(0)(0))
+        Finally
+            vForm.Close()
+        End Try
+    End Function
+
     ''' <summary>Ctrl+N in the sub-items grid, then the new row's title.</summary>
     Private Shared Function AddSubItem(ByVal Form As frmNewsEvents, ByVal Title As String) As DataRow
         PressKey(Form.grdSub, Keys.Control Or Keys.N)
