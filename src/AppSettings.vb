@@ -160,6 +160,7 @@ Public Class AppSettings
             LoadWServices()
 
         Catch ex As Exception
+            MyUtil.WriteToLog(ex, EventLogEntryType.Error)
             DM = Nothing
             Return False
         End Try
