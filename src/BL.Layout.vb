@@ -224,8 +224,8 @@ Public Class blMonitoringLayout : Implements IMyUtil
         pDP.AddDataParameter("@mlh_description", SqlDbType.VarChar, Description)
         pDP.AddDataParameter("@mlh_User", SqlDbType.VarChar, User)
         pDP.AddDataParameter("@mlh_originalUser", SqlDbType.VarChar, OriginalUser)
-        pDP.AddDataParameter("@mlh_layout", SqlDbType.VarBinary, Layout.GetBuffer)
-        pDP.AddDataParameter("@mlh_gridLayout", SqlDbType.VarBinary, LayoutGrid.GetBuffer)
+        pDP.AddDataParameter("@mlh_layout", SqlDbType.VarBinary, Layout.ToArray)
+        pDP.AddDataParameter("@mlh_gridLayout", SqlDbType.VarBinary, LayoutGrid.ToArray)
         pDP.AddDataParameter("@mlh_default", SqlDbType.Bit, DefaultLayout)
         pDP.AddDataParameter("@mlh_addUser", SqlDbType.VarChar, AddUser)
         pDP.AddDataParameter("@mlh_addDate", SqlDbType.DateTime, AddDate)
@@ -285,6 +285,7 @@ Public Class blMonitoringLayout : Implements IMyUtil
         pDP.AddDataParameter("@mlh_TrxType", SqlDbType.Int, TrxType)
         MyUtil.LastQueryRowCount = DataManip.ExecuteSPDisconnectCommandNonQuery(DataManip.OwnerSP & "spwm_DeleteMonitoringLayout", (pDP.GetParameterColection))
         pDP.Dispose()
+        Return True
     End Function
 
     Public Function DeleteRow(ByVal dr As System.Data.DataRow) As Boolean Implements SD.ClassManip.IMyUtil.DeleteRow
