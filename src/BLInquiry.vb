@@ -53,12 +53,17 @@ Public Class blInquiry
         Dim DbParam As SD.DataParam
         DbParam = DataManip.CreateParameterManip()
 
-        DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
-        DbParam.AddDataParameter("@strUserName", SqlDbType.VarChar, AppSettings.GetSettings.UserName)
-        DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, "")
-        DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, MultipleSelection)
+        Try
+            DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
+            DbParam.AddDataParameter("@strUserName", SqlDbType.VarChar, AppSettings.GetSettings.UserName)
+            DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, "")
+            DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, MultipleSelection)
 
-        Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpCompany", CommandType.StoredProcedure, DbParam.GetParameterColection)
+            Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpCompany", CommandType.StoredProcedure, DbParam.GetParameterColection)
+        Finally
+            DbParam.Dispose()
+            DbParam = Nothing
+        End Try
 
     End Function
 
@@ -67,11 +72,16 @@ Public Class blInquiry
         Dim DbParam As SD.DataParam
         DbParam = DataManip.CreateParameterManip()
 
-        DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
-        DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, " isNull(aux_blocked, 0) = 0 and cust_cmp_seq " & IIf(cmp <> "", cmp, " = " & AppSettings.GetSettings.CompanySeq))
-        DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
+        Try
+            DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
+            DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, " isNull(aux_blocked, 0) = 0 and cust_cmp_seq " & IIf(cmp <> "", cmp, " = " & AppSettings.GetSettings.CompanySeq))
+            DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
 
-        Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpCustomer", CommandType.StoredProcedure, DbParam.GetParameterColection)
+            Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpCustomer", CommandType.StoredProcedure, DbParam.GetParameterColection)
+        Finally
+            DbParam.Dispose()
+            DbParam = Nothing
+        End Try
 
     End Function
 
@@ -80,11 +90,16 @@ Public Class blInquiry
         Dim DbParam As SD.DataParam
         DbParam = DataManip.CreateParameterManip()
 
-        DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
-        DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, IIf(customer <> "", " rpaux.aux_id " & customer, ""))
-        DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
+        Try
+            DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
+            DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, IIf(customer <> "", " rpaux.aux_id " & customer, ""))
+            DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
 
-        Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpContacts", CommandType.StoredProcedure, DbParam.GetParameterColection)
+            Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpContacts", CommandType.StoredProcedure, DbParam.GetParameterColection)
+        Finally
+            DbParam.Dispose()
+            DbParam = Nothing
+        End Try
 
     End Function
 
@@ -92,13 +107,17 @@ Public Class blInquiry
 
         Dim DbParam As SD.DataParam
         DbParam = DataManip.CreateParameterManip()
-        DbParam = DataManip.CreateParameterManip()
 
-        DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
-        DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, " sat_cmp_seq " & IIf(cmp <> "", cmp, " = " & AppSettings.GetSettings.CompanySeq))
-        DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
+        Try
+            DbParam.AddDataParameter("@strCodes", SqlDbType.VarChar, filter)
+            DbParam.AddDataParameter("@strAnd", SqlDbType.VarChar, " sat_cmp_seq " & IIf(cmp <> "", cmp, " = " & AppSettings.GetSettings.CompanySeq))
+            DbParam.AddDataParameter("@intMultiSelect", SqlDbType.Int, 1)
 
-        Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpActionTypes", CommandType.StoredProcedure, DbParam.GetParameterColection)
+            Return DataManip.CreateDisconnectedDataTable(DataManip.OwnerSP & "spwm_GetHelpActionTypes", CommandType.StoredProcedure, DbParam.GetParameterColection)
+        Finally
+            DbParam.Dispose()
+            DbParam = Nothing
+        End Try
 
     End Function
 
@@ -115,6 +134,7 @@ Public Class blInquiry
             pDataManip.OpenAdmConnection()
             Return pDataManip.CreateDataTable(pDataManip.OwnerSP & "spwm_getHelpUser", CommandType.StoredProcedure, DbParam.GetParameterColection)
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return Nothing
         Finally
             DbParam.Dispose()
