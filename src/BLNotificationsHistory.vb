@@ -65,7 +65,9 @@ Public Class BLNotificationsHistory
             objDP.AddDataParameter("@strUsername", SqlDbType.VarChar, Username)
             objDP.AddDataParameter("@strDeviceType", SqlDbType.VarChar, DeviceType)
             objDP.AddDataParameter("@strDeviceToken", SqlDbType.VarChar, DeviceToken)
+            objDP.AddDataParameter("@intCmpSeq", SqlDbType.Int, CompanySeq)
             objDP.AddDataParameter("@intAuxType", SqlDbType.Int, AuxType)
+            objDP.AddDataParameter("@intAuxId", SqlDbType.Int, AuxId)
 
             ' The procedure name carries the OwnerSP prefix, the same one GetReportStoredProcedure
             ' builds, so both always name the same procedure.
