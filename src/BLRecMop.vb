@@ -65,6 +65,7 @@ Public Class BLRecMop
                 e.Row.Item(PDCBankch_aux_typeColumn) = ""
                 e.Row.Item(fk_auxb_code_PDCBankColumn) = System.DBNull.Value
                 e.Row.Item(PDCBankauxb_nameColumn) = System.DBNull.Value
+                e.Row.SetColumnError(fk_ch_account_no_PDCBankColumn, "")
 
             End If
         ElseIf strColName = cura_code1Column.ColumnName Then
