@@ -243,12 +243,12 @@ Public Class BLRegProfiles
         Select Case e.Column.ColumnName
             Case rg_activeColumn.ColumnName
                 ' Activation fills the default SO username first, then flags a third party type
-                ' still at -1. Deactivation only clears the SO username error.
+                ' still blank or at -1. Deactivation only clears the SO username error.
                 If e.ProposedValue = True Then
                     FillDefaultParams(e.Row)
                     ' -1 is the "not chosen" value for the third party type. It is the same value
                     ' the app change writes and the default of the intAuxType filter.
-                    If e.Row.Item(rg_AuxTypeColumn.ColumnName) = -1 Then
+                    If e.Row.Item(rg_AuxTypeColumn.ColumnName).ToString = "" OrElse e.Row.Item(rg_AuxTypeColumn.ColumnName) = -1 Then
                         e.Row.SetColumnError(rg_AuxTypeColumn, "Third Party Type is not specified")
                     Else
                         e.Row.SetColumnError(rg_AuxTypeColumn, "")
