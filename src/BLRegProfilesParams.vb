@@ -108,7 +108,6 @@ Public Class BLRegProfilesParams
         Try
             dpManip.AddDataParameter("@intProfileID", SqlDbType.Decimal, TrxID)
             pDataManip.FillDisconnectedDataTable(Me, pDataManip.OwnerSP & "spwm_GetRegProfilesParams", CommandType.StoredProcedure, dpManip.GetParameterColection)
-            dpManip.Dispose()
             If Rows.Count > 0 Then
                 Return True
             End If
@@ -116,6 +115,8 @@ Public Class BLRegProfilesParams
         Catch ex As Exception
             SD.Util.MyUtil.CatchException(ex)
             Return False
+        Finally
+            dpManip.Dispose()
         End Try
     End Function
 
@@ -273,6 +274,7 @@ Public Class BLRegProfilesParams
                     e.Row(fk_ps_codeColumn.ColumnName) = DBNull.Value
                     e.Row(POSNameColumn.ColumnName) = DBNull.Value
                     e.Row(JDBrCodeColumn.ColumnName) = DBNull.Value
+                    e.Row(JDBrNameColumn.ColumnName) = DBNull.Value
 
                 End If
 
@@ -348,12 +350,13 @@ Public Class BLRegProfilesParams
     End Sub
 
     Public Function ValidateProfilesCompanies(ByVal intProfileId As Double, ByVal strUsername As String, ByVal strCompaniesSeqs As String) As DataTable
+        Dim dpManip As SD.DataParam = Nothing
         Try
             ' This replaces the shared DataManip instance. A DataManip assigned earlier through
             ' the property is discarded for this call and for every later Insert, Update, Delete
             ' and Fill.
             pDataManip = New SD.DataManip(AppSettings.GetSettings)
-            Dim dpManip As SD.DataParam = pDataManip.CreateParameterManip
+            dpManip = pDataManip.CreateParameterManip
             dpManip.AddDataParameter("@intProfileId", SqlDbType.Int, intProfileId)
             dpManip.AddDataParameter("@strUsername", SqlDbType.VarChar, strUsername)
             dpManip.AddDataParameter("@strCompaniesSeqs", SqlDbType.VarChar, strCompaniesSeqs)
@@ -365,6 +368,10 @@ Public Class BLRegProfilesParams
         Catch ex As Exception
             SD.Util.MyUtil.CatchException(ex)
             Return Nothing
+        Finally
+            If dpManip IsNot Nothing Then
+                dpManip.Dispose()
+            End If
         End Try
     End Function
 
