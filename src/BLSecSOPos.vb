@@ -78,9 +78,10 @@ Public Class BLSecSOPos
             ' from the global settings.
             pDataManip = New SD.DataManip(AppSettings.GetSettings)
 
-            ' Select skips rows marked Deleted, so they are not sent. CopyToDataTable throws
-            ' on an empty table, and the catch below turns that into False.
-            Dim _dt As DataTable = Me.Select("1=1").CopyToDataTable
+            ' Select skips rows marked Deleted, so they are not sent. With no rows left an
+            ' empty table of the same structure is sent.
+            Dim _rows As DataRow() = Me.Select("1=1")
+            Dim _dt As DataTable = If(_rows.Length > 0, _rows.CopyToDataTable, Me.Clone())
 
             Dim ParamsColl As SD.DataParam = pDataManip.CreateParameterManip
             ParamsColl.AddDataParameter("@dtSecPos", SqlDbType.Structured, _dt)
