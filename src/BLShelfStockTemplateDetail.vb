@@ -162,7 +162,7 @@ Public Class BLShelfStockTemplateDetail
         ' Clearing must come after the copy has been taken. Clearing first would send an empty
         ' table to the procedure.
         MyUtil.Clear()
-        Dim SqlPrm As SD.DataParam = pDataManip.CreateParameterManip
+        Dim SqlPrm As SD.DataParam = Nothing
         Try
 
             SqlPrm = pDataManip.CreateParameterManip
@@ -175,6 +175,7 @@ Public Class BLShelfStockTemplateDetail
             pDataManip.FillDisconnectedDataTable(Me, pDataManip.OwnerSP & "spwm_FillShelfStockTemplateDetailByCatalog ", CommandType.StoredProcedure _
                                                  , SqlPrm.GetParameterColection)
             SqlPrm.Dispose()
+            SqlPrm = Nothing
 
             If Me.Rows.Count > 0 Then
                 Return True
@@ -182,6 +183,7 @@ Public Class BLShelfStockTemplateDetail
                 Return False
             End If
         Catch ex As Exception
+            If SqlPrm IsNot Nothing Then SqlPrm.Dispose()
             Util.CatchException(ex)
             Return False
         End Try
