@@ -96,7 +96,7 @@ Partial Public Class DualList
         Do While SelectedList.MoveNext = True
             Dim selectedItem As Object = SelectedList.Current
 
-            lstDic.Add(lstDefaultItems.Item(selectedItem).ToString, selectedItem)
+            lstDic.Add((From item In lstDefaultItems Where item.Value = selectedItem.ToString Select item.Key).First(), selectedItem.ToString)
         Loop
         Return lstDic
     End Function
@@ -114,6 +114,9 @@ Partial Public Class DualList
         Dim keysArr() As String = Split(ItemKeys.ToLower, ",")
 
         'clear the list box
+        For Each oldItem As Object In lstSelected.Items
+            lstDefault.Items.Add(oldItem)
+        Next
         lstSelected.Items.Clear()
         'load the selected items
         For i As Integer = 0 To UBound(keysArr)
@@ -179,11 +182,11 @@ Partial Public Class DualList
                 oObject = Me.pListBox.Items(Me.pListBox.IndexFromPoint(Me.pPointer))
                 'Check if the item is valid
                 If oObject Is Nothing Then Exit Sub
+                If ctrListBox IsNot Me.pListBox AndAlso ctrListBox.Items.Contains(oObject) = True Then Exit Sub
                 'Remove the item from the source listbox
                 Me.pListBox.Items.Remove(oObject)
 
                 'Check if the item being moved is dragged over a blank area i.e. index returned is negative
-                If ctrListBox.Items.Contains(oObject) = True Then Exit Sub
                 If nIndex = -1 Then
                     ctrListBox.Items.Add(oObject)
                 Else
