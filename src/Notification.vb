@@ -103,18 +103,23 @@ Public Class Notification
         Dim cNotificationsHistory As New BLNotificationsHistory
         Dim Temp As New PushNotif()
         Dim nRow As DataRow = cNotificationsHistory.NewRow
-        cNotificationsHistory.DataManip.OpenConnection()
-        nRow(cNotificationsHistory.fk_rg_idColumn) = ProfileId
-        nRow(cNotificationsHistory.nh_NotificationSentColumn) = NotifSent
-        nRow(cNotificationsHistory.nh_NotificationInfoColumn) = NotifInfo
-        nRow(cNotificationsHistory.nh_NotificationColumn) = Message
-        nRow(cNotificationsHistory.nh_NotificationProtocolColumn) = IIf(Protocol = "", ProtocolType.Misc, Protocol)
-        nRow(cNotificationsHistory.nh_devicetokenColumn) = DeviceToken
-        nRow(cNotificationsHistory.nh_devicetypeColumn) = DeviceType
-        nRow(cNotificationsHistory.nh_MobileAppColumn) = Temp.getMobileAppName(Application)
-        cNotificationsHistory.InsertRow(nRow)
-        cNotificationsHistory.Dispose()
+        Try
+            cNotificationsHistory.DataManip.OpenConnection()
+            nRow(cNotificationsHistory.fk_rg_idColumn) = ProfileId
+            nRow(cNotificationsHistory.nh_NotificationSentColumn) = NotifSent
+            nRow(cNotificationsHistory.nh_NotificationInfoColumn) = NotifInfo
+            nRow(cNotificationsHistory.nh_NotificationColumn) = Message
+            nRow(cNotificationsHistory.nh_NotificationProtocolColumn) = IIf(Protocol = "", ProtocolType.Misc, Protocol)
+            nRow(cNotificationsHistory.nh_devicetokenColumn) = DeviceToken
+            nRow(cNotificationsHistory.nh_devicetypeColumn) = DeviceType
+            nRow(cNotificationsHistory.nh_MobileAppColumn) = Temp.getMobileAppName(Application)
+            cNotificationsHistory.InsertRow(nRow)
+        Finally
+            cNotificationsHistory.DataManip.CloseConnection()
+            cNotificationsHistory.Dispose()
+        End Try
         Temp = Nothing
+        Return True
     End Function
 
 End Class
