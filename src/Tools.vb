@@ -130,7 +130,7 @@ Public Class Tools
     Public Shared Function IsValidEmailFormat(ByVal s As String) As Boolean
         ' The local part and each domain label must start and end with a letter or digit; the last
         ' label is 2 to 9 letters.
-        Return Regex.IsMatch(s, "^([0-9a-zA-Z]([-\.\w]*[0-9a-zA-Z])*@([0-9a-zA-Z][-\w]*[0-9a-zA-Z]\.)+[a-zA-Z]{2,9})$")
+        Return Regex.IsMatch(s, "^([0-9a-zA-Z]([-\.\w]*[0-9a-zA-Z])*@([0-9a-zA-Z]([-\w]*[0-9a-zA-Z])?\.)+[a-zA-Z]{2,9})$")
     End Function
 
     Public Shared Function GetOverRegProfilesNbUsers() As String
