@@ -226,9 +226,9 @@ Public Class BLMenuSecurity
 
         pDatap = DataManip.CreateParameterManip
 
-        ' sec_id is read from the Current version, so the row must not already be marked Deleted
-        ' when passed in.
-        pDatap.AddDataParameter("@SecId", SqlDbType.Decimal, CurrentRow.sec_id)
+        ' sec_id is read from the Original version when the row is already marked Deleted, since
+        ' such a row has no Current version to read.
+        pDatap.AddDataParameter("@SecId", SqlDbType.Decimal, CurrentRow(sec_idColumn.ColumnName, If(CurrentRow.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)))
 
         MyUtil.LastQueryRowCount = DataManip.ExecuteSPCommandNonQuery(DataManip.OwnerSP & "spwm_DeleteMenuSecurity", pDatap.GetParameterColection)
         pDatap.Dispose()
