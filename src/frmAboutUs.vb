@@ -89,8 +89,8 @@ Public Class frmAboutUs
     ''' <summary>
     ''' Saves the header first, then rewrites the image set. Old image rows for this au_ID are
     ''' deleted and the current ones saved again, so whatever the gallery holds replaces what was
-    ''' stored. Any failed step returns False before EndSave. An exception also returns False, with
-    ''' nothing logged here.
+    ''' stored. Any failed step returns False before EndSave. An exception is logged and also
+    ''' returns False.
     ''' </summary>
     Public Function Save() As Boolean Implements SD.IFormManagement.Save
         Try
@@ -107,6 +107,7 @@ Public Class frmAboutUs
             If Not MyUtil.EndSave() Then Return False
             Return True
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
     End Function
@@ -212,5 +213,6 @@ Public Class frmAboutUs
             ' Takes back the images object the gallery returns; Save writes it.
             pBlAboutUsImages = .SubNewsEventsImages()
         End With
+        pFrm.Dispose()
     End Sub
 End Class
