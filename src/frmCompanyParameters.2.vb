@@ -53,7 +53,7 @@ Partial Public Class frmCompanyParameters
 
     Private Function GetRetGridRow(ByVal WithEndEdit As Boolean) As DSInitialization.spwm_FillRetMopRow
 
-        Return DirectCast(BLRecMopGridView.GetFocusedDataRow, DSInitialization.spwm_FillRetMopRow)
+        Return DirectCast(BLRetMopGridView.GetFocusedDataRow, DSInitialization.spwm_FillRetMopRow)
 
     End Function
 
