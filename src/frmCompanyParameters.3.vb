@@ -117,7 +117,8 @@ Partial Public Class frmCompanyParameters
                 AppSettings.GetSettings.LoadCompanyParameters()
             End If
         Catch ex As Exception
-            ' Any exception makes Save return False, with no message raised in this method.
+            ' Any exception is reported through CatchException and makes Save return False.
+            CatchException(ex)
             Return False
         End Try
 
