@@ -107,9 +107,12 @@ Public Class frmDeliveryOrderSignature
 
 
         ' The path is built by plain concatenation, so the configured folder must end with a
-        ' separator. FromFile throws if the file is missing or not an image, and the file stays
-        ' open while the image is in use.
-        Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(AppSettings.GetSettings.GeneralParams.gp_UploadedImagesLocalPath & _URL)
+        ' separator. FromFile throws if the file is missing or not an image; the image is copied
+        ' so the file is closed once it has been read.
+        Dim img As System.Drawing.Image
+        Using fileImg As System.Drawing.Image = System.Drawing.Image.FromFile(AppSettings.GetSettings.GeneralParams.gp_UploadedImagesLocalPath & _URL)
+            img = New System.Drawing.Bitmap(fileImg)
+        End Using
         picEdit.Image = img
         ' At 20 percent, an 860 by 575 image fits the 172 by 115 box.
         picEdit.Properties.ZoomPercent = 20
