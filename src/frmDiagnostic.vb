@@ -483,6 +483,7 @@ Public Class frmDiagnostic
         If lstDiagnosticType.SelectedItem = "Items" Then
             pBLGetDiagnostic.FillItemsDiagnostic(IIf(IsDBNull(GetHeaderRow()("CmpSeq")), 0, GetHeaderRow()("CmpSeq")), IIf(IsDBNull(GetHeaderRow()("cl_id")), 0, GetHeaderRow()("cl_id")), IIf(IsDBNull(GetHeaderRow()("AuxId")), 0, GetHeaderRow()("AuxId")), cboItemsTrxType.EditValue, IIf(IsDBNull(GetHeaderRow()("ia_id")), "", GetHeaderRow()("ia_id")))
         End If
+        Return True
     End Function
 
     Public Function Delete() As Boolean Implements SD.IFormManagement.Delete
