@@ -130,6 +130,7 @@ Public Class frmGeneralParameters
             ' ImagePath from these reloaded settings, not from the edit box.
             AppSettings.GetSettings.LoadGeneralParameters()
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
         Return True
@@ -361,22 +362,23 @@ Public Class frmGeneralParameters
     End Sub
 
     Private Sub btnMainImages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainImages.Click
-        Dim ProductForm As New frmImageGallery
-        With ProductForm
-            .SubNewsEventsImages = pBLMainImages
-            .SubNewsEventsID = -1
-            ' The path comes from the saved settings. A banner path typed but not yet saved is not
-            ' used here until Save reloads the settings. Where the separator is "/", backslashes
-            ' become "/" (the gallery reads the images through System.Drawing, which takes the path
-            ' as given).
-            .ImagePath = AppSettings.GetSettings.GeneralParams.gp_MainImagesLocalPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
-            .FormStatus = MyUtil.FormAction
-            .NewsServices = BLSubNewsEventsImages.ScreenType.Main
-            .ShowDialog(Me)
-            ' The dialog may return a different image object, so it is copied back after the
-            ' dialog closes. Save writes whatever object is held here.
-            pBLMainImages = .SubNewsEventsImages
-        End With
+        Using ProductForm As New frmImageGallery
+            With ProductForm
+                .SubNewsEventsImages = pBLMainImages
+                .SubNewsEventsID = -1
+                ' The path comes from the saved settings. A banner path typed but not yet saved is
+                ' not used here until Save reloads the settings. Where the separator is "/",
+                ' backslashes become "/" (the gallery reads the images through System.Drawing, which
+                ' takes the path as given).
+                .ImagePath = AppSettings.GetSettings.GeneralParams.gp_MainImagesLocalPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
+                .FormStatus = MyUtil.FormAction
+                .NewsServices = BLSubNewsEventsImages.ScreenType.Main
+                .ShowDialog(Me)
+                ' The dialog may return a different image object, so it is copied back after the
+                ' dialog closes. Save writes whatever object is held here.
+                pBLMainImages = .SubNewsEventsImages
+            End With
+        End Using
     End Sub
 
     ''' <summary>
