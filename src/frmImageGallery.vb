@@ -71,7 +71,7 @@ Public Class frmImageGallery
         If FormStatus = SD.FormActionStatus.Delete Then Exit Sub
         With imgFileDialog
             .Filter = "Image Files|*.jpg;*.jpeg;*.gif;*.bmp;*.png"
-            .InitialDirectory = CStr(39)
+            .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
             .Title = "Select a Picture"
             If .ShowDialog() = DialogResult.OK Then
 
@@ -109,13 +109,16 @@ Public Class frmImageGallery
                 imgName = pImagePath & fllName
             End If
         End If
-        photoImg = Image.FromFile(imgName)
+        Using fileImg As Image = Image.FromFile(imgName)
+            photoImg = New Bitmap(fileImg)
+        End Using
         Dim gal1Item As New GalleryItem()
         With gal1Item
             .Image = photoImg
             .HoverImage = photoImg
             .Caption = fllName
             .Tag = fllName
+            .Hint = imgName
         End With
         Gallery1.Gallery.Groups(0).Items.Add(gal1Item)
     End Function
@@ -228,8 +231,8 @@ Public Class frmImageGallery
     End Sub
 
     Private Sub ItemCheckChanged(ByVal sender As Object, ByVal e As GalleryItemEventArgs) Handles Gallery1.Gallery.ItemCheckedChanged
-        ' Tag is a bare file name, so the path is rebuilt from pImagePath.
-        picViewer.LoadAsync(pImagePath & CStr(e.Item.Tag))
+        ' Hint holds the full path the image was loaded from.
+        picViewer.LoadAsync(CStr(e.Item.Hint))
         picViewer.EditValue = e.Item.Tag
     End Sub
 
@@ -353,6 +356,7 @@ Public Class frmImageGallery
             clonedEventsImages.HoverImage = evnsImg.HoverImage
             clonedEventsImages.Caption = evnsImg.Caption
             clonedEventsImages.Tag = evnsImg.Tag
+            clonedEventsImages.Hint = evnsImg.Hint
 
             Gallery1.Gallery.Groups(0).Items.Insert(newIndex, clonedEventsImages)
             Gallery1.Gallery.Groups(0).Items.RemoveAt(oldIndex + 1)
@@ -397,6 +401,7 @@ Public Class frmImageGallery
             clonedEventsImages.HoverImage = evnsImg.HoverImage
             clonedEventsImages.Caption = evnsImg.Caption
             clonedEventsImages.Tag = evnsImg.Tag
+            clonedEventsImages.Hint = evnsImg.Hint
 
             Gallery1.Gallery.Groups(0).Items.Insert(newIndex, clonedEventsImages)
             Gallery1.Gallery.Groups(0).Items.RemoveAt(oldIndex)

@@ -260,6 +260,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
         Public Property HoverImage As Image
         Public Property Caption As String = ""
         Public Property Tag As Object
+        Public Property Hint As String
         Public Property Checked As Boolean
 
         Public Property Visible As Boolean
