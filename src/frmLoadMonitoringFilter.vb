@@ -30,6 +30,7 @@ Public Class frmLoadMonitoringFilter
     End Sub
 
     Private Sub grvFilters_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grvFilters.DoubleClick
+        If grvFilters.GetFocusedDataRow() Is Nothing Then Exit Sub
 
         ' Needs a focused data row. CInt, CStr and CDate throw on DBNull, so every column read
         ' here must be non-null, except mf_DbDataArea, which goes through ToString instead.
