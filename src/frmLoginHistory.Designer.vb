@@ -153,7 +153,7 @@ Partial Class frmLoginHistory
         'collh_date
         '
         Me.collh_date.Caption = "Date"
-        Me.collh_date.DisplayFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+        Me.collh_date.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.collh_date.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.collh_date.FieldName = "lh_date"
         Me.collh_date.Name = "collh_date"
