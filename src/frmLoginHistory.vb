@@ -143,8 +143,8 @@ Public Class frmLoginHistory
         pBLModules.Fill(False)
         drTmp = pBLModules.Select("menu_id < 0")
 
-        ' When no module has a negative menu_id, dtModules keeps its earlier value.
-        If drTmp.Length > 0 Then dtModules = drTmp.CopyToDataTable
+        ' When no module has a negative menu_id, dtModules is an empty copy of the modules schema.
+        If drTmp.Length > 0 Then dtModules = drTmp.CopyToDataTable Else dtModules = pBLModules.Clone
 
         Dim dv As New DataView(dtModules)
         dv.Sort = " smod_id ASC"
@@ -183,6 +183,7 @@ Public Class frmLoginHistory
         ' mean no company. The row exists only after CreateTable has run in Load.
         pBLLoginHistory.Fill(dtFromDate.DateTime.Date, dtTillDate.DateTime.Date, txtUsername.Text.ToString, _
             LookUpEditModule.EditValue, IIf(IsDBNull(GetHeaderRow("CmpSeq")), 0, GetHeaderRow("CmpSeq")))
+        Return True
 
     End Function
 
