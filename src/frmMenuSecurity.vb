@@ -497,9 +497,9 @@ Public Class frmMenuSecurity
         If Not info.Column Is Nothing Then
             Dim viewInfo As DevExpress.XtraTreeList.ViewInfo.ColumnInfo = tree.ViewInfo.ColumnsInfo(info.Column)
             Dim r As New Rectangle(viewInfo.Bounds.Left + 3, viewInfo.Bounds.Top + 3, 12, 12)
-            If r.Contains(p) Then
+            If r.Contains(p) AndAlso MyUtil.FormStatus <> SD.FormManagementStatus.View Then
                 'meaning checkbox on the header is clicked
-                CheckUncheckNodes(Me.lstMenuByModuleRole.Nodes, info.Column.VisibleIndex, IIf(info.Column.AppearanceHeader.ForeColor = Color.Blue, True, False))
+                CheckUncheckNodes(Me.lstMenuByModuleRole.Nodes, info.Column.AbsoluteIndex, IIf(info.Column.AppearanceHeader.ForeColor = Color.Blue, True, False))
                 info.Column.AppearanceHeader.ForeColor = IIf(info.Column.AppearanceHeader.ForeColor = Color.Blue, Color.BlueViolet, Color.Blue)
             End If
         End If
