@@ -237,6 +237,7 @@ Public Class frmMenuShortcuts
             If Not MyUtil.EndSave() Then Return False
 
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
 
@@ -284,7 +285,9 @@ Public Class frmMenuShortcuts
 
         ' The stored procedure returns one row per clash with the header's company, id, module and
         ' name. Its first column is the shortcut id shown to the user.
-        If DupMenuShortcutsData.Rows.Count > 0 Then
+        If DupMenuShortcutsData Is Nothing Then
+            blnFormStatus = False
+        ElseIf DupMenuShortcutsData.Rows.Count > 0 Then
             SdStatus1.AddError("Duplicate Menu Shortcut Name with Shortcut ID: " & DupMenuShortcutsData.Rows(0).Item(0))
             blnFormStatus = False
         End If
@@ -699,6 +702,8 @@ Public Class frmMenuShortcuts
     Private Sub btnUp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUp.Click
         If MyUtil.FormStatus = SD.FormManagementStatus.View Then Exit Sub
 
+        If GetGridRow(False) Is Nothing Then Exit Sub
+
         Dim drFind() As DataRow = pBLMenuShortcutsDetail.Select("msd_order = " & GetGridRow(False).msd_order - 1)
 
         If drFind.Length > 0 Then
@@ -718,6 +723,8 @@ Public Class frmMenuShortcuts
     ''' </summary>
     Private Sub btnDown_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDown.Click
         If MyUtil.FormStatus = SD.FormManagementStatus.View Then Exit Sub
+
+        If GetGridRow(False) Is Nothing Then Exit Sub
 
         Dim drFind() As DataRow = pBLMenuShortcutsDetail.Select("msd_order = " & GetGridRow(False).msd_order + 1)
 
