@@ -71,6 +71,7 @@ Public Class frmNewsEvents
         Try
             If Not MyUtil.FormDelete() Then Return False
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
         Return True
@@ -144,10 +145,10 @@ Public Class frmNewsEvents
                 ' for the same news/services kind as the header.
                 pBLSubNewsEvents.NewsServices = pNewsServices
                 pBLSubNewsEvents.Fill(SD.MoveCursorStatus.None, GetHeaderRow(False).ID)
-                LoadImageHeader(Nev_logoTextEdit.Text)
 
                 pBLSubNewsEventsImages.NewsServices = pNewsServices
                 pBLSubNewsEventsImages.Fill(SD.MoveCursorStatus.None, GetHeaderRow(False).ID)
+                LoadImageHeader(Nev_logoTextEdit.Text)
                 Return True
             End If
             ' When the header fill fails, the logo preview still follows whatever the logo field
@@ -196,6 +197,7 @@ Public Class frmNewsEvents
             If Not MyUtil.EndSave() Then Return False
             Return True
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
     End Function
@@ -384,7 +386,7 @@ Public Class frmNewsEvents
                 If MyUtil.FormAction = SD.FormActionStatus.Browse Then Exit Sub
                 With Me.dlgChooseImg
                     .Filter = "Image Files|*.jpg;*.jpeg;*.gif;*.bmp;*.png"
-                    .InitialDirectory = CStr(39)
+                    .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
                     .Title = "Select a Logo"
 
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -404,7 +406,7 @@ Public Class frmNewsEvents
                 If MyUtil.FormAction = SD.FormActionStatus.Browse Then Exit Sub
                 ' Only the preview and the stored name are cleared; the copied file stays in
                 ' ImagesLocalPath.
-                picEdit.Image = Nothing
+                LoadImageHeader("")
                 Nev_logoTextEdit.Text = ""
 
             Case 2 'View Pic
@@ -422,6 +424,7 @@ Public Class frmNewsEvents
     End Sub
 
     Private Sub LoadImageHeader(ByVal strImageFile As String)
+        Dim oldImg As Image = picEdit.Image
         If String.IsNullOrEmpty(strImageFile) Then
             picEdit.Image = Nothing
         Else
@@ -433,6 +436,7 @@ Public Class frmNewsEvents
 
             picEdit.Image = img
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 
@@ -443,7 +447,7 @@ Public Class frmNewsEvents
                 If MyUtil.FormAction = SD.FormActionStatus.Browse Then Exit Sub
                 With Me.dlgChooseImg
                     .Filter = "Image Files|*.jpg;*.jpeg;*.gif;*.bmp;*.png"
-                    .InitialDirectory = CStr(39)
+                    .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
                     .Title = "Select a Logo"
 
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -491,12 +495,15 @@ Public Class frmNewsEvents
                     rchFrm.rchTxt.ReadOnly = False
                 End If
 
+                Dim strOrigHtml As String = rchFrm.rchTxt.HtmlText
                 rchFrm.ShowDialog()
-                ' Both columns are written back from the editor once the dialog closes, so the
-                ' plain text and HTML copies stay in step.
-                BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.DescriptionColumn) = rchFrm.rchTxt.Text
-                BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.DescriptionHtmlColumn) = rchFrm.rchTxt.HtmlText
-                BlSubNewsEventsGridView.RefreshRow(BlSubNewsEventsGridView.FocusedRowHandle)
+                ' Both columns are written back from the editor once the dialog closes with edited
+                ' text, so the plain text and HTML copies stay in step.
+                If MyUtil.FormAction <> SD.FormActionStatus.Browse AndAlso rchFrm.rchTxt.HtmlText <> strOrigHtml Then
+                    BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.DescriptionColumn) = rchFrm.rchTxt.Text
+                    BlSubNewsEventsGridView.GetFocusedDataRow(pBLSubNewsEvents.DescriptionHtmlColumn) = rchFrm.rchTxt.HtmlText
+                    BlSubNewsEventsGridView.RefreshRow(BlSubNewsEventsGridView.FocusedRowHandle)
+                End If
 
                 ' The editor's Text and HtmlText are read above, before the form is disposed.
                 rchFrm.Dispose()
@@ -535,13 +542,20 @@ Public Class frmNewsEvents
     End Sub
 
     Private Sub LoadImageDock(ByVal strImageFile As String)
+        Dim oldImg As Image = picEditDock.Image
         If String.IsNullOrEmpty(strImageFile) Then
             picEditDock.Image = Nothing
         Else
-            Dim img As Image = Image.FromFile(AppSettings.GetSettings.ImagesLocalPath & strImageFile)
-            picEditDock.Image = img
+            Try
+                Dim img As Image = Image.FromFile(AppSettings.GetSettings.ImagesLocalPath & strImageFile)
+                picEditDock.Image = img
+            Catch ex As Exception
+                SD.Util.MyUtil.CatchException(ex)
+                picEditDock.Image = Nothing
+            End Try
 
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
         ' The sliding panel is shown even when there is no image, leaving it empty.
         DockPanImgViewer.ShowSliding()
 
