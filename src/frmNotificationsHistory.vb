@@ -204,6 +204,7 @@ Public Class frmNotificationsHistory
         ' only if both change together. Company and third-party ids fall back to 0 until a lookup
         ' has filled them.
         pBLNotificationsHistory.Fill(dtFromDate.DateTime.Date, dtTillDate.DateTime.Date, IIf(cboStatus.SelectedIndex = 2, -1, cboStatus.SelectedIndex), IIf(cboProtocolType.SelectedIndex = 2, -1, cboProtocolType.SelectedIndex), txtFirstName.Text.ToString(), txtLastName.Text.ToString(), txtMobileNbr.Text.ToString(), txtUsername.Text.ToString(), cboDeviceType.EditValue, txtDeviceToken.Text.ToString(), IIf(IsDBNull(pHeaderRow("CmpSeq")), 0, pHeaderRow("CmpSeq")), cboThirdParty.EditValue, IIf(IsDBNull(pHeaderRow("AuxId")), 0, pHeaderRow("AuxId")))
+        Return True
     End Function
 
     Public Function Delete() As Boolean Implements SD.IFormManagement.Delete
