@@ -108,12 +108,13 @@ Public Class frmPosSoSecurity : Implements SD.IFormManagement
     Public Function Save() As Boolean Implements SD.IFormManagement.Save
         Try
             ' Each step runs only if the one before it returned True. A False or an exception
-            ' stops the save and returns False; exceptions get no message here.
+            ' stops the save and returns False; exceptions are reported first.
             If Not MyUtil.BeginSave() Then Return False
             If Not pBLSecSOPos.save Then Return False
             If Not MyUtil.EndSave() Then Return False
             Return True
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
     End Function
