@@ -403,12 +403,13 @@ Partial Public Class frmRegProfilesParams
     End Function
 
     ''' <summary>
-    ''' Any exception from FormSave is swallowed, so callers see only False and no error detail.
+    ''' Any exception from FormSave is shown to the user, and callers then see False.
     ''' </summary>
     Public Function Save() As Boolean Implements SD.IFormManagement.Save
         Try
             If Not MyUtil.FormSave() Then Return False
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
         Return True
