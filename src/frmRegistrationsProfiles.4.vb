@@ -282,15 +282,12 @@ Partial Public Class frmRegistrationsProfiles
 
         If strFieldName = Me.colrg_AuxType.FieldName Then
 
-            ClearProfileThirdPartyInfo(CInt(e.Value))
+            ClearProfileThirdPartyInfo(If(IsDBNull(e.Value) OrElse e.Value Is Nothing, -1, CInt(e.Value)))
 
         ElseIf strFieldName = Me.colCmpCode.FieldName Then
 
 
-            If IsDBNull(e.Value) Then
-                sClearCompanyRelated()
-            End If
-            If String.IsNullOrEmpty(e.Value.ToString()) Then
+            If e.Value Is Nothing OrElse String.IsNullOrEmpty(e.Value.ToString()) Then
                 sClearCompanyRelated()
             End If
 
