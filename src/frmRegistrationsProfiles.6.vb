@@ -88,7 +88,7 @@ Partial Public Class frmRegistrationsProfiles
 
                 FillDeviceTokens(Me.BLRegProfilesGridView.GetDataRow(Me.BLRegProfilesGridView.FocusedRowHandle))
 
-                For Each dr As Object In pBLRegProfilesTokens.Rows
+                For Each dr As Object In pBLRegProfilesTokens.Select(pBLRegProfilesTokens.DefaultView.RowFilter)
 
                     With dr
                         If .Item(pBLRegProfilesTokens.rgt_BlockedColumn.ColumnName) = True Then
@@ -120,8 +120,11 @@ Partial Public Class frmRegistrationsProfiles
                                 ' row and closes it again, so earlier sends stay recorded even if
                                 ' a later one fails.
                                 pBLRegProfiles.DataManip.OpenConnection()
-                                pBLRegProfiles.UpdateRow(Me.BLRegProfilesGridView.GetFocusedDataRow)
-                                pBLRegProfiles.DataManip.CloseConnection()
+                                Try
+                                    pBLRegProfiles.UpdateRow(Me.BLRegProfilesGridView.GetFocusedDataRow)
+                                Finally
+                                    pBLRegProfiles.DataManip.CloseConnection()
+                                End Try
                             End If
 
                             ' Builds one line per token, separated by line feeds, with no
@@ -166,7 +169,7 @@ Partial Public Class frmRegistrationsProfiles
 
         Dim dr As System.Data.DataRow
         Dim ResultStatus As iPushNotification.NotificationStatus
-        For i As Integer = 0 To dtv.Count - 1
+        For i As Integer = dtv.Count - 1 To 0 Step -1
             LocalNotifStatus = ""
             LocalNotifInfo = ""
 
@@ -174,32 +177,32 @@ Partial Public Class frmRegistrationsProfiles
 
             FillDeviceTokens(dr)
 
-            For Each devicedr As Object In pBLRegProfilesTokens.Rows
+            For Each devicedr As Object In pBLRegProfilesTokens.Select(pBLRegProfilesTokens.DefaultView.RowFilter)
                 With devicedr
+                    If .RowState = DataRowState.Deleted Then Continue For
                     If .Item(pBLRegProfilesTokens.rgt_BlockedColumn.ColumnName) = 1 Then
                         Continue For
                     End If
 
                     If SD.Util.MyUtil.IsStringEmpty(.Item(pBLRegProfilesTokens.rgt_devicetokenColumn.ColumnName)) Then Continue For
-                    If .RowState = DataRowState.Deleted Then Continue For
 
-                    ResultStatus = objNotification.SendProfileActivationNotification(dtv.Item(i).Item(Me.colrg_id.FieldName), _
+                    ResultStatus = objNotification.SendProfileActivationNotification(dr.Item(Me.colrg_id.FieldName), _
                                                             .Item(pBLRegProfilesTokens.rgt_devicetokenColumn.ColumnName), _
                                                             .Item(pBLRegProfilesTokens.rgt_devicetypeColumn.ColumnName), _
-                                                            dtv.Item(i).Item(Me.colrg_username.FieldName), _
-                                                            dtv.Item(i).Item(Me.colrg_password.FieldName), _
-                                                            dtv.Item(i).Item(Me.colrg_wsurl.FieldName), _
-                                                            dtv.Item(i).Item(Me.colrg_WsName.FieldName))
+                                                            dr.Item(Me.colrg_username.FieldName), _
+                                                            dr.Item(Me.colrg_password.FieldName), _
+                                                            dr.Item(Me.colrg_wsurl.FieldName), _
+                                                            dr.Item(Me.colrg_WsName.FieldName))
 
                     ' Marks the profile changed on every attempt, sent or not, so the row is
                     ' reported as modified even when all sends fail.
-                    If dtv.Item(i).Row.RowState = DataRowState.Unchanged Then
-                        dtv.Item(i).Row.SetModified()
+                    If dr.RowState = DataRowState.Unchanged Then
+                        dr.SetModified()
                     End If
                     If ResultStatus.Sent Then
                         ' Unlike the single send, this sets the counter to 1 rather than
                         ' incrementing it, and nothing is saved here.
-                        dtv.Item(i).Item(Me.colrg_NotificationSent.FieldName) = 1
+                        dr.Item(Me.colrg_NotificationSent.FieldName) = 1
                     End If
 
 
@@ -226,7 +229,7 @@ Partial Public Class frmRegistrationsProfiles
         Select Case e.Button.Index
             Case 0
                 ' Opening from the grid keeps any existing third-party details on the parameters.
-                OpenProfileParams(False, CInt(GetGridRow(False).Item(pBLRegProfiles.rg_AuxTypeColumn.ColumnName)))
+                OpenProfileParams(False, If(IsDBNull(GetGridRow(False).Item(pBLRegProfiles.rg_AuxTypeColumn.ColumnName)), -1, CInt(GetGridRow(False).Item(pBLRegProfiles.rg_AuxTypeColumn.ColumnName))))
         End Select
     End Sub
 
