@@ -14,7 +14,7 @@ Partial Public Class frmRegistrationsProfiles
 
     Private Sub ChangeAppConfiguration()
         GetHeaderRow()("App") = LookUpEditModule.EditValue
-        Dim CurModule = dtModules.Select("smod_name='" & LookUpEditModule.EditValue & "'")
+        Dim CurModule = dtModules.Select("smod_name='" & Convert.ToString(LookUpEditModule.EditValue).Replace("'", "''") & "'")
 
         ' With no matching module row, App is already stored but the group flag, column and lists
         ' keep their old state.
