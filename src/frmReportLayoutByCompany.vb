@@ -157,7 +157,7 @@ Public Class frmReportLayoutByCompany
             ' all of them in the default view during the save.
             pBLReport.DefaultView.RowFilter = ""
 
-            pBLReport.MyUtil.LinkDataManip(pBLReport)
+            pBLReport.MyUtil.LinkDataManip(pBLModule)
             pBLSubReport.MyUtil.LinkDataManip(pBLReport)
 
             ' Reports are saved before sub-reports. If the report save fails, no sub-report is
@@ -167,6 +167,7 @@ Public Class frmReportLayoutByCompany
             If Not MyUtil.EndSave Then Return False
             Return True
         Catch ex As Exception
+            CatchException(ex, "Error during save")
             Return False
         End Try
 
@@ -286,6 +287,7 @@ Public Class frmReportLayoutByCompany
         frm.blnAddRep = False
         frm.formstatus = MyUtil.FormStatus
         frm.ShowDialog(Me)
+        frm.Dispose()
 
     End Sub
 
@@ -300,6 +302,7 @@ Public Class frmReportLayoutByCompany
         frm.blnAddRep = True
         frm.formstatus = MyUtil.FormStatus
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub colOfflineLayoutButton_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles colOfflineLayoutButton.ButtonClick
