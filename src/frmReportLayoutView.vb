@@ -207,6 +207,7 @@ Public Class frmReportLayoutView
 
             Return True
         Catch ex As Exception
+            SD.Util.MyUtil.CatchException(ex)
             Return False
         End Try
     End Function
@@ -453,9 +454,9 @@ Public Class frmReportLayoutView
                     Dim intMax = (From x In pBLParentSubReport Select subrptorder = x("subrptorder")).Max()
                     dr.Item(i) = intMax + 1
                 Case intSpecialCol
-                    ' Copies column 9 of the last parent report row into the sub-report's special
-                    ' column.
-                    dr.Item(i) = pBLParentReport.Rows(pBLParentReport.Rows.Count - 1).Item(9)
+                    ' Copies column 9 of this report (the last parent row when adding) into the
+                    ' sub-report's special column.
+                    dr.Item(i) = IIf(pblnAddRep = False, dt.Rows(0).Item(9), pBLParentReport.Rows(pBLParentReport.Rows.Count - 1).Item(9))
                 Case Else
 
                     If drOrigin Is Nothing Then
