@@ -227,6 +227,7 @@ Public Class frmRequestReturnDetails
             .ShowDialog(Me)
 
             objSubNewsEventsImages = .SubNewsEventsImages
+            .Dispose()
         End With
     End Sub
 
