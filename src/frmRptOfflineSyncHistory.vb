@@ -53,6 +53,7 @@ Public Class frmRptOfflineSyncHistory
     pBlRptOfflineSyncHistory.Fill(deFromDate.DateTime.Date, deTillDate.DateTime.Date, CInt(IIf(IsDBNull(GetHeaderRow()("CmpSeq")) = True, 0, GetHeaderRow()("CmpSeq"))), txtUsername.Text, CInt(cboSend.EditValue))
 
     BlRptOfflineSyncHistoryGridView.RefreshData()
+    Return True
 
   End Function
 
