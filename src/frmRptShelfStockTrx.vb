@@ -95,6 +95,7 @@ Public Class frmRptShelfStockTrx
                CStr(IIf(IsDBNull(GetHeaderRow()("ssty_code")), "", GetHeaderRow()("ssty_code"))))
 
         BLGetShelfStockTrxGridView.RefreshData()
+        Return True
     End Function
 
     Public Function Delete() As Boolean Implements SD.IFormManagement.Delete
@@ -337,6 +338,9 @@ Public Class frmRptShelfStockTrx
         ShowSubSubFamilyHelp()
     End Sub
 
+    Private Sub txtType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtType.KeyDown
+        If MyUtil.IsF2KeyDown(e) Then ShowTypeHelp(True)
+    End Sub
     Private Sub txtType_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtType.Validating
         ShowTypeHelp()
     End Sub
