@@ -312,6 +312,7 @@ Partial Public Class frmRptUploadedImages
     Private Sub SaveFilter(ByVal UpdateFilter As Boolean, ByVal Filters As List(Of SearchFilterCondition))
         Dim frm As New frmMonitoringSaveFilter
         Dim DataAreasettings As IDictionary(Of String, String)
+        Dim DashBoardSettings As IDictionary(Of String, String)
         Dim i As Integer
         ' Saving works only after a filter set has been loaded. Without one, nothing is saved and
         ' no message is shown.
@@ -338,11 +339,13 @@ Partial Public Class frmRptUploadedImages
             ' Seq comes back from the dialog, whether it is a new filter or an existing one.
             Me.blMonitoringFilter.Seq = frm.Seq
         Else
+            frm.Dispose()
             Exit Sub
         End If
 
         Me.blMonitoringFilter.Name = frm.txtName.Text
         Me.blMonitoringFilter.Description = frm.txtDescription.Text
+        frm.Dispose()
         Me.blMonitoringFilter.ModuleId = Me.ModuleId
         Me.blMonitoringFilter.TrxType = Me.TrxType
         Me.blMonitoringFilter.Filters = ""
@@ -354,6 +357,11 @@ Partial Public Class frmRptUploadedImages
             ' stored as A"B. This must match the Split in the load handler.
             Me.blMonitoringFilter.Filters = Me.blMonitoringFilter.Filters + Filters(i).SqlValue & IIf(i <> Filters.Count - 1, """", "")
             Me.blMonitoringFilter.FiltersDisplay = Me.blMonitoringFilter.FiltersDisplay + Filters(i).DisplayValue & IIf(i <> Filters.Count - 1, """", "")
+        Next
+        Me.blMonitoringFilter.DbFields = ""
+        DashBoardSettings = Me.dlDashBoardColumns.GetItems
+        For i = 0 To DashBoardSettings.Count - 1
+            Me.blMonitoringFilter.DbFields = Me.blMonitoringFilter.DbFields + DashBoardSettings.Keys(i) & IIf(i <> DashBoardSettings.Count - 1, """", "")
         Next
         Me.blMonitoringFilter.DbDataArea = ""
         DataAreasettings = Me.dlDataArea.GetItems
