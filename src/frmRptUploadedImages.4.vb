@@ -197,22 +197,28 @@ Partial Public Class frmRptUploadedImages
         newCompositeLink.EnablePageDialog = True
 
         ' Only codes 0 to 6 export. Any other value writes no file.
-        Select Case (type)
-            Case 0
-                newCompositeLink.ExportToPdf(fileName)
-            Case 1
-                newCompositeLink.ExportToHtml(fileName)
-            Case 2
-                newCompositeLink.ExportToMht(fileName)
-            Case 3
-                newCompositeLink.ExportToXls(fileName)
-            Case 4
-                newCompositeLink.ExportToXlsx(fileName)
-            Case 5
-                newCompositeLink.ExportToRtf(fileName)
-            Case 6
-                newCompositeLink.ExportToText(fileName)
-        End Select
+        Try
+            Select Case (type)
+                Case 0
+                    newCompositeLink.ExportToPdf(fileName)
+                Case 1
+                    newCompositeLink.ExportToHtml(fileName)
+                Case 2
+                    newCompositeLink.ExportToMht(fileName)
+                Case 3
+                    newCompositeLink.ExportToXls(fileName)
+                Case 4
+                    newCompositeLink.ExportToXlsx(fileName)
+                Case 5
+                    newCompositeLink.ExportToRtf(fileName)
+                Case 6
+                    newCompositeLink.ExportToText(fileName)
+            End Select
+        Finally
+            Dim exportPrintingSystem = newCompositeLink.PrintingSystem
+            newCompositeLink.Dispose()
+            exportPrintingSystem.Dispose()
+        End Try
     End Sub
     Private Sub composLink_CreateMarginalHeaderArea(ByVal sender As Object, ByVal e As DevExpress.XtraPrinting.CreateAreaEventArgs)
         ' Date and time of the export, in a 200 by 20 box at the top left of the page header.
@@ -427,10 +433,10 @@ Partial Public Class frmRptUploadedImages
         AfterString = IIf(String.IsNullOrEmpty(AfterString), "", "." + AfterString)
 
         MainString = Replace(MainString, "###", "###,", , , CompareMethod.Binary)
-        ' A comma directly before the decimal point would divide the number by 1000 in a .NET
-        ' format string, so the grouping comma that Replace leaves at the end of the integer part
-        ' is removed there. With AfterDec 2 and BeforeDec 6, "######" becomes "###,###," and then
-        ' "###,###.00".
+        ' A comma at the end of the integer part would divide the number by 1000 in a .NET format
+        ' string, so the grouping comma that Replace leaves there is trimmed. With AfterDec 2 and
+        ' BeforeDec 6, "######" becomes "###,###," and then "###,###.00".
+        MainString = MainString.TrimEnd(","c)
         Dim test = Replace(MainString + AfterString, ",.", ".", , , CompareMethod.Binary)
 
         ' Three sections: positive, negative, zero. For the example above this returns
