@@ -537,12 +537,10 @@ Namespace SD
         End Function
 
         ''' <summary>
-        ''' The active filters as "Caption: value" lines (ToString gives them one per line).
+        ''' The active filters as "Caption: value" lines.
         ''' </summary>
         Public Function GetFiltersDisplay() As List(Of String)
-            Dim vLines As New DisplayList
-            vLines.AddRange(GetFilters().Select(Function(c) c.DisplayValue))
-            Return vLines
+            Return GetFilters().Select(Function(c) c.DisplayValue).ToList()
         End Function
 
         ''' <summary>
@@ -819,13 +817,6 @@ Namespace SD
             Public Values As New List(Of String)
         End Class
 
-        Private Class DisplayList
-            Inherits List(Of String)
-
-            Public Overrides Function ToString() As String
-                Return String.Join(vbLf, Me.ToArray)
-            End Function
-        End Class
 #End Region
 
     End Class

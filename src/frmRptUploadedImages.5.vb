@@ -291,11 +291,11 @@ Partial Public Class frmRptUploadedImages
         End Sub
 
     Private Sub lcgFilter_Hidden(sender As Object, e As EventArgs) Handles lcgFilter.Hidden
-        lcgFilter.OptionsToolTip.ToolTip = UcSearchFillter.GetFiltersDisplay().ToString()
+        lcgFilter.OptionsToolTip.ToolTip = String.Join("" & vbLf, UcSearchFillter.GetFiltersDisplay().ToArray())
     End Sub
 
     Private Sub lcgFilter_Hiding(sender As Object, e As EventArgs) Handles lcgFilter.Hiding
-        lcgFilter.OptionsToolTip.ToolTip = UcSearchFillter.GetFiltersDisplay().ToString()
+        lcgFilter.OptionsToolTip.ToolTip = String.Join("" & vbLf, UcSearchFillter.GetFiltersDisplay().ToArray())
     End Sub
     Private Sub layoutControl1_GroupExpandChanged(ByVal sender As Object, ByVal e As DevExpress.XtraLayout.Utils.LayoutGroupEventArgs) Handles layoutControl1.GroupExpandChanged
         ' Expand changes raised while the form is still being created are ignored.
@@ -355,61 +355,62 @@ Partial Public Class frmRptUploadedImages
             Return
         End If
 
-        Dim frmMonitoringSaveLayout As New frmMonitoringSaveLayout
+        Using frmMonitoringSaveLayout As New frmMonitoringSaveLayout
 
 
-        If Not (blMonitoringLayout Is Nothing) Then
+            If Not (blMonitoringLayout Is Nothing) Then
 
 
-            ' An unnamed layout opens the dialog empty. A named one pre-fills name, description,
-            ' default flag and Seq.
-            If Not (blMonitoringLayout.Name = "") Then
-                frmMonitoringSaveLayout.txtName.Text = blMonitoringLayout.Name
-                frmMonitoringSaveLayout.txtDescription.Text = blMonitoringLayout.Description
-                frmMonitoringSaveLayout.chkDefault.Checked = blMonitoringLayout.DefaultLayout
-                frmMonitoringSaveLayout.Seq = blMonitoringLayout.Seq
+                ' An unnamed layout opens the dialog empty. A named one pre-fills name, description,
+                ' default flag and Seq.
+                If Not (blMonitoringLayout.Name = "") Then
+                    frmMonitoringSaveLayout.txtName.Text = blMonitoringLayout.Name
+                    frmMonitoringSaveLayout.txtDescription.Text = blMonitoringLayout.Description
+                    frmMonitoringSaveLayout.chkDefault.Checked = blMonitoringLayout.DefaultLayout
+                    frmMonitoringSaveLayout.Seq = blMonitoringLayout.Seq
 
+                End If
+                frmMonitoringSaveLayout.cmpseq = blMonitoringLayout.fk_cmp_seq
+                frmMonitoringSaveLayout.moduleId = blMonitoringLayout.ModuleId
+                frmMonitoringSaveLayout.TrxType = blMonitoringLayout.TrxType
+                frmMonitoringSaveLayout.User = blMonitoringLayout.User
+
+                frmMonitoringSaveLayout.pblmonitoringLayout = blMonitoringLayout
+                frmMonitoringSaveLayout.UpdateLayout = UpdateLayout
+                ModuleId = blMonitoringLayout.ModuleId
+                TrxType = blMonitoringLayout.TrxType
+            Else
+                Exit Sub
             End If
-            frmMonitoringSaveLayout.cmpseq = blMonitoringLayout.fk_cmp_seq
-            frmMonitoringSaveLayout.moduleId = blMonitoringLayout.ModuleId
-            frmMonitoringSaveLayout.TrxType = blMonitoringLayout.TrxType
-            frmMonitoringSaveLayout.User = blMonitoringLayout.User
-
-            frmMonitoringSaveLayout.pblmonitoringLayout = blMonitoringLayout
-            frmMonitoringSaveLayout.UpdateLayout = UpdateLayout
-            ModuleId = blMonitoringLayout.ModuleId
-            TrxType = blMonitoringLayout.TrxType
-        Else
-            Exit Sub
-        End If
 
 
-        Dim res As Windows.Forms.DialogResult = frmMonitoringSaveLayout.ShowDialog()
-        If res = Windows.Forms.DialogResult.OK Then
+            Dim res As Windows.Forms.DialogResult = frmMonitoringSaveLayout.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK Then
 
-            ' Seq comes back from the dialog, so the save targets the row chosen or created there.
-            blMonitoringLayout.Seq = frmMonitoringSaveLayout.Seq
-        Else
-            Exit Sub
-        End If
+                ' Seq comes back from the dialog, so the save targets the row chosen or created there.
+                blMonitoringLayout.Seq = frmMonitoringSaveLayout.Seq
+            Else
+                Exit Sub
+            End If
 
-        blMonitoringLayout.Name = frmMonitoringSaveLayout.txtName.Text
-        blMonitoringLayout.Description = frmMonitoringSaveLayout.txtDescription.Text
-        blMonitoringLayout.DefaultLayout = frmMonitoringSaveLayout.chkDefault.Checked
-        blMonitoringLayout.ModuleId = ModuleId
-        blMonitoringLayout.TrxType = TrxType
-        ' Set before saving, so the grid stream keeps every column option.
-        grvInquiry.OptionsLayout.Columns.StoreAllOptions = True
+            blMonitoringLayout.Name = frmMonitoringSaveLayout.txtName.Text
+            blMonitoringLayout.Description = frmMonitoringSaveLayout.txtDescription.Text
+            blMonitoringLayout.DefaultLayout = frmMonitoringSaveLayout.chkDefault.Checked
+            blMonitoringLayout.ModuleId = ModuleId
+            blMonitoringLayout.TrxType = TrxType
+            ' Set before saving, so the grid stream keeps every column option.
+            grvInquiry.OptionsLayout.Columns.StoreAllOptions = True
 
-        ' A fresh stream on each save keeps older layout bytes out of the saved data.
-        blMonitoringLayout.Layout = New System.IO.MemoryStream
-        Me.layoutControl1.SaveLayoutToStream(blMonitoringLayout.Layout)
+            ' A fresh stream on each save keeps older layout bytes out of the saved data.
+            blMonitoringLayout.Layout = New System.IO.MemoryStream
+            Me.layoutControl1.SaveLayoutToStream(blMonitoringLayout.Layout)
 
-        blMonitoringLayout.LayoutGrid = New System.IO.MemoryStream
-        Me.grvInquiry.SaveLayoutToStream(blMonitoringLayout.LayoutGrid, DevExpress.Utils.OptionsLayoutBase.FullLayout)
+            blMonitoringLayout.LayoutGrid = New System.IO.MemoryStream
+            Me.grvInquiry.SaveLayoutToStream(blMonitoringLayout.LayoutGrid, DevExpress.Utils.OptionsLayoutBase.FullLayout)
 
 
-        Me.blMonitoringLayout.SaveLayout()
+            Me.blMonitoringLayout.SaveLayout()
+        End Using
 
     End Sub
 
@@ -418,15 +419,16 @@ Partial Public Class frmRptUploadedImages
         ' Replaces any previous layout object for the current module and type, and later saves use
         ' this one.
         blMonitoringLayout = New blMonitoringLayout(SD.MainSettings.MySettings.DataManip(), ModuleId, TrxType)
-        Dim frmLoadLayout As New frmLoadMonitoringLayout
-        frmLoadLayout.MonitoringLayout = blMonitoringLayout
-        Dim res As Windows.Forms.DialogResult = frmLoadLayout.ShowDialog()
-        If res = Windows.Forms.DialogResult.OK Then
-            blMonitoringLayout.Seq = frmLoadLayout.MonitoringLayout.Seq
-            loadLayout()
+        Using frmLoadLayout As New frmLoadMonitoringLayout
+            frmLoadLayout.MonitoringLayout = blMonitoringLayout
+            Dim res As Windows.Forms.DialogResult = frmLoadLayout.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK Then
+                blMonitoringLayout.Seq = frmLoadLayout.MonitoringLayout.Seq
+                loadLayout()
 
 
-        End If
+            End If
+        End Using
     End Sub
 
 
