@@ -376,14 +376,14 @@ Partial Class frmRptUploadedImages
         '
         Me.bbrXls.Caption = "Xls"
         Me.bbrXls.Id = 12
-        Me.bbrXls.ImageIndex = 10
+        Me.bbrXls.ImageIndex = 11
         Me.bbrXls.Name = "bbrXls"
         '
         'bbrXlsx
         '
         Me.bbrXlsx.Caption = "Xlsx"
         Me.bbrXlsx.Id = 13
-        Me.bbrXlsx.ImageIndex = 11
+        Me.bbrXlsx.ImageIndex = 10
         Me.bbrXlsx.Name = "bbrXlsx"
         '
         'bbrRtf
