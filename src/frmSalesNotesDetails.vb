@@ -175,19 +175,20 @@ Public Class frmSalesNotesDetails
         ' Same lookup as the voice memo button except for the final argument.
         objUploadedimages.FillUploadedImages(Me._ID, Me._CompanySeq, Me._CustomerId, 0, 0, 0, "A")
 
-        Dim imgGallery As New frmImageGallery
-        With imgGallery
-            .SubNewsEventsImages = objUploadedimages
-            .SubNewsEventsID = -1
-            .ImagePath = AppSettings.GetSettings.GeneralParams.gp_UploadedImagesLocalPath
-            .FormStatus = SD.FormActionStatus.Update
-            .NewsServices = BLSubNewsEventsImages.ScreenType.SalesNotes
-            ' ShowDialog blocks until the gallery closes, so the read-back below sees the
-            ' gallery's final state.
-            .ShowDialog(Me)
+        Using imgGallery As New frmImageGallery
+            With imgGallery
+                .SubNewsEventsImages = objUploadedimages
+                .SubNewsEventsID = -1
+                .ImagePath = AppSettings.GetSettings.GeneralParams.gp_UploadedImagesLocalPath
+                .FormStatus = SD.FormActionStatus.Update
+                .NewsServices = BLSubNewsEventsImages.ScreenType.SalesNotes
+                ' ShowDialog blocks until the gallery closes, so the read-back below sees the
+                ' gallery's final state.
+                .ShowDialog(Me)
 
-            objUploadedimages = .SubNewsEventsImages
-        End With
+                objUploadedimages = .SubNewsEventsImages
+            End With
+        End Using
     End Sub
 
     Private Sub btnVoiceMemo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVoiceMemo.Click
