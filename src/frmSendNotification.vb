@@ -304,7 +304,8 @@ Public Class frmSendNotification : Implements SD.IFormManagement
             SendingDataView.RowFilter = ""
 
         Catch ex As Exception
-
+            blnSent = False
+            Throw
         End Try
 
     End Sub
@@ -316,6 +317,7 @@ Public Class frmSendNotification : Implements SD.IFormManagement
     Private Sub bgWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorker.RunWorkerCompleted
         pDlgLoading.Close()
         pDlgLoading.Dispose()
+        If e.Error IsNot Nothing Then MsgBox("Notification Not Sent: " & e.Error.ToString)
     End Sub
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
         Try
