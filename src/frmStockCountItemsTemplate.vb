@@ -193,6 +193,7 @@ Public Class frmStockCountItemsTemplate
             End If
             Return True
         Catch ex As Exception
+            CatchException(ex)
             Return False
         End Try
     End Function
@@ -238,7 +239,9 @@ Public Class frmStockCountItemsTemplate
         ' The stored procedure returns rows for templates that clash with this header. Only the
         ' first column of the first row is shown.
         dTable = dtCheckDuplicateShelfStockTemplate()
-        If dTable.Rows.Count > 0 Then
+        If dTable Is Nothing Then
+            mResult = False
+        ElseIf dTable.Rows.Count > 0 Then
             SdStatus1.AddError("Duplicate Shelf Stock Template: " & dTable.Rows(0).Item(0))
             mResult = False
         End If
@@ -768,6 +771,7 @@ Public Class frmStockCountItemsTemplate
 
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -776,6 +780,9 @@ Public Class frmStockCountItemsTemplate
         ' A form shown with ShowDialog is not disposed by Close, so it is disposed here, and a new
         ' one is created on each click.
         dlgloading.Dispose()
+        If e.Error IsNot Nothing Then
+            CatchException(e.Error)
+        End If
     End Sub
 
     Private Sub btnDuplicateTransaction_Click(sender As Object, e As EventArgs) Handles btnDuplicateTransaction.Click
