@@ -125,9 +125,10 @@ Public Class frmSyncMobileApps
 
     Public Sub FixDataSet(ByVal TableName As String)
         ' Guarantees the named table exists so later Select calls on "SDMenu" and "SDReport" never
-        ' hit a missing table. A table added here has no columns.
+        ' hit a missing table. A table added here has only the SubModule column.
         If Not pDS.Tables.Contains(TableName) Then
             pDS.Tables.Add(New DataTable(TableName))
+            pDS.Tables(TableName).Columns.Add("SubModule", GetType(String))
         End If
     End Sub
 
@@ -162,12 +163,13 @@ Public Class frmSyncMobileApps
 
             If Not DSReport.Tables("SDSubReport") Is Nothing Then
                 ' Group Join with DefaultIfEmpty is a left outer join. A report with no
-                ' sub-reports still yields one row, and a report matching three sub-reports yields
-                ' three rows. SDReport_Id is the key column ReadXml generates for nested elements.
+                ' sub-reports still yields one row, and Take(1) keeps a report matching several
+                ' sub-reports to one row. SDReport_Id is the key column ReadXml generates for
+                ' nested elements.
                 IEReportList = From t1 In DSReport.Tables("SDReport")
                                Group Join t2 In DSReport.Tables("SDSubReport")
                                On t1("SDReport_Id") Equals t2("SDReport_Id") Into RightTableResults = Group
-                               From subRpt In RightTableResults.DefaultIfEmpty()
+                               From subRpt In RightTableResults.DefaultIfEmpty().Take(1)
                                Select New ReportXML With {.RptType = DirectCast(t1("RptType"), String),
                                                           .DBTable = DirectCast(t1("RptMenu"), String),
                                                           .RptTag = Long.Parse(CStr(t1("RptTag"))),
@@ -291,6 +293,8 @@ Public Class frmSyncMobileApps
             Dim tb As New DataTable
             If rows.Length > 0 Then
                 tb = rows.CopyToDataTable
+            Else
+                tb = pBLModules.Clone
             End If
             tb.Rows.Add()
             tb.Rows(tb.Rows.Count - 1).Item("smod_id") = -1
