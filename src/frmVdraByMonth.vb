@@ -76,6 +76,7 @@ Public Class frmVdraByMonth
             Return False
         End If
         pBLVdraByMonth.Fill(dtFromDate.DateTime.Date, dtTillDate.DateTime.Date)
+        Return True
     End Function
 
     Public Function Delete() As Boolean Implements SD.IFormManagement.Delete
@@ -127,7 +128,7 @@ Public Class frmVdraByMonth
             DelRows = pBLVdraByMonth.Select("deleted <> 0").CopyToDataTable()
 
             pBLVdraByMonth.DataManip.OpenConnection()
-            ' The connection is opened before DeleteSelectedRows and closed only after the reload.
+            ' The connection is opened before DeleteSelectedRows and closed in the Finally block.
             If pBLVdraByMonth.DeleteSelectedRows(DelRows) = True Then
                 ' The list is reloaded with the same range so the grid shows only the rows that
                 ' remain after the delete.
@@ -135,9 +136,10 @@ Public Class frmVdraByMonth
             Else
                 Return False
             End If
-            pBLVdraByMonth.DataManip.CloseConnection()
         Catch ex As Exception
             Return False
+        Finally
+            pBLVdraByMonth.DataManip.CloseConnection()
         End Try
         Return True
     End Function
