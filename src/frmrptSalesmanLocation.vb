@@ -193,9 +193,9 @@ Public Class frmrptSalesmanLocation
             GridView1.Columns("sio_user").Caption = "User"
             GridView1.Columns("sio_date").Caption = "Date"
             GridView1.Columns("sio_date").DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-            ' hh is the 12-hour hour and the pattern has no AM/PM part, so 14:05:09 displays as
-            ' 02:05:09.
-            GridView1.Columns("sio_date").DisplayFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+            ' HH is the 24-hour hour, so 14:05:09 displays as
+            ' 14:05:09.
+            GridView1.Columns("sio_date").DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
             GridView1.Columns("sio_type").Caption = "Type"
             GridView1.Columns("sio_locationName").Caption = "Location Name"
             GridView1.Columns("fk_salauxid").Caption = "Salesman Auxiliary"
