@@ -530,6 +530,7 @@ Public Class frmNewsEvents
                     ' The gallery may hand back a different images object, and Save uses whatever
                     ' is stored here.
                     pBLSubNewsEventsImages = .SubNewsEventsImages
+                    .Dispose()
                 End With
         End Select
     End Sub

@@ -289,6 +289,7 @@ Partial Public Class frmRptUploadedImages
 
 
         End If
+        frm.Dispose()
 
 
     End Sub
