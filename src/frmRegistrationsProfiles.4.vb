@@ -94,7 +94,7 @@ Partial Public Class frmRegistrationsProfiles
         pBLModules.Fill(False)
         ' Only module rows with a negative menu_id are offered as profile modules.
         Dim rowsModules() As DataRow = pBLModules.Select("menu_id < 0")
-        If rowsModules.Length > 0 Then dtModules = rowsModules.CopyToDataTable()
+        If rowsModules.Length > 0 Then dtModules = rowsModules.CopyToDataTable() Else dtModules = pBLModules.Clone
 
         Dim view As DataView
         view = New DataView(dtModules)
