@@ -92,6 +92,7 @@ Partial Public Class frmRegistrationsProfiles
             pBLRegProfilesParams.MyUtil.Clear()
             pBLRegProfilesTokens.MyUtil.Clear()
         End If
+        Return True
 
     End Function
 

@@ -375,6 +375,7 @@ Public Class frmSendNotification : Implements SD.IFormManagement
         colSending.Visible = False
 
         pBLProfilesToSendNot.Fill(txtFirstName.Text.ToString(), txtLastName.Text.ToString(), txtUsername.Text.ToString(), txtMobileNbr.Text, txtDeviceToken.Text.ToString(), cboDeviceType.EditValue(), IIf(IsDBNull(GetHeaderRow()("CmpSeq")), 0, GetHeaderRow()("CmpSeq")), cboThirdParty.EditValue, IIf(IsDBNull(GetHeaderRow()("AuxId")), 0, GetHeaderRow()("AuxId")), IIf(IsDBNull(GetHeaderRow()("UserRole")), "", GetHeaderRow()("UserRole")))
+        Return True
 
     End Function
     Public Function Delete() As Boolean Implements SD.IFormManagement.Delete
