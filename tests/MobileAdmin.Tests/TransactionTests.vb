@@ -48,6 +48,12 @@ Public Class TransactionTests
         vRow("rg_email") = "sami@cedar"
         Assert.Equal("Email is not valid", vRow.GetColumnError("rg_email"))
         Assert.Equal("", vRow("rg_email"))
+        vRow("rg_email") = "sami@m.cedar.example"
+        Assert.Equal("", vRow.GetColumnError("rg_email"))
+        ' A new row's third party type is still blank when it is activated.
+        Dim vNew As DataRow = vProfiles.NewRow
+        vNew("rg_active") = True
+        Assert.Equal("Third Party Type is not specified", vNew.GetColumnError("rg_AuxType"))
         vRow("rg_AuxType") = -1
         vRow("rg_active") = True
         Assert.Equal("Third Party Type is not specified", vRow.GetColumnError("rg_AuxType"))
@@ -185,6 +191,13 @@ Public Class TransactionTests
             Dim vView = vForm.BLNotificationsHistoryAdvBandedGridView
             Assert.Equal({"Failed"}, Column(vView, "NotificationSentDesc").Distinct.ToArray)
             Assert.Contains("Device token not registered", Column(vView, "nh_NotificationInfo"))
+
+            ' Every notification went to profiles of company 01, so company 02 lists none.
+            vForm.cboStatus.SelectedIndex = 2
+            vForm.txtUsername.EditValue = ""
+            Pick(vForm.txtCompany, "Company", "02")
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Browse)
+            Assert.Equal(0, vView.RowCount)
         Finally
             vForm.Close()
         End Try
