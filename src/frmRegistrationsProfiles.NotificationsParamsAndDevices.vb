@@ -41,16 +41,16 @@ Partial Public Class frmRegistrationsProfiles
     End Function
 
     ''' <summary>
-    ''' The cases evaluate to 0, 1, 2 and -1, the same IDs the AuxType lookup offers. Any other
+    ''' The cases are 0, 1, 2 and -1, the same IDs the AuxType lookup offers. Any other
     ''' value falls through and returns the enumeration's zero value.
     ''' </summary>
     Private Function intGetAuxType(ByVal AuxType As Integer) As Notification.ThirdPartyType
         Select Case AuxType
-            Case -1 + 1
+            Case 0
                 Return Notification.ThirdPartyType.Salesman
-            Case -1 + 2
+            Case 1
                 Return Notification.ThirdPartyType.Customer
-            Case -1 + 3
+            Case 2
                 Return Notification.ThirdPartyType.MivalinEmployee
             Case -1
                 Return Notification.ThirdPartyType.Both
