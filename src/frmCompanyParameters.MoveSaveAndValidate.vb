@@ -193,7 +193,7 @@ Partial Public Class frmCompanyParameters
         Return blnIsValid
     End Function
 
-    Private Sub frmParameters_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompanyParameters_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This must be set before dtType is built, because it decides whether the PDC type is
             ' added. MoveCursor also reads it for the Rcpt+PDC option.

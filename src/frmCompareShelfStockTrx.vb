@@ -53,10 +53,10 @@ Public Class frmCompareShelfStockTrx
     Public myRow() As DataRow
 #Region " Events "
 
-    Private Sub frmProfileTokens_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmCompareShelfStockTrx_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
     End Sub
 
-    Private Sub frmProfileTokens_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompareShelfStockTrx_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' These settings replace the designer's ones for the editor, so change them here. The edit
         ' format type becomes Custom. Quantities always show three decimals whatever the currency.

@@ -153,7 +153,7 @@ Public Class frmGrpOfUsersParams : Implements SD.IFormManagement
         ValidateForm = True
     End Function
 #Region "From Events"
-    Private Sub frmCustomMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmGrpOfUsersParams_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' This must come before InitializeForm, which takes this object and its uid column.
             ' UserTypeSec therefore has to be set before the form loads.

@@ -242,7 +242,7 @@ Public Class frmMenuSecurity
         Return (blnIsValid)
     End Function
 
-    Private Sub frmCustomMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMenuSecurity_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             pBLLoginName = New BLLoginNames(pUserTypeSec)
 

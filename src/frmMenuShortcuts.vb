@@ -355,7 +355,7 @@ Public Class frmMenuShortcuts
 
 #Region "Form Events"
 
-    Private Sub frmStockCountItemsTemplate_Load(ByVal Sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMenuShortcuts_Load(ByVal Sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pBLMenuShortcutsHeader = New BLMenuShortcutsHeader
         pBLMenuShortcutsDetail = New BLMenuShortcutsDetail()
         pBLAllMenuShortcutsDetail = New BLMenuShortcutsDetail()

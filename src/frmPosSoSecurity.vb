@@ -160,7 +160,7 @@ Public Class frmPosSoSecurity : Implements SD.IFormManagement
         Return True
     End Function
 
-    Private Sub frmLevels_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmPosSoSecurity_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' This is created first because InitializeForm and the other interface methods use
         ' pBLSecSOPos without a null check.
         pBLSecSOPos = New BLSecSOPos()

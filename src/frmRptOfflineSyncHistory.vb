@@ -191,7 +191,7 @@ Public Class frmRptOfflineSyncHistory
 
   End Sub
 
-  Private Sub frmRegistrationsProfiles_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub frmRptOfflineSyncHistory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     MyUtil.FillSecurity(MainSettings, "MnuRptOfflineSyncHistory")
 
     MyUtil.AddValidationControl(SdValidator1)

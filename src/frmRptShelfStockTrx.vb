@@ -263,7 +263,7 @@ Public Class frmRptShelfStockTrx
 
     End Sub
 
-    Private Sub frmRegistrationsProfiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRptShelfStockTrx_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This menu name also selects the report layout in PrintReport.
         MyUtil.FillSecurity(MainSettings, "MnuRptShelfCount")
         MyUtil.AddValidationControl(SdValidator1)

@@ -101,7 +101,7 @@ Partial Public Class frmRptUploadedImages
 
 #Region "Methods"
 
-    Private Sub frmMonitoringPurchTrx_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmRptUploadedImages_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If Asc(e.KeyChar) = 13 Then
             SendKeys.Send("{Tab}")
             e.Handled = True
@@ -109,7 +109,7 @@ Partial Public Class frmRptUploadedImages
 
     End Sub
 
-    Private Sub frmMonitoringPurchTrx_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmRptUploadedImages_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         lblNbRows.Text = ""
         lblTotal.Text = ""

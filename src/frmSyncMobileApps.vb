@@ -279,7 +279,7 @@ Public Class frmSyncMobileApps
     ''' InitalizeScreen must run before FillGrids because it creates pDS. CheckAllLayout must run
     ''' before the CreateDefaultStructure block because padjs is Nothing until then.
     ''' </summary>
-    Private Sub frmDBMaintenance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSyncMobileApps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             MyUtil.InitializeForm(Nothing, Nothing, Nothing, Nothing, Nothing)
             InitGridProperties(SDMenuGridControl)

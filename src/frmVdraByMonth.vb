@@ -34,7 +34,7 @@ Public Class frmVdraByMonth
 #End Region
 
 #Region "Events"
-    Private Sub frmNotificationsHistory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVdraByMonth_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyUtil.FillSecurity(Me.MainSettings, "MnuVdraByMonth")
         MyUtil.AddValidationControl(Me.SdValidator1)
         MyUtil.AddErrorProviderControl(Me.DxErrorProvider1)

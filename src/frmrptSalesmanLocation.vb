@@ -40,7 +40,7 @@ Public Class frmrptSalesmanLocation
     ''' MainSettings must be assigned before the form loads, because security is filled from it
     ''' first.
     ''' </summary>
-    Private Sub frmSalesmanLocation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmrptSalesmanLocation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyUtil.FillSecurity(MainSettings.MySettings, Me.Name)
         MyUtil.SetControlsMaxLength()
 
