@@ -174,8 +174,6 @@ Public Class BLShelfStockTemplateDetail
 
             pDataManip.FillDisconnectedDataTable(Me, pDataManip.OwnerSP & "spwm_FillShelfStockTemplateDetailByCatalog ", CommandType.StoredProcedure _
                                                  , SqlPrm.GetParameterColection)
-            SqlPrm.Dispose()
-            SqlPrm = Nothing
 
             If Me.Rows.Count > 0 Then
                 Return True
@@ -183,9 +181,10 @@ Public Class BLShelfStockTemplateDetail
                 Return False
             End If
         Catch ex As Exception
-            If SqlPrm IsNot Nothing Then SqlPrm.Dispose()
             Util.CatchException(ex)
             Return False
+        Finally
+            If SqlPrm IsNot Nothing Then SqlPrm.Dispose()
         End Try
 
     End Function

@@ -290,7 +290,7 @@ Public Class frmSyncMobileApps
             ' Module rows are the ones with menu_id < 0. An extra row with smod_id -1 stands for
             ' ALL.
             Dim rows() As DataRow = pBLModules.Select("menu_id < 0")
-            Dim tb As New DataTable
+            Dim tb As DataTable
             If rows.Length > 0 Then
                 tb = rows.CopyToDataTable
             Else
