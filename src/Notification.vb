@@ -80,18 +80,19 @@ Public Class Notification
     Function SendProfileActivationNotification(ByVal ProfileId As Integer, ByVal DeviceToken As String, ByVal DeviceType As String, ByVal Username As String, ByVal Password As String, ByVal WebserviceURL As String, ByVal WebServiceName As String) As NotificationStatus
         Try
             Dim Protocol As String = ProtocolType.ProfileActivation & "///" & Username & "///" & Password & "///" & WebserviceURL & "///" & WebServiceName
-            Return SendNotification(ProfileId, "Account '" & Username & "' Successfully Activated", DeviceToken, intDeviceType(DeviceType), Protocol, MobileAppCode.DaltaNixAdmin, "Account Activation")
+            ' The device needs the password; the history's copy of the protocol leaves it out.
+            Return SendNotification(ProfileId, "Account '" & Username & "' Successfully Activated", DeviceToken, intDeviceType(DeviceType), Protocol, MobileAppCode.DaltaNixAdmin, "Account Activation", True, ProtocolType.ProfileActivation & "///" & Username & "//////" & WebserviceURL & "///" & WebServiceName)
         Catch ex As Exception
             MyUtil.CatchException(ex)
             Return New NotificationStatus(False, "ERROR: " & ex.ToString)
         End Try
     End Function
 
-    Function SendNotification(ByVal ProfileId As Integer, ByVal Message As String, ByVal DeviceToken As String, ByVal DeviceType As DeviceType, ByVal Protocol As String, ByVal Application As MobileAppCode, Optional ByVal AndroidTitle As String = "", Optional ByVal SaveNotifHistory As Boolean = True) As NotificationStatus
+    Function SendNotification(ByVal ProfileId As Integer, ByVal Message As String, ByVal DeviceToken As String, ByVal DeviceType As DeviceType, ByVal Protocol As String, ByVal Application As MobileAppCode, Optional ByVal AndroidTitle As String = "", Optional ByVal SaveNotifHistory As Boolean = True, Optional ByVal HistoryProtocol As String = Nothing) As NotificationStatus
         Try
             Dim Temp As New PushNotif()
             Dim Res As NotificationStatus = Temp.SendPushNotification(Message, DeviceToken, DeviceType, Protocol, Application, AndroidTitle, "")
-            If SaveNotifHistory Then InsertNotificationHistory(ProfileId, Res.Sent, Res.Message, Message, Protocol, DeviceToken, DeviceType, Temp.getMobileAppName(Application))
+            If SaveNotifHistory Then InsertNotificationHistory(ProfileId, Res.Sent, Res.Message, Message, If(HistoryProtocol, Protocol), DeviceToken, DeviceType, Temp.getMobileAppName(Application))
             Temp = Nothing
             Return Res
         Catch ex As Exception

@@ -134,8 +134,9 @@ Public Class TransactionTests
 
             Assert.Equal("Token: f6e5d4c3b2a1- Sent", vView.GetDataRow(0)("NotifStatus"))
             Assert.Equal(vSent + 1, CInt(Query("select rg_NotificationSent from swm_RegistrationsProfiles where rg_id = 2").Rows(0)(0)))
-            Assert.Contains("1///market1///m1234///", Query("select nh_NotificationProtocol from swm_NotificationsHistory where fk_rg_id = 2 order by nh_id desc").Rows(0)(0).ToString)
-            Assert.Contains(Outbox(vBefore), Function(m) m.Contains("Device: IOS f6e5d4c3b2a1") AndAlso m.Contains("Account 'market1' Successfully Activated"))
+            ' The device gets the password; the history keeps the protocol without it.
+            Assert.Equal("1///market1//////https://ws.cedar-trading.example/calia///CaliaWS", Query("select nh_NotificationProtocol from swm_NotificationsHistory where fk_rg_id = 2 order by nh_id desc").Rows(0)(0).ToString)
+            Assert.Contains(Outbox(vBefore), Function(m) m.Contains("Device: IOS f6e5d4c3b2a1") AndAlso m.Contains("1///market1///m1234///") AndAlso m.Contains("Account 'market1' Successfully Activated"))
         Finally
             vForm.Close()
         End Try
