@@ -245,8 +245,8 @@ Partial Public Class frmRegProfilesParams
     End Function
 
     ''' <summary>
-    ''' Nulls the focused row's third party, warehouse, point of sale, batch and branch name, since
-    ''' these all depend on the company. The user name column is left as is.
+    ''' Nulls the focused row's third party, warehouse, point of sale, batch and branch, codes and
+    ''' names, since these all depend on the company. The user name column is left as is.
     ''' </summary>
     Private Sub ClearCompanyRelated()
         GetGridRow(False)(colfk_aux_id.FieldName) = DBNull.Value
@@ -257,6 +257,7 @@ Partial Public Class frmRegProfilesParams
         GetGridRow(False)(colPOSName.FieldName) = DBNull.Value
         GetGridRow(False)(colfk_bat_code.FieldName) = DBNull.Value
         GetGridRow(False)(colBatchName.FieldName) = DBNull.Value
+        GetGridRow(False)(colJDBrCode.FieldName) = DBNull.Value
         GetGridRow(False)(colJDBrName.FieldName) = DBNull.Value
     End Sub
 

@@ -118,6 +118,16 @@ Public Class TransactionTests
                                                End Sub)
         Assert.Contains("Printer type/ paper width cannot be empty for profiles: 01", vErrors)
         Assert.Contains("Duplicate Lines For Same Company, Company: 01", vErrors)
+        ' A line's company cleared in its cell takes the branch chosen for it along.
+        CheckLines(1, Sub(l)
+                          l.Rows(0)("JDBrCode") = "B1"
+                          l.Rows(0)("JDBrName") = "Main"
+                          Dim vView = Application.OpenForms.OfType(Of frmRegProfilesParams).Single.BLRegProfilesParamsGridView
+                          vView.FocusedColumn = vView.Columns("CmpCode")
+                          vView.ShowEditor()
+                          vView.ActiveEditor.EditValue = ""
+                          Assert.Equal(DBNull.Value, l.Rows(0)("JDBrCode"))
+                      End Sub)
     End Sub
 
     <Fact>
