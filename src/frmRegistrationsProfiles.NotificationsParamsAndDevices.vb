@@ -313,7 +313,7 @@ Partial Public Class frmRegistrationsProfiles
     ''' </summary>
     Private Sub BLRegProfilesGridView_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles BLRegProfilesGridView.CustomRowCellEdit
         If e.Column Is colrg_AuxType Then
-            Dim App As String = Me.BLRegProfilesGridView.GetRowCellValue(e.RowHandle, colrg_app)
+            Dim App As String = Me.BLRegProfilesGridView.GetRowCellValue(e.RowHandle, colrg_app).ToString
 
             Dim dtAuxTypes As New DataTable
             dtAuxTypes.Columns.Add("ID", Type.GetType("System.Int32"))

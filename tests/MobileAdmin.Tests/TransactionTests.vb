@@ -61,6 +61,23 @@ Public Class TransactionTests
     End Sub
 
     <Fact>
+    Public Sub NewRowWithNoAppYetOffersTheSellDorThirdPartyTypes()
+        Dim vForm As frmRegistrationsProfiles = OpenProfiles("SellDor")
+        Try
+            vForm.SdNavigatorBar1.PerformAction(SD.SDNavigatorBar.NavigationType.Add)
+            ' With the grid focused, the new row is drawn before its app is set.
+            Dim vView = vForm.BLRegProfilesGridView
+            vView.GetFocusedDataRow()("rg_app") = DBNull.Value
+            vView.FocusedColumn = vForm.colrg_AuxType
+            vView.ShowEditor()
+            Dim vTypes As DataView = DirectCast(vView.ActiveEditor, DevExpress.XtraEditors.LookUpEdit).Properties.DataSource
+            Assert.Equal({"Salesman", "Client", "<Not Specified>"}, vTypes.Cast(Of DataRowView).Select(Function(r) r("Name").ToString))
+        Finally
+            CloseProfiles(vForm)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DuplicatesAreRefusedInTheGridAndOnTheServer()
         Dim vForm As frmRegistrationsProfiles = OpenProfiles("SellDor")
         Try
