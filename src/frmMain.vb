@@ -17,12 +17,12 @@ Public Class frmMain
     Dim multiExe As SDMultiExe
 
     ''' <summary>
-    ''' When the settings say the form was opened from the menu, the constructor returns early.
-    ''' Settings, skins and RunForms are then never set up, so RunForms stays Nothing and every menu
-    ''' handler that calls it would fail.
+    ''' When the settings say the form was opened from the menu, the constructor returns early, after
+    ''' RunForms and before the settings and skins are set up.
     ''' </summary>
     Sub New()
         InitializeComponent()
+        RunForms = New AppRunForm(Me)
         If AppSettings.GetSettings IsNot Nothing Then
             If AppSettings.GetSettings.IsFromMenu Then
                 Exit Sub
@@ -30,7 +30,6 @@ Public Class frmMain
         End If
         LoadMainSettings()
         InitSkins()
-        RunForms = New AppRunForm(Me)
     End Sub
     Private Sub InitSkins()
         ' The bar manager is forced to initialise first so the skin items can be added to
@@ -475,8 +474,11 @@ Public Class frmMain
                 multiExe.RequestFromChild(myProcess.Id, "Action", "Show", "width", "0", "height", "0", "", "", "", "", "", "", "", "", "", "", "", "", "", "")
                 FormName.Focus()
             End If
-            ' This blocks the calling thread until the child process exits.
-            myProcess.WaitForExit()
+            ' This returns when the child process exits. Messages are handled meanwhile, so the
+            ' window and the child re-parented into it stay responsive.
+            While Not myProcess.WaitForExit(100)
+                Application.DoEvents()
+            End While
         Catch ex As Exception
             SD.Util.MyUtil.CatchException(ex)
             Try
@@ -500,7 +502,7 @@ Public Class frmMain
     Private Sub MnuRptShelfCount_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles MnuRptShelfCount.ItemClick
         RunForms.MnuRptShelfCount()
     End Sub
-    Public Sub BarSubItemEditAddMenu1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarSubItemEditAddMenu.ItemClick
+    Public Sub BarSubItemEditAddMenu1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         RunForms.BarSubItemEditAddMenu()
     End Sub
 

@@ -70,7 +70,21 @@ Public Class FormsTests
         Try
             vMain.MnuPosSoSecurity.PerformClick()
             Assert.Contains(vMain.MdiChildren, Function(f) TypeOf f Is frmPosSoSecurity)
+            ' Edit → Add runs the add action once.
+            Dim vClick = GetType(DevExpress.XtraBars.BarItem).GetField("ItemClickEvent", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Single(DirectCast(vClick.GetValue(vMain.BarSubItemEditAddMenu), [Delegate]).GetInvocationList)
         Finally
+            vMain.Dispose()
+        End Try
+
+        ' A main window made for the menu of a host program still opens screens.
+        AppSettings.GetSettings.IsFromMenu = True
+        vMain = New frmMain
+        Try
+            vMain.MnuPosSoSecurity.PerformClick()
+            Assert.Contains(vMain.MdiChildren, Function(f) TypeOf f Is frmPosSoSecurity)
+        Finally
+            AppSettings.GetSettings.IsFromMenu = False
             vMain.Dispose()
         End Try
     End Sub
