@@ -81,7 +81,7 @@ Public Class Notification
         Try
             Dim Protocol As String = ProtocolType.ProfileActivation & "///" & Username & "///" & Password & "///" & WebserviceURL & "///" & WebServiceName
             ' The device needs the password; the history's copy of the protocol leaves it out.
-            Return SendNotification(ProfileId, "Account '" & Username & "' Successfully Activated", DeviceToken, intDeviceType(DeviceType), Protocol, MobileAppCode.DaltaNixAdmin, "Account Activation", True, ProtocolType.ProfileActivation & "///" & Username & "//////" & WebserviceURL & "///" & WebServiceName)
+            Return SendNotification(ProfileId, "Account '" & Username & "' Successfully Activated", DeviceToken, intDeviceType(DeviceType), Protocol, MobileAppCode.DaltaNixAdmin, "Account Activation", HistoryProtocol:=ProtocolType.ProfileActivation & "///" & Username & "//////" & WebserviceURL & "///" & WebServiceName)
         Catch ex As Exception
             MyUtil.CatchException(ex)
             Return New NotificationStatus(False, "ERROR: " & ex.ToString)
